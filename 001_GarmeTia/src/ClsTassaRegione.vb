@@ -1,0 +1,6 @@
+''' <summary>
+''' This class declares no members, so an instance holds no data of its own.
+''' </summary>
+Public Class ClsTassaRegione
+
+End Class

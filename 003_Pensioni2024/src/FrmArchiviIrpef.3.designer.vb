@@ -1,0 +1,5 @@
+Partial Class FrmArchiviIrpef
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmDirigenti_Stipendi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents CmdCalcola As Button
+    Friend WithEvents CmdChiudi As Button
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label16 As Label
+    Friend WithEvents EtiTotale_AltriCompensi As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents CmbMeseStipendio As ComboBox
+    Friend WithEvents EtiTotaleBase As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents MTxtAnnoStipendio As MaskedTextBox
+    Friend WithEvents TxtVacanza As TextBox
+    Friend WithEvents TxtStipendioBase As TextBox
+    Friend WithEvents TxtCompensiAccessori_Altri As TextBox
+    Friend WithEvents TxtContingenza As TextBox
+    Friend WithEvents TxtAdPersonam As TextBox
+    Friend WithEvents TxtRetribuzionePosizione_Fissa As TextBox
+    Friend WithEvents TxtRetribuzionePosizione_Variabile As TextBox
+    Friend WithEvents TxtRetribuzioneRisultato As TextBox
+    Friend WithEvents TxtAltreVoci_Stipendio As TextBox
+    Friend WithEvents TxtCompensiAccessori As TextBox
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents EtiTotale_Complessivo As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents CmdNuovo As Button
+    Friend WithEvents CmdInserisci As Button
+    Friend WithEvents EtiCodiceDipende As Label
+    Private WithEvents GrdCompensiMensiliDigenti As DataGridView
+    Friend WithEvents EtiDataInizioCarrieraDirigente As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents EtiCodiceValuta As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label13 As Label
+End Class

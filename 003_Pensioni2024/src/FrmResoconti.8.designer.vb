@@ -1,0 +1,4 @@
+Partial Class FrmResoconti
+    Inherits System.Windows.Forms.Form
+
+End Class

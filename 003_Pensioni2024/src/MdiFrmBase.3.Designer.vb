@@ -1,0 +1,4 @@
+Partial Class MdiFrmBase
+    Inherits System.Windows.Forms.Form
+
+End Class
