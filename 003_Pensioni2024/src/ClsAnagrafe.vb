@@ -23,6 +23,7 @@ Public Class ClsAnagrafe
     Private _DataInizioTFR As Date = DataErrata
     Private _CodiceDipende As String = "NESSUNO"
     Private _CodiceMansioneImmissione As Integer = -1
+    Private _CodiceMansione As Integer = -1
     Private _CodiceTipoPensione As String = "Ant" ' Pensione Anticipata
     Private _NomeTipoPensione As String = "Anticipata" ' Pensione Anticipata
     Private _CkPartTime As Boolean = True
@@ -42,6 +43,7 @@ Public Class ClsAnagrafe
     Friend FlagUsaEmolumenti As Boolean = False
     Friend Flag18_Contributivo As Boolean = True
 
+    Friend DatoIndennita As String = ""
     Friend BeneficiariReversibilita As String = ""
     Friend PercentualeReversibilita As String = ""
 
@@ -71,7 +73,21 @@ Public Class ClsAnagrafe
             End Select
 
             FlagUsaEmolumenti = False
-            C_Carriera.CodiceMansioneImmissione(EffettuaRicalcolo) = _CodiceMansioneImmissione
+            C_Carriera.CodiceMansione(EffettuaRicalcolo) = _CodiceMansioneImmissione
+        End Set
+    End Property
+    ''' <summary>
+    ''' The job code of the personal data (the job combo of FrmAnagrafe), also passed on to the
+    ''' career through CodiceMansioneImmissione.
+    ''' </summary>
+    Friend Property CodiceMansione(Optional ByVal EffettuaRicalcolo As Boolean = True) As Integer
+        Get
+            Return _CodiceMansione
+        End Get
+        Set(ByVal Value As Integer)
+            _CodiceMansione = Value
+            NomeMansione = TrovaNomeMansione(Value)
+            CodiceMansioneImmissione(EffettuaRicalcolo) = Value
         End Set
     End Property
     Friend Property CodiceTipoPensione() As String
@@ -270,7 +286,7 @@ Public Class ClsAnagrafe
         Get
             ' Hours come from the job code held by C_Carriera, which differs from
             ' _CodiceMansioneImmissione after one of the codes that are not forwarded.
-            Return VBLeggeImporti.Oremansione(C_Carriera.CodiceMansioneImmissione(True))
+            Return VBLeggeImporti.Oremansione(C_Carriera.CodiceMansione(True))
         End Get
     End Property
     Friend Sub ChiudeClsAnagrafe()
@@ -294,6 +310,6 @@ Public Class ClsAnagrafe
         Dim DataTemp As Date = DataPensione.AddMonths(-1)
         DatiAnagrafe.AnnoCalcoloStipendio = DataTemp.Year
         DatiAnagrafe.MeseCalcoloStipendio = DataTemp.Month
-        DatiAnagrafe.CodiceMansione_X_Carriera(True) = 8
+        DatiAnagrafe.CodiceMansione(True) = 8
     End Sub
  End Class

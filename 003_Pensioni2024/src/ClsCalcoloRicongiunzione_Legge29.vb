@@ -150,7 +150,7 @@ Public Class ClsCalcoloRicongiunzione_Legge29
 
             ' Eta always receives the date, including the error date, so it does not keep an
             ' earlier valid one.
-            Eta.DataPresentazioneDomanda(True) = DataPresentazioneDomanda
+            Eta.DataSuccessiva(True) = DataPresentazioneDomanda
 
         End Set
     End Property
@@ -408,7 +408,7 @@ Public Class ClsCalcoloRicongiunzione_Legge29
         ' The dates are pushed again so that Eta.Anni, Mesi and Giorni reflect the current values
         ' before they are read.
         Eta.DataNascita(True) = _DataNascita
-        Eta.DataPresentazioneDomanda(True) = DataPresentazioneDomanda
+        Eta.DataSuccessiva(True) = DataPresentazioneDomanda
 
 
         ' proviamo ad "arrotondare" il periodo

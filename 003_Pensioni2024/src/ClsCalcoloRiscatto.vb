@@ -103,7 +103,7 @@ Public Class ClsCalcoloRiscatto
                 _DataPresentazioneDomanda = Eta.DataErrata
             End Try
             ' Eta receives the stored date, including the marker when parsing fails.
-            Eta.DataDomanda = _DataPresentazioneDomanda
+            Eta.DataSuccessiva = _DataPresentazioneDomanda
         End Set
         Get
             Return _DataPresentazioneDomanda

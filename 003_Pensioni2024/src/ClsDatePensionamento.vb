@@ -70,9 +70,9 @@ Public Class ClsDatePensionamento
             _DataImmissioneEconomica = value
             ' A date not later than DataErrata is passed on to the table object as DataErrata.
             If value > DataErrata Then
-                C_TabellaDatiUtili(True) = _DataImmissioneEconomica
+                C_TabellaDatiUtili.DataInizioruolo(True) = _DataImmissioneEconomica
             Else
-                C_TabellaDatiUtili(True) = _DataErrata
+                C_TabellaDatiUtili.DataInizioruolo(True) = _DataErrata
             End If
             If EffettuaRicalcolo Then
                 RicalcolaDatePensione()

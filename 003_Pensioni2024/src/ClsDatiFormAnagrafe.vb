@@ -134,7 +134,7 @@ Public Class ClsDatiFormAnagrafe
             End Try
             ' The economic hire date is passed to C_Carriera as a Date.
             C_Carriera.DataImmissioneEconomica(True) = _DataImmissioneEconomica
-            C_Pensione_CalcoliDatiUtili(True) = _DataImmissioneEconomica  'dobbiamo effettuare i ricalcoli
+            C_Pensione_CalcoliDatiUtili.DataInizioruolo(True) = _DataImmissioneEconomica  'dobbiamo effettuare i ricalcoli
             ' An error text is only written here, never cleared. It is reset to empty only by
             ' ControllaEsattezzaDateImmissione on success.
             If _DataImmissioneEconomica = DataErrata Then _DatoErrore = "La data Di Immissione economica sembra errata"

@@ -22,6 +22,7 @@ Public Class ClsIndiciIstat
 
 
 	Friend Tab_Coef_QuotaB As New DataTable
+	Friend InizializzaPerCoefficenteQuotaB As Boolean = False
 
 	'Anno iniziale per il calcolo degli Indici
 	Private _AnnoIniziale As Integer = 1993

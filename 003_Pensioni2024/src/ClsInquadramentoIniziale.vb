@@ -228,6 +228,12 @@ Public Class ClsInquadramentoIniziale
         End Get
     End Property
 
+    Public ReadOnly Property D_CodiceMansione As Integer
+        Get
+            Return _CodiceMansione
+        End Get
+    End Property
+
 
     ''' <summary>
     ''' A valid entered date is returned as is. Otherwise the date is derived from the economic

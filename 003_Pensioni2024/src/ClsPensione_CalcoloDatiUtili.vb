@@ -266,7 +266,7 @@ Public Class ClsPensione_CalcoloDatiUtili
     End Property
     Friend ReadOnly Property CodiceTipoCalcoloPensione() As String
         Get
-            Return C_TabellaDatiUtili.CodiceTipoCalcoloPensione()
+            Return C_TabellaDatiUtili.CodiceTipoCalcoloPensione
         End Get
     End Property
 

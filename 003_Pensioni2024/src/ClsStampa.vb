@@ -1775,7 +1775,7 @@ Public Class ClsStampa
         ii = ii + 1
         With DatiStampaInizioReport(ii)
             .Nome = "Qualifica"
-            .Testo = TrovaNomeMansione(Anagrafe(True))
+            .Testo = TrovaNomeMansione(Anagrafe.CodiceMansione(True))
             .PosiX = C4
             .PosiY = RigaFoglio(RigaFoglioInizio1)
 

@@ -148,13 +148,13 @@ Public Class CslTabellaDatiUtiliPensione
 
     Friend Property Anni(Indice As Integer, Optional ByVal CkRicalcola As Boolean = True) As Integer
         Get
-            Return C_Valori(Indice)(True)
+            Return C_Valori(Indice).Anni(True)
 
         End Get
         Set(ByVal value As Integer)
-            C_Valori(Indice)(True) = value
+            C_Valori(Indice).Anni(True) = value
             If Indice = 15 Then
-                C_Valori(0)(True) = value
+                C_Valori(0).Anni(True) = value
             End If
             If CkRicalcola Then Ricalcola()
         End Set
@@ -356,7 +356,7 @@ Public Class CslTabellaDatiUtiliPensione
 
             C_Valori(1).Giorni(True) = Giorni
             C_Valori(1).Mesi(True) = Mesi
-            C_Valori(1)(True) = Anni
+            C_Valori(1).Anni(True) = Anni
 
             ' The count uses a 360-day year and a 30-day month. Example: 10 years, 3 months and 5
             ' days give 3600 + 90 + 5 = 3695.
@@ -366,7 +366,7 @@ Public Class CslTabellaDatiUtiliPensione
         Else
             C_Valori(1).Giorni(True) = 0
             C_Valori(1).Mesi(True) = 0
-            C_Valori(1)(True) = 0
+            C_Valori(1).Anni(True) = 0
 
             _GiorniTotRuolo = 0
         End If
@@ -413,7 +413,7 @@ Public Class CslTabellaDatiUtiliPensione
 
             If C_Valori(Indice).ValidoPensione = True Then
 
-                AM0 = AM0 + C_Valori(Indice)(True)
+                AM0 = AM0 + C_Valori(Indice).Anni(True)
                 MM0 = MM0 + C_Valori(Indice).Mesi(True)
                 GM0 = GM0 + C_Valori(Indice).Giorni(True)
 

@@ -288,7 +288,7 @@ Public Class FrmAnagrafe
         Dim DataPensione = DatiAnagrafe.DataPensione
         Try
             If MtxtDataNascita.Focused Then
-                DatiAnagrafe.DataNascita = TestoInserito
+                DatiAnagrafe.DataNascitaP = TestoInserito
                 ' A birth date from which no old-age pension date can be derived is reported in
                 ' the status bar and coloured red.
                 If DatiAnagrafe.DataPensioneVecchiaia > DatiAnagrafe.DataErrata Then

@@ -65,7 +65,7 @@ Public Class FrmDGSARicostruzioneCarriera
         Try
 
             ' Any error in this check is ignored and loading goes on.
-            If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe.Trasferimento()(0).ToString Then
+            If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe.CodiceMansione(True).ToString Then
 
                 Call MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe", MsgBoxStyle.Critical, "Attenzione")
 

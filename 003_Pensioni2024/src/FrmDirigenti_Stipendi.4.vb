@@ -183,7 +183,7 @@ Partial Public Class FrmDirigenti_Stipendi
         Dim appo_N As Single = -2000
         Dim DataApp As New Date(1900, 1, 1)
         Try
-            TxtStipendioBase.Text = C_Stip.TotaleBase.ToString
+            TxtStipendioBase.Text = C_Stip.StipendioBase.ToString
             TxtVacanza.Text = C_Stip.Vacanza.ToString
             TxtRetribuzionePosizione_Fissa.Text = C_Stip.RetribuzionePosizione_Fissa.ToString
             TxtRetribuzionePosizione_Variabile.Text = C_Stip.RetribuzionePosizione_Variabile.ToString

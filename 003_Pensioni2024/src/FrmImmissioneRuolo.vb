@@ -61,7 +61,7 @@ Public Class FrmImmissioneRuolo
         Try
             ' Any exception from this check is swallowed, for example when the registry combo has
             ' no selection. It is a warning only.
-            If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe(True).ToString Then
+            If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe.CodiceMansione(True).ToString Then
                 MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe", MsgBoxStyle.Critical, "Attenzione")
             End If
         Catch ex As Exception
@@ -76,7 +76,7 @@ Public Class FrmImmissioneRuolo
         ' A stored role-confirmation date earlier than the legal appointment date is replaced by
         ' the default one before the form is filled.
         If DatiAnagrafe.C_Carriera.DataConfermainruolo < DatiAnagrafe.DataImmissioneGiuridica Then
-            DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(DatiAnagrafe(True))
+            DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(DatiAnagrafe.CodiceMansione(True))
 
 
         End If
@@ -271,7 +271,7 @@ Public Class FrmImmissioneRuolo
 
 
         End If
-        If CmbMansione.SelectedValue <> DatiAnagrafe(True) Then
+        If CmbMansione.SelectedValue <> DatiAnagrafe.CodiceMansione(True) Then
             If MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe, continuo?", MsgBoxStyle.OkCancel, "Attenzione") = MsgBoxResult.Cancel Then Exit Sub
         End If
         'elimina le variazioni carriera già presenti
@@ -498,7 +498,7 @@ Public Class FrmImmissioneRuolo
         TxtAnniMilitare.Text = DatiAnagrafe.AnniMilitare
         TxtMesiMilitare.Text = DatiAnagrafe.MesiMilitare
         TxtGiorniMIlitare.Text = DatiAnagrafe.GiorniMilitare
-        CmbMansione.SelectedValue = DatiAnagrafe(True)
+        CmbMansione.SelectedValue = DatiAnagrafe.CodiceMansione(True)
 
     End Sub
 

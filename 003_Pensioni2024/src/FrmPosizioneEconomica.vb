@@ -85,7 +85,7 @@ Public Class FrmPosizioneEconomica
         '' Mettere l'associazione sulla mansione
         '' qua visualizzo il collegamento tra mansione posati e mansione irg
 
-        _CodiceMansione = DatiAnagrafe("CodiceMansione")
+        _CodiceMansione = DatiAnagrafe.CodiceMansione
         Dim NomeMansione As String = ""
         Dim CodiceCategoria As Integer = 0
         TrovaDatiMansione(_CodiceMansione, NomeMansione, CodiceCategoria)

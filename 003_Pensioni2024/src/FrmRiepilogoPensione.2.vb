@@ -3,7 +3,7 @@ Imports CalcoloPensioni
 Partial Public Class FrmRiepilogoPensione
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmRiepilogoPensione_Load(sender As Object, e As EventArgs)
+    Private Sub FrmRiepilogoPensione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The pension tab is always removed at load, whatever data exists.
         TabPensione.TabPages.Remove(TbPensione)
         Try
@@ -156,6 +156,8 @@ Partial Public Class FrmRiepilogoPensione
         DialogoStampa.ShowDialog()
     End Sub
 
+    Private NumeroPagina As Integer = 0
+    Private RigaFinale As Integer = 0
     Private Sub StampaTabella_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles StampaTabella.PrintPage
         Dim MOntanteRighe As Integer = 0
         Dim FontStampa As Font = Nothing

@@ -542,7 +542,7 @@ Public Class FrmServiziPreruolo
     Private Sub AggiungiNuovo() Handles CmdNuovo.Click
         ' predispone un nuovo periodo di preruolo da inserire
         '----------------------------------------------------
-        Dim ValMansione As String = VbAvvioPensione.DatiAnagrafe.Item(True)
+        Dim ValMansione As String = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
         ' Mansione and type are read before AddNew, because the blank row would reset the bound
         ' combos. The new period inherits the last choice, with EXSE when no type is selected.
         If Not IsNothing(DbcMansione.SelectedValue) Then ValMansione = DbcMansione.SelectedValue.ToString

@@ -103,9 +103,9 @@ Public Class FrmServiziRuolo
 
     Private Sub FrmServiziRuolo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' DatiAnagrafe(True) gives the role code, and only codes 14, 30, 31 and 32 use this form.
+        ' DatiAnagrafe.CodiceMansione gives the role code, and only codes 14, 30, 31 and 32 use this form.
         ' For any other role the allowances button is enabled and this form closes.
-        Select Case VbAvvioPensione.DatiAnagrafe(True)
+        Select Case VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
             Case 14, 30, 31, 32
             Case Else
                 MsgBox("Per questa mansione si devono fornire solo emolumenti", MsgBoxStyle.Exclamation, "Attenzione")
@@ -114,7 +114,7 @@ Public Class FrmServiziRuolo
                 Me.Close()
         End Select
 
-        _CodiceMansioneAnagrafe = VbAvvioPensione.DatiAnagrafe(True)
+        _CodiceMansioneAnagrafe = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
         _CodiceDipende = VbAvvioPensione.DatiAnagrafe.CodiceDipende
 
         VBGenerali.TrovaDatiMansione(_CodiceMansioneAnagrafe, _NomeMansioneAnagrafe, _OrarioMansioneAnagrafe)
@@ -172,7 +172,7 @@ Public Class FrmServiziRuolo
 
         LivStipendio = VBLeggeImporti.LivelloStipendio(CodiceMansioneSelect)
         If LivStipendio = -2 Then
-            CodiceMansioneSelect = VbAvvioPensione.DatiAnagrafe(True)
+            CodiceMansioneSelect = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
 
             Return False
         End If
@@ -385,7 +385,7 @@ Public Class FrmServiziRuolo
     ''' When the user changes role, the role's standard hours fill an empty or zero hours box, and
     ''' the position list is refiltered for the date.
     ''' </summary>
-    Private Sub CmbTipoMansione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbTipoMansione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DbcMansione.SelectedIndexChanged
         If sender.focused = False Then Return
         Dim Codicemansione As Object
         Dim R1 As DataRow

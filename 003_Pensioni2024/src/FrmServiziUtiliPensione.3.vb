@@ -402,7 +402,7 @@ Partial Public Class FrmServiziUtiliPensione
             Return False
         End Try
         ' Reached only when the load succeeded.
-        CkOrfanoDiGuerra.Checked = CAV_DatiAnagrafe.OrfanoGuerra
+        CkOrfanoDiGuerra.Checked = DatiAnagrafe.OrfanoGuerra
         Return True
     End Function
     Private Sub CmbAnnoCessazioneLavoro_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
@@ -416,20 +416,20 @@ Partial Public Class FrmServiziUtiliPensione
         Select Case nome.ToUpper
 
             Case "CmbAnnoCessazioneLavoro".ToUpper
-                CAV_DatiAnagrafe.set_AnnoCessazioneFornito(True, CmbAnnoCessazioneLavoro.Text)
+                DatiAnagrafe.AnnoCessazioneFornito(True) = CmbAnnoCessazioneLavoro.Text
             Case "CmbMeseCessazioneLavoro".ToUpper
                 ' SelectedIndex is zero based, so the first entry is month 1.
-                CAV_DatiAnagrafe.set_MeseCessazioneFornito(True, CStr(CmbMeseCessazioneLavoro.SelectedIndex + 1))
+                DatiAnagrafe.MeseCessazioneFornito(True) = CStr(CmbMeseCessazioneLavoro.SelectedIndex + 1)
 
         End Select
 
         ' A cessation date after the pension date is rejected on screen, but the value already set
         ' is kept and the recalculation still runs.
-        If CAV_DatiAnagrafe.DataCessazioneFornito > CAV_DatiAnagrafe.DataPensione Then
+        If DatiAnagrafe.DataCessazioneFornito > DatiAnagrafe.DataPensione Then
             EtiDataCessazioneFornita.Text = ""
             MsgBox("La Data di termine servizio non può essere successiva alla data di pensione", MsgBoxStyle.Critical, "Attenzione")
         Else
-            EtiDataCessazioneFornita.Text = CAV_DatiAnagrafe.DataCessazioneFornito
+            EtiDataCessazioneFornita.Text = DatiAnagrafe.DataCessazioneFornito
         End If
 
         Ricalcola()
@@ -505,15 +505,15 @@ Partial Public Class FrmServiziUtiliPensione
     Private Sub CmdSalva_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         CmdSalva.Click, Me.FormClosing
 
-        Dim CodiceDipendente As String = CAV_DatiAnagrafe.CodiceDipende
+        Dim CodiceDipendente As String = DatiAnagrafe.CodiceDipende
 
         SalvaDatiUtiliPensione(CodiceDipendente)
 
         ' Only on closing: when the pension date is exactly the day after the cessation date,
-        ' set_FlagDataCessazioneFornita is called with False.
+        ' FlagDataCessazioneFornita is set to False.
         If sender.name = "FrmServiziUtiliPensione" Then
-            If CAV_DatePensionamento.DataPensione = CAV_DatiAnagrafe.DataCessazioneLavoro.AddDays(1) Then
-                CAV_DatiAnagrafe.set_FlagDataCessazioneFornita(True, False)
+            If DatiAnagrafe.DataPensione = DatiAnagrafe.DataCessazioneLavoro.AddDays(1) Then
+                DatiAnagrafe.FlagDataCessazioneFornita(True) = False
             End If
         End If
 

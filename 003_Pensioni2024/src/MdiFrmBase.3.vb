@@ -44,7 +44,7 @@ Partial Public Class MdiFrmBase
         Case "MnuDGSATemporizzazione"
           FrmDSGATemporizzazione_2000.ShowDialog()
         Case "CmdPosizioniEconomicheATA", "MnuPosizioniEconomicheATA"   ' ATA
-          Select Case VbAvvioPensione.DatiAnagrafe.GetCategoria
+          Select Case VbAvvioPensione.DatiAnagrafe.CodiceMansione
             ' Only categories 1, 2, 17, 18, 19 and 23 have the economic position screen.
             Case 1, 2, 17 To 19, 23
               FrmPosizioneEconomica.ShowDialog()
@@ -83,7 +83,7 @@ Partial Public Class MdiFrmBase
         If ControllaValiditaValori() Then FrmServiziUtiliPensione.ShowDialog()
       Case "MnuUtiliStipendio", "CmdUtiliStipendi"
         ' Category 31 only gets a warning; the screen still opens afterwards.
-        If VbAvvioPensione.DatiAnagrafe.GetCategoria = 31 Then MsgBox("Per queste mansioni necessario utilizzare gli emolumenti", MsgBoxStyle.Critical, "Attenzione")
+        If VbAvvioPensione.DatiAnagrafe.CodiceMansione = 31 Then MsgBox("Per queste mansioni necessario utilizzare gli emolumenti", MsgBoxStyle.Critical, "Attenzione")
         If ControllaValiditaValori() Then
           Try
             FrmServiziRuolo.ShowDialog()

@@ -110,7 +110,7 @@ Partial Public Class MdiFrmBase
 
         DatiAnagrafe.Cognome = "AAAAPROVA"
         DatiAnagrafe.Nome = "BBBBBProva"
-        DatiAnagrafe.DataNascita = DateSerial(1960, 1, 1).ToShortDateString
+        DatiAnagrafe.DataNascitaP = DateSerial(1960, 1, 1).ToShortDateString
         DatiAnagrafe.MesePensione(True) = MesePensione.ToString
         DatiAnagrafe.AnnoPensione(True) = AnnoPensione.ToString
 

@@ -60,7 +60,7 @@ Module VBCalcoli
         '*********
         DataInizioCalcolo = DateSerial(1991, 1, 1)
         DataInizioUso = DatiAnagrafe.DataInizioUsoEmolumenti
-        TipoDip = DatiAnagrafe(True)
+        TipoDip = DatiAnagrafe.CodiceMansione(True)
         ' For TipoDip 13 or 14 the whole career-based block is skipped, and the start of use
         ' becomes 1 Jan 1991.
         If TipoDip = 13 Or TipoDip = 14 Then
@@ -702,7 +702,7 @@ Module VBCalcoli
                 Dim MansioneDonne As Integer = VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Item(IRiga).Item("MansioneStipendio")
                 Dim OreDonne As Integer = VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Item(IRiga).Item("oremansione")
                 RigaDonne = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.NewRow
-                Dim IndRig As Integer = DatiAnagrafe(True)
+                Dim IndRig As Integer = DatiAnagrafe.CodiceMansione(True)
                 Dim importi_fonte As Decimal = VBLeggeImporti.ImpStipendi(0, IndRig, #1/1/1992#)
                 importi_fonte = importi_fonte + VBLeggeImporti.ImpAumentiStip(#1/1/1992#, IndRig, 0, 1)
                 Dim ImpContin As Decimal = VBLeggeImporti.ImpContingenza(IndRig, #1/1/1992#, AnnoCS)

@@ -47,7 +47,7 @@ Module VbCarriera
 
         '************** Calcolo età Corretto al 26_04_2023
         C_Eta = CAV_Eta
-        C_Eta(True) = DatiAnagrafe.DataPensione
+        C_Eta.DataSuccessiva(True) = DatiAnagrafe.DataPensione
 
         ' CalcoloEffettuato is checked right after the pension date is assigned. If it is not set,
         ' nothing below runs and the function returns False.
@@ -145,7 +145,7 @@ Module VbCarriera
         ' roles, as the error message in ControllaCongruenzaValori shows. If the current role is
         ' one of them, the date is the economic entry date. Otherwise it is the earliest service
         ' row with role 13 or 14.
-        Select Case DatiAnagrafe.MansioneAttuale(True)
+        Select Case DatiAnagrafe.CodiceMansione(True)
             Case 13, 14
                 DatiAnagrafe.DataInizioUsoEmolumenti = DatiAnagrafe.DataImmissioneEconomica
             Case Else
@@ -317,7 +317,7 @@ Module VbCarriera
         With C_DatePensionamento
             .Sesso(False) = DatiAnagrafe.Sesso
             .C_Eta.DataNascita(True) = DatiAnagrafe.DataNascita
-            .DataImmisssioneGiuridica(False) = DatiAnagrafe.DataImmissioneEconomica
+            .DataImmissioneEconomica(False) = DatiAnagrafe.DataImmissioneEconomica
             .RicalcolaDatePensione()
         End With
 
@@ -336,7 +336,7 @@ Module VbCarriera
 
         ' Same derivation of DataInizioUsoEmolumenti as in AggiornaDatiCalcolati, repeated here
         ' before AggiornaDati is called.
-        Select Case DatiAnagrafe.MansioneAttuale(True)
+        Select Case DatiAnagrafe.CodiceMansione(True)
             Case 13, 14
                 DatiAnagrafe.DataInizioUsoEmolumenti = DatiAnagrafe.DataImmissioneEconomica
             Case Else
@@ -372,7 +372,7 @@ Module VbCarriera
         Dim d_imm As Date = DatiAnagrafe.DataImmissioneEconomica
         Dim d_giur As Date = DatiAnagrafe.D_DataImmissioneGiuridica
         Dim Codicedip As String = DatiAnagrafe.CodiceDipende
-        Dim Mansio As String = DatiAnagrafe.MansioneAttuale(True)
+        Dim Mansio As String = DatiAnagrafe.CodiceMansione(True)
         Dim Obb As Decimal = 0
         Dim Sent As Decimal = 0
         Dim iMesi As Integer
@@ -603,7 +603,7 @@ Module VbCarriera
         DvCarriera.Sort = "Codicemotivazione"
         Dim IndM As Integer = DvCarriera.Find("101")
         If IndM >= 0 Then
-            DvCarriera(IndM)("MansioneStipendio") = DatiAnagrafe.MansioneAttuale(True)
+            DvCarriera(IndM)("MansioneStipendio") = DatiAnagrafe.CodiceMansione(True)
         End If
         '----------  29/06/2009
         'Aggiornamento mansioni
@@ -722,7 +722,7 @@ Errore:
         DvCarriera.Sort = "Codicemotivazione"
         Dim IndM As Integer = DvCarriera.Find("101")
         If IndM >= 0 Then
-            DvCarriera(IndM)("MansioneStipendio") = DatiAnagrafe.MansioneAttuale(True)
+            DvCarriera(IndM)("MansioneStipendio") = DatiAnagrafe.CodiceMansione(True)
         End If
         '----------  29/06/2009
         'Aggiornamento mansioni
@@ -964,7 +964,7 @@ Errore:
         '-----------  26/04/2016 Controllo solo dirigenti
         If DsArcPensDip.Tables("ServiziRuolo").Rows.Count = 0 Then
         Else
-            If DatiAnagrafe.MansioneAttuale(True) = 13 Or DatiAnagrafe.MansioneAttuale(True) = 14 Then
+            If DatiAnagrafe.CodiceMansione(True) = 13 Or DatiAnagrafe.CodiceMansione(True) = 14 Then
                 Return True
             End If
             If DatiAnagrafe.CodiceTipoCalcoloPensione = "C" Then
@@ -998,12 +998,12 @@ Errore:
         Try
             ' A full-time row with code 101 at the economic entry date, so that a first period
             ' exists even when the recorded rows start later.
-            OreMans = Oremansione(DatiAnagrafe.MansioneAttuale(True))
+            OreMans = Oremansione(DatiAnagrafe.CodiceMansione(True))
             Dim Rgn As DataRow = DVR1.Table.NewRow
             Rgn.Item("codiceLavoratore") = DatiAnagrafe.CodiceDipende
             Rgn.Item("codiceMotivazione") = 101
             Rgn.Item("DataInizio") = DatiAnagrafe.DataImmissioneEconomica
-            Rgn.Item("CodiceMansione") = DatiAnagrafe.MansioneAttuale(True)
+            Rgn.Item("CodiceMansione") = DatiAnagrafe.CodiceMansione(True)
             Rgn.Item("Oremansione") = OreMans
             Rgn.Item("Orariosvolto") = OreMans
             Rgn.Item("AnnoClasseStipendio") = 0
@@ -1180,7 +1180,7 @@ Errore:
         Dim GGPreruolo As Integer = DatiAnagrafe.C_Carriera.GiorniPreruolo(True)
         Dim DataIngRuolo As Date = DatiAnagrafe.DataImmissioneGiuridica
         Dim DataIngEcon As Date = DatiAnagrafe.DataImmissioneEconomica
-        Dim MansioneIngr As Integer = DatiAnagrafe.MansioneAttuale(True)
+        Dim MansioneIngr As Integer = DatiAnagrafe.CodiceMansione(True)
 
         Dim DataParzialeIngresso As Date = #12/31/1995#.AddDays(1)
         Dim AnniFunzionePre1996 As Integer = 0
@@ -2047,7 +2047,7 @@ Errore:
             MsgBar("ERRORE: La data di cessazione dal servizio sembra errata -CAR")
         ElseIf DatiAnagrafe.OpzioneTuttoContributivo = False And DatiAnagrafe.DataPensione <= DatiAnagrafe.DataCessazioneLavoro Then
             MsgBar("ERRORE: La data di pensionamento deve essere successiva a quella di termine servizio -CAR")
-        ElseIf (DatiAnagrafe.MansioneAttuale(True) = 13 Or DatiAnagrafe.MansioneAttuale(True) = 14) And DsArcPensDip.CompensiMensiliTotali.Rows.Count = 0 Then
+        ElseIf (DatiAnagrafe.CodiceMansione(True) = 13 Or DatiAnagrafe.CodiceMansione(True) = 14) And DsArcPensDip.CompensiMensiliTotali.Rows.Count = 0 Then
             PriErrore = 2
             MsgBar("Errore: Per il calcolo dei dirigenti è necessario inserire gli emolumenti")
             Return False

@@ -211,7 +211,7 @@ errore_Compensi:
         Resume Next
     End Function
 
-    Public Function VacanzAumento(ByVal DataCalcolo As Date, ByVal Classe As Integer, ByVal Mansione As Integer, ByRef TipoAumento As String) As Decimal
+    Public Function VacanzAumento(ByVal DataCalcolo As Date, ByVal Classe As Integer, ByVal Mansione As Integer, Optional ByRef TipoAumento As String = "") As Decimal
         On Error GoTo errore_Vacanza
         Dim DataInizioAumento As Date
         Dim ImportoAumento As Decimal

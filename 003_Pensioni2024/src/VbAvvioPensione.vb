@@ -1949,7 +1949,7 @@ Stipend:
         DatiAnagrafe.AnnoCalcoloStipendio = DataPrec.Year
         DatiAnagrafe.MeseCalcoloStipendio = DataPrec.Month
 
-        DatiAnagrafe(True) = 8
+        DatiAnagrafe.CodiceMansione(True) = 8
 
 
     End Sub

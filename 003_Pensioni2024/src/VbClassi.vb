@@ -50,8 +50,8 @@ Module VbClassi
 
             Dim IntMansSel As Integer
 
-            ' The role index comes from DatiAnagrafe(True), not from the Mansione property.
-            IntMansSel = DatiAnagrafe(True)
+            ' The role index comes from DatiAnagrafe.CodiceMansione, not from the Mansione property.
+            IntMansSel = DatiAnagrafe.CodiceMansione(True)
             Stipendio = ImpStipendi(0, IntMansSel, _DataCorrente)
             AumentoStipendio = ImpAumentiStip(_DataCorrente, IntMansSel, 0, 1)
 

@@ -92,7 +92,7 @@ Module VBGenerali
             End If
         End If
     End Sub
-    Friend Sub MsgBar(ByRef rsMsg As String, ByRef rPauseFlag As Short)
+    Friend Sub MsgBar(Optional ByRef rsMsg As String = "", Optional ByRef rPauseFlag As Short = 0)
         '------------------------------------------------------------
         ' Purpose   : Display info in browser and optionally
         '             indicate to user that there will be a
@@ -169,7 +169,7 @@ Module VBGenerali
         End Try
         Return True
     End Function
-    Friend Sub EtiMsg(ByRef rsMsg As String, ByRef rPauseFlag As Short, ByVal FormAttivo As Object)
+    Friend Sub EtiMsg(ByRef rsMsg As String, Optional ByRef rPauseFlag As Short = 0, Optional ByVal FormAttivo As Object = Nothing)
 
         If Len(rsMsg) = 0 Then
 
@@ -216,7 +216,7 @@ Module VBGenerali
             MsgBox(Msg, MsgBoxStyle.OkOnly + MsgBoxStyle.OkOnly, "Errore in esecuzione")
         End If
     End Sub
-    Public Sub MostraErrore(ByVal ex As Exception, ByVal Posizione As String, Optional ByVal NomeFunzione As String = "")
+    Public Sub MostraErrore(ByVal ex As Exception, Optional ByVal Posizione As String = "", Optional ByVal NomeFunzione As String = "")
         Dim Testo As String = ""
         Dim titolo As String = ""
         If Posizione = "" Then

@@ -7,8 +7,8 @@ Module VbInquadramenti
     Friend TBInquadro96 As DataTable = DsArcPensDip.Tables.Add("Inquadro96")
 
     Public Sub CalcolaPosizStipGiorni(ByVal DataCalcolo As Date, ByVal GiorniTotali As Integer, ByRef GiorniEconomici As Integer, _
-                                      ByVal Mansione As Integer, ByRef AnnoClasseAssegnata As Integer, ByRef ClasseAssegnata As String, ByRef Scatti As Integer, _
-                                      ByRef MesiMancTot As Integer, ByRef MesiMancGiur As Integer, ByRef DataProssima As Date, Optional ByVal Stato As Integer = 0)
+                                      ByVal Mansione As Integer, ByRef AnnoClasseAssegnata As Integer, ByRef ClasseAssegnata As String, Optional ByRef Scatti As Integer = 0, _
+                                      Optional ByRef MesiMancTot As Integer = 0, Optional ByRef MesiMancGiur As Integer = 0, Optional ByRef DataProssima As Date = Nothing, Optional ByVal Stato As Integer = 0)
         Dim AnnoClasse As Integer
         Dim AnnoPrimoMob As Integer
         Dim MesePrimoMob As Integer

@@ -179,6 +179,9 @@ Module VbStampaFunzioni
         Friend Function BaseAreaStampa() As Integer
             BaseAreaStampa = LarghezzaPagina() - (DocumentoCampione.DefaultPageSettings.Margins.Left + DocumentoCampione.DefaultPageSettings.Margins.Right)
         End Function
+        Friend Function AreaStampa() As Integer
+            AreaStampa = BaseAreaStampa() * AltezzaAreaStampa()
+        End Function
 
         Friend Function LimiteStampaSuperiore() As Integer
             LimiteStampaSuperiore = MargineSuperiore()
