@@ -248,9 +248,9 @@ Public Class ClsIrpef
             0, 1859, 3099, 8057, 23163, _
             0, 3450, 7510, 8626, 23212, _
             0, 5980, 8455, 34390, _
-            0, 3450, 9960, 17422, 25420, _
+            0, 3450, 6960, 17220, 25420, _
             0, 3450, 6700, 13960, _
-            0, 6440, 14400.0}
+            0, 6440, 14140.0}
 
         ' Dates must stay ascending, because the lookup takes the last match.
         For Each Datainizup In ArrDate
