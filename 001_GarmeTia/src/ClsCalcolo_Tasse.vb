@@ -49,6 +49,7 @@ Public Class ClsCalcolo_Tasse
 
     Public DetMoglie As Decimal
     Public DetFigli As Decimal
+    Public DetFam As Decimal
     Public FamilyDeduction As Decimal
     Public WorkDeduction As Decimal
     Public DatoConiuge As Integer = 0
@@ -105,6 +106,7 @@ Public Class ClsCalcolo_Tasse
         DetLavDip_Pens = ValoreErrato
         DetMoglie = 0
         DetFigli = 0
+        DetFam = 0
         FamilyDeduction = 0
         WorkDeduction = 0
 
@@ -447,6 +449,7 @@ Public Class ClsCalcolo_Tasse
 
                 ' One DetrazioneAltri is counted per other family member, so zero members give 0.
                 FamilyDeduction = IntDattori * DetrazioneAltri
+                DetFam = FamilyDeduction
 
             End If
 
