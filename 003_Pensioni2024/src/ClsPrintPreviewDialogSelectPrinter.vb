@@ -4,6 +4,7 @@ Imports System.Drawing.Printing
 Public Class ClsPrintPreviewDialogSelectPrinter : Inherits System.Windows.Forms.PrintPreviewDialog
 
     Sub New()
+        InitializeComponent()
     End Sub
 
     Private Sub myPrintPreview_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -20,7 +20,7 @@ Partial Public Class ClsStampaCorpoReporter
     ''' the first row of TabellaStipendioMensile. Returns True when done and False when an error was
     ''' reported; entries placed before the error keep their values.
     ''' </summary>
-    Function StampaCorpoStipendioMensile_StampaPagina(ByRef L_DatiStampa() As VBClassiStampa.StrTipoDatiStampa,
+    Friend Function StampaCorpoStipendioMensile_StampaPagina(ByRef L_DatiStampa() As VBClassiStampa.StrTipoDatiStampa,
                                             ByVal TabellaStipendioMensile As DataTable,
                                             ByRef IndiceCor As Integer,
                                             ByRef YIN As Integer, ByVal YFIN As Integer) As Boolean

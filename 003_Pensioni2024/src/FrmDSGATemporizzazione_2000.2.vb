@@ -70,7 +70,7 @@ ErrorHandler:
             TxtMesiGiuridici.Text = .MesiGiur.ToString
         End With
     End Sub
-    Private Sub CmdStampa_Click()
+    Private Sub CmdStampa_Click() Handles CmdStampa.Click
         On Error GoTo Errore
 
         Exit Sub

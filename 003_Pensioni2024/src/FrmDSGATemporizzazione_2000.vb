@@ -8,11 +8,7 @@ Partial Public Class FrmDSGATemporizzazione_2000
         MyBase.Dispose()
     End Sub
 
-    ''' <summary>
-    ''' This sub has no Handles clause, so it runs only if it is attached to the Load event with
-    ''' AddHandler.
-    ''' </summary>
-    Private Sub FrmInquadroDSGA_Load(ser As Object, e As EventArgs)
+    Private Sub FrmInquadroDSGA_Load(ser As Object, e As EventArgs) Handles MyBase.Load
 
         ' Bindings are set up before the date is written, so the date text assigned below is the
         ' last value this sub puts on EtiDataCalcolo.

@@ -176,13 +176,13 @@ Partial Public Class FrmDirigenti_Stipendi
                 BdsImportiStipendiDirigenti.CancelEdit()
                 CmdNuovo.Enabled = True
                 CmdSalva.Enabled = True
-            Case "CmdRicacola"
+            Case "CmdCalcola"
                 Call Ricalcola()
-            Case "CmdNuovo", "CmdSalvaeNuovo"
+            Case "CmdNuovo", "CmdSalva_Nuovo"
                 ' Values must pass ControlloValori before the current row is committed and a new
                 ' one added.
                 If Not ControlloValori() Then Exit Sub
-                If sender.name = "CmdSalvaeNuovo" Then SalvaDato()
+                If sender.name = "CmdSalva_Nuovo" Then SalvaDato()
                 Try
                     CmdElimina.Enabled = False
                     ' Pending edits are committed before AddNew so the current row is kept.

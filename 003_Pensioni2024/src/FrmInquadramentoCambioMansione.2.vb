@@ -7,7 +7,7 @@ Partial Public Class FrmInquadramentoCambioMansione
     End Sub
 
 
-    Private Sub Form_Load()
+    Private Sub Form_Load() Handles MyBase.Load
 
         Dim DatiInizialiTemporizzazione As New TipoDatiTemporizzazione
 

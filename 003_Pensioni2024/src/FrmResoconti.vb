@@ -5,7 +5,7 @@ Partial Public Class FrmResoconti
     ''' Runs each binding section once, when the form opens. Adding a second binding for the same
     ''' label's Text throws, so these sections must not run again on the same form instance.
     ''' </summary>
-    Private Sub FrmResoconti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmResoconti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the horizontal position follows FrmAnagrafe, so the two windows line up on the
         ' left; the vertical position is left as it is.
         Me.Left = FrmAnagrafe.Left

@@ -12,7 +12,7 @@ Partial Public Class FrmRicongiunzione
         Ricalcola()
     End Sub
 
-    Private Sub FrmRiscattoUniversità_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmRiscattoUniversità_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

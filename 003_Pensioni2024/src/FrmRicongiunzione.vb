@@ -105,8 +105,7 @@ Partial Public Class FrmRicongiunzione
 
     ''' <summary>
     ''' A class-level Dim is Private and is not declared WithEvents, so no Handles clause can attach
-    ''' to this object's events. The field stays Nothing until it is assigned, and any member access
-    ''' before then throws a NullReferenceException.
+    ''' to this object's events.
     ''' </summary>
-    Dim C_Ricongiunzione As ClsCalcoloRicongiunzione_Legge29
+    Dim C_Ricongiunzione As New ClsCalcoloRicongiunzione_Legge29
 End Class

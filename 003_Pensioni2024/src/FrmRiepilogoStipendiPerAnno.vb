@@ -375,7 +375,7 @@ Public Class FrmRiepilogoStipendiPerAnno
     ''' The effective-amount columns start hidden in the designer and are shown or hidden together
     ''' here.
     ''' </summary>
-    Private Sub CkStipendi_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CkStipendi_CheckedChanged(sender As Object, e As EventArgs) Handles CkStipendi.CheckedChanged
         If CkStipendi.Checked = True Then
             GrdStipendiPerAnno.Columns("StipendioEffettivo").Visible = True
             GrdStipendiPerAnno.Columns("ContingenzaEffettiva").Visible = True
@@ -401,7 +401,7 @@ Public Class FrmRiepilogoStipendiPerAnno
 
     End Sub
 
-    Private Sub ToolStripFiltaStipendi_TextChanged(sender As Object, e As EventArgs)
+    Private Sub ToolStripFiltaStipendi_TextChanged(sender As Object, e As EventArgs) Handles ToolStripFiltraTipoRuolo.TextChanged
         Try
 
             Dim CampoRicerca As String = sender.text
@@ -421,7 +421,7 @@ Public Class FrmRiepilogoStipendiPerAnno
         End Try
     End Sub
 
-    Private Sub ToolStripFiltraDateStipendi_TextChanged(sender As Object, e As EventArgs)
+    Private Sub ToolStripFiltraDateStipendi_TextChanged(sender As Object, e As EventArgs) Handles ToolStripFiltraDateStipendi.TextChanged
         Try
 
             ' Text that is not an integer, an empty box included, throws here and ends in the

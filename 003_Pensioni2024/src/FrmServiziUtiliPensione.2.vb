@@ -98,7 +98,7 @@ Partial Public Class FrmServiziUtiliPensione
                 DatiAnagrafe.TrovaDataCessazioneLavoro()
             End If
             ' A negative age is treated as unset and is derived from the termination date.
-            If DatiAnagrafe.EtaAnniDataCessazione < 0 Then CAV_Eta(True) = DatiAnagrafe.DataCessazioneLavoro
+            If DatiAnagrafe.EtaAnniDataCessazione < 0 Then CAV_Eta.DataSuccessiva(True) = DatiAnagrafe.DataCessazioneLavoro
 
 
             CkPartTime.Checked = DatiAnagrafe.CkPartTimeP
@@ -139,9 +139,8 @@ Partial Public Class FrmServiziUtiliPensione
     ''' <summary>
     ''' Upper bound 15 gives 16 boxes per array, indices 0 to 15.
     ''' </summary>
-    Private TxtAnni(15) As TextBox
-    Private TxtMesi(15) As TextBox
-    Private TxtGiorni(15) As TextBox
+    Friend TxtAnni(15) As TextBox
+    Friend TxtMesi(15) As TextBox
+    Friend TxtGiorni(15) As TextBox
 
-    Private mPrintDocument As New PrintDocument
 End Class

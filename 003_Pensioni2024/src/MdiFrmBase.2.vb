@@ -252,7 +252,7 @@ Partial Public Class MdiFrmBase
     End Sub
 
 
-    Private Sub ApriFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdCalcola.Click, CmdChiudi.Click, mnuChiudi.Click, mnuScegli.Click, MnuCalcola.Click
+    Private Sub ApriFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdCalcola.Click, CmdChiudi.Click, mnuChiudi.Click, mnuScegli.Click, MnuCalcola.Click, MnuStampante.Click
         Select Case sender.name
 
             Case "mnuScegli"

@@ -16,6 +16,7 @@ Partial Public Class MdiFrmBase
 
     Private cp As Integer
     Private cq As Integer
+    Private Const SW_SHOWNORMAL As Integer = 1
 
 #Region "Menu Archivi"
 

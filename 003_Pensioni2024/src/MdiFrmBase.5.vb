@@ -125,7 +125,7 @@ Partial Public Class MdiFrmBase
     End Sub
 
 
-    Private Sub CkEmolumenti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CkEmolumenti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkEmolumenti.CheckedChanged
 
         If CkEmolumenti.Checked = True Then
             VbAvvioPensione.DatiAnagrafe.FlagUsaEmolumenti = True

@@ -351,5 +351,11 @@ Module VBStrutture
         Dim Informa As String
     End Structure
 
+    ' Stato del calcolo in corso (Cls_TFS_TFR imposta "TFS_TFR")
+    Friend Structure TipoDbCalcoliBody
+        Dim FlagCalcolo As String
+    End Structure
+    Friend DbCalcoliBody As TipoDbCalcoliBody
+
 
 End Module
