@@ -41,8 +41,8 @@ Module VBLeggeArchivi
 
     ''' <summary>
     ''' Proposes an unused 7-character code: the first five letters of surname and name, then a
-    ''' two-digit counter (ROSSM01). ValoreDefault is left as it is, so the caller still asks the
-    ''' user to confirm the proposal.
+    ''' two-digit counter (ROSSI01 for Rossi Mario). ValoreDefault is left as it is, so the
+    ''' caller still asks the user to confirm the proposal.
     ''' </summary>
     Friend Sub DefinisciCodiceSalvataggio(ByRef CodDip As String, ByRef ValoreDefault As String)
         Dim Base As String = ""
@@ -50,8 +50,8 @@ Module VBLeggeArchivi
             If Char.IsLetter(c) Then Base &= c
         Next
         Base = Left(Base & "XXXXX", 5)
-        For Numero As Integer = 1 To 99
-            Dim Codice As String = Base & Numero.ToString("00")
+        For Contatore As Integer = 1 To 99
+            Dim Codice As String = Base & Contatore.ToString("00")
             If Not ControllaMemorizzazioneCodice(Codice) Then
                 CodDip = Codice
                 Exit Sub
@@ -91,10 +91,8 @@ Module VBLeggeArchivi
             DatiAnagrafe.CodiceDipende = Codice
             VbAvvioPensione.CodiceDipende = Codice
             ScriviDatiDipendente(Codice)
-            If Not AggiornaArchivioDipendente() Then Return False
-
-            If Copia And Tipo = 0 Then CancellaArchiviAnagrafe(CodiceOrig, 1)
-            Return True
+            If Copia And Tipo = 0 Then CancellaArchiviAnagrafe(CodiceOrig, 0)
+            Return AggiornaArchivioDipendente()
         Catch ex As Exception
             MostraErrore(ex, "Salva dati dipendente", "SalvaDipende")
             Return False
@@ -150,10 +148,9 @@ Module VBLeggeArchivi
                 .MesiConvenzionaliBuon = Numero(Riga("MesiConvenzionali"), 0)
                 .AnnoCalcolo = Numero(Riga("AnnoCalcolo"), Today.Year)
 
-                ' Hiring dates first: the pension and cessation setters test against them.
-                .DataNascitaP = TestoData(Riga("DataNascita"))
-                .DataImmissioneGiuridicaP = TestoData(Riga("DataImmissioneGiuridica"))
-                .DataImmissioneEconomicaP = TestoData(Riga("DataImmissioneEconomica"))
+                ' Job, pre-service and military time come before the hiring dates, whose setters
+                ' rebuild the initial career with them; the dates come before the pension and
+                ' cessation setters, which test against them.
                 If Not IsDBNull(Riga("MansionePensionamento")) Then .CodiceMansione(False) = Numero(Riga("MansionePensionamento"), 8)
                 If Not IsDBNull(Riga("CodiceMansioneImmissione")) Then .CodiceMansioneImmissione(False) = Numero(Riga("CodiceMansioneImmissione"), -1)
                 .C_Carriera.AnniPreruolo(False) = Numero(Riga("AnniPreruolo"), 0)
@@ -165,6 +162,9 @@ Module VBLeggeArchivi
                 .AnniMilitare = .C_Carriera.AnniMilitare(False)
                 .MesiMilitare = .C_Carriera.MesiMilitare(False)
                 .GiorniMilitare = .C_Carriera.GiorniMilitare(False)
+                .DataNascitaP = TestoData(Riga("DataNascita"))
+                .DataImmissioneGiuridicaP = TestoData(Riga("DataImmissioneGiuridica"))
+                .DataImmissioneEconomicaP = TestoData(Riga("DataImmissioneEconomica"))
 
                 If Testo(Riga("AnnoCalcoloStipendio")) <> "" Then .AnnoCalcoloStipendio = Testo(Riga("AnnoCalcoloStipendio"))
                 If Testo(Riga("MeseCalcoloStipendio")) <> "" Then .MeseCalcoloStipendio = Testo(Riga("MeseCalcoloStipendio"))
@@ -202,12 +202,13 @@ Module VBLeggeArchivi
 
     ''' <summary>
     ''' Row CodiceDato N of DatiPeriodiPensione is row N of the service table of
-    ''' FrmServiziUtiliPensione. Rows missing in the archive get the values of a new table.
+    ''' FrmServiziUtiliPensione. Rows missing in the archive get the values of a new table. Row 1
+    ''' (ruolo) is stored for its readers but not read back: it follows the career dates.
     ''' </summary>
     Private Sub LeggeDatiUtiliPensione(ByVal Codice As String)
         Dim Utili As ClsPensione_CalcoloDatiUtili = DatiAnagrafe.C_Pensione_CalcoliDatiUtili
         Dim Tabella As DataTable = DsArcPensDip.Tables("DatiPeriodiPensione")
-        For Indice As Integer = 1 To 15
+        For Indice As Integer = 2 To 15
             Dim Righe() As DataRow = Tabella.Select(FiltroCodice(Codice) & " AND CodiceDato = " & Indice)
             If Righe.Length > 0 Then
                 Utili.Anni(Indice, False) = Numero(Righe(0)("Anni"), 0)
@@ -376,6 +377,8 @@ Module VBLeggeArchivi
         Try
             CancellaDipende("NESSUNO")
             With DatiAnagrafe
+                ' DatiIniziali first: it gives the career a valid job before the dates are cleared.
+                .DatiIniziali()
                 .CodiceDipende = "NESSUNO"
                 VbAvvioPensione.CodiceDipende = "NESSUNO"
                 .Cognome = ""
@@ -402,7 +405,6 @@ Module VBLeggeArchivi
                 .MesiMilitare = 0
                 .GiorniMilitare = 0
                 .OpzioneTuttoContributivo = False
-                .DatiIniziali()
             End With
             LeggeDatiUtiliPensione("NESSUNO")
             FrmAnagrafe.AggiornaControlli()
@@ -426,12 +428,11 @@ Module VBLeggeArchivi
     End Sub
 
     ''' <summary>
-    ''' After the career start row of a manager is written: the employee must be stored, and his
-    ''' pay is taken from the monthly amounts (emolumenti).
+    ''' After the career start row of a manager is added or moved, the employee it hangs on must be
+    ''' stored before ServiziRuolo is written.
     ''' </summary>
     Friend Sub ControllaMemorizzazioneDirigente(ByVal Codice As String)
         If Not ControllaMemorizzazioneCodice(Codice) Then SalvaDipende(Codice, "", 0)
-        DatiAnagrafe.FlagUsaEmolumenti = True
     End Sub
 
     ''' <summary>
@@ -570,6 +571,7 @@ Module VBLeggeArchivi
         FrmArchiviRipristina.DsRipristina = DsRipristino
         FrmArchiviRipristina.CmdRipristina.Enabled = Tutti
         FrmArchiviRipristina.ShowDialog()
+        FrmArchiviRipristina.CmdRipristina.Enabled = True
     End Sub
 
 #End Region
