@@ -26,6 +26,7 @@ CREATE TABLE Stipendi (
     Anno INT NOT NULL,
     Livello INT NOT NULL,
     Importo CURRENCY,
+    Classe TEXT(10),
     PRIMARY KEY (DataInizio, Anno, Livello)
 );
 
@@ -144,7 +145,11 @@ WITH dat(DataInizio, Fattore, Cambio) AS (VALUES
     ('2022-01-01 00:00:00', 0.955, 1), ('2024-01-01 00:00:00', 1.0, 1))
 SELECT DataInizio, Anno, Livello,
        CASE WHEN Cambio > 1 THEN round(Base * Fattore * Molt * Cambio / 1000) * 1000
-            ELSE round(Base * Fattore * Molt, 2) END
+            ELSE round(Base * Fattore * Molt, 2) END,
+       CASE Anno WHEN 0 THEN '0-2' WHEN 3 THEN CASE WHEN DataInizio < '1996' THEN '3-7' ELSE '3-8' END
+            WHEN 8 THEN '8-13' WHEN 9 THEN '9-14' WHEN 14 THEN '14-19' WHEN 15 THEN '15-20'
+            WHEN 20 THEN '20-26' WHEN 21 THEN '21-27' WHEN 27 THEN '27-34' WHEN 28 THEN '28-34'
+            ELSE 'da 35' END
 FROM dat, Classe, Liv;
 
 INSERT INTO PosizioniRetributive SELECT 1988, Livello, Anno FROM Liv, Classe WHERE Anno IN (0, 3, 8, 14, 20, 27, 35);
