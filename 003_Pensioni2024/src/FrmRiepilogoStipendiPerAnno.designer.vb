@@ -73,6 +73,7 @@ Partial Class FrmRiepilogoStipendiPerAnno
         Me.CompensiAggiuntiviEffettivi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DiciottoPerCentoEffettivo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.MaggioreEffettivo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OreFatte = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.BdvStipendiPerAnno, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BdvStipendiPerAnno.SuspendLayout()
         CType(Me.GrdStipendiPerAnno, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -203,7 +204,7 @@ Partial Class FrmRiepilogoStipendiPerAnno
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GrdStipendiPerAnno.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GrdStipendiPerAnno.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Anno, Me.Stipendio, Me.IIS, Me.Totale, Me.Aggiuntivi, Me.DiciottoPerCento, Me.Maggiore, Me.StipendioBase, Me.StipendioEffettivo, Me.ContingenzaEffettiva, Me.TotaleEffettivo, Me.CompensiAggiuntiviEffettivi, Me.DiciottoPerCentoEffettivo, Me.MaggioreEffettivo})
+        Me.GrdStipendiPerAnno.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Anno, Me.Stipendio, Me.IIS, Me.Totale, Me.Aggiuntivi, Me.DiciottoPerCento, Me.Maggiore, Me.StipendioBase, Me.StipendioEffettivo, Me.ContingenzaEffettiva, Me.TotaleEffettivo, Me.CompensiAggiuntiviEffettivi, Me.DiciottoPerCentoEffettivo, Me.MaggioreEffettivo, Me.OreFatte})
         Me.GrdStipendiPerAnno.Location = New System.Drawing.Point(7, 39)
         Me.GrdStipendiPerAnno.Name = "GrdStipendiPerAnno"
         Me.GrdStipendiPerAnno.ReadOnly = True
@@ -459,6 +460,14 @@ Partial Class FrmRiepilogoStipendiPerAnno
         Me.MaggioreEffettivo.ReadOnly = True
         Me.MaggioreEffettivo.Visible = False
         '
+        'OreFatte
+        '
+        Me.OreFatte.DataPropertyName = "OreFatte"
+        Me.OreFatte.HeaderText = "Ore Fatte"
+        Me.OreFatte.Name = "OreFatte"
+        Me.OreFatte.ReadOnly = True
+        Me.OreFatte.Visible = False
+        '
         'FrmRiepilogoStipendiPerAnno
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
@@ -515,4 +524,5 @@ Partial Class FrmRiepilogoStipendiPerAnno
     Friend WithEvents CompensiAggiuntiviEffettivi As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DiciottoPerCentoEffettivo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MaggioreEffettivo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OreFatte As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class
