@@ -210,8 +210,8 @@ Public Class ClsCalcolo_Tasse
         Data = DataCalcolo.ToString("M/dd/yyyy")
 
         Stringa = "Datainizio <= " & "#" & Data & "#" & " and  " & _
-                  "ImportoFinale " & "> " & Reddito & " and  " & _
-                  "ImportoIniziale " & "<= " & Reddito
+                  "ImportoFinale " & "> " & Str(Reddito) & " and  " & _
+                  "ImportoIniziale " & "<= " & Str(Reddito)
 
         ColSel = Ds_Irpef.Tables("DetrazioniLav").Select(Stringa)
 
@@ -394,8 +394,8 @@ Public Class ClsCalcolo_Tasse
         NumGiorni = DataCalcolo.Day
         Data = DataCalcolo
         Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
-                  "ImportoFinale " & "> " & ImponibileLordo & " and  " & _
-                  "ImportoIniziale " & "<= " & ImponibileLordo
+                  "ImportoFinale " & "> " & Str(ImponibileLordo) & " and  " & _
+                  "ImportoIniziale " & "<= " & Str(ImponibileLordo)
         Ord = "DataInizio ASC"
 
         ' DatoConiuge 0 gives the spouse deduction and 1 gives none. With 2 and at least one
@@ -468,8 +468,8 @@ Public Class ClsCalcolo_Tasse
 
         ' The filter date comes from the _DataCalcolo field.
         Condizione = "Datainizio <= " & "#" & _DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
-                   "ImportoFinale " & "> " & _Imponibile & " and  " & _
-                   "ImportoIniziale " & "<= " & _Imponibile
+                   "ImportoFinale " & "> " & Str(_Imponibile) & " and  " & _
+                   "ImportoIniziale " & "<= " & Str(_Imponibile)
 
 
         Dim Ord As String = "DataInizio ASC"
@@ -1026,8 +1026,8 @@ Public Class ClsCalcolo_Tasse
         NumGiorni = DataCalcolo.Day
         Data = DataCalcolo
         Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
-                  "ImportoFinale " & "> " & Reddito & " and  " & _
-                  "ImportoIniziale " & "<= " & Reddito
+                  "ImportoFinale " & "> " & Str(Reddito) & " and  " & _
+                  "ImportoIniziale " & "<= " & Str(Reddito)
 
         ColSel = Ds_Irpef.Tables("DetrazioniLav").Select(Stringa)
 
