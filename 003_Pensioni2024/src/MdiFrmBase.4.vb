@@ -422,8 +422,9 @@ Partial Public Class MdiFrmBase
         TabelleNelDb = New DataView
 
         Try
-            ' NomeCompleto starts empty and is then used as the connection string.
-            Call ImpostaStringaPerConnessione(TipoDb, NomeArchivioEstratto, NomeCompleto, "")
+            ' NomeCompleto starts empty and is then used as the connection string, on the full
+            ' path of the chosen file (the dialog does not change the current folder).
+            Call ImpostaStringaPerConnessione(TipoDb, NomeArchivioTrovato, NomeCompleto, "")
 
             Ripristino.ConnectionString = NomeCompleto
             Ripristino.Open()

@@ -1588,10 +1588,9 @@ pd:
 
             End Try
 
-            ' These paths are relative, so they resolve against the current directory, not
-            ' Application.StartupPath.
-            If System.IO.File.Exists("PensSET.dat") Then
-                System.IO.File.Delete("PensSET.dat")
+            ' PensSET.dat is where LeggePensSET reads it, so the search below runs again.
+            If System.IO.File.Exists(Application.StartupPath & "\PensSET.dat") Then
+                System.IO.File.Delete(Application.StartupPath & "\PensSET.dat")
 
             End If
             DsInquadramenti.Clear()

@@ -125,10 +125,10 @@ Module VbSceltaArchivi
                     Dim Sicuro As String = .SafeFileName
                     Dim c As Short
 
-                    c = InStrRev(Database, "\")
-                    ' The folder is everything before the last backslash, in upper case. For
-                    ' example, "C:\Dati\Stipendi.mdb" gives c = 8 and "C:\DATI".
-                    CartellaDatabase = Left(UCase(.FileName), c - 1)
+                    c = InStrRev(Database, IO.Path.DirectorySeparatorChar)
+                    ' The folder is everything before the last separator, as the file system
+                    ' spells it. For example, "C:\Dati\Stipendi.mdb" gives c = 8 and "C:\Dati".
+                    CartellaDatabase = Left(.FileName, c - 1)
                     ' Archivio is filled from the chosen file only when the caller passed it
                     ' empty.
                     If Archivio = "" Then Archivio = .SafeFileName
