@@ -466,6 +466,8 @@ Public Class ClsIndiciIstat
 		Dim Condizione As String = "AnnoBase > " & AnnoIniziale
 		Dim ArrayRighe() As System.Data.DataRow = TabellaRaccordi.Select(Condizione)
 		Dim Coefficiente As Single = 1
+		' Rebuilt on every call (at start and when the ISTAT form opens), so no year is added twice.
+		TabellaIstatRivalutato.Rows.Clear()
 
 		'Rivaluta Indici ISTAT con i coefficienti
 		Try

@@ -38,6 +38,7 @@ Public Class FrmArchiviStipendi
         DbcTabelle.SelectedIndex = 0  'Stipendi 
         Dim NomeCorrente As String = DbcTabelle.SelectedText
 
+        DvImportiVariaTabelle.Table = DsStipendi.Tables.Item(NomeCorrente)
         AggiornaDate(NomeCorrente)
 
         If IsDate(DbcDate.Text) Then

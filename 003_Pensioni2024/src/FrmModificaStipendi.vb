@@ -27,8 +27,12 @@ Public Class FrmModificaStipendi
         DataInizioTabella = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(NomeCorrente, DataInizioTabella)
     End Sub
+    ''' <summary>
+    ''' The view starts on the first table of the list, so the grid bound to it below gets its
+    ''' columns.
+    ''' </summary>
     Private Sub CreaDataset()
-
+        DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(Nometabella(DbcTabelle.Items(0).ToString))
     End Sub
     Private Sub InizializzaBinding()
 

@@ -361,7 +361,6 @@ Partial Class FrmPercentualiContributivo
         '
         Me.BdvPercentualiContributivo.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BdvPercentualiContributivo.CountItem = Me.BindingNavigatorCountItem
-        Me.BdvPercentualiContributivo.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BdvPercentualiContributivo.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.BdvPercentualiContributivo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ToolStripDropDownButton1, Me.BdnFiltaPercentuali, Me.SalvaToolStripButton, Me.StampaToolStripButton})
         Me.BdvPercentualiContributivo.Location = New System.Drawing.Point(0, 503)
