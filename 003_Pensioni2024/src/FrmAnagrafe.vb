@@ -218,7 +218,8 @@ Public Class FrmAnagrafe
             Case Else
                 CmbMansione.Visible = True
                 EtiAltroSettore.Visible = False
-                CmbMansione.SelectedValue = DatiAnagrafe.CodiceMansione(True)
+                ' The list's CodiceMansione column is Short: the value is given in that type to match.
+                CmbMansione.SelectedValue = CShort(DatiAnagrafe.CodiceMansione(True))
                 If DatiAnagrafe.CodiceMansione(True) = 14 Then
                     MdiFrmBase.CmdUtiliStipendi.Enabled = False
                 Else

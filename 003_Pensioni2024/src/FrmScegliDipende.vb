@@ -119,6 +119,8 @@ Public Class FrmScegliDipende
 
             CnPensDip.Open()
             DaAnagrafe.Update(DsArcPensDip, "Anagrafe")
+            ' The database drops the employee's other rows with the Anagrafe row; so does the DataSet.
+            CancellaArchiviAnagrafe(CodiceLavoratore, 0)
             DsArcPensDip.Tables("Anagrafe").AcceptChanges()
             DsArcPensDip.AcceptChanges()
         Catch ex As Exception

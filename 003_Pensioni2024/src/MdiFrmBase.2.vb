@@ -190,8 +190,8 @@ Partial Public Class MdiFrmBase
                             Exit Sub
                     End Select
                     ' The existing record under this code is deleted before SalvaDipende writes
-                    ' the new one.
-                    CancellaDipende(defaultResponse)
+                    ' the new one; under its own code ("Salva con nome") the record keeps its rows.
+                    If defaultResponse <> UCase(CodiceDefault) Then CancellaDipende(defaultResponse)
                     Exit Do
                 Else
                     If Len(defaultResponse) > 7 Then

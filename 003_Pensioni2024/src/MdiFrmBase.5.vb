@@ -10,7 +10,7 @@ Partial Public Class MdiFrmBase
 
 
         'data di nascita controlli generali
-        If IsDate(VbAvvioPensione.DatiAnagrafe.DataNascita) = False Or VbAvvioPensione.DatiAnagrafe.DataNascita < DateSerial(1900, 1, 1) Then
+        If IsDate(VbAvvioPensione.DatiAnagrafe.DataNascita) = False Or VbAvvioPensione.DatiAnagrafe.DataNascita <= DateSerial(1900, 1, 1) Then
             MsgBox("Dati incompleti: data di nascita necessaria, impossibile memorizzare", MsgBoxStyle.Critical, "Attenzione")
             ControllaSePossibileMemorizza = False
             Exit Function

@@ -69,7 +69,10 @@ Partial Public Class MdiFrmBase
 
     Private Sub TlpScuola_VisibleChanged(sender As Object, e As EventArgs) Handles TlpScuola.VisibleChanged
         ' The school panel and the other-administration panel are kept mutually exclusive. The
-        ' school panel's visibility also sets the sector flag.
+        ' school panel's visibility also sets the sector flag. While the window itself is not
+        ' shown (built, or hidden) the panel reads as hidden whatever was chosen, so nothing
+        ' changes then.
+        If Not Visible Then Exit Sub
         TlpAltraAmministrazione.Visible = Not TlpScuola.Visible
         FrmAnagrafe.CmbMansione.Visible = TlpScuola.Visible
         FrmAnagrafe.EtiAltroSettore.Visible = TlpAltraAmministrazione.Visible

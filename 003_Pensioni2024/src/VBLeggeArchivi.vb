@@ -90,6 +90,7 @@ Module VBLeggeArchivi
 
             DatiAnagrafe.CodiceDipende = Codice
             VbAvvioPensione.CodiceDipende = Codice
+            MdiFrmBase.BarraStato.Panels(2).Text = Codice
             ScriviDatiDipendente(Codice)
             If Copia And Tipo = 0 Then CancellaArchiviAnagrafe(CodiceOrig, 0)
             Return AggiornaArchivioDipendente()
@@ -381,6 +382,7 @@ Module VBLeggeArchivi
                 .DatiIniziali()
                 .CodiceDipende = "NESSUNO"
                 VbAvvioPensione.CodiceDipende = "NESSUNO"
+                MdiFrmBase.BarraStato.Panels(2).Text = "NESSUNO"
                 .Cognome = ""
                 .Nome = ""
                 .Sesso = "M"
@@ -440,7 +442,8 @@ Module VBLeggeArchivi
     ''' changes stay in the DataSet.
     ''' </summary>
     Friend Sub ControllaValoriCambiatiTabella()
-        If DsArcPensDip.ServiziRuolo.GetChanges() Is Nothing Then Exit Sub
+        ' Counted on the rows themselves: GetChanges clones the table, and the clone loses the parent relation its expression column reads.
+        If DsArcPensDip.ServiziRuolo.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted).Length = 0 Then Exit Sub
         If MsgBox("Dati modificati, li salvo?", MsgBoxStyle.YesNo, "Attenzione") <> MsgBoxResult.Yes Then Exit Sub
         Try
             If CnPensDip.State = ConnectionState.Closed Then CnPensDip.Open()

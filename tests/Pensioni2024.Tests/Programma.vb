@@ -1,9 +1,11 @@
 Imports System.Reflection
 Imports Xunit
+Imports Xunit.Abstractions
 Imports Pensioni_2024
 
 ' The program keeps its state in module fields and forms, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("Pensioni2024.Tests.OrdineCollezioni", "Pensioni2024.Tests")>
 
 ''' <summary>
 ''' The program as Main leaves it behind the expiry check: the three databases made from the
@@ -87,5 +89,20 @@ End Class
 
 <CollectionDefinition("Programma")>
 Public Class CollezioneProgramma
+    Implements ICollectionFixture(Of Programma)
+End Class
+
+''' <summary>
+''' The collections run by name, so the one that leaves FrmAnagrafe's edits behind comes last.
+''' </summary>
+Public Class OrdineCollezioni
+    Implements ITestCollectionOrderer
+    Public Function OrderTestCollections(Collezioni As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return Collezioni.OrderBy(Function(C) C.DisplayName, StringComparer.Ordinal)
+    End Function
+End Class
+
+<CollectionDefinition("Programma Anagrafe")>
+Public Class CollezioneAnagrafe
     Implements ICollectionFixture(Of Programma)
 End Class

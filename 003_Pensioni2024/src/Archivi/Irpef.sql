@@ -56,9 +56,11 @@ CREATE TABLE Riduzioni (
     PRIMARY KEY (DataInizio, CodiceRiduzione)
 );
 
+-- SiglaRegione: the three-letter code the registration request stores as the user's Localita.
 CREATE TABLE Regioni (
     CodiceRegione TEXT(2) NOT NULL PRIMARY KEY,
-    NomeRegione TEXT(50)
+    NomeRegione TEXT(50),
+    SiglaRegione TEXT(3)
 );
 
 CREATE TABLE IrpefRegionale (
@@ -372,11 +374,12 @@ INSERT INTO Riduzioni VALUES
     ('1998-01-01 00:00:00', 'ENA', 0.8, 80, 0, 0);
 
 INSERT INTO Regioni VALUES
-    ('1', 'Piemonte'), ('2', 'Valle d''Aosta'), ('3', 'Lombardia'), ('4', 'Provincia di Bolzano'),
-    ('5', 'Veneto'), ('6', 'Friuli-Venezia Giulia'), ('7', 'Liguria'), ('8', 'Emilia-Romagna'),
-    ('9', 'Toscana'), ('10', 'Umbria'), ('11', 'Marche'), ('12', 'Lazio'), ('13', 'Abruzzo'),
-    ('14', 'Molise'), ('15', 'Campania'), ('16', 'Puglia'), ('17', 'Basilicata'), ('18', 'Calabria'),
-    ('19', 'Sicilia'), ('20', 'Sardegna'), ('21', 'Provincia di Trento');
+    ('1', 'Piemonte', 'PIE'), ('2', 'Valle d''Aosta', 'VDA'), ('3', 'Lombardia', 'LOM'),
+    ('4', 'Provincia di Bolzano', 'PAB'), ('5', 'Veneto', 'VEN'), ('6', 'Friuli-Venezia Giulia', 'FVG'),
+    ('7', 'Liguria', 'LIG'), ('8', 'Emilia-Romagna', 'EMR'), ('9', 'Toscana', 'TOS'), ('10', 'Umbria', 'UMB'),
+    ('11', 'Marche', 'MAR'), ('12', 'Lazio', 'LAZ'), ('13', 'Abruzzo', 'ABR'), ('14', 'Molise', 'MOL'),
+    ('15', 'Campania', 'CAM'), ('16', 'Puglia', 'PUG'), ('17', 'Basilicata', 'BAS'), ('18', 'Calabria', 'CAL'),
+    ('19', 'Sicilia', 'SIC'), ('20', 'Sardegna', 'SAR'), ('21', 'Provincia di Trento', 'PAT');
 
 -- Regional surcharge: a flat rate (ImpostaMassima 0) until 2023, brackets from 2024.
 INSERT INTO IrpefRegionale
