@@ -247,7 +247,7 @@ Public Class FrmConfrontoPensione
 
         'Variabili di appoggio
 
-        AnnoIniziale1 = VbAvvioPensione.DatiAnagrafe.AnnoCalcolo
+        AnnoIniziale1 = VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio
         MesCalcoloStipendio = VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio
         MesePensioneIniziale = VbAvvioPensione.DatiAnagrafe.MesePensione(True)
         AnnoPensioneIniziale = VbAvvioPensione.DatiAnagrafe.AnnoPensione(True)

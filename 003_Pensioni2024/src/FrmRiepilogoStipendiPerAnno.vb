@@ -406,12 +406,11 @@ Public Class FrmRiepilogoStipendiPerAnno
 
             Dim CampoRicerca As String = sender.text
 
-            ' Only the exact text "Preruolo" selects the pre-role table. Every other value,
-            ' "Ruolo" included, binds the monthly amounts.
+            ' Only the exact text "Preruolo" selects the pre-role table; "Ruolo" binds the yearly amounts.
             If CampoRicerca = "Preruolo" Then
                 BdsStipendiPerAnno.DataSource = VbAvvioPensione.DsRiepilogoStipendi.ImpStipMensPreruolo
             Else
-                BdsStipendiPerAnno.DataSource = VbAvvioPensione.DsCalcoli.ImportiStipendiMensili
+                BdsStipendiPerAnno.DataSource = VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiPerAnno
             End If
 
         Catch ex As Exception

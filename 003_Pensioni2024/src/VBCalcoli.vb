@@ -1647,7 +1647,7 @@ GestisciErrore:
         '***************
         'Salva lo stato corrente
         '***************
-        AnnoCalcolo = DatiAnagrafe.AnnoCalcolo
+        AnnoCalcolo = DatiAnagrafe.AnnoCalcoloStipendio
         Mese = DatiAnagrafe.MeseCalcoloStipendio
         MeseSott = DatiAnagrafe.MesePensione(True)
         AnnoPens = DatiAnagrafe.AnnoPensione(True)
@@ -1672,6 +1672,7 @@ GestisciErrore:
         DatiAnagrafe.AnnoCalcoloStipendio = DatiAnagrafe.AnnoPensione(True)
         Call AggiornaCarriera()
         Call CalcolaRiepilogoStipendi()
+        VbAvvioPensione.DsCalcoli.ImportiStipendiMensili.Clear()
         If DatiAnagrafe.FlagUsaEmolumenti Then
             Call CalcolaStipendiMensiliDaEmolumenti()
         Else

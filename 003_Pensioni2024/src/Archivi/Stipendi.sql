@@ -150,7 +150,8 @@ SELECT DataInizio, Anno, Livello,
             WHEN 8 THEN '8-13' WHEN 9 THEN '9-14' WHEN 14 THEN '14-19' WHEN 15 THEN '15-20'
             WHEN 20 THEN '20-26' WHEN 21 THEN '21-27' WHEN 27 THEN '27-34' WHEN 28 THEN '28-34'
             ELSE 'da 35' END
-FROM dat, Classe, Liv;
+FROM dat, Classe, Liv
+WHERE Anno IN (0, 3, 35) OR (Anno IN (8, 14, 20, 27)) = (DataInizio < '1996');
 
 INSERT INTO PosizioniRetributive SELECT 1988, Livello, Anno FROM Liv, Classe WHERE Anno IN (0, 3, 8, 14, 20, 27, 35);
 INSERT INTO PosizioniRetributive SELECT 1995, 0, Anno FROM Classe WHERE Anno IN (0, 3, 9, 15, 21, 28, 35);
@@ -226,6 +227,10 @@ INSERT INTO IndicePIL VALUES
     (2012, 1.011344), (2013, 1.001643), (2014, 1.0), (2015, 1.005058), (2016, 1.004648),
     (2017, 1.005205), (2018, 1.013478), (2019, 1.018254), (2020, 1.019199), (2021, 1.0),
     (2022, 1.004), (2023, 1.023082), (2024, 1.036603);
+-- Years not yet published (a retirement can fall in them): an assumed factor of 1.02.
+INSERT INTO IndicePIL
+WITH RECURSIVE a(Anno) AS (SELECT 2025 UNION ALL SELECT Anno + 1 FROM a WHERE Anno < 2050)
+SELECT Anno, 1.02 FROM a;
 
 -- School years from 1/9 to 31/8, coded by the starting year.
 INSERT INTO AnniScolastici

@@ -1,0 +1,296 @@
+Imports System.Reflection
+Imports Xunit
+Imports Pensioni_2024
+
+''' <summary>
+''' Jobs 21-22 and 42-53: the calculation ("File" → "Calcola"), the results panel and the views
+''' of the "Quadri" menu, on employees typed into FrmAnagrafe with the career that
+''' FrmImmissioneRuolo stores.
+''' </summary>
+<Collection("Programma")>
+Public Class CalcoloTests
+    Implements IDisposable
+
+    Private ReadOnly Base As MdiFrmBase = Pensioni_2024.My.MyProject.Forms.MdiFrmBase
+    Private ReadOnly Anagrafe As FrmAnagrafe = Pensioni_2024.My.MyProject.Forms.FrmAnagrafe
+
+    Public Sub New()
+        Base.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Riga As DataRow In DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'NESSUNO'")
+            Riga.Delete()
+        Next
+        DsArcPensDip.ServiziRuolo.AcceptChanges()
+        DatiAnagrafe.OpzioneTuttoContributivo = False
+        Rispondi(Sub() VBLeggeArchivi.CreaNuovoDipende())
+        Base.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Azione; each modal window it opens is handed to the next of Dentro (message boxes
+    ''' are answered Yes), and the texts of the message boxes are returned. A failure inside a
+    ''' window, or a window that never opened, fails the caller.
+    ''' </summary>
+    Private Shared Function Rispondi(Azione As Action, ParamArray Dentro() As Action(Of Form)) As List(Of String)
+        Dim Testi As New List(Of String)
+        Dim Visti As New HashSet(Of Form)
+        Dim Finestre As Integer = 0
+        Dim Errore As Exception = Nothing
+        Dim Orologio As New Timer With {.Interval = 100}
+        AddHandler Orologio.Tick, Sub()
+                                      Dim D As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                      If D Is Nothing OrElse Visti.Contains(D) Then Return
+                                      Visti.Add(D)
+                                      Dim Campo As FieldInfo = D.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                      If Campo IsNot Nothing Then
+                                          Testi.Add(CStr(Campo.GetValue(D)))
+                                          D.BeginInvoke(Sub() D.DialogResult = DialogResult.Yes)
+                                      Else
+                                          Finestre += 1
+                                          Dim Azione1 As Action(Of Form) = If(Finestre <= Dentro.Length, Dentro(Finestre - 1), Nothing)
+                                          D.BeginInvoke(Sub()
+                                                            Try
+                                                                If Azione1 IsNot Nothing Then Azione1(D)
+                                                            Catch ex As Exception
+                                                                Errore = ex
+                                                            Finally
+                                                                D.Close()
+                                                            End Try
+                                                        End Sub)
+                                      End If
+                                  End Sub
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+        End Try
+        If Errore IsNot Nothing Then Throw New Exception("Dentro una finestra", Errore)
+        Assert.True(Finestre >= Dentro.Length, "Finestre aperte: " & Finestre)
+        Return Testi
+    End Function
+
+    Private Shared Sub Digita(Controllo As Control, Testo As String)
+        Controllo.Focus()
+        Controllo.Text = Testo
+    End Sub
+
+    ''' <summary>
+    ''' "File" → "Nuovo", the data typed into FrmAnagrafe (salary month: the one before the
+    ''' pension), then the role career as FrmImmissioneRuolo stores it in ServiziRuolo.
+    ''' </summary>
+    Private Sub Inserisci(Nascita As String, Immissione As String, Mansione As Integer, AnnoPensione As Integer)
+        Rispondi(Sub()
+                     Base.mnuNuovo.PerformClick()
+                     Digita(Anagrafe.TxtCognome, "Prova")
+                     Anagrafe.TxtSesso.Focus()
+                     GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Anagrafe.TxtSesso, {New KeyPressEventArgs("F"c)})
+                     Digita(Anagrafe.MtxtDataNascita, Nascita)
+                     Digita(Anagrafe.MtxtDataImmissioneGiuridica, Immissione)
+                     Digita(Anagrafe.CmbAnnoPensione, AnnoPensione.ToString)
+                     Anagrafe.CmbMesePensione.Focus()
+                     Anagrafe.CmbMesePensione.SelectedIndex = 8
+                     Digita(Anagrafe.CmbAnnoStipendio, AnnoPensione.ToString)
+                     Anagrafe.CmbMeseStipendio.Focus()
+                     Anagrafe.CmbMeseStipendio.SelectedIndex = 7
+                     Anagrafe.CmbTipoPensione.Focus()
+                     Anagrafe.CmbTipoPensione.SelectedValue = "Vec"
+                     Anagrafe.CmbMansione.Focus()
+                     Anagrafe.CmbMansione.SelectedIndex = Anagrafe.CmbMansione.FindStringExact(CStr(DsArcPensDip.TabMansione.Select("CodiceMansione = " & Mansione)(0)("NomeMansione")))
+                     Anagrafe.TxtCognome.Focus()
+                 End Sub)
+        Assert.Equal(Mansione, DatiAnagrafe.CodiceMansione(True))
+        DatiAnagrafe.C_Carriera.TabellaCarriera = DsCarriera.CarrieraRuolo
+        DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(Mansione)
+        DatiAnagrafe.C_Carriera.CalcolaCarriera()
+        For Each Riga As DataRow In DsCarriera.CarrieraRuolo.Select("CodiceMotivazione > 105  or CodiceMotivazione < 105 ")
+            Dim Nuova As DataRow = DsArcPensDip.ServiziRuolo.NewRow()
+            For Each Coppia As String() In {New String() {"CodiceLavoratore", "CodiceDipende"}, New String() {"DataInizio", "DataCorrente"}, New String() {"CodiceMansione", "MansioneStipendio"},
+                                            New String() {"CodiceMotivazione", "CodiceMotivazione"}, New String() {"OrarioSvolto", "OreFatte"}, New String() {"AnnoClasseStipendio", "AnnoClasseStip"},
+                                            New String() {"PosizioneStipendio", "ScattoStip"}, New String() {"ImportoAdPersonam", "AdPersonam"}, New String() {"NomeClasseStipendio", "NomeClasseStip"}}
+                Nuova(Coppia(0)) = Riga(Coppia(1))
+            Next
+            Nuova("ImportoAggiuntivoPensione") = 0
+            DsArcPensDip.ServiziRuolo.Rows.Add(Nuova)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' "File" → "Calcola"; returns the messages it showed.
+    ''' </summary>
+    Private Function Calcola() As List(Of String)
+        Return Rispondi(Sub() Base.MnuCalcola.PerformClick())
+    End Function
+
+    Private Shared Function Valore(Tabella As DataTable, Colonna As String) As Decimal
+        Return CDec(Tabella.Rows(0)(Colonna))
+    End Function
+
+    <Fact>
+    Public Sub Job21_22_Calcola_fills_salary_TFS_pension_and_the_results_panel()
+        ' Hired 10/09/1985, leaving 31/08/2025: 39 years 11 months, 10 of them by 1995 (mixed).
+        Inserisci("15/03/1958", "10/09/1985", 8, 2025)
+        Assert.Empty(Calcola())
+
+        ' The salary of August 2025 is the yearly amount of the summary at that date, by month.
+        Dim Riepilogo As DataRow = DsRiepilogoStipendi.RiepilogoImportiStipendi.Select("DataCorrente <= #8/1/2025#", "DataCorrente DESC")(0)
+        Assert.Equal(CDec(Riepilogo("Stipendio")) / 12, Valore(DsCalcoli.StipendioMese, "StipendioBase"))
+        Assert.True(Valore(DsCalcoli.StipendioMese, "StipendioNetto") < Valore(DsCalcoli.StipendioMese, "TotaleImpStipendio"))
+
+        Dim Pensione As DataRow = DsPensione.Pensione.Rows(0)
+        Assert.Contains("Misto", CStr(Pensione("TipoCalcolo")))
+        Assert.Equal(39, CInt(Pensione("AnniPensione")))
+        Assert.Equal(11, CInt(Pensione("MesiPensione")))
+        Assert.True(CAV_CalcoloPensione.ImpPensioneNettaMensile > 0)
+
+        ' Hired before 2001: TFS, no TFR; the total is the net TFS.
+        Assert.Equal(1, DsResoconti.TFS.Rows.Count)
+        Assert.Equal(0, DsResoconti.TFR.Rows.Count)
+        Assert.Equal(Math.Round(Valore(DsResoconti.TFS, "ImportoNettoBuon"), 2), Math.Round(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto"), 2))
+        Assert.Equal("Aut. TFS 31/08/2025", Base.BarraStato.Panels("BpTFS_TFR").Text)
+
+        ' The four tabs of the results panel.
+        Dim Resoconti As FrmResoconti = Pensioni_2024.My.MyProject.Forms.FrmResoconti
+        Assert.Equal(DsCarriera.DatiCarriera.Rows.Count, Resoconti.GrdCarriera.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+        Assert.Equal("39", Resoconti.EtiAnniPensione.Text)
+        Assert.Equal("11", Resoconti.EtiMesiPensione.Text)
+        Assert.Equal(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto").ToString("N2"), Resoconti.EtiTFRTFSFinale.Text)
+        Base.MnuBuonuscita.PerformClick()
+        Assert.Equal(3, Resoconti.TabTabelle.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub Job21_Rules_contributory_TFR_part_time_TuttoContributivo_and_no_service()
+        ' Hired in 2001: contributory pension, TFR instead of TFS.
+        Inserisci("20/06/1968", "01/09/2001", 2, 2032)
+        Assert.Empty(Calcola())
+        Assert.Contains("Contributivo", CStr(DsPensione.Pensione.Rows(0)("TipoCalcolo")))
+        Assert.Equal(0, DsResoconti.TFS.Rows.Count)
+        Assert.Equal(1, DsResoconti.TFR.Rows.Count)
+        Assert.Equal(Math.Round(Valore(DsResoconti.TFR, "ImportoTFRNetto"), 2), Math.Round(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto"), 2))
+
+        ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
+        Inserisci("15/03/1958", "10/09/1985", 8, 2025)
+        Assert.Empty(Calcola())
+        Dim PienoTempo As Decimal = Valore(DsCalcoli.StipendioMese, "StipendioBase")
+        Dim Misto As Decimal = CAV_CalcoloPensione.ImpPensioneNettaMensile
+        DatiAnagrafe.OpzioneTuttoContributivo = True
+        Assert.Empty(Calcola())
+        Assert.Contains("TUTTO Contributivo", CStr(DsPensione.Pensione.Rows(0)("TipoCalcolo")))
+        Assert.True(CAV_CalcoloPensione.ImpPensioneNettaMensile < Misto)
+        DatiAnagrafe.OpzioneTuttoContributivo = False
+
+        ' 9 hours of 18 from the second year: half the salary, a share of 0.5 after the first year.
+        For Each Riga As DataRow In DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'NESSUNO' AND DataInizio > #9/10/1985#")
+            Riga("OrarioSvolto") = 9
+        Next
+        Assert.Empty(Calcola())
+        Assert.Equal(PienoTempo / 2, Valore(DsCalcoli.StipendioMese, "StipendioBase"))
+        Assert.Equal(0.5, CDbl(DsCalcoli.DatiOreGiorno.Select("DataInizio = #9/10/1986#")(0)("RapportoOreGiorno")))
+
+        ' No service: refused with the program's message, nothing computed.
+        For Each Riga As DataRow In DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'NESSUNO'")
+            Riga.Delete()
+        Next
+        Assert.Equal({"La Carriera non è stata aggiornata, nessun calcolo effettuato"}, Calcola())
+        Assert.Equal("Errore: mancano i dati relativi alla carrera", Base.BarraStato.Panels("BpMessaggio").Text)
+        Assert.Equal(0, DsPensione.Pensione.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Job42_43_Forecast_and_comparison_by_year()
+        Inserisci("15/03/1958", "10/09/1985", 8, 2025)
+        Assert.Empty(Calcola())
+        Dim Pensione As String = CAV_CalcoloPensione.ImpPensioneNettaMensile.ToString("N2")
+        Dim Griglia As DataGridView = Nothing
+        Dim Righe As New List(Of DataRow)
+        Dim Leggi As Action(Of Form) = Sub(F)
+                                           CType(F.Controls.Find("CmdCalcola", True)(0), Button).PerformClick()
+                                           Griglia = CType(F.Controls.Find("GrdDatiFuturi", True)(0), DataGridView)
+                                           Righe = CType(Griglia.DataSource, DataTable).Rows.Cast(Of DataRow).ToList
+                                       End Sub
+
+        ' Forecast: one row a year from 2025, the first one being the pension just computed.
+        Assert.Empty(Rispondi(Sub() Base.MnuPrevisione.PerformClick(), Leggi))
+        Assert.True(Righe.Count > 1)
+        Assert.Equal(2025, CInt(Righe(0)("AnnoPensione")))
+        Assert.Equal(Pensione, CStr(Righe(0)("ImpPensione")))
+        Assert.Equal(2026, CInt(Righe(1)("AnnoPensione")))
+        Assert.True(CDec(Righe(1)("ImpPensione")) > CDec(Righe(0)("ImpPensione")))
+        ' The employee's dates are put back afterwards.
+        Assert.Equal(2025, DatiAnagrafe.AnnoCalcoloStipendio)
+        Assert.Equal(8, DatiAnagrafe.MeseCalcoloStipendio)
+        Assert.Equal(2025, DatiAnagrafe.AnnoPensione(True))
+
+        ' Comparison: the mixed pension against the fully contributory one, lower here.
+        Assert.Empty(Rispondi(Sub() Base.CmdConfronta.PerformClick(), Leggi))
+        Assert.Equal(Pensione, CStr(Righe(0)("ImpPensione")))
+        Assert.True(CDec(Righe(0)("ImpPensioneTuttoContributivo")) < CDec(Righe(0)("ImpPensione")))
+        Assert.False(DatiAnagrafe.OpzioneTuttoContributivo)
+        Assert.Equal(2025, DatiAnagrafe.AnnoCalcoloStipendio)
+    End Sub
+
+    <Fact>
+    Public Sub Job44_53_Views_of_the_Quadri_menu()
+        Inserisci("15/03/1958", "10/09/1985", 8, 2025)
+        Assert.Empty(Calcola())
+        Dim Visti As New Dictionary(Of String, Form)
+        Dim Griglia As Func(Of Form, String, DataGridView) = Function(F, Nome) CType(F.Controls.Find(Nome, True)(0), DataGridView)
+        Dim Testo As Func(Of Form, String, String) = Function(F, Nome) F.Controls.Find(Nome, True)(0).Text
+        Dim Righe As Func(Of DataGridView, Integer) = Function(G) G.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow)
+
+        ' 44: the career summary, one row per change of pay.
+        Rispondi(Sub() Base.MnuRiepilogoStipendi.PerformClick(),
+                 Sub(F) Assert.Equal(DsCalcoli.RiepilogoImportiStipendi.Rows.Count, Righe(Griglia(F, "GrdRiepilogoStipendi"))))
+        ' 45: the thirteen monthly payments of 2024 (December's tredicesima included).
+        Rispondi(Sub() Base.MnuRiepilogoStipendiMensili.PerformClick(),
+                 Sub(F)
+                     Dim G As DataGridView = Griglia(F, "GrdStipendiMensili")
+                     Assert.Equal(DsRiepilogoStipendi.ImportiStipendiMensili.Rows.Count, Righe(G))
+                     CType(F, FrmRiepilogoStipendiMensili).ToolStripFiltraDateStipendi.Text = "2024"
+                     Assert.Equal(13, Righe(G))
+                 End Sub)
+        ' 46: the yearly totals ("Ruolo"); the year filter leaves the one row of 2024.
+        Rispondi(Sub() Base.MnuRiepilogoStipendiAnnuali.PerformClick(),
+                 Sub(F)
+                     Dim G As DataGridView = Griglia(F, "GrdStipendiPerAnno")
+                     Assert.Equal(DsRiepilogoStipendi.ImportiStipendiPerAnno.Rows.Count, Righe(G))
+                     CType(F, FrmRiepilogoStipendiPerAnno).ToolStripFiltraDateStipendi.Text = "2024"
+                     Assert.Equal(1, Righe(G))
+                     Assert.Same(DsRiepilogoStipendi.ImportiStipendiPerAnno.Select("Anno = 2024")(0), CType(G.Rows(0).DataBoundItem, DataRowView).Row)
+                 End Sub)
+        ' 48: the contributory capital from 1996 to 2025, 30 years.
+        Rispondi(Sub() Base.MnuRiepilogoPensione.PerformClick(),
+                 Sub(F) Assert.Equal(30, Righe(Griglia(F, "GrdMontanteContributivo"))))
+        ' 49: role service up to 1995, 10 years 3 months 21 days, full time.
+        Rispondi(Sub() Base.MnuRiepilogoGiorniOre.PerformClick(),
+                 Sub(F)
+                     Assert.Equal({"10", "3", "21", "100"}, {"EtiAnniRuolo", "EtiMesiRuolo", "EtiGiorniRuolo", "EtiPercentuale"}.Select(Function(N) Testo(F, N)).ToArray)
+                 End Sub)
+        ' 50: the TFR summary binds the TFR tables (empty for a TFS employee).
+        Rispondi(Sub() Base.MnuRiepilogoTFR.PerformClick(),
+                 Sub(F) Assert.Same(DsResoconti.CalcoloTFR, Griglia(F, "GrdDatiTFR").DataSource))
+        ' 51: the yearly amounts sheet.
+        Rispondi(Sub() Base.MnuPensioneTipoInpdap.PerformClick(),
+                 Sub(F)
+                     Assert.Equal({"39", "11", "31/08/2025", "31/12/1995"}, {"EtiAnniPensioneCessazione", "EtiMesiPensioneCessazione", "EtiDataCessazione", "EtiDataFineRetributivo"}.Select(Function(N) Testo(F, N)).ToArray)
+                     Assert.Equal(CAV_CalcoloPensione.ImpPensioneNettaMensile.ToString("N2"), Testo(F, "EtiPensioneFinaleAnno"))
+                 End Sub)
+        ' 52: births from 1950 to 1987.
+        Rispondi(Sub() Base.MnuDatePensioneVecchiaia.PerformClick(),
+                 Sub(F) Assert.Equal(38, Righe(Griglia(F, "GrdDateNascita"))))
+        ' 53: the data viewer (modeless).
+        Base.CmdVaria.PerformClick()
+        Dim Varia As FrmVaria = Pensioni_2024.My.MyProject.Forms.FrmVaria
+        Assert.True(Varia.Visible)
+        Varia.Close()
+
+        ' Without a pension the sheet of job 51 is refused.
+        DsPensione.Pensione.Clear()
+        Assert.Equal({"Effettuare prima il calcolo della pensione"}, Rispondi(Sub() Base.MnuPensioneTipoInpdap.PerformClick()))
+    End Sub
+
+End Class
