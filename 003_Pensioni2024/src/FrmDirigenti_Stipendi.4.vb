@@ -54,8 +54,9 @@ Partial Public Class FrmDirigenti_Stipendi
         For Each roww As DataRow In DrvStip
             Try
                 ' Column mapping: TotaleBase goes to Stipendio, Contingenza to IIS,
-                ' Totale_AltriCompensi to AltriCompensi02, and Totale_Complessivo to
-                ' TotaleStipendio.
+                ' Totale_AltriCompensi to AltriCompensi02, and Totale_CompensiAccessori to
+                ' CompensiAccessori; TotaleStipendio, an expression column, adds them up to
+                ' Totale_Complessivo.
                 Dim NewRow As DataRow = VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.NewRow
                 NewRow("CodiceLavoratore") = roww("CodiceLavoratore")
                 NewRow("Anno") = roww("Anno")
@@ -64,7 +65,6 @@ Partial Public Class FrmDirigenti_Stipendi
                 NewRow("IIS") = roww("Contingenza")
                 NewRow("AltriCompensi02") = roww("Totale_AltriCompensi")
                 NewRow("CompensiAccessori") = roww("Totale_CompensiAccessori")
-                NewRow("TotaleStipendio") = roww("Totale_Complessivo")
                 NewRow("CodiceValuta") = roww("CodiceValuta")
 
                 ' A row that breaks a table constraint, such as a duplicate key, is reported and

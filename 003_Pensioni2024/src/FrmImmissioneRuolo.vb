@@ -435,7 +435,7 @@ Public Class FrmImmissioneRuolo
         Static RigaPartenza As Int32
 
         Dim TabellaStamp As New StampaDataGridView(GrdDipende)
-        Dim RigaFin As Int32
+        Dim RigaFin As Int32 = GrdDipende.Rows.Count
         Dim FontIntestazione As System.Drawing.Font = GrdDipende.DefaultCellStyle.Font
 
 

@@ -50,5 +50,5 @@ Partial Public Class FrmInquadramentoCambioMansione
     ''' its PrintPage event, so handlers must be attached with AddHandler, and only code inside this
     ''' class can reach it.
     ''' </summary>
-    Private StampaCambioMansione As System.Drawing.Printing.PrintDocument
+    Private StampaCambioMansione As New System.Drawing.Printing.PrintDocument
 End Class

@@ -615,7 +615,7 @@ Public Class FrmPosizioneEconomica
         Next
     End Sub
     Private Sub BdsRuolo_PositionChanged(sender As Object, e As EventArgs) Handles BdsPosizione.PositionChanged
-        If BdsPosizione.Current.ISNEW = False Then
+        If BdsPosizione.Current IsNot Nothing AndAlso BdsPosizione.Current.ISNEW = False Then
         End If
     End Sub
     Private Sub AggiornaGRDPosizioneEconomica()

@@ -559,7 +559,8 @@ Public Class FrmServiziPreruolo
             CmdNuovo.Enabled = False
 
             DbcTipoPreruolo.SelectedValue = TipoRuolo
-            DbcMansione.SelectedValue = ValMansione
+            ' The list's CodiceMansione column is Short: the value is given in that type to match.
+            DbcMansione.SelectedValue = CShort(ValMansione)
 
 
             EtiOrarioMansione.Text = DbcMansione.SelectedItem("OreMansione").ToString

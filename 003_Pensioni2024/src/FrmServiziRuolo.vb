@@ -136,7 +136,8 @@ Public Class FrmServiziRuolo
         End Try
 
         If DbcMansione.Items.Count > 0 Then
-            DbcMansione.SelectedValue = _CodiceMansioneAnagrafe
+            ' The list's CodiceMansione column is Short: the value is given in that type to match.
+            DbcMansione.SelectedValue = CShort(_CodiceMansioneAnagrafe)
         End If
 
 
@@ -670,7 +671,7 @@ Public Class FrmServiziRuolo
 
         Try
             If DbcMansione.Items.Count > 0 Then
-                DbcMansione.SelectedValue = codiceMansione
+                DbcMansione.SelectedValue = CShort(codiceMansione)
             End If
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Inserimento mansione", "")
