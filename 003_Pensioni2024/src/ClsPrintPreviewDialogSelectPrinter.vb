@@ -8,6 +8,12 @@ Public Class ClsPrintPreviewDialogSelectPrinter : Inherits System.Windows.Forms.
     End Sub
 
     Private Sub myPrintPreview_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Under Mono the dialog's toolbar is a ToolBar whose first button is Print: it goes to MyPrintItemClicked too.
+        Dim BarraMono As ToolBar = Me.Controls.OfType(Of ToolBar)().FirstOrDefault()
+        If BarraMono IsNot Nothing Then
+            AddHandler BarraMono.ButtonClick, Sub(s As Object, a As ToolBarButtonClickEventArgs) If a.Button Is BarraMono.Buttons(0) Then MyPrintItemClicked(s, a)
+            Return
+        End If
         ' The designer puts CkStampa at child index 0, so the built-in toolstrip is expected at
         ' index 1; a different control order makes this cast fail.
         Dim myToolStrip As ToolStrip = CType(Me.Controls(1), ToolStrip) ' convertiamo this in uno strumento Toolstrip.

@@ -215,7 +215,7 @@ Partial Public Class MdiFrmBase
           End If
         Case "MnuStampaUtiliPensione"   ' Gestito a parte
           Dim ty() As DataRow = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(StrCodLav)
-          Dim tn As DataTable = New DataTable
+          Dim tn As DataTable = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Clone
 
           ' Same guard for CopyToDataTable: with no matching periods, tn stays an empty table and
           ' printing still goes ahead.

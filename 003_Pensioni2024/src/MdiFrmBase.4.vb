@@ -188,7 +188,6 @@ Partial Public Class MdiFrmBase
         With DocumentoStampa
             .PrinterSettings = DocumentoCampione.PrinterSettings
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
-            .PrintController = AcceptButton
             AddHandler DocumentoStampa.QueryPageSettings, AddressOf DocumentoStampa_SettaPaginaStampa
             AddHandler DocumentoStampa.EndPrint, AddressOf DocumentoStampa_FineStampa
             AddHandler DocumentoStampa.BeginPrint, AddressOf DocumentoStampa_IniziaStampa
