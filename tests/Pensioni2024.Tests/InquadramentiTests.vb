@@ -1,0 +1,300 @@
+Imports System.Reflection
+Imports Xunit
+Imports Pensioni_2024
+
+''' <summary>
+''' Jobs 23-32: the "Inquadramenti" menu and the left-panel buttons, driven from the main window on
+''' employees entered for the test (a teacher hired in 1985, a responsabile amministrativo hired in
+''' 1990, a manager, an ATA assistant hired in 2001).
+''' </summary>
+<Collection("Programma")>
+Public Class InquadramentiTests
+    Implements IDisposable
+
+    Private ReadOnly Base As MdiFrmBase = Pensioni_2024.My.MyProject.Forms.MdiFrmBase
+    Private ReadOnly Anagrafe As FrmAnagrafe = Pensioni_2024.My.MyProject.Forms.FrmAnagrafe
+
+    Public Sub New()
+        Base.Show()
+        Base.Activate()
+        Application.DoEvents()
+        ProPro.UtenteRegistrato = True
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ProPro.UtenteRegistrato = False
+        VbAvvioPensione.FlagProva = False
+        For Each Codice As String In {"TSTJ001", "TSTJ002", "TSTJ003", "TSTJ004", "NESSUNO"}
+            VBLeggeArchivi.CancellaDipende(Codice)
+        Next
+        VBLeggeArchivi.CreaNuovoDipende()
+        Base.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Job24_Preruolo_time_counted_for_the_career()
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Dim Valide As String = ""
+        Dim Caselle As String = ""
+        Dialoghi(Sub() Base.MnuRicostruzioneCarriera.PerformClick(),
+            Sub(F)
+                If TypeOf F Is FrmCalcolaPreruoloUtile_Pensione Then
+                    Dim Preruolo As FrmCalcolaPreruoloUtile_Pensione = DirectCast(F, FrmCalcolaPreruoloUtile_Pensione)
+                    Digita(Preruolo.TxtAnniPreruolo_Richiesti, "5")
+                    Digita(Preruolo.TxtMesiPreruolo_Richiesti, "6")
+                    Digita(Preruolo.TxtAnniPreruolo_NonValidi, "1")
+                    Digita(Preruolo.TxtMesiPreruolo_NonValidi, "8")
+                    Valide = Preruolo.EtiAnniPreruolo_Validi.Text & "/" & Preruolo.EtiMesiPreruolo_Validi.Text & "/" & Preruolo.EtiGiorniPreruolo_Validi.Text
+                    Preruolo.CmdInserisci.PerformClick()
+                ElseIf TypeOf F Is FrmImmissioneRuolo Then
+                    Dim Carriera As FrmImmissioneRuolo = DirectCast(F, FrmImmissioneRuolo)
+                    Carriera.CmdCalcolaPreruolo.PerformClick()
+                    Caselle = Carriera.TxtAnniPreruolo.Text & "/" & Carriera.TxtMesiPreruolo.Text & "/" & Carriera.TxtGiorniPreruolo.Text
+                    F.Close()
+                Else
+                    F.Close()
+                End If
+            End Sub)
+        ' 5 years 6 months asked less 1 year 8 months not valid: 1980 - 600 = 1380 days of 360 a year.
+        Assert.Equal("3/10/0", Valide)
+        Assert.Equal("3/10/0", Caselle)
+        Assert.Equal(3, DatiAnagrafe.C_Carriera.AnniPreruolo(True))
+        Assert.Equal(10, DatiAnagrafe.C_Carriera.MesiPreruolo(True))
+    End Sub
+
+    <Fact>
+    Public Sub Job26_Change_of_role_timing()
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Dim Esito As New Dictionary(Of String, String)
+        Dialoghi(Sub() Base.CmdTemporizzazione.PerformClick(),
+            Sub(F)
+                If TypeOf F Is FrmInquadramentoCambioMansione Then
+                    Dim Cambio As FrmInquadramentoCambioMansione = DirectCast(F, FrmInquadramentoCambioMansione)
+                    Esito("Data") = Cambio.TDataCalcolo.Text
+                    Scegli(Cambio.CmbMansionePrecedente, 5)
+                    Scegli(Cambio.CmbMansioneSuccessiva, 7)
+                    Cambio.CmdCalcola.PerformClick()
+                    For Each Etichetta As Label In {Cambio.EtiClasseIniziale, Cambio.Etistipmat, Cambio.EtiClasseAssegnata, Cambio.EtiStipInf, Cambio.EtiStipSup, Cambio.EtiClassesuccessiva}
+                        Esito(Etichetta.Name) = Etichetta.Text
+                    Next
+                    Cambio.CmdStampa.PerformClick()
+                    F.Close()
+                Else
+                    Esito("Anteprima") = F.GetType.Name
+                    F.Close()
+                End If
+            End Sub)
+        ' 29 years 8 months as a primary teacher (level 60) on 1/9/2007: class 28, 24500 x 0.76 x
+        ' 1.48 = 27558 euro. As a middle school teacher (level 70) 27558 falls between class 21
+        ' (26300 x 0.76 x 1.36 = 27184) and class 28 (26300 x 0.76 x 1.48 = 29582).
+        Assert.Equal("01/09/2007", Esito("Data"))
+        Assert.Equal("28", Esito("EtiClasseIniziale"))
+        Assert.Equal("27.558", Esito("Etistipmat"))
+        Assert.Equal("21", Esito("EtiClasseAssegnata"))
+        Assert.Equal("27.184", Esito("EtiStipInf"))
+        Assert.Equal("29.582", Esito("EtiStipSup"))
+        Assert.Equal("28", Esito("EtiClassesuccessiva"))
+        Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
+    End Sub
+
+    <Fact>
+    Public Sub Job27_28_DSGA_timing_and_career_2000()
+        Nuovo("TSTJ002", "Verdi", "01/09/1990", 3)
+        Dim Esito As New Dictionary(Of String, String)
+        Dialoghi(Sub() Base.MnuDGSATemporizzazione.PerformClick(),
+            Sub(F)
+                Dim Dsga As FrmDSGATemporizzazione_2000 = DirectCast(F, FrmDSGATemporizzazione_2000)
+                Digita(Dsga.TxtAnniGiuridici, "10")
+                Digita(Dsga.TxtMesiGiuridici, "0")
+                Dsga.CmdCalcola.PerformClick()
+                For Each Etichetta As Label In {Dsga.EtiStipInDirettAmm, Dsga.EtiStipInRespAmm, Dsga.EtiDiffStipIn, Dsga.EtiDiffStipIn70, Dsga.EtiClasseAssegnata}
+                    Esito(Etichetta.Name) = Etichetta.Text
+                Next
+                Dsga.CmdInserisci.PerformClick()
+                F.Close()
+            End Sub)
+        ' 1996 table in lire, class 0: level 80 27200 x 0.42 x 1936.27 and level 50 21500 x 0.42 x
+        ' 1936.27, to the thousand; the difference and its 70%.
+        Assert.Equal("22.120.000", Esito("EtiStipInDirettAmm"))
+        Assert.Equal("17.485.000", Esito("EtiStipInRespAmm"))
+        Assert.Equal("4.635.000", Esito("EtiDiffStipIn"))
+        Assert.Equal("3.244.500", Esito("EtiDiffStipIn70"))
+        ' Two DSGA rows (job code 12) from 1/9/2000, kept in memory until the employee is saved.
+        Dim Righe As DataRow() = DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTJ002'", "DataInizio")
+        Assert.Equal(2, Righe.Length)
+        Assert.Equal(#9/1/2000#, CDate(Righe(0)("DataInizio")))
+        Assert.Equal(12, CInt(Righe(0)("CodiceMansione")))
+        Assert.Equal(CInt(Esito("EtiClasseAssegnata")), CInt(Righe(0)("AnnoClasseStipendio")))
+
+        ' Job 28 is open only in the trial mode that CambiaSettore switches on.
+        Assert.Contains("Attenzione: quadro non attivo", Dialoghi(Sub() Base.MnuDGSARicostruzioneCarriera.PerformClick(), Sub(F) F.Close())(0))
+        VbAvvioPensione.FlagProva = True
+        Dim Carriera As DataRow() = Nothing
+        Dialoghi(Sub() Base.MnuDGSARicostruzioneCarriera.PerformClick(),
+            Sub(F)
+                Dim Dsga As FrmDGSARicostruzioneCarriera = DirectCast(F, FrmDGSARicostruzioneCarriera)
+                Digita(Dsga.TxtAnniGiuridici, "10")
+                Dsga.CmdCalcola.PerformClick()
+                Carriera = DsCarriera.CarrieraRuolo.Select("", "DataCorrente")
+                F.Close()
+            End Sub)
+        ' 10 years on 1/9/2000: class 9 of the 1996 bands, class 15 five years later.
+        Assert.Equal(#9/1/2000#, CDate(Carriera(0)("DataCorrente")))
+        Assert.Equal(9, CInt(Carriera(0)("AnnoClasseStip")))
+        Assert.Equal(#9/1/2005#, CDate(Carriera(1)("DataCorrente")))
+        Assert.Equal(15, CInt(Carriera(1)("AnnoClasseStip")))
+    End Sub
+
+    <Fact>
+    Public Sub Job31_Initial_career_data_from_the_menu()
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Dim Inserisci As Boolean = True
+        Dialoghi(Sub() Base.MnuDatiInizialiCarriera.PerformClick(),
+            Sub(F)
+                Inserisci = DirectCast(F, FrmDatiInizialiInput).CmdInserisci.Visible
+                F.Close()
+            End Sub)
+        Assert.False(Inserisci)
+    End Sub
+
+    <Fact>
+    Public Sub Job32_ATA_economic_position()
+        Nuovo("TSTJ004", "Gialli", "01/09/2001", 2)
+        Assert.Contains("Per inserire le posizioni economiche è necessario inserire i servizi di ruolo", Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(), Sub(F) F.Close(), "I dati sono cambiati"))
+        Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
+                 Sub(F)
+                     DirectCast(F, FrmImmissioneRuolo).CmdInserisci.PerformClick()
+                     F.Close()
+                 End Sub)
+        Dim Prima As Integer = Conta("ServiziRuolo", "TSTJ004")
+        Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(),
+            Sub(F)
+                Dim Posizione As FrmPosizioneEconomica = DirectCast(F, FrmPosizioneEconomica)
+                Posizione.CmbPosizioneEconomica.Focus()
+                Posizione.CmbPosizioneEconomica.SelectedIndex = 0
+                Digita(Posizione.TxtImportoPosizione, "600")
+                Digita(Posizione.MtxtDataIniziale, "01/09/2008")
+                Posizione.ValidateChildren()
+                Posizione.CmdSalva.PerformClick()
+                F.Close()
+            End Sub, "I dati sono cambiati")
+        ' A date before 2009 is refused and nothing is saved.
+        Assert.Contains("La data sembra errata, è precedente all'inizio posizione economica", Testi)
+        Assert.Equal(Prima, Conta("ServiziRuolo", "TSTJ004"))
+    End Sub
+
+    <Fact>
+    Public Sub Rules_the_screens_refuse_missing_data_and_wrong_dates()
+        Base.mnuNuovo.PerformClick()
+        ' ControllaValiditaValori: surname first, then the entry date.
+        Assert.Equal({"Necessario Fornire il Cognome"}, Dialoghi(Sub() Base.MnuRicostruzioneCarriera.PerformClick(), Sub(F) F.Close()))
+        Digita(Anagrafe.TxtCognome, "Neri")
+        Assert.Equal({"La data di Immissione Giuridica è errata oppure è nulla"}, Dialoghi(Sub() Base.MnuInquadramento96.PerformClick(), Sub(F) F.Close()))
+        ' Career reconstruction from 1983 on only.
+        Nuovo("TSTJ001", "Neri", "01/09/1982", 8)
+        Assert.Equal({"La ricostruzione funziona per date di immissioni in ruolo dopo 1982"}, Dialoghi(Sub() Base.MnuRicostruzioneCarriera.PerformClick(), Sub(F) F.Close()))
+        ' The 1996 classification only for entries up to 1/1/1996; ATA positions not for teachers.
+        Nuovo("TSTJ001", "Neri", "02/01/1996", 8)
+        Assert.Equal({"La data di immissione in ruolo è troppo recente"}, Dialoghi(Sub() Base.MnuInquadramento96.PerformClick(), Sub(F) F.Close()))
+        Assert.Equal({"Per questa mansione non è previsto il compenso posizione economica"}, Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(), Sub(F) F.Close()))
+    End Sub
+
+#Region "Dialoghi e immissione"
+
+    ''' <summary>
+    ''' Runs Azione and gives back the text of every message box it shows. A message box is answered
+    ''' "Yes" (or "OK"), "No" when its text starts with No; any other modal form goes to Finestra.
+    ''' </summary>
+    Private Shared Function Dialoghi(Azione As Action, Finestra As Action(Of Form), Optional No As String = Nothing) As List(Of String)
+        Dim Testi As New List(Of String)
+        Dim Fatti As New HashSet(Of Form)
+        Dim Timer As New Timer With {.Interval = 100}
+        AddHandler Timer.Tick, Sub()
+                                   Dim Dialogo As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                   If Dialogo Is Nothing OrElse Fatti.Contains(Dialogo) Then Return
+                                   Fatti.Add(Dialogo)
+                                   Dim Campo As FieldInfo = Dialogo.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                   If Campo Is Nothing Then
+                                       Dialogo.BeginInvoke(Sub() Finestra(Dialogo))
+                                   Else
+                                       Dim Testo As String = CStr(Campo.GetValue(Dialogo)).Trim
+                                       Testi.Add(Testo)
+                                       Dialogo.DialogResult = If(No IsNot Nothing AndAlso Testo.StartsWith(No), DialogResult.No, DialogResult.Yes)
+                                   End If
+                               End Sub
+        Timer.Start()
+        Try
+            Azione()
+        Finally
+            Timer.Dispose()
+        End Try
+        Return Testi
+    End Function
+
+    Private Shared Sub Digita(Controllo As Control, Testo As String)
+        Controllo.Focus()
+        Controllo.Text = Testo
+    End Sub
+
+    ''' <summary>
+    ''' A button whose handler answers only a focused sender, clicked as the user does.
+    ''' </summary>
+    Private Shared Sub Premi(Pulsante As Button)
+        Pulsante.Focus()
+        Pulsante.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Picks a job in a combo bound to TabMansione, as the user does from the list.
+    ''' </summary>
+    Private Shared Sub Scegli(Combo As ComboBox, Mansione As Integer)
+        Combo.Focus()
+        Combo.SelectedIndex = Enumerable.Range(0, Combo.Items.Count).First(Function(i) CInt(DirectCast(Combo.Items(i), DataRowView)("CodiceMansione")) = Mansione)
+    End Sub
+
+    ''' <summary>
+    ''' "File" → "Nuovo", the employee typed into FrmAnagrafe, then saved under Codice ("Salva", as
+    ''' it runs once registration is confirmed).
+    ''' </summary>
+    Private Sub Nuovo(Codice As String, Cognome As String, Immissione As String, Mansione As Integer)
+        VBLeggeArchivi.CancellaDipende(Codice)
+        Dialoghi(Sub()
+                     Base.mnuNuovo.PerformClick()
+                     Digita(Anagrafe.TxtCognome, Cognome)
+                     Digita(Anagrafe.MtxtDataNascita, "10/05/1960")
+                     Digita(Anagrafe.MtxtDataImmissioneGiuridica, Immissione)
+                     Scegli(Anagrafe.CmbMansione, Mansione)
+                     GetType(MdiFrmBase).GetMethod("mnuSalva_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Base, {Base.mnuSalva, EventArgs.Empty})
+                 End Sub,
+                 Sub(F)
+                     F.Controls.OfType(Of TextBox).First.Text = Codice
+                     F.DialogResult = DialogResult.OK
+                 End Sub)
+        Assert.Equal(Codice, DatiAnagrafe.CodiceDipende)
+    End Sub
+
+    ''' <summary>
+    ''' One value read from ArcPensDip through the program's connection, Codice as the parameter.
+    ''' </summary>
+    Private Shared Function Leggi(Sql As String, Codice As String) As Object
+        Dim Cn As IDbConnection = VbAvvioPensione.CnPensDip
+        Cn.Open()
+        Try
+            Dim Comando As IDbCommand = Cn.CreateCommand()
+            Comando.CommandText = Sql
+            Dim Parametro As IDbDataParameter = Comando.CreateParameter()
+            Parametro.Value = Codice
+            Comando.Parameters.Add(Parametro)
+            Return Comando.ExecuteScalar()
+        Finally
+            Cn.Close()
+        End Try
+    End Function
+
+    Private Shared Function Conta(Tabella As String, Codice As String) As Integer
+        Return CInt(Leggi("SELECT COUNT(*) FROM " & Tabella & " WHERE CodiceLavoratore = ?", Codice))
+    End Function
+
+#End Region
+
+End Class
