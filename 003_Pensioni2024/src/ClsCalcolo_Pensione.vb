@@ -1781,6 +1781,8 @@ chk:
         _DataIniziale = _DataInizioCarriera
 
         CAV_IndiciIstat.Calcola_Coef_QuotaB(_DataIniziale.Year, _DataCessazione.Year)
+        ' The ISTAT grid of the pension breakdown, as ImpStipendioMedio_Inabilita fills it.
+        VBCalcoliPensione.TabellaValoriIndiciIstat(_DataIniziale.Year, _DataCessazione.Year)
 
 
         ' se la data di inizio è precedente a quella di inizio stipendio la aggiorno con la data reale

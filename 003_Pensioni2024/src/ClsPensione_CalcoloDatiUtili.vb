@@ -339,6 +339,9 @@ Public Class ClsPensione_CalcoloDatiUtili
                 Return False
             End If
             CalcolaPercentualiPensione()
+            ' Again, now that InizioRuoloMesi is known: the contributory start of a "C" career is
+            ' taken back from the entry date by those months.
+            C_TabellaDatiUtili.TrovaTipoCalcoloPensione()
             AggiornaRigaDatiUtiliPensione()
         Catch ex As Exception
             MostraErrore(ex, "Crea Riga DatiUtili", "")

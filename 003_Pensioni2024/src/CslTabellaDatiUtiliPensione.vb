@@ -754,7 +754,7 @@ Public Class CslTabellaDatiUtiliPensione
 
     End Sub
 
-    Private Sub TrovaTipoCalcoloPensione()
+    Friend Sub TrovaTipoCalcoloPensione()
         If _DataFigurativaInizioPreruolo <= DataErrata Then
             Exit Sub
 

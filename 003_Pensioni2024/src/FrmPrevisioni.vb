@@ -8,6 +8,9 @@ Public Class FrmPrevisioni
         ' Only the designer columns appear, matched by DataPropertyName. This must be set before
         ' DataSource, or extra columns would already have been generated.
         GrdDatiFuturi.AutoGenerateColumns = False
+        ' A results grid, as in FrmConfrontoPensione: with the empty new row the last year computed
+        ' did not show under Mono.
+        GrdDatiFuturi.AllowUserToAddRows = False
         GrdDatiFuturi.DataSource = TabellaPrev
         EtiSpiegazione.Text = "Attenzione gli importi sono indicativi." & vbCrLf &
             " Essi sono calcolati facendo riferimento alla situazione della data iniziale."

@@ -163,6 +163,11 @@ Partial Public Class FrmResoconti
                 AggiornaEtichetta(VbAvvioPensione.CAV_CalcoloPensione.IrpefSuPensioneMensile, EtiIrpefSuPens, 2)
 
                 AggiornaEtichetta(VbAvvioPensione.CAV_CalcoloPensione.ImpPensioneNettaMensile, Etipensfinale, 2)
+
+                ' The TFS and TFR rows get their taxes after they are added: under Mono the labels
+                ' bound to them show those amounts only once their bindings are refreshed.
+                CType(BindingContext(VbAvvioPensione.DsResoconti.TFS), CurrencyManager).Refresh()
+                CType(BindingContext(VbAvvioPensione.DsResoconti.TFR), CurrencyManager).Refresh()
             Catch ex As Exception
                 ' The message includes the stack trace so the failing step can be located.
                 MostraErrore(ex, "Resoconto: Associazione Pensione " & ex.StackTrace, "")

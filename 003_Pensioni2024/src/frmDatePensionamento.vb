@@ -94,6 +94,8 @@ Public Class FrmDatePensionamento
                 ' With auto-generation off, only the columns added below are shown. Each one is
                 ' bound by DataPropertyName to a table column of the same name.
                 GrdDateNascita.AutoGenerateColumns = False
+                ' Load runs again each time the dialog is shown: the columns of the last time go.
+                GrdDateNascita.Columns.Clear()
                 GrdDateNascita.DataSource = TbTipoDatePensioneVecchiaia
                 GrdDateNascita.DefaultCellStyle.Font = NomeFont
 
@@ -274,6 +276,10 @@ Public Class FrmDatePensionamento
     ''' </summary>
     Private Sub CaricadatiInTabella()
         Dim Pensionamento As New ClsDatePensionamento
+        ' The requirement table and the entry date, as ClsAnagrafe and AggiornaCarriera give them
+        ' to CAV_DatePensionamento: without them no date is computed.
+        Pensionamento.C_RequisitiPensioneVecchiaia = DsArchivi.RequisitiPensioneVecchiaia
+        Pensionamento.DataImmissioneEconomica(False) = DatiAnagrafe.DataImmissioneEconomica
         Dim AnnoInizio As Integer
         Dim AnnoFine As Integer
 
@@ -298,6 +304,7 @@ Public Class FrmDatePensionamento
                     ' changes, and it is always the first of the month, e.g. 1960-03-01 for row
                     ' 1960, column Marzo.
                     Pensionamento.C_Eta.DataNascita = DateSerial(Anno, Mese, 1)
+                    Pensionamento.RicalcolaDatePensione()
                     'se le infromazioni sono corrette
                     If Pensionamento.DataPensioneVecchiaia > Pensionamento.DataErrata Then
                         Dim CampoData As Date = Pensionamento.DataPensioneVecchiaia

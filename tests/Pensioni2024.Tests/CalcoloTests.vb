@@ -82,7 +82,7 @@ Public Class CalcoloTests
     ''' "File" → "Nuovo", the data typed into FrmAnagrafe (salary month: the one before the
     ''' pension), then the role career as FrmImmissioneRuolo stores it in ServiziRuolo.
     ''' </summary>
-    Private Sub Inserisci(Nascita As String, Immissione As String, Mansione As Integer, AnnoPensione As Integer)
+    Private Sub Inserisci(Nascita As String, Immissione As String, Mansione As Integer, AnnoPensione As Integer, Optional Anni95 As Integer = -1)
         Rispondi(Sub()
                      Base.mnuNuovo.PerformClick()
                      Digita(Anagrafe.TxtCognome, "Prova")
@@ -103,6 +103,10 @@ Public Class CalcoloTests
                      Anagrafe.TxtCognome.Focus()
                  End Sub)
         Assert.Equal(Mansione, DatiAnagrafe.CodiceMansione(True))
+        If Anni95 >= 0 Then
+            Inquadra96(Mansione, Anni95)
+            Return
+        End If
         DatiAnagrafe.C_Carriera.TabellaCarriera = DsCarriera.CarrieraRuolo
         DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(Mansione)
         DatiAnagrafe.C_Carriera.CalcolaCarriera()
@@ -113,6 +117,30 @@ Public Class CalcoloTests
                                             New String() {"PosizioneStipendio", "ScattoStip"}, New String() {"ImportoAdPersonam", "AdPersonam"}, New String() {"NomeClasseStipendio", "NomeClasseStip"}}
                 Nuova(Coppia(0)) = Riga(Coppia(1))
             Next
+            Nuova("ImportoAggiuntivoPensione") = 0
+            DsArcPensDip.ServiziRuolo.Rows.Add(Nuova)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A career begun before 1983: the 1996 classification of ClsInquadramento96 from the legal years
+    ''' and 3 months of service up to 1995, stored as FrmInquadramento96's "Inserisci" stores it (the
+    ''' row of 1/1/1996 and the row of the next class change).
+    ''' </summary>
+    Private Shared Sub Inquadra96(Mansione As Integer, Anni95 As Integer)
+        Dim Inquadro As New ClsInquadramento96 With {.CodiceMansione = Mansione, .AnniGiuridici = Anni95, .MesiGiuridici = 3, .AnniEconomici = 0, .MesiEconomici = 0}
+        Assert.True(Inquadro.CalcolaInquadramento96())
+        For Each Valori As Object() In {New Object() {#1/1/1996#, 110, Inquadro.AnnoClasse96Assegnata, Inquadro.NomeClasse96Assegnata, Inquadro.AdpersonaMensile},
+                                        New Object() {Inquadro.DataProssimoCambio, 100, Inquadro.AnnoClasseSuccessivaAssegnata, Inquadro.NomeClasseSuccessivaAssegnata, 0}}
+            Dim Nuova As DataRow = DsArcPensDip.ServiziRuolo.NewRow()
+            Dim Nomi As String() = {"DataInizio", "CodiceMotivazione", "AnnoClasseStipendio", "NomeClasseStipendio", "ImportoAdPersonam"}
+            For I As Integer = 0 To 4
+                Nuova(Nomi(I)) = Valori(I)
+            Next
+            Nuova("CodiceLavoratore") = DatiAnagrafe.CodiceDipende
+            Nuova("CodiceMansione") = Mansione
+            Nuova("OrarioSvolto") = 18
+            Nuova("PosizioneStipendio") = 0
             Nuova("ImportoAggiuntivoPensione") = 0
             DsArcPensDip.ServiziRuolo.Rows.Add(Nuova)
         Next
@@ -171,6 +199,10 @@ Public Class CalcoloTests
         Assert.Equal(0, DsResoconti.TFS.Rows.Count)
         Assert.Equal(1, DsResoconti.TFR.Rows.Count)
         Assert.Equal(Math.Round(Valore(DsResoconti.TFR, "ImportoTFRNetto"), 2), Math.Round(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto"), 2))
+        ' The TFR tab shows the net after its taxes; with no earlier service the contributory
+        ' start is the entry date.
+        Assert.Equal(Valore(DsResoconti.TFR, "ImportoTFRNetto").ToString("N2"), Pensioni_2024.My.MyProject.Forms.FrmResoconti.EtiTfrNetto.Text)
+        Assert.Equal(#9/1/2001#, DatiAnagrafe.DataInizioContributivo)
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
         Inserisci("15/03/1958", "10/09/1985", 8, 2025)
@@ -198,6 +230,34 @@ Public Class CalcoloTests
         Assert.Equal({"La Carriera non è stata aggiornata, nessun calcolo effettuato"}, Calcola())
         Assert.Equal("Errore: mancano i dati relativi alla carrera", Base.BarraStato.Panels("BpMessaggio").Text)
         Assert.Equal(0, DsPensione.Pensione.Rows.Count)
+
+        ' A birth date that is no date (31 February): refused with the program's message.
+        Inserisci("31/02/1968", "01/09/2001", 2, 2032)
+        Assert.Equal({"ERRORE: La data di nascita sembra errata - Impossibile fare i calcoli "}, Calcola())
+    End Sub
+
+    <Fact>
+    Public Sub Job21_Rules_retributive_before_1978_and_the_TFS_regime()
+        ' Hired 10/09/1977 (18 years 3 months by 1995): retributive, classified in 1996.
+        Inserisci("12/05/1957", "10/09/1977", 8, 2022, 18)
+        Assert.Empty(Calcola())
+        Dim Pensione As DataRow = DsPensione.Pensione.Rows(0)
+        Assert.Equal("Calcolo effettuato con il metodo Retributivo - Anni utili alla pensione nel 95 = 18", CStr(Pensione("TipoCalcolo")))
+        Assert.Equal({44, 11}, {CInt(Pensione("AnniPensione")), CInt(Pensione("MesiPensione"))})
+        ' 15 years 4 months by 1992: 35% + 1.8% x 4/12; 34 years 3 months by 2011: 35% + 1.8% x 19.25.
+        Assert.Equal(35.6, Math.Round(CDbl(Pensione("PercentualeQuotaA")), 2))
+        Assert.Equal(Math.Round(69.65 - 35.6, 2), Math.Round(CDbl(Pensione("PercentualeQuotaB")), 2))
+        Assert.Equal(#12/31/2011#, CDate(DsCalcoli.DatiOreGiorno.Rows(0)("DataFine")))
+        Assert.Equal({1, 0}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
+
+        ' "Tipo Buonuscita" -> "Tutto TFS": a 2001 hire gets the TFS instead of the TFR.
+        Inserisci("20/06/1968", "01/09/2001", 2, 2032)
+        Base.MnuTuttoTFS.PerformClick()
+        Assert.Empty(Calcola())
+        Assert.Equal({1, 0}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
+        Assert.Equal("Solo TFS ", Base.BarraStato.Panels("BpTFS_TFR").Text)
+        Base.MnuAutomaticoTFS_TFR.PerformClick()
+        Assert.Equal("AUT", DatiAnagrafe.C_DateTFS_TFR.CodiceTipoCalcoloTFS_TFR)
     End Sub
 
     <Fact>
@@ -207,15 +267,18 @@ Public Class CalcoloTests
         Dim Pensione As String = CAV_CalcoloPensione.ImpPensioneNettaMensile.ToString("N2")
         Dim Griglia As DataGridView = Nothing
         Dim Righe As New List(Of DataRow)
+        Dim Mostrate As Integer = 0
         Dim Leggi As Action(Of Form) = Sub(F)
                                            CType(F.Controls.Find("CmdCalcola", True)(0), Button).PerformClick()
                                            Griglia = CType(F.Controls.Find("GrdDatiFuturi", True)(0), DataGridView)
                                            Righe = CType(Griglia.DataSource, DataTable).Rows.Cast(Of DataRow).ToList
+                                           Mostrate = Griglia.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow)
                                        End Sub
 
         ' Forecast: one row a year from 2025, the first one being the pension just computed.
         Assert.Empty(Rispondi(Sub() Base.MnuPrevisione.PerformClick(), Leggi))
         Assert.True(Righe.Count > 1)
+        Assert.Equal(Righe.Count, Mostrate)
         Assert.Equal(2025, CInt(Righe(0)("AnnoPensione")))
         Assert.Equal(Pensione, CStr(Righe(0)("ImpPensione")))
         Assert.Equal(2026, CInt(Righe(1)("AnnoPensione")))
@@ -262,9 +325,15 @@ Public Class CalcoloTests
                      Assert.Equal(1, Righe(G))
                      Assert.Same(DsRiepilogoStipendi.ImportiStipendiPerAnno.Select("Anno = 2024")(0), CType(G.Rows(0).DataBoundItem, DataRowView).Row)
                  End Sub)
-        ' 48: the contributory capital from 1996 to 2025, 30 years.
+        ' 48: the contributory capital from 1996 to 2025, 30 years; the ISTAT indices of the average
+        ' from 1993 (1993's mean 104.2) to 2025, beside the revalued ones.
         Rispondi(Sub() Base.MnuRiepilogoPensione.PerformClick(),
-                 Sub(F) Assert.Equal(30, Righe(Griglia(F, "GrdMontanteContributivo"))))
+                 Sub(F)
+                     Assert.Equal(30, Righe(Griglia(F, "GrdMontanteContributivo")))
+                     Dim Istat As DataGridView = Griglia(F, "GrdIndiciIstat")
+                     Assert.Equal({33, 33}, {Righe(Istat), Righe(Griglia(F, "GrdIndiciIstatRivalutato"))})
+                     Assert.Equal({"1993", "104,2000"}, {Istat.Rows(0).Cells(0).FormattedValue, Istat.Rows(0).Cells(1).FormattedValue})
+                 End Sub)
         ' 49: role service up to 1995, 10 years 3 months 21 days, full time.
         Rispondi(Sub() Base.MnuRiepilogoGiorniOre.PerformClick(),
                  Sub(F)
@@ -279,9 +348,16 @@ Public Class CalcoloTests
                      Assert.Equal({"39", "11", "31/08/2025", "31/12/1995"}, {"EtiAnniPensioneCessazione", "EtiMesiPensioneCessazione", "EtiDataCessazione", "EtiDataFineRetributivo"}.Select(Function(N) Testo(F, N)).ToArray)
                      Assert.Equal(CAV_CalcoloPensione.ImpPensioneNettaMensile.ToString("N2"), Testo(F, "EtiPensioneFinaleAnno"))
                  End Sub)
-        ' 52: births from 1950 to 1987.
-        Rispondi(Sub() Base.MnuDatePensioneVecchiaia.PerformClick(),
-                 Sub(F) Assert.Equal(38, Righe(Griglia(F, "GrdDateNascita"))))
+        ' 52: births from 1950 to 1987; born 1/1/1950: 799 months (2016's requirement); born
+        ' 1/3/1958: 804 months (2025's). Opened twice: the same 13 columns.
+        For Each Volta As Integer In {1, 2}
+            Rispondi(Sub() Base.MnuDatePensioneVecchiaia.PerformClick(),
+                     Sub(F)
+                         Dim G As DataGridView = Griglia(F, "GrdDateNascita")
+                         Assert.Equal({38, 13}, {Righe(G), G.Columns.Count})
+                         Assert.Equal({"01/08/2016", "01/03/2025"}, {G.Rows(0).Cells("Gennaio").FormattedValue, G.Rows(8).Cells("Marzo").FormattedValue})
+                     End Sub)
+        Next
         ' 53: the data viewer (modeless).
         Base.CmdVaria.PerformClick()
         Dim Varia As FrmVaria = Pensioni_2024.My.MyProject.Forms.FrmVaria
