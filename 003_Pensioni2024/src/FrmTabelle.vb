@@ -227,14 +227,15 @@ Public Class FrmTabelle
             ' Only tabs 0 to 4 export. On the other tabs nothing is written and no message is
             ' shown.
             If TabCcontrol1.SelectedIndex = 0 Then
-                ' A DataTable's ToString gives its table name, which is then looked up in
-                ' DsStipendi.
+                ' A DataTable's ToString gives its table name. The grid shows a DsArcPensDip
+                ' table or, until one is picked, DsStipendi's contributory table: the table
+                ' shown is the one written.
                 Archivio = GrdTabelle.DataSource.ToString
 
                 Dim NuovoFile As String = Cartella & "\" & Archivio & " " & Adesso.ToOADate.ToString
 
                 ' True also writes the rows of related child tables. No schema is written.
-                DsStipendi.Tables(Archivio).WriteXml(NuovoFile, True)
+                CType(GrdTabelle.DataSource, DataTable).WriteXml(NuovoFile, True)
 
 
             ElseIf TabCcontrol1.SelectedIndex = 1 Then
@@ -247,18 +248,18 @@ Public Class FrmTabelle
                 Call BackupArchivi(DsCalcoli, "XLS")
 
             ElseIf TabCcontrol1.SelectedIndex = 2 Then
-                Archivio = GrdArchivi.DataSource
+                Archivio = GrdArchivi.DataSource.ToString
 
                 Dim NuovoFile As String = Cartella & "\" & Archivio & " " & Adesso.ToOADate.ToString
                 DsArchivi.Tables(Archivio).WriteXml(NuovoFile, True)
             ElseIf TabCcontrol1.SelectedIndex = 3 Then
-                Archivio = GrdPensione.DataSource
+                Archivio = GrdPensione.DataSource.ToString
 
                 Dim NuovoFile As String = Cartella & "\" & Archivio & " " & Adesso.ToOADate.ToString
                 DsPensione.Tables(Archivio).WriteXml(NuovoFile, True)
 
             ElseIf TabCcontrol1.SelectedIndex = 4 Then
-                Archivio = GrdStipendi.DataSource
+                Archivio = GrdStipendi.DataSource.ToString
 
                 Dim NuovoFile As String = Cartella & "\" & Archivio & " " & Adesso.ToOADate.ToString
                 DsStipendi.Tables(Archivio).WriteXml(NuovoFile, True)

@@ -905,7 +905,6 @@ Partial Public Class MdiFrmBase
         '
         'MnuPercentualiRiscattoLaurea
         '
-        Me.MnuPercentualiRiscattoLaurea.Enabled = False
         Me.MnuPercentualiRiscattoLaurea.Name = "MnuPercentualiRiscattoLaurea"
         Me.MnuPercentualiRiscattoLaurea.Size = New System.Drawing.Size(310, 22)
         Me.MnuPercentualiRiscattoLaurea.Text = "Percentuali Riscatto Laurea"

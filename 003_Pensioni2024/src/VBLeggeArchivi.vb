@@ -583,22 +583,11 @@ Module VBLeggeArchivi
 
     ''' <summary>
     ''' ISTAT index (yearly average for Mese 0, else the month) of the year, linked to the current
-    ''' base by CoeffRaccordo. A year without the value takes the nearest earlier year that has it
-    ''' (a later one when none is earlier); AnniTrovati gives the year used, 0 when the table is
-    ''' empty.
+    ''' base by CoeffRaccordo, as ClsIndiciIstat gives it (a year the table lacks takes the latest
+    ''' year). The callers read nothing back from AnniTrovati.
     ''' </summary>
     Friend Function IndiceIstat(ByVal Anno As Integer, ByVal Mese As Integer, ByRef AnniTrovati As Integer) As Single
-        AnniTrovati = 0
-        Dim Tabella As DataTable = DsStipendi.Tables("IndiciIstat")
-        If Tabella Is Nothing Then Return 0
-        For Each Riga As DataRow In Tabella.Select("Anno <= " & Anno, "Anno DESC").Concat(Tabella.Select("Anno > " & Anno, "Anno ASC"))
-            Dim Valore As Single = ValoreIstat(Riga, Mese)
-            If Valore > 0 Then
-                AnniTrovati = CInt(Riga("Anno"))
-                Return Valore
-            End If
-        Next
-        Return 0
+        Return CAV_IndiciIstat.Indice_Istat(Anno, Mese)
     End Function
 
     Private Function ValoreIstat(ByVal Riga As DataRow, ByVal Mese As Integer) As Single

@@ -1623,7 +1623,9 @@ pd:
             CaricaDatiNelDataSet()
 
             CreaTabellePerDati()
+            CaricaDatiImportoMassimoPensionabile()
             CaricaDatiMesi()
+            CaricaDatiTabellaMotivazione()
 
             CancellaArchiviAnagrafe("NESSUNO", 1)
 

@@ -290,15 +290,15 @@ Public Class TabelleArchiviTests
 
     <Fact>
     Public Sub Job69_Degree_redemption_percentages_by_age_and_years()
-        ' The menu item is disabled in the designer; the form opens as the menu would open it.
-        Using Frm As New FrmTabellaRiscattoLaurea
-            Frm.Show()
-            Dim Griglia As DataGridView = Frm.GrdTabellaRiscatto
-            ' Ages 20 to 65; 5.5 + 0.17 per year of age over 20 + 0.04 per year of service.
-            Assert.Equal(46, Griglia.Rows.Count)
-            Assert.Equal(5.5F, CSng(Griglia.Rows(0).Cells("0").Value))
-            Assert.Equal(14.87F, CSng(Griglia.Rows(45).Cells("43").Value), 3)
-        End Using
+        Assert.True(Pensioni_2024.My.MyProject.Forms.MdiFrmBase.MnuPercentualiRiscattoLaurea.Enabled)
+        DalMenu(Pensioni_2024.My.MyProject.Forms.MdiFrmBase.MnuPercentualiRiscattoLaurea,
+                Sub(Finestra)
+                    Dim Griglia As DataGridView = DirectCast(Finestra, FrmTabellaRiscattoLaurea).GrdTabellaRiscatto
+                    ' Ages 20 to 65; 5.5 + 0.17 per year of age over 20 + 0.04 per year of service.
+                    Assert.Equal(46, Griglia.Rows.Count)
+                    Assert.Equal(5.5F, CSng(Griglia.Rows(0).Cells("0").Value))
+                    Assert.Equal(14.87F, CSng(Griglia.Rows(45).Cells("43").Value), 3)
+                End Sub)
     End Sub
 
     <Fact>

@@ -342,6 +342,28 @@ Public Class UtilitaTests
                         End Using
                         Assert.Equal("Verdi", LeggiArchivio("SELECT Cognome FROM Anagrafe WHERE CodiceLavoratore = 'TSTU002'"))
                         Assert.Equal("Rossi", LeggiArchivio("SELECT Cognome FROM Anagrafe WHERE CodiceLavoratore = 'TSTU001'"))
+
+                        ' Esporta writes the table shown on its tab: the Anagrafe of DsArcPensDip, then
+                        ' one table of DsArchivi, DsPensione and DsStipendi.
+                        For Each Scheda As Object() In {New Object() {0, Tabelle.LstTabelleDataset, "Anagrafe"}, New Object() {2, Tabelle.LstDsArchivi, "ImportoMassimoPensionabileContributivo"},
+                                                        New Object() {3, Tabelle.LstDsPensione, "Pensione"}, New Object() {4, Tabelle.LstDsStipendi, "TabMansione"}}
+                            Tabelle.TabCcontrol1.SelectedIndex = CInt(Scheda(0))
+                            CType(Scheda(1), ListBox).SelectedItem = Scheda(2)
+                            Using Risposte As New Dialoghi("OK")
+                                Tabelle.CmdEsportaArchivio.PerformClick()
+                                Assert.Single(Risposte.Visti)
+                            End Using
+                        Next
+                        Dim Scritti As New DataSet
+                        Scritti.ReadXml(IO.Path.Combine(Cartella, "Anagrafe " & Suffisso))
+                        Assert.Equal("Verdi", Scritti.Tables("Anagrafe").Select("CodiceLavoratore = 'TSTU002'")(0)("Cognome"))
+                        Scritti = New DataSet
+                        Scritti.ReadXml(IO.Path.Combine(Cartella, "ImportoMassimoPensionabileContributivo " & Suffisso))
+                        Assert.Equal("119650", Scritti.Tables(0).Select("Anno = '2024'")(0)("ImportoBase"))
+                        Scritti = New DataSet
+                        Scritti.ReadXml(IO.Path.Combine(Cartella, "TabMansione " & Suffisso))
+                        Assert.Equal(29, Scritti.Tables("TabMansione").Rows.Count)
+                        Assert.True(IO.File.Exists(IO.Path.Combine(Cartella, "Pensione " & Suffisso)))
                     Finally
                         Tabelle.CmdChiudi.PerformClick()
                     End Try
@@ -494,6 +516,9 @@ Public Class UtilitaTests
             Assert.Equal(Prima.Where(Function(T) T.StartsWith(DsStipendi.DataSetName & ".")), Conteggi().Where(Function(T) T.StartsWith(DsStipendi.DataSetName & ".")))
             Assert.Equal(DsArcPensDip.TabMansione.Rows.Count, CInt(LeggiArchivio("SELECT COUNT(*) FROM TabMansione")))
             Assert.True(DsArchivi.RequisitiPensioneVecchiaia.Rows.Count > 0)
+            ' The ceilings of 2022-2024 and the 44 reason codes the reset empties are loaded again.
+            Assert.Equal(3, DsArchivi.ImportoMassimoPensionabileQuotaB.Rows.Count)
+            Assert.Equal({44, 44}, {DsArchivi.Tables("TabMotivazione").Rows.Count, DsArcPensDip.Tables("TabMotivazione").Rows.Count})
             Dim Scritto As New DataSet
             Scritto.ReadXml(Settaggio)
             Assert.Equal(DsArchivi.Settaggio.Rows.Count, Scritto.Tables(0).Rows.Count)
@@ -505,9 +530,7 @@ Public Class UtilitaTests
             VbAvvioPensione.CancellaPensSET()
             IO.File.Delete(Settaggio)
             ' What Main loads beside what the reset reloads, for the other tests.
-            VBLeggeArchivi.CaricaDatiImportoMassimoPensionabile()
             DsArchivi.Tables("PercCont2019").Merge(Contributivo)
-            VBLeggeArchivi.CaricaDatiTabellaMotivazione()
             Programma.Chiama("AggiornaMotivazioneServiziRuolo")
             CAV_IndiciIstat.TabellaIndiciIstat = DsStipendi.Tables("IndiciIstat")
             CAV_IndiciIstat.RivalutaIstat(-1)
