@@ -119,7 +119,7 @@ Public Class FrmCreaPenslic
 
         Try
 
-            Using pFile As StreamWriter = IO.File.AppendText("Penslic.dat")
+            Using pFile As StreamWriter = IO.File.AppendText("PensLic.dat")
 
 
                 ' The file has eight lines in a fixed order, and its reader depends on that order.

@@ -39,6 +39,10 @@ Public Class FrmScegliDipende
 
         AnagrafeBindingSource.DataSource = DvAnagrafe
         BdvAnagrafe.BindingSource = AnagrafeBindingSource
+        ' The navigator removes the row in its own Click handler, added after this form's, so this
+        ' form's handler is added again to save once the row is gone.
+        RemoveHandler BindingNavigatorDeleteItem.Click, AddressOf BindingNavigatorDeleteItem_Click
+        AddHandler BindingNavigatorDeleteItem.Click, AddressOf BindingNavigatorDeleteItem_Click
 
         GrdDipende.AutoGenerateColumns = False
         GrdDipende.DataSource = AnagrafeBindingSource
@@ -170,6 +174,10 @@ Public Class FrmScegliDipende
         Try
 
             CnPensDip.Open()
+            ' The database drops the employee's other rows with the Anagrafe row; so does the DataSet.
+            For Each Riga As DataRow In DsArcPensDip.Tables("Anagrafe").Select("", "", DataViewRowState.Deleted)
+                CancellaArchiviAnagrafe(Riga("CodiceLavoratore", DataRowVersion.Original), 0)
+            Next
             DaAnagrafe.Update(DsArcPensDip, "Anagrafe")
             DsArcPensDip.Tables("Anagrafe").AcceptChanges()
             DsArcPensDip.AcceptChanges()

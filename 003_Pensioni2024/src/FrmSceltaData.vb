@@ -1,8 +1,9 @@
 Public Class FrmSceltaData
 
     Private Sub CmdChiudi_Click(sender As Object, e As EventArgs) Handles CmdChiudi.Click
-        ' Hides without disposing the form.
-        Me.Hide()
+        ' Ends the dialog without disposing the form (shown with ShowDialog). Hide would leave
+        ' the main window disabled under Mono.
+        Me.Close()
     End Sub
 
     Private Sub CmdInserisci_Click(sender As Object, e As EventArgs) Handles CmdInserisci.Click

@@ -125,7 +125,9 @@ Partial Public Class MdiFrmBase
     End Sub
 
 
-    Private Sub CkEmolumenti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkEmolumenti.CheckedChanged
+    ' Not wired: the switch is handled by CkEmolumento_CheckedChanged, and this older handler
+    ' would disable "Utili Pensione" from the start, the box being checked in the designer.
+    Private Sub CkEmolumenti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         If CkEmolumenti.Checked = True Then
             VbAvvioPensione.DatiAnagrafe.FlagUsaEmolumenti = True

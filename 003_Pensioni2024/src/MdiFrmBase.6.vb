@@ -150,7 +150,6 @@ Partial Public Class MdiFrmBase
                 Dim risp As MsgBoxResult = MsgBox(messaggio, vbYesNo, "Attenzione")
                 If risp = MsgBoxResult.Yes Then
                     Dim CodiceNuovo As String = ""
-                    CreaNuovoDipende()
 
                     If SalvaDipende(CodiceNuovo, DatiAnagrafe.CodiceDipende, 0) Then
                         Call ScrivePensSET()

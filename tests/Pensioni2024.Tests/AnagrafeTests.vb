@@ -227,8 +227,11 @@ Public Class AnagrafeTests
         Dim Emolumenti As Boolean = Base.CkEmolumenti.Checked
         Clicca(Base.CkEmolumenti)
         Assert.Equal(Not Emolumenti, DatiAnagrafe.FlagUsaEmolumenti)
+        ' Either way the input buttons stay as they were.
+        Assert.True(Base.CmdUtiliPensione.Enabled)
         Clicca(Base.CkEmolumenti)
         Assert.Equal(Emolumenti, DatiAnagrafe.FlagUsaEmolumenti)
+        Assert.True(Base.CmdUtiliPensione.Enabled)
         Clicca(Base.Ck18_100)
         Assert.False(DatiAnagrafe.Flag18_Contributivo)
         Clicca(Base.Ck18_100)
@@ -269,8 +272,23 @@ Public Class AnagrafeTests
             Assert.True(Base.TlpScuola.Visible)
             Assert.Equal(8, DatiAnagrafe.CodiceMansione)
             Assert.Equal(8, DatiAnagrafe.C_Carriera.CodiceMansione(True))
+            ' Saving the unsaved record: it is stored under the code proposed from its name
+            ' before the new record starts. ("Altro Settore" and the "Tipo" combo are disabled in
+            ' this version, so the routine is called as they call it.)
+            ScriviRossi()
+            Rispondi("Y")
+            CambiaSettore.Invoke(Base, {"Pubblico"})
+            Assert.Equal("", DatiAnagrafe.Cognome)
+            Assert.Equal("Pubblico", VbAvvioPensione.FlagSettoreLavoro)
+            Dim Salvato As DataRow = DsArcPensDip.Tables("Anagrafe").Rows.Find("ROSSI01")
+            Assert.Equal({"ROSSI", "MARIO"}, {Salvato("Cognome"), Salvato("Nome")})
+            Assert.Equal(#5/12/1960#, CDate(Salvato("DataNascita")))
+            Assert.Equal(Salvato.RowState, DataRowState.Unchanged)
+            Base.CmdSettoreScuola.PerformClick()
         Finally
             VbAvvioPensione.FlagProva = Prova
+            VBLeggeArchivi.CancellaDipende("ROSSI01")
+            VbAvvioPensione.CancellaPensSET()
         End Try
     End Sub
 
@@ -286,6 +304,8 @@ Public Class AnagrafeTests
                                         Scelta.CmdChiudi.PerformClick()
                                     End Sub)
         Base.MnuDataTFS_TFR.PerformClick()
+        ' Closing the date dialog gives the main window back.
+        Assert.True(Base.Enabled)
         With DatiAnagrafe.C_DateTFS_TFR
             Assert.Equal("TFR", .CodiceTipoCalcoloTFS_TFR)
             Assert.Equal(#1/1/2010#, .DataInizioTFR)

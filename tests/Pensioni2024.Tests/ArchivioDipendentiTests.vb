@@ -26,7 +26,7 @@ Public Class ArchivioDipendentiTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Rispondi(Sub()
-                     For Each Codice As String In {"TSTH001", "TSTH002", "TSTH003", "NESSUNO"}
+                     For Each Codice As String In {"TSTH001", "TSTH002", "TSTH003", "ProvaSa", "NESSUNO"}
                          VBLeggeArchivi.CancellaDipende(Codice)
                      Next
                      VBLeggeArchivi.CreaNuovoDipende()
@@ -40,7 +40,7 @@ Public Class ArchivioDipendentiTests
     <Fact>
     Public Sub Job3_Registration_writes_the_request_file_and_refuses_a_wrong_code()
         Dim Utente As String = ProPro.NomeUtente, Societa As String = ProPro.Organizzazione, Localita As String = ProPro.Localita
-        Dim Richiesta As String = IO.Path.Combine(Environment.CurrentDirectory, "Penslic.dat")
+        Dim Richiesta As String = IO.Path.Combine(Environment.CurrentDirectory, "PensLic.dat")
         Try
             Using Registra As New FrmCreaPenslic
                 Registra.Show()
@@ -55,6 +55,8 @@ Public Class ArchivioDipendentiTests
                 Assert.Equal({"IL numero di caratteri del nome utente deve essere almeno di 10" & vbCrLf & "File non creato"}, Rispondi(Sub() Registra.CmdCreaFile.PerformClick()))
                 Assert.False(IO.File.Exists(Richiesta))
                 Digita(Registra.TxtUtente, "Rossi Mario Luigi")
+                ' Made again, the file still holds one request.
+                Assert.Empty(Rispondi(Sub() Registra.CmdCreaFile.PerformClick()))
                 Assert.Empty(Rispondi(Sub() Registra.CmdCreaFile.PerformClick()))
                 Dim Righe() As String = IO.File.ReadAllLines(Richiesta)
                 Assert.Equal({"Rossi Mario Luigi", "LAZ", "Scuola Media Statale", "N"}, Righe.Skip(2).Take(4))
@@ -102,6 +104,8 @@ Public Class ArchivioDipendentiTests
         Base.mnuNuovo.PerformClick()
         Digita(Anagrafe.TxtCognome, "Bianchi")
         Assert.Equal({"Dati incompleti: data di nascita necessaria, impossibile memorizzare"}, Rispondi(Sub() Assert.False(Base.ControllaSePossibileMemorizza())))
+        Digita(Anagrafe.MtxtDataNascita, "15/03/1962")
+        Assert.Equal({"Dati incompleti: la data immissione giuridica sembra errata, impossibile memorizzare"}, Rispondi(Sub() Assert.False(Base.ControllaSePossibileMemorizza())))
         Assert.Equal(0, Righe("Anagrafe", "TSTH001"))
 
         Inserisci("Bianchi", "Anna", "F"c, "15/03/1962", "01/09/1995", 9, 2025, "Vec")
@@ -123,15 +127,22 @@ Public Class ArchivioDipendentiTests
         Inserisci("Verdi", "Luigi", "M"c, "20/11/1964", "10/09/2001", 6, 2026, "Ant")
         Assert.True(VBLeggeArchivi.SalvaDipende("TSTH002", "NESSUNO", 0))
 
-        ' "File" → "Leggi": filter by surname, "Scegli".
+        ' "File" → "Leggi": filter by surname, "Scegli". The unsaved record typed meanwhile is
+        ' kept, when the user says so, under the code "ProvaSa".
+        Base.mnuNuovo.PerformClick()
+        Digita(Anagrafe.TxtCognome, "Neri")
         Dim Visibili As Integer = -1
+        Dim Domande As New List(Of String)
         Rispondi(Sub() Base.mnuScegli.PerformClick(), Sub(F)
                                                          Dim Scegli As FrmScegliDipende = CType(F, FrmScegliDipende)
                                                          Scegli.ToolStripTextBox1.Text = "Bian"
                                                          Visibili = Scegli.GrdDipende.Rows.Count
-                                                         Scegli.CmdScegli.PerformClick()
+                                                         Domande.AddRange(Rispondi(Sub() Scegli.CmdScegli.PerformClick(), Premi(DialogResult.Yes)))
                                                      End Sub)
         Assert.Equal(1, Visibili)
+        Assert.Equal({"Dato in memoria non salvato, lo salvo?"}, Domande)
+        Assert.Equal("Neri", Campo("ProvaSa", "Cognome"))
+        Assert.Equal(0, Righe("Anagrafe", "NESSUNO"))
         Assert.Equal("TSTH001", DatiAnagrafe.CodiceDipende)
         Assert.Equal("TSTH001", Base.BarraStato.Panels(2).Text)
         Assert.Equal("Bianchi", Anagrafe.TxtCognome.Text)
@@ -205,6 +216,22 @@ Public Class ArchivioDipendentiTests
         ' The code is free again.
         Assert.True(VBLeggeArchivi.SalvaDipende("TSTH002", "", 0))
         Assert.Equal(15, Righe("DatiPeriodiPensione", "TSTH002"))
+
+        ' The navigator's "Elimina" deletes the current row without asking, and saves at once.
+        AggiungiServizi("TSTH002")
+        Rispondi(Sub() Base.mnuScegli.PerformClick(), Sub(F)
+                                                         Dim Scegli As FrmScegliDipende = CType(F, FrmScegliDipende)
+                                                         Scegli.ToolStripTextBox1.Text = "Verd"
+                                                         Scegli.BindingNavigatorDeleteItem.PerformClick()
+                                                         Dopo = Scegli.GrdDipende.Rows.Count
+                                                         Scegli.CmdChiudi.PerformClick()
+                                                     End Sub)
+        Assert.Equal(0, Dopo)
+        For Each Tabella As String In Tabelle
+            Assert.Equal(0, Righe(Tabella, "TSTH002"))
+            Assert.Empty(DsArcPensDip.Tables(Tabella).Select("CodiceLavoratore = 'TSTH002'"))
+        Next
+        Assert.Empty(Rispondi(Sub() Assert.True(VBLeggeArchivi.SalvaDipende("TSTH002", "", 0))))
     End Sub
 
     <Fact>
