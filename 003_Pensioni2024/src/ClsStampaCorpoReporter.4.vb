@@ -190,7 +190,7 @@ Partial Public Class ClsStampaCorpoReporter
             YINAttuale += Altezza
 
             ' The body box is 10 rows tall. The two right columns below are 12 rows tall, so they
-            ' run through the Totale Emolumenti row.
+            ' run through the TFS Lordo row.
             Altezza = Altezza10 * 10
 
             With L_DatiStampa(IndicePro)
@@ -232,7 +232,7 @@ Partial Public Class ClsStampaCorpoReporter
                 .PosiY = YINAttuale
                 .DisegnaRettangolo = True
                 .Larghezza = LarColImportoT
-                ' 10 + 2 rows: this column also holds the Totale Emolumenti amount, which has no
+                ' 10 + 2 rows: this column also holds the TFS Lordo amount, which has no
                 ' rectangle of its own.
                 .Altezza = Altezza + Altezza10 * 2
                 .AllineamentoOrizzontale = "L"
@@ -262,7 +262,7 @@ Partial Public Class ClsStampaCorpoReporter
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
-                .Testo = "Totale Emolumenti"
+                .Testo = "TFS Lordo"
                 .PosiX = PosiXDesc
                 .PosiY = YINAttuale
                 .DisegnaRettangolo = True
@@ -274,7 +274,7 @@ Partial Public Class ClsStampaCorpoReporter
             IndicePro += 1
 
             ' The amount has no rectangle and is drawn inside the taller Competenze box.
-            Dim ImpTotaleOrario As Decimal = RigaTele("TotaleImpstipendio")
+            Dim ImpTotaleOrario As Decimal = RigaTele("BuonuscitaLorda")
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
@@ -368,14 +368,14 @@ Partial Public Class ClsStampaCorpoReporter
 
             IndicePro += 1
 
-            ' Moves 12 rows, to the Totale Ritenute row at the bottom of the right columns.
+            ' Moves 12 rows, to the Riduzione row at the bottom of the right columns.
             YINAttuale += Altezza + Altezza10 * 2
 
 
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
-                .Testo = "Totale Ritenute previdenziali"
+                .Testo = "Riduzione"
                 .PosiX = PosiXDesc
                 .PosiY = YINAttuale
                 .DisegnaRettangolo = True
@@ -385,7 +385,7 @@ Partial Public Class ClsStampaCorpoReporter
 
             End With
             IndicePro += 1
-            Dim TotalRitenute As Decimal = RigaTele("TotaleRitenute")
+            Dim TotalRitenute As Decimal = RigaTele("ImportoRiduzione")
             ' The amount has no rectangle and sits inside the Ritenute column box.
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
@@ -495,7 +495,7 @@ Partial Public Class ClsStampaCorpoReporter
             End With
             IndicePro += 1
 
-            Dim ImpTotalIrpef As Decimal = RigaTele("Irpef")
+            Dim ImpTotalIrpef As Decimal = RigaTele("ImportoIrpefBuon")
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
@@ -515,7 +515,7 @@ Partial Public Class ClsStampaCorpoReporter
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
-                .Testo = "Stipendio Netto"
+                .Testo = "TFS Netto"
                 .PosiX = PosiXDesc
                 .PosiY = YINAttuale
                 .DisegnaRettangolo = True
@@ -525,8 +525,8 @@ Partial Public Class ClsStampaCorpoReporter
 
             End With
             IndicePro += 1
-            Dim StipendioNetto As Decimal = RigaTele("StipendioNetto")
-            ' Unlike the other totals, net pay draws its own rectangle across both total columns,
+            Dim StipendioNetto As Decimal = RigaTele("ImportoNettoBuon")
+            ' Unlike the other totals, the TFS net draws its own rectangle across both total columns,
             ' because the tall column boxes end above it.
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"

@@ -325,7 +325,7 @@ Public Class StampaDataGridView
         Dim SF As StringFormat = CreateStringFormat(DataGridView.ColumnHeadersDefaultCellStyle.Alignment)
         Dim FontIntestazione As Font = DataGridView.ColumnHeadersDefaultCellStyle.Font
         SF.Trimming = StringTrimming.EllipsisCharacter
-        SF.FormatFlags = StringFormatFlags.NoWrap
+        SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
         For Each col As DataGridViewColumn In DataGridView.Columns
             Dim HeaderCell As New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, col.HeaderCell.Size.Width, col.HeaderCell.Size.Height)
             gr.Graphics.FillRectangle(New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), HeaderCell)
@@ -442,7 +442,7 @@ Public Class StampaDataGridView
                 End If
 
                 SF.Trimming = StringTrimming.EllipsisCharacter
-                SF.FormatFlags = StringFormatFlags.NoWrap
+                SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
                 Dim str As String = cell.FormattedValue.ToString()
                 gr.DrawString(str, CellFont, New SolidBrush(CellFore), CellRect, SF)
                 CurrentOrigin = New Point(CurrentOrigin.X + cell.Size.Width, CurrentOrigin.Y)
@@ -550,7 +550,7 @@ Public Class StampaDataGridView
                 ' Each cell gets one line. Text too long for the cell is cut with an ellipsis
                 ' instead of wrapping into the next row.
                 SF.Trimming = StringTrimming.EllipsisCharacter
-                SF.FormatFlags = StringFormatFlags.NoWrap
+                SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
                 Dim str As String = cell.FormattedValue.ToString()
                 gr.Graphics.DrawString(str, CellFont, New SolidBrush(CellFore), CellRect, SF)
                 CurrentOrigin = New Point(CurrentOrigin.X + cell.Size.Width, CurrentOrigin.Y)

@@ -236,6 +236,7 @@ Partial Public Class MdiFrmBase
         Case "MNUStampaTFS"
           If VbAvvioPensione.DsResoconti.TFS.Rows.Count > 0 Then
             Stp.TabellaDati = VbAvvioPensione.DsResoconti.TFS
+            Stp.TabellaDati_2 = VbAvvioPensione.DsResoconti.TFR
             Stp.Nometabella = "CalcolaTFS"
           Else : Throw New Exception("Manca il calcolo del TFS")
           End If
@@ -265,6 +266,8 @@ Partial Public Class MdiFrmBase
           ' DocPrint is the same object as StampaTabella, so the settings made here apply to the
           ' document handed to the preview.
           Dim DocPrint As Printing.PrintDocument = Me.StampaTabella
+          ' The grid takes the sample page's own settings object, so they are put back after the preview.
+          Dim Campione As Printing.PageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone, Printing.PageSettings)
           With DocPrint
             .PrinterSettings = DocumentoCampione.PrinterSettings
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
@@ -279,6 +282,7 @@ Partial Public Class MdiFrmBase
           End With
           dlgPP.Document = Me.StampaTabella
           dlgPP.ShowDialog()
+          DocumentoCampione.DefaultPageSettings = Campione
         Case Else
           MsgBox("Comando non presente", MsgBoxStyle.Critical, "Attenzione") : Exit Sub
       End Select

@@ -135,6 +135,7 @@ Partial Public Class MdiFrmBase
     Private Sub CambiaSettore(Optional ByRef Nome As String = "Scuola")
 
         FlagProva = True
+        MNUStampaTFS.Enabled = True
 
         If Nome = FlagSettoreLavoro Then Exit Sub
         FlagSettoreLavoro = Nome

@@ -804,7 +804,6 @@ Partial Public Class MdiFrmBase
         '
         'MnuStampaStipendio
         '
-        Me.MnuStampaStipendio.Enabled = False
         Me.MnuStampaStipendio.Name = "MnuStampaStipendio"
         Me.MnuStampaStipendio.Size = New System.Drawing.Size(213, 22)
         Me.MnuStampaStipendio.Text = "Stipendio"
@@ -830,7 +829,6 @@ Partial Public Class MdiFrmBase
         'MnuStampa
         '
         Me.MnuStampa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MnuStampaGriglia, Me.FoglioCampioneToolStripMenuItem})
-        Me.MnuStampa.Enabled = False
         Me.MnuStampa.Name = "MnuStampa"
         Me.MnuStampa.Size = New System.Drawing.Size(213, 22)
         Me.MnuStampa.Text = "Stampa"
@@ -843,7 +841,6 @@ Partial Public Class MdiFrmBase
         '
         'FoglioCampioneToolStripMenuItem
         '
-        Me.FoglioCampioneToolStripMenuItem.Enabled = False
         Me.FoglioCampioneToolStripMenuItem.Name = "FoglioCampioneToolStripMenuItem"
         Me.FoglioCampioneToolStripMenuItem.Size = New System.Drawing.Size(179, 22)
         Me.FoglioCampioneToolStripMenuItem.Text = "Foglio Campione"

@@ -283,6 +283,7 @@ Module VBClassiStampa
                 ' the layout rectangle.
                 StrAllineamento.LineAlignment = _StAllineamentoVertTesto
                 StrAllineamento.Alignment = _StAllineamentoOrizTesto
+                StrAllineamento.FormatFlags = FormatoTestoStampa
 
                 ' A default-initialised element has TipoDati Nothing, which equals "" here, so it
                 ' prints nothing.

@@ -10,6 +10,12 @@ Module VbStampaFunzioni
     Public DocumentoStampa As New PrintDocument
 
     ''' <summary>
+    ''' Under Mono, libgdiplus loses on a printer page the text it clips to its layout rectangle
+    ''' (the preview shows it), so there printed text is left unclipped; elsewhere nothing changes.
+    ''' </summary>
+    Friend ReadOnly FormatoTestoStampa As StringFormatFlags = If(Type.GetType("Mono.Runtime") Is Nothing, CType(0, StringFormatFlags), StringFormatFlags.NoClip)
+
+    ''' <summary>
     ''' Marks an unset date; only dates later than this count as valid.
     ''' </summary>
     Friend DataErrata As DateTime = #1/1/1900#
@@ -219,7 +225,7 @@ Module VbStampaFunzioni
         Dim S2 As System.Drawing.Size = TeSt.DimensioniF
         Dim PuntoSX As New Point(TeSt.PosiX, TeSt.PosiY)
         ' The text area uses DimensioniF and the box uses Dimensioni, so the text can be narrower
-        ' or wider than its frame. DrawString wraps and clips inside rt1.
+        ' or wider than its frame. DrawString wraps and clips inside rt1 (no clip under Mono: FormatoTestoStampa).
         Dim rt1 As New System.Drawing.RectangleF(PuntoSX, S2)
         Dim r0 As New System.Drawing.Rectangle(PuntoSX, S1)
         Dim b1 As System.Drawing.Brush
@@ -229,6 +235,7 @@ Module VbStampaFunzioni
         Dim startFormat As New StringFormat
         Dim StartFormatCor As New StringFormat(TeSt.AllineamentoCor)
         startFormat.Alignment = TeSt.AllineamentoF
+        startFormat.FormatFlags = FormatoTestoStampa
         Try
             ' RapportoAltezzaRiga doubles as a mode: -1 draws only a horizontal rule of Larghezza
             ' at PosiY, and -2 draws only the outline. Both need DisegnaRettangolo True. Without
@@ -277,6 +284,7 @@ Module VbStampaFunzioni
         Dim startFormat As New StringFormat
         Dim StartFormatCor As New StringFormat(TeSt.AllineamentoCor)
         startFormat.Alignment = TeSt.AllineamentoF
+        startFormat.FormatFlags = FormatoTestoStampa
         Try
             If TeSt.RapportoAltezzaRiga = -1 And TeSt.DisegnaRettangolo Then
                 Dim ini As New Point(TeSt.PosiX, TeSt.PosiY)

@@ -125,7 +125,7 @@ Public Class StampeTests
 
     <Fact>
     Public Sub Job58_Pay_slip_prints_the_month_and_its_net_pay()
-        Dim Esito As Anteprima = Stampa(Base.MnuStampaStipendio)
+        Dim Esito As Anteprima = Stampa(Sub() Base.MnuStampaStipendio.PerformClick())
         Assert.Contains("Rossi Mario", Esito.Nome)
         Assert.Equal(1, Esito.Pagine)
         Assert.Equal({Registrazione}, Esito.Messaggi)
@@ -134,34 +134,71 @@ Public Class StampeTests
         Assert.True(New ClsStampa().StampaCorpoStipendioMensile_StampaPagina(Corpo, DsCalcoli.StipendioMese, 0, Alto, FoglioStampa.PosiYFin - 10))
         Dim Netto As Decimal = CDec(DsCalcoli.StipendioMese.Rows(0)("StipendioNetto"))
         Assert.True(Netto > 0)
-        Assert.Contains(Netto.ToString("N2"), Corpo.Select(Function(T) T.Testo))
+        Dim Testi As List(Of String) = Corpo.Select(Function(T) T.Testo).ToList
+        Assert.Contains(Netto.ToString("N2"), Testi)
+        ' A line is printed only when its amount is read from the slip's row: the professional
+        ' pay and the regional IRPEF too, under the names the slip's table gives them.
+        Assert.Contains("Compenso Professionale", Testi)
+        Assert.Contains("Irpef Regionale", Testi)
     End Sub
 
     <Fact>
-    Public Sub Job61_Results_grid_prints_landscape_and_its_counters_start_again()
-        ' The grid document takes the sample page's settings object itself, so what it sets there
-        ' is put back afterwards.
-        Dim Pagina As PageSettings = DocumentoCampione.DefaultPageSettings, Margini As Margins = CType(Pagina.Margins.Clone, Margins), Orizzontale As Boolean = Pagina.Landscape
+    Public Sub Job60_TFS_print_is_reached_once_FlagProva_is_on_and_prints_the_severance_pay()
+        ' Rossi Mario, in service from 01/09/1998, gets the TFS (hired before 2001) and no TFR.
+        Assert.Equal(1, DsResoconti.TFS.Rows.Count)
+        Assert.Equal(0, DsResoconti.TFR.Rows.Count)
+        Dim Abilitata As Boolean = Base.MNUStampaTFS.Enabled
         Try
-            Dim Esito As Anteprima = Stampa(Base.MnuStampaGriglia)
-            Assert.Equal("Stampa Corpo Dati Griglia", Esito.Nome)
+            ' Main leaves "TFS" off while FlagProva is off; the sector button turns both on.
+            Base.MNUStampaTFS.Enabled = False
+            GetType(MdiFrmBase).GetMethod("CmdAltroSettore_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Base, {If(VbAvvioPensione.FlagSettoreLavoro = "Scuola", Base.CmdSettoreScuola, Base.CmdAltroSettore), EventArgs.Empty})
+            Assert.True(VbAvvioPensione.FlagProva)
+            Assert.True(Base.MNUStampaTFS.Enabled)
+            Dim Esito As Anteprima = Stampa(Sub() Base.MNUStampaTFS.PerformClick())
+            Assert.Contains("Rossi Mario", Esito.Nome)
+            Assert.Contains("Stampa TFS", Esito.Nome)
             Assert.Equal(1, Esito.Pagine)
             Assert.Equal({Registrazione}, Esito.Messaggi)
-            Assert.True(Base.StampaTabella.DefaultPageSettings.Landscape)
-            Assert.Equal({15, 15, 40, 40}, {Base.StampaTabella.DefaultPageSettings.Margins.Left, Base.StampaTabella.DefaultPageSettings.Margins.Right, Base.StampaTabella.DefaultPageSettings.Margins.Top, Base.StampaTabella.DefaultPageSettings.Margins.Bottom})
-            ' After the last page the page and row counters are back at 0.
-            For Each Campo As String In {"cp", "cq"}
-                Assert.Equal(0, CInt(GetType(MdiFrmBase).GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Base)))
-            Next
         Finally
-            Pagina.Landscape = Orizzontale
-            Pagina.Margins = Margini
+            VbAvvioPensione.FlagProva = False
+            Base.MNUStampaTFS.Enabled = Abilitata
         End Try
+        ' The body shows the computed TFS in the slip's layout: gross, reduction, IRPEF and net,
+        ' the net being the gross less the IRPEF on it.
+        Dim Corpo(100) As VBClassiStampa.StrTipoDatiStampa
+        Dim Alto As Integer = FoglioStampa.PosiYIn + 180
+        Assert.True(New ClsStampa().StampaCorpoTFS_StampaPagina(Corpo, DsResoconti.TFS, 0, Alto, FoglioStampa.PosiYFin - 10, DsResoconti.TFR))
+        Dim Tfs As DataRow = DsResoconti.TFS.Rows(0)
+        Dim Lordo As Decimal = CDec(Tfs("BuonuscitaLorda")), Irpef As Decimal = CDec(Tfs("ImportoIrpefBuon")), Netto As Decimal = CDec(Tfs("ImportoNettoBuon"))
+        Assert.True(Lordo > 0 AndAlso Irpef > 0)
+        Assert.Equal(Math.Round(Lordo - Irpef, 2), Netto)
+        Dim Testi As List(Of String) = Corpo.Select(Function(T) T.Testo).ToList
+        For Each Voce As String In {"TFS Lordo", Lordo.ToString("N2"), "Riduzione", "IRPEF", Irpef.ToString("N2"), "TFS Netto", Netto.ToString("N2")}
+            Assert.Contains(Voce, Testi)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Job61_Results_grid_prints_landscape_and_leaves_the_sample_page_as_it_was()
+        Dim Esito As Anteprima = Stampa(Sub() Base.MnuStampaGriglia.PerformClick())
+        Assert.Equal("Stampa Corpo Dati Griglia", Esito.Nome)
+        Assert.Equal(1, Esito.Pagine)
+        Assert.Equal({Registrazione}, Esito.Messaggi)
+        Assert.True(Base.StampaTabella.DefaultPageSettings.Landscape)
+        Assert.Equal({15, 15, 40, 40}, {Base.StampaTabella.DefaultPageSettings.Margins.Left, Base.StampaTabella.DefaultPageSettings.Margins.Right, Base.StampaTabella.DefaultPageSettings.Margins.Top, Base.StampaTabella.DefaultPageSettings.Margins.Bottom})
+        ' The later reports find the sample page as it was set up: portrait, 39 on every side.
+        Dim Campione As PageSettings = DocumentoCampione.DefaultPageSettings
+        Assert.False(Campione.Landscape)
+        Assert.Equal({39, 39, 39, 39}, {Campione.Margins.Left, Campione.Margins.Right, Campione.Margins.Top, Campione.Margins.Bottom})
+        ' After the last page the page and row counters are back at 0.
+        For Each Campo As String In {"cp", "cq"}
+            Assert.Equal(0, CInt(GetType(MdiFrmBase).GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Base)))
+        Next
     End Sub
 
     <Fact>
     Public Sub Job62_63_Sample_sheet_page_setup_and_printer_choice()
-        Dim Campione As Anteprima = Stampa(Sub() GetType(MdiFrmBase).GetMethod("FoglioCampioneToolStripMenuItem_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Base, {Base.FoglioCampioneToolStripMenuItem, EventArgs.Empty}))
+        Dim Campione As Anteprima = Stampa(Sub() Base.FoglioCampioneToolStripMenuItem.PerformClick())
         Assert.Equal(1, Campione.Pagine)
         Assert.Equal({Registrazione}, Campione.Messaggi)
 
