@@ -351,6 +351,8 @@ Partial Public Class DtsCarriera
         
         Private columnC_NomeMotivazione As Global.System.Data.DataColumn
         
+        Private columnC_ValidoCarriera As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -451,6 +453,14 @@ Partial Public Class DtsCarriera
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property C_ValidoCarrieraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnC_ValidoCarriera
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -510,6 +520,7 @@ Partial Public Class DtsCarriera
             Me.columnC_Giorni = MyBase.Columns("C_Giorni")
             Me.columnMesiUtili = MyBase.Columns("MesiUtili")
             Me.columnC_NomeMotivazione = MyBase.Columns("C_NomeMotivazione")
+            Me.columnC_ValidoCarriera = MyBase.Columns("C_ValidoCarriera")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -531,6 +542,8 @@ Partial Public Class DtsCarriera
             MyBase.Columns.Add(Me.columnMesiUtili)
             Me.columnC_NomeMotivazione = New Global.System.Data.DataColumn("C_NomeMotivazione", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnC_NomeMotivazione)
+            Me.columnC_ValidoCarriera = New Global.System.Data.DataColumn("C_ValidoCarriera", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC_ValidoCarriera)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -498,7 +498,8 @@ Public Class FrmImmissioneRuolo
         TxtAnniMilitare.Text = DatiAnagrafe.AnniMilitare
         TxtMesiMilitare.Text = DatiAnagrafe.MesiMilitare
         TxtGiorniMIlitare.Text = DatiAnagrafe.GiorniMilitare
-        CmbMansione.SelectedValue = DatiAnagrafe.CodiceMansione(True)
+        ' The list's CodiceMansione column is Short: the value is given in that type to match.
+        CmbMansione.SelectedValue = CShort(DatiAnagrafe.CodiceMansione(True))
 
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class FrmInquadramento96
         CmbTipoMansione.DataSource = VbAvvioPensione.DsArcPensDip.Tables("TabMansione")
         CmbTipoMansione.DisplayMember = VbAvvioPensione.DsArcPensDip.Tables("TabMansione").Columns("NomeMansione").ToString
         CmbTipoMansione.ValueMember = VbAvvioPensione.DsArcPensDip.Tables("TabMansione").Columns("CodiceMansione").ToString
-        CmbTipoMansione.SelectedValue = VbAvvioPensione.DatiAnagrafe.CodiceMansione
+        CmbTipoMansione.SelectedValue = CShort(VbAvvioPensione.DatiAnagrafe.CodiceMansione)
         Exit Sub
         EtiClasse95.DataBindings.Add("Text", VbInquadramenti.DsInquadramenti.Tables("Inquadro96"), "anni95")
         EtiAnniComplessivi.DataBindings.Add("Text", VbInquadramenti.DsInquadramenti.Tables("Inquadro96"), "AnniComplessivi")

@@ -432,7 +432,7 @@ ErrExit:
 
     Try
       ' If the stored task cannot be selected, the combo falls back to its first entry.
-      CmbTipoMansione.SelectedValue = C_Inquadramento96.CodiceMansione
+      CmbTipoMansione.SelectedValue = CShort(C_Inquadramento96.CodiceMansione)
     Catch ex As Exception
       MostraErrore(ex, "Etichette parzialmente aggiornate", "")
       CmbTipoMansione.SelectedIndex = 0

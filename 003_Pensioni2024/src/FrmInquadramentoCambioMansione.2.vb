@@ -30,8 +30,8 @@ Partial Public Class FrmInquadramentoCambioMansione
         ' SelectedValue below needs ValueMember and DataSource already set.
         InizializzaBinding()
 
-        CmbMansionePrecedente.SelectedValue = DatiInizialiTemporizzazione.CodiceMansionePrecedente
-        CmbMansioneSuccessiva.SelectedValue = DatiInizialiTemporizzazione.CodiceMansioneSuccessiva
+        CmbMansionePrecedente.SelectedValue = CShort(DatiInizialiTemporizzazione.CodiceMansionePrecedente)
+        CmbMansioneSuccessiva.SelectedValue = CShort(DatiInizialiTemporizzazione.CodiceMansioneSuccessiva)
         TDataCalcolo.Text = DatiInizialiTemporizzazione.DataCalcolo.ToShortDateString
         TxtAnniGiuridici.Text = DatiInizialiTemporizzazione.AnniGiuridici
         TxtMesiGiuridici.Text = DatiInizialiTemporizzazione.MesiGiuridici
@@ -103,10 +103,9 @@ Partial Public Class FrmInquadramentoCambioMansione
                 TxtMesiGiuridici.TextChanged, TxtMesiEconomici.TextChanged,
                 TxtGiorniGiuridici.TextChanged, TxtGiorniEconomici.TextChanged
 
-        ' These events also fire while Form_Load fills the fields. The late-bound Focus call on
-        ' sender moves input focus to it, and the recalculation runs only when that call returns
-        ' True.
-        If sender.focus = False Then Exit Sub
+        ' These events also fire while Form_Load fills the fields, so the recalculation runs only
+        ' for the control the user is on.
+        If sender.focused = False Then Exit Sub
 
         '*********************************************************************************************************
         '*                           calcola i totali dei dati iniziali

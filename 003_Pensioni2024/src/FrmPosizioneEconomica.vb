@@ -615,7 +615,8 @@ Public Class FrmPosizioneEconomica
         Next
     End Sub
     Private Sub BdsRuolo_PositionChanged(sender As Object, e As EventArgs) Handles BdsPosizione.PositionChanged
-        If BdsPosizione.Current IsNot Nothing AndAlso BdsPosizione.Current.ISNEW = False Then
+        ' Under Mono, Current throws while the position is still outside the list being bound.
+        If BdsPosizione.Position >= 0 AndAlso BdsPosizione.Position < BdsPosizione.Count AndAlso BdsPosizione.Current.ISNEW = False Then
         End If
     End Sub
     Private Sub AggiornaGRDPosizioneEconomica()

@@ -18,17 +18,69 @@ Public Class InquadramentiTests
         Base.Show()
         Base.Activate()
         Application.DoEvents()
-        ProPro.UtenteRegistrato = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ProPro.UtenteRegistrato = False
         VbAvvioPensione.FlagProva = False
-        For Each Codice As String In {"TSTJ001", "TSTJ002", "TSTJ003", "TSTJ004", "NESSUNO"}
-            VBLeggeArchivi.CancellaDipende(Codice)
-        Next
-        VBLeggeArchivi.CreaNuovoDipende()
+        ' Clearing the record recalculates the career, which may warn about the last entry date.
+        Dialoghi(Sub()
+                     For Each Codice As String In {"TSTJ001", "TSTJ002", "TSTJ003", "TSTJ004", "NESSUNO"}
+                         VBLeggeArchivi.CancellaDipende(Codice)
+                     Next
+                     VBLeggeArchivi.CreaNuovoDipende()
+                 End Sub, Sub(F) F.Close())
         Base.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Job23_Career_reconstruction_saves_the_career_rows()
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Dim Mansione As Object = Nothing, Anteprime As Integer = 0, Stipendi As Boolean = False
+        Dim Carriera As DataRow() = Nothing
+        Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
+            Sub(F)
+                If TypeOf F Is FrmImmissioneRuolo Then
+                    Dim Ruolo As FrmImmissioneRuolo = DirectCast(F, FrmImmissioneRuolo)
+                    Mansione = Ruolo.CmbMansione.SelectedValue
+                    ' A teacher is confirmed after a year: from September 1985, 1 September 1986.
+                    Digita(Ruolo.MTxtDataConfermaRuolo, "01/09/1986")
+                    Carriera = DsCarriera.CarrieraRuolo.Select("", "DataCorrente")
+                    Ruolo.CmdInserisci.PerformClick()
+                    Ruolo.CmdStampa.PerformClick()
+                    Ruolo.CmdStampaTabella.PerformClick()
+                    Ruolo.CmdStipendiCarriera.PerformClick()
+                    F.Close()
+                Else
+                    Anteprime += If(TypeOf F Is ClsPrintPreviewDialogSelectPrinter, 1, 0)
+                    Stipendi = Stipendi OrElse TypeOf F Is FrmStipendiCarriera
+                    F.Close()
+                End If
+            End Sub)
+        ' The job combo shows the employee's job, so "Inserisci" asks nothing; the prints run
+        ' without errors and each opens a preview.
+        Assert.Equal(8, CInt(Mansione))
+        Assert.Empty(Testi)
+        Assert.Equal(2, Anteprime)
+        Assert.True(Stipendi)
+        ' Entered 10/09/1985: at 31/12/1995 10 years 4 months, class 8 of the old bands (8-13); on
+        ' 1/1/1996 class 9 of the 1996 bands (9-14), class 15 five years later.
+        Assert.Equal({101, 104}, Carriera.Take(2).Select(Function(r) CInt(r("CodiceMotivazione"))))
+        Assert.Equal(#9/1/1986#, CDate(Carriera(1)("DataCorrente")))
+        Dim Fine95 As DataRow = Carriera.Single(Function(r) CDate(r("DataCorrente")) = #12/31/1995#)
+        Assert.Equal("8-13/0", Fine95("NomeClasseStip"))
+        Assert.Equal(9, CInt(Carriera.Single(Function(r) CDate(r("DataCorrente")) = #1/1/1996#)("AnnoClasseStip")))
+        Assert.Equal(15, CInt(Carriera.Single(Function(r) CDate(r("DataCorrente")) = #1/1/2001#)("AnnoClasseStip")))
+        ' "Inserisci" archives every row (none has motive 105) in ServiziRuolo, in the database too.
+        Assert.Equal(Carriera.Length, Conta("ServiziRuolo", "TSTJ001"))
+        Assert.Equal("8-13/0", Leggi("SELECT NomeClasseStipendio FROM ServiziRuolo WHERE CodiceMotivazione = 109 AND CodiceLavoratore = ?", "TSTJ001"))
+        ' A second "Inserisci" asks before replacing the rows; "No" keeps them.
+        Testi = Dialoghi(Sub() Base.MnuRicostruzioneCarriera.PerformClick(),
+                         Sub(F)
+                             If TypeOf F Is FrmImmissioneRuolo Then DirectCast(F, FrmImmissioneRuolo).CmdInserisci.PerformClick()
+                             F.Close()
+                         End Sub, "Dato presente")
+        Assert.Contains("Inserimento annullato", Testi)
+        Assert.Equal(Carriera.Length, Conta("ServiziRuolo", "TSTJ001"))
     End Sub
 
     <Fact>
@@ -60,6 +112,64 @@ Public Class InquadramentiTests
         Assert.Equal("3/10/0", Caselle)
         Assert.Equal(3, DatiAnagrafe.C_Carriera.AnniPreruolo(True))
         Assert.Equal(10, DatiAnagrafe.C_Carriera.MesiPreruolo(True))
+    End Sub
+
+    <Fact>
+    Public Sub Job25_Classification_1996_and_its_initial_data()
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Dim Esito As New Dictionary(Of String, String)
+        Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdInquadro96.PerformClick(),
+            Sub(F)
+                If TypeOf F Is FrmDatiInizialiInput Then
+                    Dim Iniziali As FrmDatiInizialiInput = DirectCast(F, FrmDatiInizialiInput)
+                    Esito("Riferimento") = Iniziali.EtiDataRiferimento.Text
+                    Iniziali.TxtAnniGiuridici.Text = "12"
+                    Iniziali.TxtMesiGiuridici.Text = "x"
+                    Iniziali.TxtAnniEconomici.Text = "0"
+                    Iniziali.TxtMesiEconomici.Text = "0"
+                    Iniziali.CmdInserisci.PerformClick()
+                    Iniziali.TxtMesiGiuridici.Text = "2"
+                    Iniziali.CmdInserisci.PerformClick()
+                ElseIf TypeOf F Is FrmInquadramento96 Then
+                    Dim Inquadro As FrmInquadramento96 = DirectCast(F, FrmInquadramento96)
+                    Esito("Mansione") = CStr(Inquadro.CmbTipoMansione.SelectedValue)
+                    Scegli(Inquadro.CmbTipoMansione, 8)
+                    Digita(Inquadro.TxtAnniGiuridici, "10")
+                    Digita(Inquadro.TxtMesiGiuridici, "4")
+                    Digita(Inquadro.TxtAnniEconomici, "0")
+                    Digita(Inquadro.TxtMesiEconomici, "0")
+                    Inquadro.CmdCalcola.PerformClick()
+                    For Each Etichetta As Label In {Inquadro.EtiClasse95, Inquadro.Eticlasse96, Inquadro.Etiannimancanti, Inquadro.Etiprossimocambio}
+                        Esito(Etichetta.Name) = Etichetta.Text
+                    Next
+                    Inquadro.CmdInserisci.PerformClick()
+                    Inquadro.CmdStampa.PerformClick()
+                    Inquadro.CmdDatiInizialiCarriera.PerformClick()
+                    Esito("Mancanti2") = Inquadro.Etiannimancanti.Text
+                    Esito("Cambio2") = Inquadro.Etiprossimocambio.Text
+                    F.Close()
+                Else
+                    Esito("Anteprima") = F.GetType.Name
+                    F.Close()
+                End If
+            End Sub)
+        ' The employee's job is preselected. 10 years 4 months at the end of 1995: class 8 of the
+        ' old bands, 9 of the 1996 ones, 5 years to class 15.
+        Assert.Equal("8", Esito("Mansione"))
+        Assert.Equal("8-13/0", Esito("EtiClasse95"))
+        Assert.Equal("9", Esito("Eticlasse96"))
+        Assert.Equal("5", Esito("Etiannimancanti"))
+        Assert.Equal("01/01/2001", Esito("Etiprossimocambio"))
+        Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
+        ' "Inserisci" saves the 1996 row and the class change of 2001.
+        Assert.Equal(2, Conta("ServiziRuolo", "TSTJ001"))
+        Assert.Equal(#1/1/2001#, CDate(Leggi("SELECT DataInizio FROM ServiziRuolo WHERE CodiceMotivazione = 100 AND AnnoClasseStipendio = 15 AND CodiceLavoratore = ?", "TSTJ001")))
+        ' "Dati Iniziali" at 31/12/1995 refuses a month that is not a number, then takes 12 years
+        ' 2 months: 3 years to class 15.
+        Assert.Equal("31/12/1995", Esito("Riferimento"))
+        Assert.Contains("Il dato inserito è errato", Testi)
+        Assert.Equal("3", Esito("Mancanti2"))
+        Assert.Equal("01/01/1999", Esito("Cambio2"))
     End Sub
 
     <Fact>
@@ -95,6 +205,8 @@ Public Class InquadramentiTests
         Assert.Equal("29.582", Esito("EtiStipSup"))
         Assert.Equal("28", Esito("EtiClassesuccessiva"))
         Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
+        ' Opened again, the form fills its fields without calculating on the way.
+        Assert.Empty(Dialoghi(Sub() Base.CmdTemporizzazione.PerformClick(), Sub(F) DirectCast(F, FrmInquadramentoCambioMansione).CmdChiudi.PerformClick()))
     End Sub
 
     <Fact>
@@ -111,7 +223,8 @@ Public Class InquadramentiTests
                     Esito(Etichetta.Name) = Etichetta.Text
                 Next
                 Dsga.CmdInserisci.PerformClick()
-                F.Close()
+                ' "Chiudi" disposes the form, so the next opening binds its labels afresh.
+                Dsga.CmdChiudi.PerformClick()
             End Sub)
         ' 1996 table in lire, class 0: level 80 27200 x 0.42 x 1936.27 and level 50 21500 x 0.42 x
         ' 1936.27, to the thousand; the difference and its 70%.
@@ -146,6 +259,62 @@ Public Class InquadramentiTests
     End Sub
 
     <Fact>
+    Public Sub Job29_30_Manager_start_date_and_monthly_pay()
+        Nuovo("TSTJ003", "Bruni", "01/09/1995", 13)
+        ' Without a start date the pay form asks for it first.
+        Assert.Equal({"Manca la data di inizio carriera dirigente"}, Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(), Sub(F) F.Close()))
+        Dialoghi(Sub() Base.MnuDirigente_DataIniziale.PerformClick(),
+            Sub(F)
+                Dim Data As FrmDirigente_DataIniziale = DirectCast(F, FrmDirigente_DataIniziale)
+                Digita(Data.MtxtDataInizioCarrieraDirigente, "01/09/2010")
+                Data.CmdInserisci.PerformClick()
+            End Sub)
+        Assert.Equal(#9/1/2010#, CDate(Leggi("SELECT DataInizio FROM ServiziRuolo WHERE CodiceMotivazione = 130 AND CodiceMansione = 13 AND CodiceLavoratore = ?", "TSTJ003")))
+
+        Dim Esito As New Dictionary(Of String, String)
+        Dim Testi As List(Of String) = Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(),
+            Sub(F)
+                If TypeOf F Is FrmDirigenti_Stipendi Then
+                    Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
+                    Esito("Inizio") = Paga.EtiDataInizioCarrieraDirigente.Text
+                    ' Every amount box is filled: under Mono an empty one fails validation and keeps
+                    ' the form from closing.
+                    Digita(Paga.MTxtAnnoStipendio, "2024")
+                    Paga.CmbMeseStipendio.Focus()
+                    Paga.CmbMeseStipendio.SelectedIndex = 0
+                    For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori, Paga.TxtAdPersonam, Paga.TxtAltreVoci_Stipendio, Paga.TxtIndennitaReggenza, Paga.TxtCompensiAccessori_Altri}.Zip({"3000", "20", "500", "1000", "800", "300", "100", "0", "0", "0", "0"}, Function(C, V) New With {C, V})
+                        Digita(Importo.C, Importo.V)
+                    Next
+                    Premi(Paga.CmdCalcola)
+                    Esito("Totale") = Paga.EtiTotale_Complessivo.Text
+                    Premi(Paga.CmdSalva)
+                    Premi(Paga.CmdInserisci)
+                    Premi(Paga.CmdStampa)
+                    Premi(Paga.CmdElimina)
+                    Premi(Paga.CmdNuovo)
+                    Premi(Paga.CmdAnnulla)
+                    F.Close()
+                Else
+                    Esito("Anteprima") = F.GetType.Name
+                    F.Close()
+                End If
+            End Sub, "Elimino")
+        Assert.Equal("01/09/2010", Esito("Inizio"))
+        ' 3000 + 20 + 500 + 1000 + 800 + 300 + 100.
+        Assert.Equal("5.720,00", Esito("Totale"))
+        Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
+        Assert.Equal(3000D, CDec(Leggi("SELECT StipendioBase FROM CompensiMensiliDirigenti WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
+        ' "Inserisci" copies the month into the monthly pay: base 3000 + 20, IIS 500, position and
+        ' result pay 2100, accessory 100.
+        Assert.Equal(3020D, CDec(Leggi("SELECT Stipendio FROM CompensiMensiliTotali WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(2100D, CDec(Leggi("SELECT AltriCompensi02 FROM CompensiMensiliTotali WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(5720D, CDec(DsArcPensDip.CompensiMensiliTotali.Select("CodiceLavoratore = 'TSTJ003'")(0)("TotaleStipendio")))
+        ' "Elimina" answered "No" keeps the month; "Nuovo" then "Annulla" add nothing.
+        Assert.Contains("Elimino il record corrente. Continuo?", Testi)
+        Assert.Single(DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ003'"))
+    End Sub
+
+    <Fact>
     Public Sub Job31_Initial_career_data_from_the_menu()
         Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
         Dim Inserisci As Boolean = True
@@ -176,11 +345,19 @@ Public Class InquadramentiTests
                 Digita(Posizione.MtxtDataIniziale, "01/09/2008")
                 Posizione.ValidateChildren()
                 Posizione.CmdSalva.PerformClick()
-                F.Close()
+                Posizione.CmdChiudi.PerformClick()
             End Sub, "I dati sono cambiati")
         ' A date before 2009 is refused and nothing is saved.
         Assert.Contains("La data sembra errata, è precedente all'inizio posizione economica", Testi)
         Assert.Equal(Prima, Conta("ServiziRuolo", "TSTJ004"))
+        ' "Chiudi" disposed the form: it is made again over the service rows now in memory.
+        Dim Mansione As String = ""
+        Assert.Empty(Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(),
+                              Sub(F)
+                                  Mansione = DirectCast(F, FrmPosizioneEconomica).EtiNomeMansione.Text
+                                  F.Close()
+                              End Sub, "I dati sono cambiati").Where(Function(T) Not T.StartsWith("I dati sono cambiati")))
+        Assert.Equal("Assistente amministrativo", Mansione)
     End Sub
 
     <Fact>
@@ -253,8 +430,8 @@ Public Class InquadramentiTests
     End Sub
 
     ''' <summary>
-    ''' "File" → "Nuovo", the employee typed into FrmAnagrafe, then saved under Codice ("Salva", as
-    ''' it runs once registration is confirmed).
+    ''' "File" → "Nuovo", the employee typed into FrmAnagrafe, then saved under Codice as "Salva" does
+    ''' once registration is confirmed (ControllaSePossibileMemorizza, then SalvaDipende).
     ''' </summary>
     Private Sub Nuovo(Codice As String, Cognome As String, Immissione As String, Mansione As Integer)
         VBLeggeArchivi.CancellaDipende(Codice)
@@ -264,12 +441,9 @@ Public Class InquadramentiTests
                      Digita(Anagrafe.MtxtDataNascita, "10/05/1960")
                      Digita(Anagrafe.MtxtDataImmissioneGiuridica, Immissione)
                      Scegli(Anagrafe.CmbMansione, Mansione)
-                     GetType(MdiFrmBase).GetMethod("mnuSalva_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Base, {Base.mnuSalva, EventArgs.Empty})
-                 End Sub,
-                 Sub(F)
-                     F.Controls.OfType(Of TextBox).First.Text = Codice
-                     F.DialogResult = DialogResult.OK
-                 End Sub)
+                 End Sub, Sub(F) F.Close())
+        Assert.True(Base.ControllaSePossibileMemorizza())
+        Assert.True(VBLeggeArchivi.SalvaDipende(Codice, "NESSUNO", 0))
         Assert.Equal(Codice, DatiAnagrafe.CodiceDipende)
     End Sub
 
