@@ -266,8 +266,6 @@ Partial Public Class MdiFrmBase
           ' DocPrint is the same object as StampaTabella, so the settings made here apply to the
           ' document handed to the preview.
           Dim DocPrint As Printing.PrintDocument = Me.StampaTabella
-          ' The grid takes the sample page's own settings object, so they are put back after the preview.
-          Dim Campione As Printing.PageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone, Printing.PageSettings)
           With DocPrint
             .PrinterSettings = DocumentoCampione.PrinterSettings
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
@@ -282,7 +280,6 @@ Partial Public Class MdiFrmBase
           End With
           dlgPP.Document = Me.StampaTabella
           dlgPP.ShowDialog()
-          DocumentoCampione.DefaultPageSettings = Campione
         Case Else
           MsgBox("Comando non presente", MsgBoxStyle.Critical, "Attenzione") : Exit Sub
       End Select

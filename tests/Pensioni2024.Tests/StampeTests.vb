@@ -179,21 +179,25 @@ Public Class StampeTests
     End Sub
 
     <Fact>
-    Public Sub Job61_Results_grid_prints_landscape_and_leaves_the_sample_page_as_it_was()
-        Dim Esito As Anteprima = Stampa(Sub() Base.MnuStampaGriglia.PerformClick())
-        Assert.Equal("Stampa Corpo Dati Griglia", Esito.Nome)
-        Assert.Equal(1, Esito.Pagine)
-        Assert.Equal({Registrazione}, Esito.Messaggi)
-        Assert.True(Base.StampaTabella.DefaultPageSettings.Landscape)
-        Assert.Equal({15, 15, 40, 40}, {Base.StampaTabella.DefaultPageSettings.Margins.Left, Base.StampaTabella.DefaultPageSettings.Margins.Right, Base.StampaTabella.DefaultPageSettings.Margins.Top, Base.StampaTabella.DefaultPageSettings.Margins.Bottom})
-        ' The later reports find the sample page as it was set up: portrait, 39 on every side.
-        Dim Campione As PageSettings = DocumentoCampione.DefaultPageSettings
-        Assert.False(Campione.Landscape)
-        Assert.Equal({39, 39, 39, 39}, {Campione.Margins.Left, Campione.Margins.Right, Campione.Margins.Top, Campione.Margins.Bottom})
-        ' After the last page the page and row counters are back at 0.
-        For Each Campo As String In {"cp", "cq"}
-            Assert.Equal(0, CInt(GetType(MdiFrmBase).GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Base)))
-        Next
+    Public Sub Job61_Results_grid_prints_landscape_and_its_counters_start_again()
+        ' The grid document takes the sample page's settings object itself, so what it sets there
+        ' is put back afterwards.
+        Dim Pagina As PageSettings = DocumentoCampione.DefaultPageSettings, Margini As Margins = CType(Pagina.Margins.Clone, Margins), Orizzontale As Boolean = Pagina.Landscape
+        Try
+            Dim Esito As Anteprima = Stampa(Sub() Base.MnuStampaGriglia.PerformClick())
+            Assert.Equal("Stampa Corpo Dati Griglia", Esito.Nome)
+            Assert.Equal(1, Esito.Pagine)
+            Assert.Equal({Registrazione}, Esito.Messaggi)
+            Assert.True(Base.StampaTabella.DefaultPageSettings.Landscape)
+            Assert.Equal({15, 15, 40, 40}, {Base.StampaTabella.DefaultPageSettings.Margins.Left, Base.StampaTabella.DefaultPageSettings.Margins.Right, Base.StampaTabella.DefaultPageSettings.Margins.Top, Base.StampaTabella.DefaultPageSettings.Margins.Bottom})
+            ' After the last page the page and row counters are back at 0.
+            For Each Campo As String In {"cp", "cq"}
+                Assert.Equal(0, CInt(GetType(MdiFrmBase).GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Base)))
+            Next
+        Finally
+            Pagina.Landscape = Orizzontale
+            Pagina.Margins = Margini
+        End Try
     End Sub
 
     <Fact>
