@@ -329,6 +329,9 @@ Public Class FrmServiziRuolo
 
         ' se non trova  inserisce zero per mantenere le coerenze con il vecchio archivio
         If TxtScattoStipendio.Text = "" Then TxtScattoStipendio.Text = "0"
+        ' The box is disabled from 1988 on and never hands its text to the row: the zero goes there too,
+        ' or the empty step could not be parsed back and the form could not close.
+        If IsDBNull(BmbServiziRuolo.Current("PosizioneStipendio")) Then BmbServiziRuolo.Current("PosizioneStipendio") = 0
         ' The boxes are bound, so the "0" set here is what EndCurrentEdit writes to the row.
         If TxtAdPersonam.Text = "" Then TxtAdPersonam.Text = "0"
         ' When no hours are given, the role's standard hours are written straight into the row.

@@ -8,9 +8,15 @@ Partial Public Class FrmServiziUtiliPensione
     ''' </summary>
     Private Sub CmdAzzera_Click(sender As Object, e As EventArgs) Handles CmdAzzera.Click
 
-        VbAvvioPensione.CAV_TabellaDatiUtili = Nothing
-        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili = Nothing
+        ' A fresh table of service periods, shared again by every object that reads it.
+        VbAvvioPensione.CAV_TabellaDatiUtili = New CslTabellaDatiUtiliPensione
+        C_CalcoliDatiUtili.C_TabellaDatiUtili = VbAvvioPensione.CAV_TabellaDatiUtili
+        C_DatePensionamento.C_TabellaDatiUtili = VbAvvioPensione.CAV_TabellaDatiUtili
+        Dim Precedente As ClsPensione_CalcoloDatiUtili = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili = New ClsPensione_CalcoloDatiUtili()
+        ' The role period keeps the dates of the employee's data.
+        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.DataInizioruolo = Precedente.DataInizioruolo
+        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.DataFineRuolo = Precedente.DataFineRuolo
         ' The new object needs its table before Ricalcola uses it.
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TabellaDatiUtili = VbAvvioPensione.DsCalcoli.DatiUtiliPensione
         Ricalcola()

@@ -498,6 +498,8 @@ Public Class UtilitaTests
         Dim Prima() As String = Conteggi()
         ' Built once at the start from the contributory table and not rebuilt by the reset.
         Dim Contributivo As DataTable = DsArchivi.Tables("PercCont2019").Copy()
+        ' Filled when FrmEmolumenti opens, not by the loaders.
+        Dim Valute As DataTable = DsArcPensDip.Tables("TipoValuta").Copy()
         Dim Settaggio As String = IO.Path.Combine(Application.StartupPath, "Archivi_Settaggio.xml")
         Dim Stipendi As String = IO.Path.Combine(Programma.CartellaArchivi, "Stipendi.mdb")
         ' The PensSET.dat of an earlier start.
@@ -531,6 +533,7 @@ Public Class UtilitaTests
             IO.File.Delete(Settaggio)
             ' What Main loads beside what the reset reloads, for the other tests.
             DsArchivi.Tables("PercCont2019").Merge(Contributivo)
+            DsArcPensDip.Tables("TipoValuta").Merge(Valute)
             Programma.Chiama("AggiornaMotivazioneServiziRuolo")
             CAV_IndiciIstat.TabellaIndiciIstat = DsStipendi.Tables("IndiciIstat")
             CAV_IndiciIstat.RivalutaIstat(-1)

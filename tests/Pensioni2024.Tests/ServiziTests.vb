@@ -1,0 +1,334 @@
+Imports System.Reflection
+Imports Xunit
+Imports Pensioni_2024
+
+''' <summary>
+''' Jobs 33-41: the service and pay input forms of the "Tipo" menu and the bottom buttons, opened
+''' from the main window on employees typed into FrmAnagrafe, with their dialogs answered.
+''' </summary>
+<Collection("Programma")>
+Public Class ServiziTests
+    Implements IDisposable
+
+    Private ReadOnly Base As MdiFrmBase = Pensioni_2024.My.MyProject.Forms.MdiFrmBase
+    Private ReadOnly Anagrafe As FrmAnagrafe = Pensioni_2024.My.MyProject.Forms.FrmAnagrafe
+    Private Shared Livello As Integer = 0
+
+    Public Sub New()
+        Base.Show()
+        Base.Activate()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Codice As String In {"TSTK001", "TSTK002"}
+            VBLeggeArchivi.CancellaDipende(Codice)
+        Next
+        Rispondi(Sub() VBLeggeArchivi.CreaNuovoDipende())
+        Base.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Job33_A_period_in_ruolo_is_saved_with_its_salary_class_and_its_gradoni_listed()
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Risposte As New List(Of String)
+        Dim Gradoni As New List(Of String)
+        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
+                 Sub(F)
+                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
+                     Assert.Equal("Settore pubblico", Ruolo.DbcMansione.Text)
+                     Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdSalva)))
+                     ' Date, Enter to the role, then the salary class, as the form leads.
+                     Digita(Ruolo.MtxtDataIniziale, "01/09/1995")
+                     Ruolo.DbcMansione.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.SelectedIndex = 1
+                     Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdSalva)))
+                     Rispondi(Sub() Clic(Ruolo.CmdGradoni), Sub(G) Gradoni.AddRange(CType(G, FrmCalcolaDateGradoni).LstGradoni.Items.Cast(Of Object).Select(Function(V) CStr(V))))
+                     Clic(Ruolo.CmdChiudi)
+                 End Sub)
+        Assert.Equal({"E' necessario fornire la data iniziale del periodo"}, Risposte)
+        ' Class 3 of the 1995 table, step 0, from the employee's legal entry date (motivation 1).
+        Assert.Equal("1|30|3|0", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
+        Assert.Equal(1, Righe("ServiziRuolo", "TSTK001"))
+        ' 1/9/1995 in class 0-2, then class 3 from the first day of 1996 (the 1996 contract's classes).
+        Assert.Equal(2, Gradoni.Count)
+        Assert.StartsWith("31/12/1995   3", Gradoni(1))
+    End Sub
+
+    <Fact>
+    Public Sub Job33_Roles_of_the_school_get_only_emolumenti()
+        Inserisci("20/11/1964", "10/09/2001", 8, "TSTK002")
+        Assert.Equal({"Per questa mansione si devono fornire solo emolumenti"}, Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick()))
+        Assert.True(Base.CmdEmolumenti.Enabled)
+        Assert.Equal(0, Righe("ServiziRuolo", "TSTK002"))
+    End Sub
+
+    <Fact>
+    Public Sub Job34_Service_time_typed_per_row_is_totalled_saved_and_reset()
+        ' Hired 1/9/1995, leaving 31/8/2026: 31 years of ruolo.
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Totali As New List(Of String)
+        Rispondi(Sub() Base.MnuUtiliPensione.PerformClick(),
+                 Sub(F)
+                     Dim Utili As FrmServiziUtiliPensione = CType(F, FrmServiziUtiliPensione)
+                     Dim Totale As Func(Of String) = Function() Utili.EtiAnniTotPens.Text & "/" & Utili.EtiMesiTotPens.Text & " " & Utili.EtiAnniBuon.Text & "/" & Utili.EtiMesiBuon.Text
+                     Totali.Add(Totale())
+                     Digita(Utili.TxtAnni(9), "2")
+                     Digita(Utili.TxtMesi(9), "6")
+                     Clic(Utili.CmDAggiorna)
+                     Totali.Add(Totale())
+                     Clic(Utili.CmdSalva)
+                     Totali.Add(CStr(Leggi("SELECT Anni || '/' || Mesi FROM DatiPeriodiPensione WHERE CodiceDato = 9 AND CodiceLavoratore = ?", "TSTK001")))
+                     Clic(Utili.CmdAzzera)
+                     Totali.Add(Totale() & " " & Utili.TxtAnni(9).Text)
+                     Utili.CmdChiudi.PerformClick()
+                 End Sub)
+        ' Row 9 adds 2 years 6 months to pension and buonuscita and is saved; Azzera keeps only the
+        ' ruolo, and closing saves again.
+        Assert.Equal({"31/0 31/0", "33/6 33/6", "2/6", "31/0 31/0 "}, Totali)
+        Assert.Equal(15, Righe("DatiPeriodiPensione", "TSTK001"))
+        Assert.Equal("0/0", CStr(Leggi("SELECT Anni || '/' || Mesi FROM DatiPeriodiPensione WHERE CodiceDato = 9 AND CodiceLavoratore = ?", "TSTK001")))
+    End Sub
+
+    <Fact>
+    Public Sub Job35_Preruolo_periods_are_checked_saved_and_totalled_by_type()
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Risposte As New List(Of String)
+        Dim Totali As New List(Of String)
+        Rispondi(Sub() Base.MnuServiziPreruolo.PerformClick(),
+                 Sub(F)
+                     Dim Pre As FrmServiziPreruolo = CType(F, FrmServiziPreruolo)
+                     Dim Eti As Func(Of String, String) = Function(Nome) Pre.Controls.Find(Nome, True)(0).Text
+                     ' Reversed dates are refused.
+                     Periodo(Pre, "01/09/1990", "30/06/1989", Nothing)
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
+                     Periodo(Pre, "01/09/1990", "30/06/1991", Nothing)
+                     Totali.Add(Pre.EtiAnniCorrenti.Text & "/" & Pre.EtiMesiCorrenti.Text & "/" & Pre.EtiGiorniCorrenti.Text)
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
+                     Clic(Pre.CmdNuovo)
+                     Periodo(Pre, "01/09/1992", "15/06/1993", "SERR")
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
+                     ' A second period starting on the same day is refused by the archive's key.
+                     Clic(Pre.CmdNuovo)
+                     Periodo(Pre, "01/09/1992", "30/09/1992", Nothing)
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)).Select(Function(T) T.Split(CChar(vbLf))(0).Trim))
+                     Totali.Add(Eti("EtiAnni1") & "/" & Eti("EtiMesi1") & " " & Eti("EtiAnni2") & "/" & Eti("EtiMesi2") & "/" & Eti("EtiGiorni2") & " " & Eti("EtiAnni6") & "/" & Eti("EtiMesi6") & "/" & Eti("EtiGiorni6") & " " & Pre.EtiMesiConvenzionali.Text)
+                     Pre.CmdChiudi.PerformClick()
+                 End Sub)
+        Assert.Equal({"Impossibile memorizzare La data iniziale è successiva a quella finale", "Salva preruolo"}, Risposte)
+        ' 1/9/1990-30/6/1991 is 10 months (EXSE); 1/9/1992-15/6/1993 is 9 months 15 days (SERR);
+        ' full hours of the role give no conventional months.
+        Assert.Equal({"0/10/0", "0/10 0/9/15 1/7/15 0"}, Totali)
+        Assert.Equal(2, Righe("ServiziPreruolo", "TSTK001"))
+        Assert.Equal("EXSE|SERR", CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo, '|') FROM (SELECT CodiceTipoPreruolo FROM ServiziPreruolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
+    End Sub
+
+    <Fact>
+    Public Sub Job36_Monthly_pay_is_saved_and_a_month_entered_twice_is_refused()
+        Inserisci("20/11/1964", "10/09/2001", 8, "TSTK002")
+        ' Rows as the grid commits them: employee, year, month and amounts; a month twice is refused.
+        Dim Tabella As DataTable = DsArcPensDip.CompensiMensiliTotali
+        For Each Mese As Integer In {1, 2}
+            Tabella.Rows.Add(Mese2024(Tabella, Mese))
+        Next
+        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 2)))
+        Rispondi(Sub() Base.MnuEmolumenti.PerformClick(), Sub(F) Clic(CType(F.Controls.Find("CmdSalva", True)(0), Button)))
+        Assert.IsType(Of ConstraintException)(Doppio)
+        Assert.Equal("2|4200", CStr(Leggi("SELECT COUNT(*) || '|' || SUM(Stipendio + CompensiAccessori) FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002")))
+    End Sub
+
+    <Fact>
+    Public Sub Job37_Redemption_after_1997_costs_a_third_of_the_yearly_pay_per_year()
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Etichette As New List(Of String)
+        Rispondi(Sub() Base.MnuImportoRiscattoContributivo.PerformClick(),
+                 Sub(F)
+                     Dim Tipo As FrmTipoRiscatto = CType(F, FrmTipoRiscatto)
+                     Tipo.CkDomandaDopo97.Checked = True
+                     Tipo.CKDomanda97StudioDopo96.Checked = True
+                     Rispondi(Sub() Tipo.CmdSegli.PerformClick(),
+                              Sub(G)
+                                  Dim Calcolo As FrmCalcoloRiscattoDal97 = CType(G, FrmCalcoloRiscattoDal97)
+                                  Calcolo.CmdDatiProva.PerformClick()
+                                  Etichette.AddRange({Calcolo.EtiStipTotaleLordoDataDomanda.Text, Calcolo.EtiQuotaPensioneCorrispondente.Text, Calcolo.EtiTotaleContributiRiscatto.Text, Calcolo.EtiImportoRata.Text})
+                                  Calcolo.CmdChiudi.PerformClick()
+                              End Sub)
+                     Tipo.CmdChiudi.PerformClick()
+                 End Sub)
+        ' 30.000 a year plus a thirteenth month (2.500) = 32.500; 33% = 10.725; 5 years = 53.625
+        ' in 120 instalments of 446,875.
+        Assert.Equal({"32.500,00", "10.725,00", "53.625,00", "446,88"}, Etichette)
+    End Sub
+
+    <Fact>
+    Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Etichette As New List(Of String)
+        ' The button stays disabled from the designer on: its handler's call is made directly.
+        Assert.False(Base.CmdRicongiunzione.Enabled)
+        Rispondi(Sub() Pensioni_2024.My.MyProject.Forms.FrmRicongiunzione.ShowDialog(),
+                 Sub(F)
+                     Dim Ric As FrmRicongiunzione = CType(F, FrmRicongiunzione)
+                     Ric.CmdDatiProva.PerformClick()
+                     Etichette.AddRange({Ric.EtiDataPresentazioneDomanda.Text, Ric.EtiAnniTotaliPosseduti.Text, Ric.EtiMesiTotaliPosseduti.Text, Ric.EtiStipLordoDataDomanda.Text, Ric.EtiImportoRata.Text})
+                     Ric.CmdChiudi.PerformClick()
+                 End Sub)
+        Assert.Equal({"01/09/1999", "18,00", "7,00"}, Etichette.Take(3))
+        Assert.NotEqual("", Etichette(4))
+    End Sub
+
+    <Fact>
+    Public Sub Job39_41_Pension_type_is_chosen_bonus_form_closes_and_APE_checks_the_birth_date()
+        Inserisci("15/03/1962", "01/09/1995", 30, Nothing)
+        Rispondi(Sub() Base.MnuTipoPensione.PerformClick(),
+                 Sub(F)
+                     Dim Tipo As FrmTipoPensione = CType(F, FrmTipoPensione)
+                     Assert.Equal("Vec", CStr(Tipo.LstTipoPensione.SelectedValue))
+                     Tipo.LstTipoPensione.SelectedValue = "Ant"
+                     Tipo.CmdScegli.PerformClick()
+                 End Sub)
+        Assert.Equal("Ant", DatiAnagrafe.CodiceTipoPensione)
+        Assert.Equal("Ant", CStr(Anagrafe.CmbTipoPensione.SelectedValue))
+        Rispondi(Sub() Base.MnuSupervalutazioni.PerformClick(), Sub(F) CType(F, FrmSupervalutazioni).CmdChiudi.PerformClick())
+        ' APE: a valid birth date does nothing, one before 1940 is reported.
+        Assert.Empty(Rispondi(Sub() Base.CmdAPE.PerformClick()))
+        Inserisci("20/11/1930", "10/09/1960", 30, Nothing)
+        Assert.Equal({"La Data di Nascita  sembra errata"}, Rispondi(Sub() Base.CmdAPE.PerformClick()))
+    End Sub
+
+#Region "Dialoghi e immissione"
+
+    ''' <summary>
+    ''' Runs Azione; each modal window it opens is handed to the next of Dentro and then closed,
+    ''' message boxes are answered No, and their texts are returned. Only the innermost call answers,
+    ''' and windows already open when it started are left alone.
+    ''' </summary>
+    Private Shared Function Rispondi(Azione As Action, ParamArray Dentro() As Action(Of Form)) As List(Of String)
+        Livello += 1
+        Dim Mio As Integer = Livello
+        Dim Testi As New List(Of String)
+        Dim Visti As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form).Where(Function(F) F.Modal))
+        Dim Finestre As Integer = 0
+        Dim Errore As Exception = Nothing
+        Dim Orologio As New Timer With {.Interval = 100}
+        AddHandler Orologio.Tick, Sub()
+                                      If Mio <> Livello Then Return
+                                      Dim D As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                      If D Is Nothing OrElse Visti.Contains(D) Then Return
+                                      Visti.Add(D)
+                                      Dim Campo As FieldInfo = D.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                      If Campo IsNot Nothing Then
+                                          Testi.Add(CStr(Campo.GetValue(D)).Trim)
+                                          D.BeginInvoke(Sub() D.DialogResult = DialogResult.No)
+                                      Else
+                                          Finestre += 1
+                                          Dim Azione1 As Action(Of Form) = If(Finestre <= Dentro.Length, Dentro(Finestre - 1), Nothing)
+                                          D.BeginInvoke(Sub()
+                                                            Try
+                                                                If Azione1 IsNot Nothing Then Azione1(D)
+                                                            Catch ex As Exception
+                                                                Errore = ex
+                                                            Finally
+                                                                If Not D.IsDisposed Then D.Close()
+                                                            End Try
+                                                        End Sub)
+                                      End If
+                                  End Sub
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+            Livello -= 1
+        End Try
+        If Errore IsNot Nothing Then Throw New Exception("Dentro una finestra", Errore)
+        Assert.True(Finestre >= Dentro.Length, "Finestre aperte: " & Finestre)
+        Return Testi
+    End Function
+
+    Private Shared Sub Digita(Controllo As Control, Testo As String)
+        Controllo.Focus()
+        Controllo.Text = Testo
+    End Sub
+
+    ''' <summary>
+    ''' A click as the user makes it: the button takes the focus, so the field left is validated.
+    ''' </summary>
+    Private Shared Sub Clic(Pulsante As Button)
+        Pulsante.Focus()
+        Pulsante.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' A pre-service period typed field by field (the type only when given).
+    ''' </summary>
+    Private Shared Sub Periodo(Pre As FrmServiziPreruolo, Inizio As String, Fine As String, Tipo As String)
+        Digita(Pre.MtxtDataIniziale, Inizio)
+        Digita(Pre.MtxtDataFinale, Fine)
+        Pre.DbcTipoPreruolo.Focus()
+        If Tipo IsNot Nothing Then Pre.DbcTipoPreruolo.SelectedValue = Tipo
+        Pre.DbcMansione.Focus()
+        Pre.MOrarioSvolto.Focus()
+    End Sub
+
+    Private Shared Function Mese2024(Tabella As DataTable, Mese As Integer) As DataRow
+        Dim Riga As DataRow = Tabella.NewRow
+        Riga("CodiceLavoratore") = "TSTK002" : Riga("Anno") = 2024 : Riga("NumeroMese") = Mese : Riga("CodiceValuta") = "EU"
+        Riga("Stipendio") = 2000 : Riga("IIS") = 0 : Riga("AltriCompensi01") = 0 : Riga("AltriCompensi02") = 0 : Riga("CompensiAccessori") = 100 : Riga("CodiceMotivazione") = 100
+        Return Riga
+    End Function
+
+    ''' <summary>
+    ''' "File" → "Nuovo", then the data typed into FrmAnagrafe (pension 9/2026), the role picked from
+    ''' its list; saved under Codice when one is given.
+    ''' </summary>
+    Private Sub Inserisci(Nascita As String, Immissione As String, Mansione As Integer, Codice As String)
+        Rispondi(Sub()
+                     Base.mnuNuovo.PerformClick()
+                     Digita(Anagrafe.TxtCognome, "Prova")
+                     Digita(Anagrafe.TxtNome, "Anna")
+                     Anagrafe.TxtSesso.Focus()
+                     GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Anagrafe.TxtSesso, {New KeyPressEventArgs("F"c)})
+                     Digita(Anagrafe.MtxtDataNascita, Nascita)
+                     Digita(Anagrafe.MtxtDataImmissioneGiuridica, Immissione)
+                     Digita(Anagrafe.MtxtDataImmissioneEconomica, Immissione)
+                     Digita(Anagrafe.CmbAnnoPensione, "2026")
+                     Anagrafe.CmbMesePensione.Focus()
+                     Anagrafe.CmbMesePensione.SelectedIndex = 8
+                     Anagrafe.CmbTipoPensione.Focus()
+                     Anagrafe.CmbTipoPensione.SelectedValue = "Vec"
+                     Anagrafe.CmbMansione.Focus()
+                     Anagrafe.CmbMansione.SelectedIndex = Anagrafe.CmbMansione.FindStringExact(CStr(DsArcPensDip.TabMansione.Select("CodiceMansione = " & Mansione)(0)("NomeMansione")))
+                     Anagrafe.TxtCognome.Focus()
+                 End Sub)
+        Assert.Equal(Mansione, DatiAnagrafe.CodiceMansione(True))
+        If Codice IsNot Nothing Then Assert.True(VBLeggeArchivi.SalvaDipende(Codice, "", 0))
+    End Sub
+
+    ''' <summary>
+    ''' Reads from ArcPensDip through the program's connection.
+    ''' </summary>
+    Private Shared Function Leggi(Sql As String, Codice As String) As Object
+        Dim Cn As IDbConnection = VbAvvioPensione.CnPensDip
+        Cn.Open()
+        Try
+            Using Comando As IDbCommand = Cn.CreateCommand
+                Comando.CommandText = Sql
+                Dim Parametro As IDbDataParameter = Comando.CreateParameter
+                Parametro.Value = Codice
+                Comando.Parameters.Add(Parametro)
+                Return Comando.ExecuteScalar
+            End Using
+        Finally
+            Cn.Close()
+        End Try
+    End Function
+
+    Private Shared Function Righe(Tabella As String, Codice As String) As Integer
+        Return CInt(Leggi("SELECT COUNT(*) FROM " & Tabella & " WHERE CodiceLavoratore = ?", Codice))
+    End Function
+
+#End Region
+
+End Class
