@@ -1359,7 +1359,6 @@ Partial Public Class MdiFrmBase
         Me.CmdRicongiunzione.BackColor = System.Drawing.SystemColors.Control
         Me.CmdRicongiunzione.Cursor = System.Windows.Forms.Cursors.Arrow
         Me.CmdRicongiunzione.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.CmdRicongiunzione.Enabled = False
         Me.CmdRicongiunzione.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CmdRicongiunzione.ForeColor = System.Drawing.Color.Black
         Me.CmdRicongiunzione.Location = New System.Drawing.Point(5, 329)

@@ -159,15 +159,31 @@ Public Class ServiziTests
         ' 30.000 a year plus a thirteenth month (2.500) = 32.500; 33% = 10.725; 5 years = 53.625
         ' in 120 instalments of 446,875.
         Assert.Equal({"32.500,00", "10.725,00", "53.625,00", "446,88"}, Etichette)
+
+        ' A request of 1982-1997: the sample 15.807.192 lire read as Single, kept to 7 digits in the
+        ' Decimal field = 15.807.190; a thirteenth 1.317.265,83, total 17.124.455,83; 4 years at 2%
+        ' each = 8% of it = 1.369.956,47.
+        Etichette.Clear()
+        Rispondi(Sub() Base.MnuImportoRiscattoContributivo.PerformClick(),
+                 Sub(F)
+                     Dim Tipo As FrmTipoRiscatto = CType(F, FrmTipoRiscatto)
+                     Tipo.CkDomanda82_97.Checked = True
+                     Rispondi(Sub() Tipo.CmdSegli.PerformClick(),
+                              Sub(G)
+                                  Dim Calcolo As FrmCalcoloRiscatto8297 = CType(G, FrmCalcoloRiscatto8297)
+                                  Calcolo.CmdDatiProva.PerformClick()
+                                  Etichette.AddRange({Calcolo.EtiStipLordoDataDomanda.Text, Calcolo.EtiImportoTredicesima.Text, Calcolo.EtiStipTotaleLordoDataDomanda.Text, Calcolo.EtiAliquotaPensione.Text, Calcolo.EtiQuotaPensioneCorrispondente.Text})
+                                  Calcolo.CmdChiudi.PerformClick()
+                              End Sub)
+                 End Sub)
+        Assert.Equal({"15.807.190", "1.317.266", "17.124.456", "8,0000", "1.369.956"}, Etichette)
     End Sub
 
     <Fact>
     Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Etichette As New List(Of String)
-        ' The button stays disabled from the designer on: its handler's call is made directly.
-        Assert.False(Base.CmdRicongiunzione.Enabled)
-        Rispondi(Sub() Pensioni_2024.My.MyProject.Forms.FrmRicongiunzione.ShowDialog(),
+        Rispondi(Sub() Base.CmdRicongiunzione.PerformClick(),
                  Sub(F)
                      Dim Ric As FrmRicongiunzione = CType(F, FrmRicongiunzione)
                      Ric.CmdDatiProva.PerformClick()
