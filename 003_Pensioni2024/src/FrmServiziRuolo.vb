@@ -339,6 +339,9 @@ Public Class FrmServiziRuolo
             Dim Codicemans As Integer = DbcMansione.SelectedValue
             Dim oremansione As Integer = VBLeggeImporti.Oremansione(Codicemans)
             BmbServiziRuolo.Current("OrarioSvolto") = oremansione
+        Else
+            ' The hours shown reach the row here too: Mono's EndCurrentEdit takes no value from the boxes.
+            BmbServiziRuolo.Current("OrarioSvolto") = CInt(TxtOre.Text)
         End If
         ' qualifica andrebbe modificata solo se esiste
         If Not IsDBNull(BmbServiziRuolo.Current("AnnoClasseStipendio")) Then

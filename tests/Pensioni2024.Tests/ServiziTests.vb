@@ -49,7 +49,7 @@ Public Class ServiziTests
                  End Sub)
         Assert.Equal({"E' necessario fornire la data iniziale del periodo"}, Risposte)
         ' Class 3 of the 1995 table, step 0, from the employee's legal entry date (motivation 1).
-        Assert.Equal("1|30|3|0", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
+        Assert.Equal("1|30|3|0|36", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio || '|' || OrarioSvolto FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
         Assert.Equal(1, Righe("ServiziRuolo", "TSTK001"))
         ' 1/9/1995 in class 0-2, then class 3 from the first day of 1996 (the 1996 contract's classes).
         Assert.Equal(2, Gradoni.Count)
