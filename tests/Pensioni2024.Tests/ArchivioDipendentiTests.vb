@@ -363,11 +363,6 @@ Public Class ArchivioDipendentiTests
                End Sub
     End Function
 
-    Private Shared Sub Digita(Controllo As Control, Testo As String)
-        Controllo.Focus()
-        Controllo.Text = Testo
-    End Sub
-
     ''' <summary>
     ''' "File" → "Nuovo", then the data typed into FrmAnagrafe as a user does.
     ''' </summary>

@@ -73,11 +73,6 @@ Public Class CalcoloTests
         Return Testi
     End Function
 
-    Private Shared Sub Digita(Controllo As Control, Testo As String)
-        Controllo.Focus()
-        Controllo.Text = Testo
-    End Sub
-
     ''' <summary>
     ''' "File" → "Nuovo", the data typed into FrmAnagrafe (salary month: the one before the
     ''' pension), then the role career as FrmImmissioneRuolo stores it in ServiziRuolo.

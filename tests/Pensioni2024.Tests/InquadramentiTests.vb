@@ -285,14 +285,14 @@ Public Class InquadramentiTests
                     For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori, Paga.TxtAdPersonam, Paga.TxtAltreVoci_Stipendio, Paga.TxtIndennitaReggenza, Paga.TxtCompensiAccessori_Altri}.Zip({"3000", "20", "500", "1000", "800", "300", "100", "0", "0", "0", "0"}, Function(C, V) New With {C, V})
                         Digita(Importo.C, Importo.V)
                     Next
-                    Premi(Paga.CmdCalcola)
+                    Clic(Paga.CmdCalcola)
                     Esito("Totale") = Paga.EtiTotale_Complessivo.Text
-                    Premi(Paga.CmdSalva)
-                    Premi(Paga.CmdInserisci)
-                    Premi(Paga.CmdStampa)
-                    Premi(Paga.CmdElimina)
-                    Premi(Paga.CmdNuovo)
-                    Premi(Paga.CmdAnnulla)
+                    Clic(Paga.CmdSalva)
+                    Clic(Paga.CmdInserisci)
+                    Clic(Paga.CmdStampa)
+                    Clic(Paga.CmdElimina)
+                    Clic(Paga.CmdNuovo)
+                    Clic(Paga.CmdAnnulla)
                     F.Close()
                 Else
                     Esito("Anteprima") = F.GetType.Name
@@ -407,19 +407,6 @@ Public Class InquadramentiTests
         End Try
         Return Testi
     End Function
-
-    Private Shared Sub Digita(Controllo As Control, Testo As String)
-        Controllo.Focus()
-        Controllo.Text = Testo
-    End Sub
-
-    ''' <summary>
-    ''' A button whose handler answers only a focused sender, clicked as the user does.
-    ''' </summary>
-    Private Shared Sub Premi(Pulsante As Button)
-        Pulsante.Focus()
-        Pulsante.PerformClick()
-    End Sub
 
     ''' <summary>
     ''' Picks a job in a combo bound to TabMansione, as the user does from the list.

@@ -106,3 +106,25 @@ End Class
 Public Class CollezioneAnagrafe
     Implements ICollectionFixture(Of Programma)
 End Class
+
+''' <summary>
+''' Input as the user gives it.
+''' </summary>
+Public Module Utente
+    ''' <summary>
+    ''' Text typed into a field, which takes the focus first.
+    ''' </summary>
+    Public Sub Digita(Controllo As Control, Testo As String)
+        Controllo.Focus()
+        Controllo.Text = Testo
+    End Sub
+
+    ''' <summary>
+    ''' A click as the user makes it: the button takes the focus, so the field left is validated
+    ''' and a handler that answers only a focused sender runs.
+    ''' </summary>
+    Public Sub Clic(Pulsante As Button)
+        Pulsante.Focus()
+        Pulsante.PerformClick()
+    End Sub
+End Module

@@ -263,19 +263,6 @@ Public Class ServiziTests
         Return Testi
     End Function
 
-    Private Shared Sub Digita(Controllo As Control, Testo As String)
-        Controllo.Focus()
-        Controllo.Text = Testo
-    End Sub
-
-    ''' <summary>
-    ''' A click as the user makes it: the button takes the focus, so the field left is validated.
-    ''' </summary>
-    Private Shared Sub Clic(Pulsante As Button)
-        Pulsante.Focus()
-        Pulsante.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' A pre-service period typed field by field (the type only when given).
     ''' </summary>

@@ -319,11 +319,6 @@ Public Class StampeTests
         Return Testi
     End Function
 
-    Private Shared Sub Digita(Controllo As Control, Testo As String)
-        Controllo.Focus()
-        Controllo.Text = Testo
-    End Sub
-
 #End Region
 
 End Class
