@@ -118,7 +118,7 @@ Public Class FrmCalcoloRiscatto8297
                     ' value is assigned.
                     C_RiscattoUniversita.NumeroRate = Int16.Parse(sender.text)
                 Case "TxtStipLordoDataDomanda", "MTxtStipLordoDataDomanda"
-                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(sender.text)
+                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CifreDigitate(sender))
                 Case "TxtAnniRiscattoRichiesti"
                     C_RiscattoUniversita.AnniRiscattoRichiesti = Int16.Parse(sender.text)
                 Case "TxtMesiRiscattoRichiesti"

@@ -122,7 +122,7 @@ Public Class FrmCalcoloRiscattoDal97
                     C_RiscattoUniversita.NumeroRate = Int16.Parse(sender.text)
 
                 Case "TxtStipLordoDataDomanda", "MTxtStipLordoDataDomanda"
-                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(sender.text)
+                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CifreDigitate(sender))
 
                 Case "TxtAnniRiscattoRichiesti"             'Anni Congiuntura
                     C_RiscattoUniversita.AnniRiscattoRichiesti = Int16.Parse(sender.text)

@@ -148,11 +148,11 @@ Partial Public Class FrmRicongiunzione
 
                 Case "TxtStipLordoDataDomanda", "MTxtStipLordoDataDomanda"
 
-                    C_Ricongiunzione.StipLordoDataDomanda = CDec(sender.text)
+                    C_Ricongiunzione.StipLordoDataDomanda = CDec(CifreDigitate(sender))
 
                 Case "MTxtContributiVersati"
 
-                    C_Ricongiunzione.ContributiVersati = CDec(sender.text)
+                    C_Ricongiunzione.ContributiVersati = CDec(CifreDigitate(sender))
 
                 Case "TxtAnniRiscattoRichiesti"
 

@@ -169,6 +169,14 @@ Module VBGenerali
         End Try
         Return True
     End Function
+    ''' <summary>
+    ''' The digits typed in a masked box, without prompt or literals. Under Mono the box's Text
+    ''' still holds both while its TextChanged runs, so it is read from the box's mask provider.
+    ''' </summary>
+    Friend Function CifreDigitate(ByVal Casella As MaskedTextBox) As String
+        If Casella.MaskedTextProvider Is Nothing Then Return Casella.Text
+        Return Casella.MaskedTextProvider.ToString(False, False)
+    End Function
     Friend Sub EtiMsg(ByRef rsMsg As String, Optional ByRef rPauseFlag As Short = 0, Optional ByVal FormAttivo As Object = Nothing)
 
         If Len(rsMsg) = 0 Then

@@ -180,6 +180,47 @@ Public Class ServiziTests
     End Sub
 
     <Fact>
+    Public Sub Job37_38_A_salary_typed_key_by_key_reaches_the_calculation()
+        Inserisci("10/05/1960", "01/09/1985", 14, "TSTK001")
+        Dim Etichette As New List(Of String)
+        Dim Risposte As New List(Of String)
+        Rispondi(Sub() Base.MnuImportoRiscattoContributivo.PerformClick(),
+                 Sub(F)
+                     Dim Tipo As FrmTipoRiscatto = CType(F, FrmTipoRiscatto)
+                     Tipo.CkDomandaDopo97.Checked = True
+                     Risposte.AddRange(Rispondi(Sub() Tipo.CmdSegli.PerformClick(),
+                              Sub(G)
+                                  Dim Calcolo As FrmCalcoloRiscattoDal97 = CType(G, FrmCalcoloRiscattoDal97)
+                                  Digita(Calcolo.MtxtDataPresentazioneDomanda, "01/03/2024")
+                                  Tasti(Calcolo.MTxtStipLordoDataDomanda, "3000000")
+                                  Digita(Calcolo.TxtAnniRiscattoRichiesti, "2")
+                                  Digita(Calcolo.TxtMesiRiscattoRichiesti, "6")
+                                  Etichette.AddRange({Calcolo.EtiStipLordoDataDomanda.Text, Calcolo.EtiTotaleContributiRiscatto.Text})
+                                  Calcolo.CmdChiudi.PerformClick()
+                              End Sub))
+                     Tipo.CmdChiudi.PerformClick()
+                 End Sub)
+        Risposte.AddRange(Rispondi(Sub() Base.CmdRicongiunzione.PerformClick(),
+                 Sub(F)
+                     Dim Ric As FrmRicongiunzione = CType(F, FrmRicongiunzione)
+                     Digita(Ric.MtxtDataPresentazioneDomanda, "05/01/1999")
+                     Tasti(Ric.MTxtStipLordoDataDomanda, "25000000")
+                     Digita(Ric.TxtAnniRiscattoRichiesti, "5")
+                     Digita(Ric.TxtMesiRiscattoRichiesti, "3")
+                     Digita(Ric.TxtNumeroRate, "120")
+                     Etichette.AddRange({Ric.EtiStipLordoDataDomanda.Text, Ric.EtiImportoRata.Text})
+                     Tasti(Ric.MTxtContributiVersati, "40000000")
+                     Etichette.AddRange({Ric.EtiTotaleContributiRiscattoArrotondato.Text, Ric.EtiImportoRata.Text})
+                     Ric.CmdChiudi.PerformClick()
+                 End Sub))
+        ' 3.000.000 and a thirteenth = 3.250.000; 33% for 2 years 6 months = 2.681.250. Rejoining at
+        ' 38 years 7 months (39, reserve 10,05): 10,5% of 27.083.333 × 10,05 = 28.579.688 in 120
+        ' instalments of 238.164; contributions paid beyond that leave nothing owed, no instalment.
+        Assert.Empty(Risposte)
+        Assert.Equal({"3.000.000,00", "2.681.250,00", "25.000.000", "238.164", "", "0"}, Etichette)
+    End Sub
+
+    <Fact>
     Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Etichette As New List(Of String)
@@ -273,6 +314,16 @@ Public Class ServiziTests
         If Tipo IsNot Nothing Then Pre.DbcTipoPreruolo.SelectedValue = Tipo
         Pre.DbcMansione.Focus()
         Pre.MOrarioSvolto.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Keys pressed one by one into a box, as the user types them.
+    ''' </summary>
+    Private Shared Sub Tasti(Casella As Control, Testo As String)
+        Casella.Focus()
+        For Each Carattere As Char In Testo
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Casella, {New KeyPressEventArgs(Carattere)})
+        Next
     End Sub
 
     Private Shared Function Mese2024(Tabella As DataTable, Mese As Integer) As DataRow
