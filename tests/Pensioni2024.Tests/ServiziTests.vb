@@ -51,9 +51,35 @@ Public Class ServiziTests
         ' Class 3 of the 1995 table, step 0, from the employee's legal entry date (motivation 1).
         Assert.Equal("1|30|3|0|36", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio || '|' || OrarioSvolto FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
         Assert.Equal(1, Righe("ServiziRuolo", "TSTK001"))
-        ' 1/9/1995 in class 0-2, then class 3 from the first day of 1996 (the 1996 contract's classes).
-        Assert.Equal(2, Gradoni.Count)
-        Assert.StartsWith("31/12/1995   3", Gradoni(1))
+        ' The saved class stays shown after Salva, and the gradoni start from it: 1/9/1995 in class 3
+        ' (3-7), then class 8 from 31/12/1995.
+        Assert.Equal({"01/09/1995   3   3-7", "31/12/1995   8   8-13"}, Gradoni)
+    End Sub
+
+    <Fact>
+    Public Sub Job33_The_next_employee_opens_the_periods_clean_after_one_from_1985()
+        Inserisci("10/05/1960", "01/09/1985", 14, "TSTK001")
+        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
+                 Sub(F)
+                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
+                     Digita(Ruolo.MtxtDataIniziale, "01/09/1985")
+                     Ruolo.DbcMansione.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.Focus()
+                     Clic(Ruolo.CmdSalva)
+                     Clic(Ruolo.CmdChiudi)
+                 End Sub)
+        ' The class list holds the 1988 table's class 0, so closing leaves it in the row; a row with
+        ' no class would stop the next employee's opening with errors.
+        Assert.Equal(0, CInt(DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTK001'")(0)("AnnoClasseStipendio")))
+        Inserisci("20/11/1970", "01/09/2001", 30, "TSTK002")
+        Dim Mansione As String = Nothing
+        Assert.Empty(Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
+                              Sub(F)
+                                  Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
+                                  Mansione = Ruolo.DbcMansione.Text
+                                  Clic(Ruolo.CmdChiudi)
+                              End Sub))
+        Assert.Equal("Settore pubblico", Mansione)
     End Sub
 
     <Fact>

@@ -17,7 +17,7 @@ CREATE TABLE PercentualePensioneContributivo (
 CREATE TABLE PosizioniRetributive (
     Anno INT NOT NULL,
     Livello INT NOT NULL,
-    Posizione INT NOT NULL,
+    Posizione SMALLINT NOT NULL,
     PRIMARY KEY (Anno, Livello, Posizione)
 );
 
