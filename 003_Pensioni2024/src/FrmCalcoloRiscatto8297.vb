@@ -365,8 +365,6 @@ Public Class FrmCalcoloRiscatto8297
         Else
             MTxtStipLordoDataDomanda.Mask = ("999 999 000")
         End If
-        ' Mono puts the literals back into Text with each new mask: the box's own setting again.
-        MTxtStipLordoDataDomanda.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals
     End Sub
 
     ''' <summary>
@@ -389,7 +387,7 @@ Public Class FrmCalcoloRiscatto8297
         ' Under Mono the new mask drops the text, so the sample salary is typed again.
         MTxtStipLordoDataDomanda.Text = " 15807192"
         C_RiscattoUniversita.NumeroRate = Int16.Parse(TxtNumeroRate.Text)
-        C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(MTxtStipLordoDataDomanda.Text)
+        C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CifreDigitate(MTxtStipLordoDataDomanda))
         C_RiscattoUniversita.AnniRiscattoRichiesti = Int16.Parse(TxtAnniRiscattoRichiesti.Text)
 
         C_RiscattoUniversita.TxAnniTotaliPosseduti = TxtAnniTotaliPosseduti.Text
