@@ -57,12 +57,6 @@ Public Class AnagrafeTests
         Attendi()
     End Sub
 
-    ''' <summary>A key typed into a box: the KeyPress event the keyboard raises.</summary>
-    Private Shared Sub Tasto(Controllo As Control, Carattere As Char)
-        Controllo.Focus()
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Controllo, {New KeyPressEventArgs(Carattere)})
-    End Sub
-
     ''' <summary>Once a modal form of type T, named like Nome, is shown, Azione answers it.</summary>
     Private Shared Sub AlDialogo(Of T As Form)(Azione As Action(Of T), Optional Nome As String = "")
         Dim Orologio As New Timer With {.Interval = 100}
@@ -110,10 +104,10 @@ Public Class AnagrafeTests
     <Fact>
     Public Sub Job14_Job16_Typed_data_reach_DatiAnagrafe_the_career_and_the_status_bar()
         ScriviRossi()
-        Tasto(Anagrafe.TxtSesso, "f"c)
+        Tasti(Anagrafe.TxtSesso, "f"c)
         Assert.Equal("F", DatiAnagrafe.Sesso)
         ' Any other key flips the sex back.
-        Tasto(Anagrafe.TxtSesso, "x"c)
+        Tasti(Anagrafe.TxtSesso, "x"c)
         Scegli(Anagrafe.CmbConiuge, 0)
         Scrivi(Anagrafe.TxtFigliMin3, "1")
         Scrivi(Anagrafe.TxtFigliMag3, "2")
@@ -178,7 +172,7 @@ Public Class AnagrafeTests
         Assert.Equal(#6/1/2001#, DatiAnagrafe.DataImmissioneGiuridica)
         Assert.Equal("01/06/2001", Anagrafe.MtxtDataImmissioneGiuridica.Text)
         ' Old age for a woman born 03/02/1968: 2036 is the first year past the 824 months asked.
-        Tasto(Anagrafe.TxtSesso, "F"c)
+        Tasti(Anagrafe.TxtSesso, "F"c)
         Assert.Equal("V - 03/10/2036", Pannello("BpDataPensioneVecchiaia"))
     End Sub
 

@@ -127,4 +127,15 @@ Public Module Utente
         Pulsante.Focus()
         Pulsante.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' Keys pressed one by one into a box, as the user types them: the KeyPress events the
+    ''' keyboard raises, after the box takes the focus.
+    ''' </summary>
+    Public Sub Tasti(Controllo As Control, Testo As String)
+        Controllo.Focus()
+        For Each Carattere As Char In Testo
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Controllo, {New KeyPressEventArgs(Carattere)})
+        Next
+    End Sub
 End Module

@@ -342,16 +342,6 @@ Public Class ServiziTests
         Pre.MOrarioSvolto.Focus()
     End Sub
 
-    ''' <summary>
-    ''' Keys pressed one by one into a box, as the user types them.
-    ''' </summary>
-    Private Shared Sub Tasti(Casella As Control, Testo As String)
-        Casella.Focus()
-        For Each Carattere As Char In Testo
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Casella, {New KeyPressEventArgs(Carattere)})
-        Next
-    End Sub
-
     Private Shared Function Mese2024(Tabella As DataTable, Mese As Integer) As DataRow
         Dim Riga As DataRow = Tabella.NewRow
         Riga("CodiceLavoratore") = "TSTK002" : Riga("Anno") = 2024 : Riga("NumeroMese") = Mese : Riga("CodiceValuta") = "EU"
@@ -368,8 +358,7 @@ Public Class ServiziTests
                      Base.mnuNuovo.PerformClick()
                      Digita(Anagrafe.TxtCognome, "Prova")
                      Digita(Anagrafe.TxtNome, "Anna")
-                     Anagrafe.TxtSesso.Focus()
-                     GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Anagrafe.TxtSesso, {New KeyPressEventArgs("F"c)})
+                     Tasti(Anagrafe.TxtSesso, "F"c)
                      Digita(Anagrafe.MtxtDataNascita, Nascita)
                      Digita(Anagrafe.MtxtDataImmissioneGiuridica, Immissione)
                      Digita(Anagrafe.MtxtDataImmissioneEconomica, Immissione)
