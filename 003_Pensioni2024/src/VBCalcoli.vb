@@ -61,9 +61,10 @@ Module VBCalcoli
         DataInizioCalcolo = DateSerial(1991, 1, 1)
         DataInizioUso = DatiAnagrafe.DataInizioUsoEmolumenti
         TipoDip = DatiAnagrafe.CodiceMansione(True)
-        ' For TipoDip 13 or 14 the whole career-based block is skipped, and the start of use
-        ' becomes 1 Jan 1991.
-        If TipoDip = 13 Or TipoDip = 14 Then
+        ' For TipoDip 13, 14 and 30 to 32 the whole career-based block is skipped, and the start
+        ' of use becomes 1 Jan 1991: VbCarriera builds their career with only the fixed dates and
+        ' no hours (AggiornaCarriera_Dirigenti_AltraAmm).
+        If TipoDip = 13 Or TipoDip = 14 Or TipoDip = 30 Or TipoDip = 31 Or TipoDip = 32 Then
             DataInizioUso = DataInizioCalcolo
         Else
             '**************

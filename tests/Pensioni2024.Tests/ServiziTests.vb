@@ -249,14 +249,25 @@ Public Class ServiziTests
     <Fact>
     Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        ' A period in ruolo first: closing its form builds the career the rejoining form opens on.
+        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
+                 Sub(F)
+                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
+                     Digita(Ruolo.MtxtDataIniziale, "01/09/1995")
+                     Ruolo.DbcMansione.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.Focus()
+                     Clic(Ruolo.CmdSalva)
+                     Clic(Ruolo.CmdChiudi)
+                 End Sub)
         Dim Etichette As New List(Of String)
-        Rispondi(Sub() Base.CmdRicongiunzione.PerformClick(),
+        Dim Risposte As List(Of String) = Rispondi(Sub() Base.CmdRicongiunzione.PerformClick(),
                  Sub(F)
                      Dim Ric As FrmRicongiunzione = CType(F, FrmRicongiunzione)
                      Ric.CmdDatiProva.PerformClick()
                      Etichette.AddRange({Ric.EtiDataPresentazioneDomanda.Text, Ric.EtiAnniTotaliPosseduti.Text, Ric.EtiMesiTotaliPosseduti.Text, Ric.EtiStipLordoDataDomanda.Text, Ric.EtiImportoRata.Text})
                      Ric.CmdChiudi.PerformClick()
                  End Sub)
+        Assert.Empty(Risposte)
         Assert.Equal({"01/09/1999", "18,00", "7,00"}, Etichette.Take(3))
         Assert.NotEqual("", Etichette(4))
     End Sub
