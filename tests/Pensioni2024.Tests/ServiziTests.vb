@@ -13,6 +13,8 @@ Public Class ServiziTests
     Private ReadOnly Base As MdiFrmBase = Pensioni_2024.My.MyProject.Forms.MdiFrmBase
     Private ReadOnly Anagrafe As FrmAnagrafe = Pensioni_2024.My.MyProject.Forms.FrmAnagrafe
     Private Shared Livello As Integer = 0
+    ''' <summary>The answer Rispondi gives to message boxes.</summary>
+    Private Shared Risposta As DialogResult = DialogResult.No
 
     Public Sub New()
         Base.Show()
@@ -164,7 +166,7 @@ Public Class ServiziTests
     End Sub
 
     <Fact>
-    Public Sub Job36_Monthly_pay_is_saved_and_a_month_entered_twice_is_refused()
+    Public Sub Job36_Monthly_pay_is_saved_deleted_and_a_month_entered_twice_is_refused()
         Inserisci("20/11/1964", "10/09/2001", 8, "TSTK002")
         ' Rows as the grid commits them: employee, year, month and amounts; a month twice is refused.
         Dim Tabella As DataTable = DsArcPensDip.CompensiMensiliTotali
@@ -172,9 +174,25 @@ Public Class ServiziTests
             Tabella.Rows.Add(Mese2024(Tabella, Mese))
         Next
         Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 2)))
-        Rispondi(Sub() Base.MnuEmolumenti.PerformClick(), Sub(F) Clic(CType(F.Controls.Find("CmdSalva", True)(0), Button)))
+        Dim Totali As New List(Of String)
+        Dim Totale As Func(Of String) = Function() CStr(Leggi("SELECT IFNULL(group_concat(NumeroMese || ':' || (Stipendio + CompensiAccessori), ' '), '') FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002"))
+        Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
+                 Sub(F)
+                     Dim Emolumenti As FrmEmolumenti = CType(F, FrmEmolumenti)
+                     Clic(Emolumenti.CmdSalva)
+                     Totali.Add(Totale())
+                     ' February picked by its row, then deleted after the question.
+                     Dim Griglia As DataGridView = CType(F.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
+                     Griglia.Focus()
+                     Griglia.CurrentCell = Griglia.Rows(1).Cells("Stipendio")
+                     Griglia.Rows(1).Selected = True
+                     Risposta = DialogResult.Yes
+                     Totali.AddRange(Rispondi(Sub() Clic(Emolumenti.CmdElimina)))
+                     Totali.Add(Totale())
+                     Risposta = DialogResult.No
+                 End Sub)
         Assert.IsType(Of ConstraintException)(Doppio)
-        Assert.Equal("2|4200", CStr(Leggi("SELECT COUNT(*) || '|' || SUM(Stipendio + CompensiAccessori) FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002")))
+        Assert.Equal({"1:2100 2:2100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "1:2100"}, Totali)
     End Sub
 
     <Fact>
@@ -308,8 +326,8 @@ Public Class ServiziTests
 
     ''' <summary>
     ''' Runs Azione; each modal window it opens is handed to the next of Dentro and then closed,
-    ''' message boxes are answered No, and their texts are returned. Only the innermost call answers,
-    ''' and windows already open when it started are left alone.
+    ''' message boxes are answered with Risposta (No), and their texts are returned. Only the
+    ''' innermost call answers, and windows already open when it started are left alone.
     ''' </summary>
     Private Shared Function Rispondi(Azione As Action, ParamArray Dentro() As Action(Of Form)) As List(Of String)
         Livello += 1
@@ -327,7 +345,7 @@ Public Class ServiziTests
                                       Dim Campo As FieldInfo = D.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                       If Campo IsNot Nothing Then
                                           Testi.Add(CStr(Campo.GetValue(D)).Trim)
-                                          D.BeginInvoke(Sub() D.DialogResult = DialogResult.No)
+                                          D.BeginInvoke(Sub() D.DialogResult = Risposta)
                                       Else
                                           Finestre += 1
                                           Dim Azione1 As Action(Of Form) = If(Finestre <= Dentro.Length, Dentro(Finestre - 1), Nothing)
