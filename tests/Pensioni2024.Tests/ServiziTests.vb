@@ -133,6 +133,30 @@ Public Class ServiziTests
     End Sub
 
     <Fact>
+    Public Sub Job34_35_Calcola_on_a_row_opens_its_preruolo_type_and_Inserisci_brings_the_total_back()
+        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Dim Totali As New List(Of String)
+        Rispondi(Sub() Base.MnuUtiliPensione.PerformClick(),
+                 Sub(F)
+                     Dim Utili As FrmServiziUtiliPensione = CType(F, FrmServiziUtiliPensione)
+                     Utili.TxtMesi(3).Focus()
+                     Rispondi(Sub() Clic(Utili.CmdCalcola),
+                              Sub(G)
+                                  Dim Pre As FrmServiziPreruolo = CType(G, FrmServiziPreruolo)
+                                  Totali.Add(Pre.EtiTipo.Text & " " & Pre.CmdInserisci.Enabled)
+                                  Periodo(Pre, "01/09/1992", "15/06/1993", "SERR")
+                                  Rispondi(Sub() Clic(Pre.CmdSalva))
+                                  Clic(Pre.CmdInserisci)
+                              End Sub)
+                     Totali.Add(Utili.TxtAnni(3).Text & "/" & Utili.TxtMesi(3).Text & "/" & Utili.TxtGiorni(3).Text & " " & Utili.EtiAnniTotPens.Text & "/" & Utili.EtiMesiTotPens.Text)
+                     Utili.CmdChiudi.PerformClick()
+                 End Sub)
+        ' Row 3 opens the SERR periods with Inserisci on; 1/9/1992-15/6/1993 comes back as 9 months
+        ' 15 days, and the pension time grows from 31/0 to 31/9.
+        Assert.Equal({"SERR True", "/9/15 31/9"}, Totali)
+    End Sub
+
+    <Fact>
     Public Sub Job35_Preruolo_periods_are_checked_saved_and_totalled_by_type()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Risposte As New List(Of String)
@@ -144,7 +168,7 @@ Public Class ServiziTests
                      ' Reversed dates are refused.
                      Periodo(Pre, "01/09/1990", "30/06/1989", Nothing)
                      Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
-                     Periodo(Pre, "01/09/1990", "30/06/1991", Nothing)
+                     Periodo(Pre, "01/09/1990", "30/06/1991", "EXSE")
                      Totali.Add(Pre.EtiAnniCorrenti.Text & "/" & Pre.EtiMesiCorrenti.Text & "/" & Pre.EtiGiorniCorrenti.Text)
                      Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
                      Clic(Pre.CmdNuovo)
