@@ -157,7 +157,7 @@ Public Class ServiziTests
     End Sub
 
     <Fact>
-    Public Sub Job35_Preruolo_periods_are_checked_saved_and_totalled_by_type()
+    Public Sub Job35_Preruolo_periods_are_checked_saved_deleted_and_totalled_by_type()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Risposte As New List(Of String)
         Dim Totali As New List(Of String)
@@ -179,14 +179,22 @@ Public Class ServiziTests
                      Periodo(Pre, "01/09/1992", "30/09/1992", Nothing)
                      Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)).Select(Function(T) T.Split(CChar(vbLf))(0).Trim))
                      Totali.Add(Eti("EtiAnni1") & "/" & Eti("EtiMesi1") & " " & Eti("EtiAnni2") & "/" & Eti("EtiMesi2") & "/" & Eti("EtiGiorni2") & " " & Eti("EtiAnni6") & "/" & Eti("EtiMesi6") & "/" & Eti("EtiGiorni6") & " " & Pre.EtiMesiConvenzionali.Text)
+                     ' The first period picked by its row header, then deleted after the question.
+                     Dim Griglia As DataGridView = CType(Pre.Controls.Find("GrdServiziPreruolo", True)(0), DataGridView)
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells(1)
+                     GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Griglia, {New DataGridViewCellMouseEventArgs(-1, 0, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                     Risposta = DialogResult.Yes
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdElimina)))
+                     Risposta = DialogResult.No
+                     Totali.Add(Eti("EtiMesi1") & " " & Eti("EtiMesi2"))
                      Pre.CmdChiudi.PerformClick()
                  End Sub)
-        Assert.Equal({"Impossibile memorizzare La data iniziale è successiva a quella finale", "Salva preruolo"}, Risposte)
+        Assert.Equal({"Impossibile memorizzare La data iniziale è successiva a quella finale", "Salva preruolo", "Elimino il record corrente. Continuo?"}, Risposte)
         ' 1/9/1990-30/6/1991 is 10 months (EXSE); 1/9/1992-15/6/1993 is 9 months 15 days (SERR);
-        ' full hours of the role give no conventional months.
-        Assert.Equal({"0/10/0", "0/10 0/9/15 1/7/15 0"}, Totali)
-        Assert.Equal(2, Righe("ServiziPreruolo", "TSTK001"))
-        Assert.Equal("EXSE|SERR", CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo, '|') FROM (SELECT CodiceTipoPreruolo FROM ServiziPreruolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
+        ' full hours of the role give no conventional months. Deleting the first leaves SERR's 9.
+        Assert.Equal({"0/10/0", "0/10 0/9/15 1/7/15 0", "0 9"}, Totali)
+        Assert.Equal(1, Righe("ServiziPreruolo", "TSTK001"))
+        Assert.Equal("SERR", CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo, '|') FROM (SELECT CodiceTipoPreruolo FROM ServiziPreruolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
     End Sub
 
     <Fact>
