@@ -61,15 +61,7 @@ Public Class ServiziTests
     <Fact>
     Public Sub Job33_The_next_employee_opens_the_periods_clean_after_one_from_1985()
         Inserisci("10/05/1960", "01/09/1985", 14, "TSTK001")
-        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
-                 Sub(F)
-                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
-                     Digita(Ruolo.MtxtDataIniziale, "01/09/1985")
-                     Ruolo.DbcMansione.Focus()
-                     Ruolo.CmbAnnoClasseStipendio.Focus()
-                     Clic(Ruolo.CmdSalva)
-                     Clic(Ruolo.CmdChiudi)
-                 End Sub)
+        PeriodoInRuolo("01/09/1985")
         ' The class list holds the 1988 table's class 0, so closing leaves it in the row; a row with
         ' no class would stop the next employee's opening with errors.
         Assert.Equal(0, CInt(DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTK001'")(0)("AnnoClasseStipendio")))
@@ -313,15 +305,7 @@ Public Class ServiziTests
     Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         ' A period in ruolo first: closing its form builds the career the rejoining form opens on.
-        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
-                 Sub(F)
-                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
-                     Digita(Ruolo.MtxtDataIniziale, "01/09/1995")
-                     Ruolo.DbcMansione.Focus()
-                     Ruolo.CmbAnnoClasseStipendio.Focus()
-                     Clic(Ruolo.CmdSalva)
-                     Clic(Ruolo.CmdChiudi)
-                 End Sub)
+        PeriodoInRuolo("01/09/1995")
         Dim Etichette As New List(Of String)
         Dim Risposte As List(Of String) = Rispondi(Sub() Base.CmdRicongiunzione.PerformClick(),
                  Sub(F)
@@ -403,6 +387,22 @@ Public Class ServiziTests
         Assert.True(Finestre >= Dentro.Length, "Finestre aperte: " & Finestre)
         Return Testi
     End Function
+
+    ''' <summary>
+    ''' A period in ruolo from Inizio, saved with the role and class the form offers; closing the
+    ''' form rebuilds the career.
+    ''' </summary>
+    Private Sub PeriodoInRuolo(Inizio As String)
+        Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
+                 Sub(F)
+                     Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
+                     Digita(Ruolo.MtxtDataIniziale, Inizio)
+                     Ruolo.DbcMansione.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.Focus()
+                     Clic(Ruolo.CmdSalva)
+                     Clic(Ruolo.CmdChiudi)
+                 End Sub)
+    End Sub
 
     ''' <summary>
     ''' A pre-service period typed field by field (the type only when given).
