@@ -287,10 +287,11 @@ Public Class ClsDatePensionamento
 
         Try
 
-            ' Rows are taken in table order. The first year whose 31 December is more than the
-            ' required months after birth gives the date. DateDiff counts month boundaries and
-            ' ignores days. Example: born 15/03/1958, year 2025 requiring 804 months gives (2025 −
-            ' 1958) × 12 + 9 = 813 > 804, so the date is 15/03/2025.
+            ' Rows are taken in table order. The first year whose 31 December is at least the
+            ' required months after birth gives the date, so a requirement met in December counts
+            ' in that year. DateDiff counts month boundaries and ignores days. Example: born
+            ' 15/03/1958, year 2025 requiring 804 months gives (2025 − 1958) × 12 + 9 = 813 ≥ 804,
+            ' so the date is 15/03/2025.
             For Each dr As DataRow In C_RequisitiPensioneVecchiaia.Rows
                 ' A row that fails to read or convert is skipped, and the scan goes on.
                 Try
@@ -300,13 +301,13 @@ Public Class ClsDatePensionamento
                     _MeseRequisitoDonna = dr!MesiDonnaTotalePub
                     _MesiUtili = DateDiff(DateInterval.Month, _DataNascita, _DataTerminePeriodo)
 
-                    If Sesso = "M" And _MesiUtili > _MeseRequisitoUomo Then
+                    If Sesso = "M" And _MesiUtili >= _MeseRequisitoUomo Then
                         _DataPensioneVecchiaia = DateAdd("m", _MeseRequisitoUomo, _DataNascita)
                         Trovato = True
                         Exit For
                     End If
 
-                    If Sesso = "F" And _MesiUtili > _MeseRequisitoDonna Then
+                    If Sesso = "F" And _MesiUtili >= _MeseRequisitoDonna Then
                         _DataPensioneVecchiaia = DateAdd("m", _MeseRequisitoDonna, _DataNascita)
                         Trovato = True
                         Exit For

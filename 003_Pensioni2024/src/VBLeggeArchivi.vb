@@ -790,8 +790,9 @@ Module VBLeggeArchivi
     ''' Fills the requirement tables for each year from DataInizio's year to 2040 and the
     ''' Settaggio table. Early retirement: the contribution months of TrovaMesiRichiestiPensione
     ''' ("Q110"). Old age: the age in months, 67 years (804) from 2019 to 2026, the steps of the
-    ''' law before and after. The "Da2011" columns give the months added to the 2011 requirement,
-    ''' Aumento the months added to the previous year's.
+    ''' law before; from 2027 68 years (816), the months ClsDatePensionamento asks past the last
+    ''' row, so that a later birth never gets an earlier date. The "Da2011" columns give the
+    ''' months added to the 2011 requirement, Aumento the months added to the previous year's.
     ''' </summary>
     Friend Sub CaricaTabellePensione(ByVal DataInizio As Date)
         Dim Vecchiaia As DataTable = DsArchivi.RequisitiPensioneVecchiaia
@@ -808,9 +809,7 @@ Module VBLeggeArchivi
                 Case 2013 To 2015 : MesiEta = 795
                 Case 2016 To 2018 : MesiEta = 799
                 Case 2019 To 2026 : MesiEta = 804
-                Case 2027 To 2028 : MesiEta = 816
-                Case 2029 To 2030 : MesiEta = 818
-                Case Else : MesiEta = 824
+                Case Else : MesiEta = 816
             End Select
             Dim MesiDonna As Integer = If(Anno <= 2011, 732, MesiEta)
             Dim Riga As DataRow = Vecchiaia.NewRow

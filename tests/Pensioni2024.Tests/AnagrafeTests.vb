@@ -138,7 +138,7 @@ Public Class AnagrafeTests
             Assert.Equal(5, .C_Carriera.CodiceMansione(True))
             Assert.Equal(#9/10/1985#, CDate(.C_Carriera.DataImmissioneEconomica(True)))
         End With
-        ' Old age for a man: the first year whose 31 December is more than the required months
+        ' Old age for a man: the first year whose 31 December is at least the required months
         ' after birth; 2028 asks 816 months (68 years), 823 have passed: 12/05/1960 + 68 years.
         Assert.Equal("V - 12/05/2028", Pannello("BpDataPensioneVecchiaia"))
         ' Hired before 2001: TFS up to the end of service.
@@ -171,9 +171,10 @@ Public Class AnagrafeTests
         Scrivi(Anagrafe.MtxtDataImmissioneEconomica, "01/06/2001")
         Assert.Equal(#6/1/2001#, DatiAnagrafe.DataImmissioneGiuridica)
         Assert.Equal("01/06/2001", Anagrafe.MtxtDataImmissioneGiuridica.Text)
-        ' Old age for a woman born 03/02/1968: 2036 is the first year past the 824 months asked.
+        ' Old age for a woman born 03/02/1968: 2036 is the first year that reaches the 816 months
+        ' (68 years) asked from 2027.
         Tasti(Anagrafe.TxtSesso, "F"c)
-        Assert.Equal("V - 03/10/2036", Pannello("BpDataPensioneVecchiaia"))
+        Assert.Equal("V - 03/02/2036", Pannello("BpDataPensioneVecchiaia"))
     End Sub
 
     <Fact>

@@ -342,14 +342,29 @@ Public Class CalcoloTests
                      Assert.Equal({"39", "11", "31/08/2025", "31/12/1995"}, {"EtiAnniPensioneCessazione", "EtiMesiPensioneCessazione", "EtiDataCessazione", "EtiDataFineRetributivo"}.Select(Function(N) Testo(F, N)).ToArray)
                      Assert.Equal(CAV_CalcoloPensione.ImpPensioneNettaMensile.ToString("N2"), Testo(F, "EtiPensioneFinaleAnno"))
                  End Sub)
-        ' 52: births from 1950 to 1987; born 1/1/1950: 799 months (2016's requirement); born
-        ' 1/3/1958: 804 months (2025's). Opened twice: the same 13 columns.
+        ' 52: births from 1950 to 1987; born 1/1/1950: 799 months (2016's requirement) for a man,
+        ' 732 (2011's) for a woman; born 1/3/1958: 804 months (2025's). Opened twice: the same 13
+        ' columns. For either sex (a click on the status bar switches) each date is later than the
+        ' one of the month of birth before; born 1/12/1959, 804 months are met on 1/12/2026, still in
+        ' 2026; born 1/3/1972 and 1/4/1972, 68 years (816 months) in 2040, asked from 2027 as past
+        ' the table's end.
         For Each Volta As Integer In {1, 2}
             Rispondi(Sub() Base.MnuDatePensioneVecchiaia.PerformClick(),
                      Sub(F)
                          Dim G As DataGridView = Griglia(F, "GrdDateNascita")
-                         Assert.Equal({38, 13}, {Righe(G), G.Columns.Count})
-                         Assert.Equal({"01/08/2016", "01/03/2025"}, {G.Rows(0).Cells("Gennaio").FormattedValue, G.Rows(8).Cells("Marzo").FormattedValue})
+                         Dim Barra As StatusBar = CType(F, FrmDatePensionamento).BarraStato
+                         Dim Sessi As New List(Of String)
+                         For Each Sesso As Integer In {1, 2}
+                             Sessi.Add(Barra.Panels("Sesso").Text)
+                             Assert.Equal({38, 13}, {Righe(G), G.Columns.Count})
+                             Dim Pensioni As List(Of Date) = (From R In G.Rows.Cast(Of DataGridViewRow) From M In Enumerable.Range(1, 12) Select CDate(R.Cells(M).Value)).ToList
+                             Assert.Equal(38 * 12 - 1, Pensioni.Zip(Pensioni.Skip(1), Function(A, B) A < B).Count(Function(Sale) Sale))
+                             Assert.Equal({If(Sessi.Last = "M", "01/08/2016", "01/01/2011"), "01/03/2025", "01/12/2026", "01/03/2040", "01/04/2040"},
+                                          {G.Rows(0).Cells("Gennaio").FormattedValue, G.Rows(8).Cells("Marzo").FormattedValue, G.Rows(9).Cells("Dicembre").FormattedValue,
+                                           G.Rows(22).Cells("Marzo").FormattedValue, G.Rows(22).Cells("Aprile").FormattedValue})
+                             GetType(StatusBar).GetMethod("OnPanelClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Barra, {New StatusBarPanelClickEventArgs(Barra.Panels("Sesso"), MouseButtons.Left, 1, 0, 0)})
+                         Next
+                         Assert.Equal({"F", "M"}, Sessi.OrderBy(Function(S) S).ToArray)
                      End Sub)
         Next
         ' 53: the data viewer (modeless).
