@@ -119,6 +119,8 @@ Partial Public Class FrmRiepilogoPensione
                 TabPensione.TabPages.Remove(TbRetribuzoneDataPensione)
 
             End If
+            ' Under Mono the tab that moves up in place of a removed selected tab stays hidden.
+            TabPensione.SelectedTab.Show()
 
         Catch ex As Exception
             ' Any failure during load goes to MostraErrore; labels and tabs already set before the

@@ -320,9 +320,12 @@ Public Class CalcoloTests
                      Assert.Same(DsRiepilogoStipendi.ImportiStipendiPerAnno.Select("Anno = 2024")(0), CType(G.Rows(0).DataBoundItem, DataRowView).Row)
                  End Sub)
         ' 48: the contributory capital from 1996 to 2025, 30 years; the ISTAT indices of the average
-        ' from 1993 (1993's mean 104.2) to 2025, beside the revalued ones.
+        ' from 1993 (1993's mean 104.2) to 2025, beside the revalued ones. It opens on the average
+        ' salary, shown.
         Rispondi(Sub() Base.MnuRiepilogoPensione.PerformClick(),
                  Sub(F)
+                     Dim Schede As TabControl = CType(F, FrmRiepilogoPensione).TabPensione
+                     Assert.Equal({"TbStipendioMedio", "True"}, {Schede.SelectedTab.Name, Schede.SelectedTab.Visible.ToString})
                      Assert.Equal(30, Righe(Griglia(F, "GrdMontanteContributivo")))
                      Dim Istat As DataGridView = Griglia(F, "GrdIndiciIstat")
                      Assert.Equal({33, 33}, {Righe(Istat), Righe(Griglia(F, "GrdIndiciIstatRivalutato"))})
@@ -376,6 +379,17 @@ Public Class CalcoloTests
         ' Without a pension the sheet of job 51 is refused.
         DsPensione.Pensione.Clear()
         Assert.Equal({"Effettuare prima il calcolo della pensione"}, Rispondi(Sub() Base.MnuPensioneTipoInpdap.PerformClick()))
+
+        ' 48 for a contributory employee hired in 2001: no average salary, so it opens on the
+        ' contributory capital, shown.
+        Inserisci("20/06/1968", "01/09/2001", 2, 2032)
+        Assert.Empty(Calcola())
+        Rispondi(Sub() Base.MnuRiepilogoPensione.PerformClick(),
+                 Sub(F)
+                     Dim Schede As TabControl = CType(F, FrmRiepilogoPensione).TabPensione
+                     Assert.Equal({"TbMontanteContributivo", "True"}, {Schede.SelectedTab.Name, Schede.SelectedTab.Visible.ToString})
+                     Assert.Equal(Righe(Griglia(F, "GrdMontanteContributivo")), DsPensione.MontanteContributivo.Rows.Count)
+                 End Sub)
     End Sub
 
 End Class
