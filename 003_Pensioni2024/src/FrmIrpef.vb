@@ -242,6 +242,7 @@ Public Class FrmIrpef
         Try
 
             PnlCalcolo.Enabled = False
+            LstDate.DataSource = Nothing
             Select Case Sscelta.SelectedIndex
                 Case 0
                     ' ToTable copies the rows in the view's DataInizio order. The list therefore

@@ -336,6 +336,15 @@ Public Class TabelleArchiviTests
             ' Picking a start date in the list keeps only the brackets of that date.
             Frm.LstDate.SelectedIndex = Frm.LstDate.Items.Count - 1
             Assert.Equal(3, Frm.GrdAliquoteIrpef.Rows.Count)
+            ' The employee deductions, then the pensioner ones: each tab lists its own start dates.
+            Frm.Sscelta.SelectedIndex = 2
+            Attende()
+            Assert.Equal(2, Frm.LstDate.Items.Count)
+            Frm.Sscelta.SelectedIndex = 3
+            Attende()
+            Assert.Equal(3, Frm.LstDate.Items.Count)
+            Frm.LstDate.SelectedIndex = 1
+            Assert.Equal(4, Frm.GrdDetrazioniLav_Pens.Rows.Count)
         End Using
     End Sub
 
