@@ -259,7 +259,7 @@ Public Class FrmArchiviStipendi
 
 
         Dim g As Integer = 0
-        'Carica prima completamente gli importi dell'Art 9
+        ' This loop only sets g, the bound of the merging loop below, which builds the rows.
         For Each riga As DataRow In DvImportiVariaTabelle.ToTable.Rows
             Dim RigaNuova As DataRow = DataSetImporti.Tables.Item("ImportiSet").NewRow
             Dim AnnoNew As Integer
@@ -286,7 +286,6 @@ Public Class FrmArchiviStipendi
 
             Loop Until g >= DvImportiVariaTabelle.ToTable.Rows.Count - 1
 
-            DataSetImporti.Tables.Item("ImportiSet").Rows.Add(RigaNuova)
         Next riga
 
 

@@ -121,12 +121,18 @@ Public Class TabelleArchiviTests
                     Assert.Equal("LIRE", Frm.EtiTipoImporto.Text)
                     ' 1985, class 0: 16800 euro of 2024 x 0.22 x 1936.27 = 7156454 lire, to the thousand.
                     Dim Importi As DataTable = DirectCast(Frm.GrdImporti.DataSource, DataTable)
-                    Dim Classe0 As DataRow = Importi.Rows.Cast(Of DataRow).Last(Function(r) CInt(r("Anno")) = 0)
+                    Assert.Equal(7, Importi.Rows.Count)
+                    Dim Classe0 As DataRow = Importi.Rows.Cast(Of DataRow).Single(Function(r) CInt(r("Anno")) = 0)
                     Assert.Equal(7156000D, CDec(Classe0("20")))
                     Assert.Equal(19169000D, CDec(Classe0("100")))
+                    ' The 1996 table picked in the date list: again one row for each of its 7 classes.
+                    Frm.DbcDate.Focus()
+                    Frm.DbcDate.SelectedIndex = 2
+                    Assert.Equal(7, Importi.Rows.Count)
+                    Assert.Equal(57089000D, CDec(Importi.Rows.Cast(Of DataRow).Single(Function(r) CInt(r("Anno")) = 35)("100")))
                     ' "Importi in Euro" turns the lire of tables before 2002 into euro.
                     Frm.CkFlagEuro.Checked = True
-                    Classe0 = Importi.Rows.Cast(Of DataRow).Last(Function(r) CInt(r("Anno")) = 0)
+                    Classe0 = Importi.Rows.Cast(Of DataRow).Single(Function(r) CInt(r("Anno")) = 0)
                     Assert.Equal(3695.77D, Math.Round(CDec(Classe0("20")), 2))
                 End Sub)
     End Sub
