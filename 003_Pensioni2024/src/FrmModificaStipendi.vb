@@ -127,10 +127,17 @@ Public Class FrmModificaStipendi
 
 
     Private Sub CmdSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSalva.Click
+        ' The DsStipendi table shown is named as its table in Stipendi.mdb.
+        Dim Da As New OleDb.OleDbDataAdapter(New OleDb.OleDbCommand("SELECT * FROM " & DvImportiVariaTabelle.Table.TableName, VbAvvioPensione.CnStipendi))
+        Da.MissingSchemaAction = MissingSchemaAction.AddWithKey
+        Call VBGenerali.CreaComandi(Da)
 
         Try
+            ' The cell and the row still being edited reach the table before Update reads it.
+            GrdVariaImporti.EndEdit()
+            Me.BindingContext(DvImportiVariaTabelle).EndCurrentEdit()
             VbAvvioPensione.CnStipendi.Open()
-
+            Da.Update(DvImportiVariaTabelle.Table)
 
         Catch ex As Exception
             Call VBGenerali.MostraErrore(ex, "Errore in salvataggio", "")
@@ -270,7 +277,7 @@ Errore:
     Private Sub CmdElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdElimina.Click
         Dim k As Integer
 
-        k = 0
+        k = GrdVariaImporti.CurrentRow.Index
 
         DvImportiVariaTabelle.Delete(k)
 

@@ -153,32 +153,56 @@ Public Class TabelleArchiviTests
     End Sub
 
     <Fact>
-    Public Sub Job65_Modifica_lists_the_rows_of_the_date_and_Elimina_drops_one_in_memory_only()
+    Public Sub Job65_Modifica_saves_an_edited_amount_and_deletes_the_chosen_row_in_Stipendi()
         Dim Stipendi As DataTable = VbAvvioPensione.DsStipendi.Tables("Stipendi")
-        Dim Tolta As DataRow = Nothing
+        Dim Cambiata() As Object = Nothing
+        Dim Tolta() As Object = Nothing
+        Dim Riga As Func(Of DataTable, Object(), DataRow) = Function(Tabella, Chiave) Tabella.Rows.Cast(Of DataRow).SingleOrDefault(Function(r) CDate(r("DataInizio")) = CDate(Chiave(0)) AndAlso CInt(r("Anno")) = CInt(Chiave(1)) AndAlso CInt(r("Livello")) = CInt(Chiave(2)))
         Try
             DalMenu(Pensioni_2024.My.MyProject.Forms.MdiFrmBase.MnuTabelleStipendi,
                     Sub(Finestra)
                         ApreDialogo(Sub() DirectCast(Finestra, FrmArchiviStipendi).CmdModifica.PerformClick(),
                                     Sub(Modifica)
                                         Dim Frm As FrmModificaStipendi = DirectCast(Modifica, FrmModificaStipendi)
-                                        Dim Vista As DataView = DirectCast(Frm.GrdVariaImporti.DataSource, DataView)
+                                        Dim Griglia As DataGridView = Frm.GrdVariaImporti
+                                        Dim Vista As DataView = DirectCast(Griglia.DataSource, DataView)
                                         ' 15 levels x 7 classes on 1/1/1985, lowest level first.
                                         Assert.Equal(105, Vista.Count)
-                                        Assert.Equal(105, Frm.GrdVariaImporti.Rows.Count - 1)
+                                        Assert.Equal(105, Griglia.Rows.Count - 1)
                                         Assert.Equal(20, CInt(Vista(0)("Livello")))
-                                        Tolta = Vista(0).Row
-                                        Frm.CmdElimina.PerformClick()
+                                        ' The first amount typed over and saved, read back from Stipendi.mdb.
+                                        Cambiata = Vista(0).Row.ItemArray
+                                        Griglia.Focus()
+                                        Griglia.CurrentCell = Griglia.Rows(0).Cells("Importo")
+                                        Griglia.BeginEdit(True)
+                                        Griglia.EditingControl.Text = "7200000"
+                                        Assert.Empty(Rispondendo(DialogResult.OK, Sub() Clic(Frm.CmdSalva)))
+                                        Assert.Equal(7200000D, CDec(Riga(Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM Stipendi"), Cambiata)("Importo")))
+                                        ' A row picked further down deleted and saved: that row goes, the first stays.
+                                        Tolta = Vista(10).Row.ItemArray
+                                        Griglia.CurrentCell = Griglia.Rows(10).Cells("Importo")
+                                        Clic(Frm.CmdElimina)
                                         Assert.Equal(104, Vista.Count)
-                                        Assert.Empty(Rispondendo(DialogResult.OK, Sub() Frm.CmdSalva.PerformClick()))
+                                        Assert.Empty(Rispondendo(DialogResult.OK, Sub() Clic(Frm.CmdSalva)))
+                                        Dim Salvate As DataTable = Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM Stipendi")
+                                        Assert.Equal(1049, Salvate.Rows.Count)
+                                        Assert.Null(Riga(Salvate, Tolta))
+                                        Assert.Equal(7200000D, CDec(Riga(Salvate, Cambiata)("Importo")))
                                     End Sub)
                     End Sub)
-            Assert.Equal(DataRowState.Deleted, Tolta.RowState)
-            ' Salva writes nothing: the row is still in Stipendi.mdb.
-            Assert.Equal(1050, Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM Stipendi").Rows.Count)
         Finally
-            If Tolta IsNot Nothing Then Tolta.RejectChanges()
+            ' Stipendi as it was, in memory and in Stipendi.mdb, saved through the form.
+            Stipendi.RejectChanges()
+            If Tolta IsNot Nothing AndAlso Riga(Stipendi, Tolta) Is Nothing Then Stipendi.Rows.Add(Tolta)
+            If Cambiata IsNot Nothing Then Riga(Stipendi, Cambiata)("Importo") = Cambiata(Stipendi.Columns("Importo").Ordinal)
+            Using Frm As New FrmModificaStipendi
+                Frm.Show()
+                Rispondendo(DialogResult.OK, Sub() Frm.CmdSalva.PerformClick())
+            End Using
         End Try
+        Dim Rimesse As DataTable = Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM Stipendi")
+        Assert.Equal(1050, Rimesse.Rows.Count)
+        Assert.Equal(CDec(Cambiata(Stipendi.Columns("Importo").Ordinal)), CDec(Riga(Rimesse, Cambiata)("Importo")))
     End Sub
 
     <Fact>
