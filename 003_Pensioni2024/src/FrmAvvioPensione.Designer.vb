@@ -171,7 +171,6 @@ Partial Class FrmAvvioPensione
         '
         'CmdRegistra
         '
-        Me.CmdRegistra.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CmdRegistra.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CmdRegistra.Location = New System.Drawing.Point(301, 382)
         Me.CmdRegistra.Margin = New System.Windows.Forms.Padding(4)

@@ -68,7 +68,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Start_screen_shows_version_user_expiry_and_notice()
+    Public Sub Job2_Start_screen_shows_version_user_expiry_and_notice_and_stays_after_Registra()
         Using Avvio As New FrmAvvioPensione
             Avvio.Show()
             Assert.Equal("Utente Non Registrato", Avvio.EtiNomeUtente.Text)
@@ -80,6 +80,32 @@ Public Class AvvioTests
             Assert.Contains("calcola in modo solo approssimativo", Avvio.EtiNotifica.Text)
             Assert.Equal(Avvio.EtiNotifica.Text, ProPro.Informa)
             Avvio.Hide()
+        End Using
+        ' Shown as Main shows it: "Registra" opens the registration form, and once that is closed
+        ' with "Chiudi" the start screen still waits for "Avanti" or "Esci" (here the test closes it).
+        Using Avvio As New FrmAvvioPensione
+            Dim Passo As Integer = 0
+            Dim Timer As New Timer With {.Interval = 100}
+            AddHandler Timer.Tick, Sub()
+                                       Dim Dialogo As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                       If Passo = 0 AndAlso Dialogo Is Avvio Then
+                                           Passo = 1
+                                           Avvio.BeginInvoke(Sub() Clic(Avvio.CmdRegistra))
+                                       ElseIf Passo = 1 AndAlso TypeOf Dialogo Is FrmCreaPenslic Then
+                                           Passo = 2
+                                           Dialogo.BeginInvoke(Sub() Clic(CType(Dialogo, FrmCreaPenslic).CmdChiudi))
+                                       ElseIf Passo = 2 AndAlso Dialogo Is Avvio Then
+                                           Passo = 3
+                                           Avvio.DialogResult = DialogResult.Cancel
+                                       End If
+                                   End Sub
+            Timer.Start()
+            Try
+                Avvio.ShowDialog()
+            Finally
+                Timer.Dispose()
+            End Try
+            Assert.Equal(3, Passo)
         End Using
     End Sub
 
