@@ -816,7 +816,6 @@ Partial Public Class MdiFrmBase
         '
         'MNUStampaTFS
         '
-        Me.MNUStampaTFS.Enabled = False
         Me.MNUStampaTFS.Name = "MNUStampaTFS"
         Me.MNUStampaTFS.Size = New System.Drawing.Size(213, 22)
         Me.MNUStampaTFS.Text = "TFS"

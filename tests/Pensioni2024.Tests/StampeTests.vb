@@ -153,11 +153,14 @@ Public Class StampeTests
             GetType(MdiFrmBase).GetMethod("CmdAltroSettore_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Base, {If(VbAvvioPensione.FlagSettoreLavoro = "Scuola", Base.CmdSettoreScuola, Base.CmdAltroSettore), EventArgs.Empty})
             Assert.True(VbAvvioPensione.FlagProva)
             Assert.True(Base.MNUStampaTFS.Enabled)
-            Dim Esito As Anteprima = Stampa(Sub() Base.MNUStampaTFS.PerformClick())
-            Assert.Contains("Rossi Mario", Esito.Nome)
-            Assert.Contains("Stampa TFS", Esito.Nome)
-            Assert.Equal(1, Esito.Pagine)
-            Assert.Equal({Registrazione}, Esito.Messaggi)
+            ' With FlagProva on from the start, Main leaves "TFS" as the menu is made: it prints.
+            Using Avviata As New MdiFrmBase
+                Dim Esito As Anteprima = Stampa(Sub() Avviata.MNUStampaTFS.PerformClick())
+                Assert.Contains("Rossi Mario", Esito.Nome)
+                Assert.Contains("Stampa TFS", Esito.Nome)
+                Assert.Equal(1, Esito.Pagine)
+                Assert.Equal({Registrazione}, Esito.Messaggi)
+            End Using
         Finally
             VbAvvioPensione.FlagProva = False
             Base.MNUStampaTFS.Enabled = Abilitata
