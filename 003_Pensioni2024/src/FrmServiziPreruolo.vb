@@ -384,6 +384,10 @@ Public Class FrmServiziPreruolo
                 ' empty role type defaults to N.
                 If BmbServiziPreRuolo.Current.item("CodiceLavoratore").ToString <> VbAvvioPensione.CodiceDipende Then BmbServiziPreRuolo.Current.Item("CodiceLavoratore") = VbAvvioPensione.CodiceDipende
                 If BmbServiziPreRuolo.Current.item("CodiceTipoRuolo").ToString = "" Then BmbServiziPreRuolo.Current.Item("CodiceTipoRuolo") = "N"
+                ' Under Mono the type, role and hours set after AddNew never reach the row: the ones shown are written here.
+                If IsDBNull(BmbServiziPreRuolo.Current.item("CodiceTipoPreruolo")) Then BmbServiziPreRuolo.Current.Item("CodiceTipoPreruolo") = DbcTipoPreruolo.SelectedValue
+                If IsDBNull(BmbServiziPreRuolo.Current.item("CodiceMansione")) Then BmbServiziPreRuolo.Current.Item("CodiceMansione") = DbcMansione.SelectedValue
+                If IsDBNull(BmbServiziPreRuolo.Current.item("OrarioSvolto")) Then BmbServiziPreRuolo.Current.Item("OrarioSvolto") = CInt(MOrarioSvolto.Text)
 
             Catch ex As Exception
                 MostraErrore(ex, "Salva dato", "")

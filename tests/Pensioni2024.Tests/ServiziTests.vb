@@ -128,6 +128,7 @@ Public Class ServiziTests
     Public Sub Job34_35_Calcola_on_a_row_opens_its_preruolo_type_and_Inserisci_brings_the_total_back()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Totali As New List(Of String)
+        Dim Mostrati As String = Nothing
         Rispondi(Sub() Base.MnuUtiliPensione.PerformClick(),
                  Sub(F)
                      Dim Utili As FrmServiziUtiliPensione = CType(F, FrmServiziUtiliPensione)
@@ -138,14 +139,23 @@ Public Class ServiziTests
                                   Totali.Add(Pre.EtiTipo.Text & " " & Pre.CmdInserisci.Enabled)
                                   Periodo(Pre, "01/09/1992", "15/06/1993", "SERR")
                                   Rispondi(Sub() Clic(Pre.CmdSalva))
+                                  ' The next period keeps the type and role shown: only its dates are typed.
+                                  Clic(Pre.CmdNuovo)
+                                  Digita(Pre.MtxtDataIniziale, "01/09/1993")
+                                  Digita(Pre.MtxtDataFinale, "30/06/1994")
+                                  Mostrati = Pre.DbcTipoPreruolo.SelectedValue & "|" & Pre.DbcMansione.SelectedValue & "|" & Pre.MOrarioSvolto.Text
+                                  Totali.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
                                   Clic(Pre.CmdInserisci)
                               End Sub)
                      Totali.Add(Utili.TxtAnni(3).Text & "/" & Utili.TxtMesi(3).Text & "/" & Utili.TxtGiorni(3).Text & " " & Utili.EtiAnniTotPens.Text & "/" & Utili.EtiMesiTotPens.Text)
                      Utili.CmdChiudi.PerformClick()
                  End Sub)
-        ' Row 3 opens the SERR periods with Inserisci on; 1/9/1992-15/6/1993 comes back as 9 months
-        ' 15 days, and the pension time grows from 31/0 to 31/9.
-        Assert.Equal({"SERR True", "/9/15 31/9"}, Totali)
+        ' Row 3 opens the SERR periods with Inserisci on; 1/9/1992-15/6/1993 and 1/9/1993-30/6/1994
+        ' come back as 1 year 7 months 15 days, and the pension time grows from 31/0 to 32/7.
+        Assert.Equal({"SERR True", "1/7/15 32/7"}, Totali)
+        ' Both are stored with the type, role and hours shown.
+        Assert.StartsWith("SERR|", Mostrati)
+        Assert.Equal(Mostrati & " " & Mostrati, CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo || '|' || CodiceMansione || '|' || OrarioSvolto, ' ') FROM ServiziPreruolo WHERE CodiceLavoratore = ?", "TSTK001")))
     End Sub
 
     <Fact>
@@ -372,6 +382,9 @@ Public Class ServiziTests
                                                                 Errore = ex
                                                             Finally
                                                                 If Not D.IsDisposed Then D.Close()
+                                                                ' A window with a field it can't read back refuses to close: hidden, its dialog ends
+                                                                ' and so does a failing test.
+                                                                If D.Visible Then D.Hide()
                                                             End Try
                                                         End Sub)
                                       End If
