@@ -658,6 +658,9 @@ Public Class FrmServiziPreruolo
             FiltroLocale = "codicelavoratore like '" & CodiceDipende & "' and Codicetipopreruolo like '" & TipoFiltro & "'"
         End If
 
+        ' Under Mono a new filter leaves the position where it was, past the end of a shorter list,
+        ' and the new period then fails on it: the first row is taken before filtering.
+        BmbServiziPreRuolo.Position = 0
         DvServiziPreRuolo.RowFilter = FiltroLocale
 
         ' Every filter change ends with a new blank period; totals are not recomputed here.

@@ -159,7 +159,7 @@ Public Class ServiziTests
     End Sub
 
     <Fact>
-    Public Sub Job35_Preruolo_periods_are_checked_saved_deleted_and_totalled_by_type()
+    Public Sub Job35_Preruolo_periods_are_checked_saved_deleted_filtered_and_totalled_by_type()
         Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
         Dim Risposte As New List(Of String)
         Dim Totali As New List(Of String)
@@ -189,14 +189,26 @@ Public Class ServiziTests
                      Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdElimina)))
                      Risposta = DialogResult.No
                      Totali.Add(Eti("EtiMesi1") & " " & Eti("EtiMesi2"))
+                     ' An EXSE period after it, then the filter "Singolo" on the type it shows: that period
+                     ' alone and the new one it starts. Nuovo is off since the refused save: Annulla first.
+                     Clic(Pre.CmdAnnulla)
+                     Clic(Pre.CmdNuovo)
+                     Periodo(Pre, "01/09/1993", "30/06/1994", "EXSE")
+                     Risposte.AddRange(Rispondi(Sub() Clic(Pre.CmdSalva)))
+                     Pre.OpzFiltroPreruoloSingolo.Focus()
+                     Risposte.AddRange(Rispondi(Sub() Pre.OpzFiltroPreruoloSingolo.PerformClick()))
+                     Totali.Add(Pre.DbcTipoFiltro.Text & ":" & String.Concat(Griglia.Rows.Cast(Of DataGridViewRow).Select(Function(R) " " & CStr(R.Cells(1).FormattedValue))))
+                     ' "Tutti" again for the next opening.
+                     Pre.OpzFiltroPreruoloTutti.Checked = True
                      Pre.CmdChiudi.PerformClick()
                  End Sub)
         Assert.Equal({"Impossibile memorizzare La data iniziale è successiva a quella finale", "Salva preruolo", "Elimino il record corrente. Continuo?"}, Risposte)
         ' 1/9/1990-30/6/1991 is 10 months (EXSE); 1/9/1992-15/6/1993 is 9 months 15 days (SERR);
-        ' full hours of the role give no conventional months. Deleting the first leaves SERR's 9.
-        Assert.Equal({"0/10/0", "0/10 0/9/15 1/7/15 0", "0 9"}, Totali)
-        Assert.Equal(1, Righe("ServiziPreruolo", "TSTK001"))
-        Assert.Equal("SERR", CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo, '|') FROM (SELECT CodiceTipoPreruolo FROM ServiziPreruolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
+        ' full hours of the role give no conventional months. Deleting the first leaves SERR's 9;
+        ' filtered on EXSE, the grid lists 1/9/1993 and the new period.
+        Assert.Equal({"0/10/0", "0/10 0/9/15 1/7/15 0", "0 9", "Non di ruolo in conto entrata Tesoro: 01/09/1993 "}, Totali)
+        Assert.Equal(2, Righe("ServiziPreruolo", "TSTK001"))
+        Assert.Equal("SERR|EXSE", CStr(Leggi("SELECT group_concat(CodiceTipoPreruolo, '|') FROM (SELECT CodiceTipoPreruolo FROM ServiziPreruolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
     End Sub
 
     <Fact>
