@@ -103,15 +103,16 @@ Public Class FrmServiziRuolo
 
     Private Sub FrmServiziRuolo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' DatiAnagrafe.CodiceMansione gives the role code, and only codes 14, 30, 31 and 32 use this form.
-        ' For any other role the allowances button is enabled and this form closes.
+        ' DatiAnagrafe.CodiceMansione gives the role code. Codes 14, 30, 31 and 32 (another administration)
+        ' are paid from emolumenti only: the allowances button is enabled and this form closes without
+        ' loading the periods (under Mono, loading them anyway left the form open at its next opening).
         Select Case VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
             Case 14, 30, 31, 32
-            Case Else
                 MsgBox("Per questa mansione si devono fornire solo emolumenti", MsgBoxStyle.Exclamation, "Attenzione")
                 MdiFrmBase.CmdUtiliStipendi.Enabled = False
                 MdiFrmBase.CmdEmolumenti.Enabled = True
                 Me.Close()
+                Exit Sub
         End Select
 
         _CodiceMansioneAnagrafe = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)

@@ -24,7 +24,7 @@ Public Class ServiziTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each Codice As String In {"TSTK001", "TSTK002"}
-            VBLeggeArchivi.CancellaDipende(Codice)
+            Rispondi(Sub() VBLeggeArchivi.CancellaDipende(Codice))
         Next
         Rispondi(Sub() VBLeggeArchivi.CreaNuovoDipende())
         Base.Hide()
@@ -32,16 +32,16 @@ Public Class ServiziTests
 
     <Fact>
     Public Sub Job33_A_period_in_ruolo_is_saved_with_its_salary_class_and_its_gradoni_listed()
-        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Inserisci("20/11/1970", "01/09/2001", 2, "TSTK001")
         Dim Risposte As New List(Of String)
         Dim Gradoni As New List(Of String)
         Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
                  Sub(F)
                      Dim Ruolo As FrmServiziRuolo = CType(F, FrmServiziRuolo)
-                     Assert.Equal("Settore pubblico", Ruolo.DbcMansione.Text)
+                     Assert.Equal("Assistente amministrativo", Ruolo.DbcMansione.Text)
                      Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdSalva)))
                      ' Date, Enter to the role, then the salary class, as the form leads.
-                     Digita(Ruolo.MtxtDataIniziale, "01/09/1995")
+                     Digita(Ruolo.MtxtDataIniziale, "01/09/2001")
                      Ruolo.DbcMansione.Focus()
                      Ruolo.CmbAnnoClasseStipendio.Focus()
                      Ruolo.CmbAnnoClasseStipendio.SelectedIndex = 1
@@ -50,22 +50,22 @@ Public Class ServiziTests
                      Clic(Ruolo.CmdChiudi)
                  End Sub)
         Assert.Equal({"E' necessario fornire la data iniziale del periodo"}, Risposte)
-        ' Class 3 of the 1995 table, step 0, from the employee's legal entry date (motivation 1).
-        Assert.Equal("1|30|3|0|36", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio || '|' || OrarioSvolto FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
+        ' Class 3 of the 1995 table, step 0, 36 hours of the ATA role, from the employee's legal entry date (motivation 1).
+        Assert.Equal("1|2|3|0|36", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio || '|' || OrarioSvolto FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
         Assert.Equal(1, Righe("ServiziRuolo", "TSTK001"))
-        ' The saved class stays shown after Salva, and the gradoni start from it: 1/9/1995 in class 3
-        ' (3-7), then class 8 from 31/12/1995.
-        Assert.Equal({"01/09/1995   3   3-7", "31/12/1995   8   8-13"}, Gradoni)
+        ' The saved class stays shown after Salva, and the gradoni start from it: 1/9/2001 in class 3
+        ' (3-8), then class 9 from 1/9/2007.
+        Assert.Equal({"01/09/2001   3   3-8", "01/09/2007   9   9-14"}, Gradoni.Take(2))
     End Sub
 
     <Fact>
     Public Sub Job33_The_next_employee_opens_the_periods_clean_after_one_from_1985()
-        Inserisci("10/05/1960", "01/09/1985", 14, "TSTK001")
+        Inserisci("10/05/1960", "01/09/1985", 8, "TSTK001")
         PeriodoInRuolo("01/09/1985")
         ' The class list holds the 1988 table's class 0, so closing leaves it in the row; a row with
         ' no class would stop the next employee's opening with errors.
         Assert.Equal(0, CInt(DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTK001'")(0)("AnnoClasseStipendio")))
-        Inserisci("20/11/1970", "01/09/2001", 30, "TSTK002")
+        Inserisci("20/11/1970", "01/09/2001", 2, "TSTK002")
         Dim Mansione As String = Nothing
         Assert.Empty(Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick(),
                               Sub(F)
@@ -73,14 +73,17 @@ Public Class ServiziTests
                                   Mansione = Ruolo.DbcMansione.Text
                                   Clic(Ruolo.CmdChiudi)
                               End Sub))
-        Assert.Equal("Settore pubblico", Mansione)
+        Assert.Equal("Assistente amministrativo", Mansione)
     End Sub
 
     <Fact>
-    Public Sub Job33_Roles_of_the_school_get_only_emolumenti()
-        Inserisci("20/11/1964", "10/09/2001", 8, "TSTK002")
-        Assert.Equal({"Per questa mansione si devono fornire solo emolumenti"}, Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick()))
-        Assert.True(Base.CmdEmolumenti.Enabled)
+    Public Sub Job33_Roles_of_other_administrations_get_only_emolumenti()
+        ' Each opening gets the message and the form closes, also after an earlier opening closed it.
+        For Each Codice As Integer In {14, 30, 31, 32}
+            Inserisci("20/11/1964", "10/09/2001", Codice, "TSTK002")
+            Assert.Equal("Per questa mansione si devono fornire solo emolumenti", Rispondi(Sub() Base.MnuUtiliStipendio.PerformClick()).Last)
+            Assert.True(Base.CmdEmolumenti.Enabled)
+        Next
         Assert.Equal(0, Righe("ServiziRuolo", "TSTK002"))
     End Sub
 
@@ -325,7 +328,7 @@ Public Class ServiziTests
 
     <Fact>
     Public Sub Job38_Rejoining_fills_its_summary_from_the_sample_data()
-        Inserisci("15/03/1962", "01/09/1995", 30, "TSTK001")
+        Inserisci("15/03/1962", "01/09/1995", 8, "TSTK001")
         ' A period in ruolo first: closing its form builds the career the rejoining form opens on.
         PeriodoInRuolo("01/09/1995")
         Dim Etichette As New List(Of String)
