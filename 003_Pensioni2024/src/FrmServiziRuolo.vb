@@ -344,8 +344,9 @@ Public Class FrmServiziRuolo
             ' The hours shown reach the row here too: Mono's EndCurrentEdit takes no value from the boxes.
             BmbServiziRuolo.Current("OrarioSvolto") = CInt(TxtOre.Text)
         End If
-        ' Under Mono the class shown reaches the row only when it is picked again: it is written here.
+        ' Under Mono the class and the role shown reach the row only when they are picked again: they are written here.
         If IsDBNull(BmbServiziRuolo.Current("AnnoClasseStipendio")) Then BmbServiziRuolo.Current("AnnoClasseStipendio") = CShort(CmbAnnoClasseStipendio.Text)
+        If IsDBNull(BmbServiziRuolo.Current("CodiceMansione")) Then BmbServiziRuolo.Current("CodiceMansione") = DbcMansione.SelectedValue
         ' qualifica andrebbe modificata solo se esiste
         If Not IsDBNull(BmbServiziRuolo.Current("AnnoClasseStipendio")) Then
             ' The class name is recomputed only when the row already holds a salary position. It

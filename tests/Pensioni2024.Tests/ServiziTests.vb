@@ -47,12 +47,18 @@ Public Class ServiziTests
                      Ruolo.CmbAnnoClasseStipendio.SelectedIndex = 1
                      Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdSalva)))
                      Rispondi(Sub() Clic(Ruolo.CmdGradoni), Sub(G) Gradoni.AddRange(CType(G, FrmCalcolaDateGradoni).LstGradoni.Items.Cast(Of Object).Select(Function(V) CStr(V))))
+                     ' A second period, its class picked straight after the date: the role stays the one preselected.
+                     Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdNuovo)))
+                     Digita(Ruolo.MtxtDataIniziale, "01/09/2007")
+                     Ruolo.CmbAnnoClasseStipendio.Focus()
+                     Ruolo.CmbAnnoClasseStipendio.SelectedIndex = 2
+                     Risposte.AddRange(Rispondi(Sub() Clic(Ruolo.CmdSalva)))
                      Clic(Ruolo.CmdChiudi)
                  End Sub)
         Assert.Equal({"E' necessario fornire la data iniziale del periodo"}, Risposte)
         ' Class 3 of the 1995 table, step 0, 36 hours of the ATA role, from the employee's legal entry date (motivation 1).
         Assert.Equal("1|2|3|0|36", CStr(Leggi("SELECT CodiceMotivazione || '|' || CodiceMansione || '|' || AnnoClasseStipendio || '|' || PosizioneStipendio || '|' || OrarioSvolto FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTK001")))
-        Assert.Equal(1, Righe("ServiziRuolo", "TSTK001"))
+        Assert.Equal("2|3;2|9", CStr(Leggi("SELECT group_concat(CodiceMansione || '|' || AnnoClasseStipendio, ';') FROM (SELECT * FROM ServiziRuolo WHERE CodiceLavoratore = ? ORDER BY DataInizio)", "TSTK001")))
         ' The saved class stays shown after Salva, and the gradoni start from it: 1/9/2001 in class 3
         ' (3-8), then class 9 from 1/9/2007.
         Assert.Equal({"01/09/2001   3   3-8", "01/09/2007   9   9-14"}, Gradoni.Take(2))
