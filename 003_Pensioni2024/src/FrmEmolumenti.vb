@@ -112,6 +112,7 @@ Public Class FrmEmolumenti
             ' This is attached here rather than with Handles, so InizializzaBinding must run only
             ' once per form or the handler fires twice.
             AddHandler GrdCompensiMensili.EditingControlShowing, AddressOf GrdCompensiMensili_EditingControlShowing
+            AddHandler DvCompensiMensiliTotali.ListChanged, AddressOf DvCompensiMensiliTotali_ListChanged
         Catch ex As Exception
             MostraErrore(ex, "Apre Form Emolumenti", "InizializzaBinding")
         End Try
@@ -329,6 +330,27 @@ Public Class FrmEmolumenti
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A month added through the grid's new row or "Aggiungi nuovo" gets the starting values of
+    ''' DefaultValuesNeeded here too: Mono's grid does not raise that event, and the navigator's add
+    ''' never did.
+    ''' </summary>
+    Private Sub DvCompensiMensiliTotali_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse Not DvCompensiMensiliTotali(e.NewIndex).IsNew Then Exit Sub
+        DvCompensiMensiliTotali(e.NewIndex)("CodiceLavoratore") = CodiceDipendeEmol
+        DvCompensiMensiliTotali(e.NewIndex)("CodiceMotivazione") = 100
+        DvCompensiMensiliTotali(e.NewIndex)("NumeroMese") = 1
+        ' Mono's grid drops its new row (and its current cell) before adding the month, so the move
+        ' to the month would add a second one and commit this one still without a year: the new row
+        ' is put back below it first.
+        If GrdCompensiMensili.CurrentCell Is Nothing AndAlso GrdCompensiMensili.NewRowIndex = e.NewIndex Then
+            GrdCompensiMensili.AllowUserToAddRows = False
+            GrdCompensiMensili.AllowUserToAddRows = True
+        End If
+        ' Mono's BindingSource.AddNew leaves the position where it was: the month typed goes to the new row.
+        BdsCompensiMensiliTotali.Position = e.NewIndex
+    End Sub
+
     Private Sub GrdStipendiMensili_SelectionChanged(sender As Object, e As EventArgs) Handles GrdCompensiMensili.SelectionChanged
         'Attiva o disattiva cmd elimina se le righe selezionte sono maggiori di zero
         If sender.focused = False Then Exit Sub
@@ -448,8 +470,9 @@ Public Class FrmEmolumenti
     Private Sub CmdSalva_Click(sender As Object, e As EventArgs) Handles CmdSalva.Click
         Try
             ' EndEdit commits the value still being typed into the row. Without it, the last edit
-            ' would not reach Update.
+            ' would not reach Update. A month added and still pending is then added to the table.
             GrdCompensiMensili.EndEdit()
+            BdsCompensiMensiliTotali.EndEdit()
             CnPensDip.Open()
             DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
             ' This runs only when Update succeeds. DuplicateNameException is swallowed without a

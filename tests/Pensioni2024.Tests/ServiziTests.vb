@@ -223,21 +223,32 @@ Public Class ServiziTests
     <Fact>
     Public Sub Job36_Monthly_pay_is_saved_deleted_and_a_month_entered_twice_is_refused()
         Inserisci("20/11/1964", "10/09/2001", 8, "TSTK002")
-        ' Rows as the grid commits them: employee, year, month and amounts; a month twice is refused.
         Dim Tabella As DataTable = DsArcPensDip.CompensiMensiliTotali
-        For Each Mese As Integer In {1, 2}
-            Tabella.Rows.Add(Mese2024(Tabella, Mese))
-        Next
-        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 2)))
         Dim Totali As New List(Of String)
-        Dim Totale As Func(Of String) = Function() CStr(Leggi("SELECT IFNULL(group_concat(NumeroMese || ':' || (Stipendio + CompensiAccessori), ' '), '') FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002"))
+        Dim Totale As Func(Of String) = Function() CStr(Leggi("SELECT IFNULL(group_concat(NumeroMese || ':' || Anno || ':' || Stipendio || ':' || CodiceMotivazione, ' '), '') FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002"))
         Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
                  Sub(F)
                      Dim Emolumenti As FrmEmolumenti = CType(F, FrmEmolumenti)
+                     Dim Griglia As DataGridView = CType(F.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
+                     Dim Scrivi As Action(Of String, String) = Sub(Colonna, Testo)
+                                                                   Griglia.CurrentCell = Griglia.CurrentRow.Cells(Colonna)
+                                                                   Griglia.BeginEdit(True)
+                                                                   Griglia.EditingControl.Text = Testo
+                                                                   Griglia.EndEdit()
+                                                               End Sub
+                     ' January typed into the grid's new row, February after "Aggiungi nuovo".
+                     Griglia.Focus()
+                     Griglia.CurrentCell = Griglia.Rows(Griglia.NewRowIndex).Cells("Anno")
+                     Scrivi("Anno", "2024")
+                     Scrivi("Stipendio", "2000")
+                     Emolumenti.BindingNavigatorAddNewItem.PerformClick()
+                     Scrivi("Anno", "2024")
+                     Griglia.CurrentCell = Griglia.CurrentRow.Cells("NomeMese")
+                     Griglia.CurrentCell.Value = 2
+                     Scrivi("Stipendio", "2100")
                      Clic(Emolumenti.CmdSalva)
                      Totali.Add(Totale())
                      ' February picked by its row, then deleted after the question.
-                     Dim Griglia As DataGridView = CType(F.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
                      Griglia.Focus()
                      Griglia.CurrentCell = Griglia.Rows(1).Cells("Stipendio")
                      Griglia.Rows(1).Selected = True
@@ -246,8 +257,10 @@ Public Class ServiziTests
                      Totali.Add(Totale())
                      Risposta = DialogResult.No
                  End Sub)
+        ' A month already there is refused by the table's key.
+        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 1)))
         Assert.IsType(Of ConstraintException)(Doppio)
-        Assert.Equal({"1:2100 2:2100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "1:2100"}, Totali)
+        Assert.Equal({"1:2024:2000:100 2:2024:2100:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "1:2024:2000:100"}, Totali)
     End Sub
 
     <Fact>
