@@ -143,6 +143,7 @@ Partial Public Class FrmDirigenti_Stipendi
                     ' to the year the career started.
                     BdsImportiStipendiDirigenti.AddNew()
                     MTxtAnnoStipendio.Text = DataInizioCarriera.Year.ToString
+                    C_Stip.AnnoCorrente = DataInizioCarriera.Year
                 Else
                     ' esegue il loop delle date precedemtemente inserite per il
                     ' dipendente interessato ed effettua il riposizionamento in

@@ -26,7 +26,7 @@ Partial Public Class FrmDirigenti_Stipendi
             Select Case sender.name
                 Case "MTxtAnnoStipendio", "CmbMeseStipendio"
                     If sender.name = "MTxtAnnoStipendio" Then
-                        C_Stip.AnnoCorrente = Convert.ToInt16(ValoreCampo)
+                        C_Stip.AnnoCorrente = Convert.ToInt16(CifreDigitate(sender))
                     Else
                         C_Stip.MeseCorrente = CmbMeseStipendio.SelectedValue
                     End If
@@ -273,6 +273,8 @@ Partial Public Class FrmDirigenti_Stipendi
 
         MsgBar("Salva dati", 1)
         Try
+            ' Under Mono the currency shown never reaches the row from its label: it is written here.
+            If BdsImportiStipendiDirigenti.Count > 0 Then BdsImportiStipendiDirigenti.Current("CodiceValuta") = C_Stip.CodiceValuta
             ' EndEdit pushes the row being edited into the DataSet so Update includes it.
             BdsImportiStipendiDirigenti.EndEdit()
             CnPensDip.Open()
