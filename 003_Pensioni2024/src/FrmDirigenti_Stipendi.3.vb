@@ -188,6 +188,8 @@ Partial Public Class FrmDirigenti_Stipendi
                     ' Pending edits are committed before AddNew so the current row is kept.
                     BdsImportiStipendiDirigenti.EndEdit()
                     BdsImportiStipendiDirigenti.AddNew()
+                    ' Mono's AddNew leaves the position on the row just committed: the new row is the last.
+                    BdsImportiStipendiDirigenti.MoveLast()
                     ' The new row is not yet in emoluments, so closing will prompt.
                     FlagInserito = False
                 Catch ex As Exception
@@ -292,19 +294,18 @@ Partial Public Class FrmDirigenti_Stipendi
         'Occorre fare così perchè il textbox che è legato al contratto, spesso dà problemi
         Try
             ' A new row is tied to the current employee through CodiceLavoratore. An existing row
-            ' is copied into C_Stip, with null optional columns read as 0. A null in StipendioBase
-            ' or the RetribuzionePosizione/Risultato columns throws, and the fields after it keep
-            ' their previous values.
+            ' is copied into C_Stip, with null columns read as 0 (a month committed by "Nuovo"
+            ' before its amounts were typed has none).
             If BdsImportiStipendiDirigenti.Current.ISNEW = True Then
                 BdsImportiStipendiDirigenti.Current("CodiceLavoratore") = DatiAnagrafe.CodiceDipende
                 AggiornaCaselleTesto(True)
             Else
-                C_Stip.StipendioBase = BdsImportiStipendiDirigenti.Current("StipendioBase")
+                If IsDBNull(BdsImportiStipendiDirigenti.Current("StipendioBase")) = False Then C_Stip.StipendioBase = BdsImportiStipendiDirigenti.Current("StipendioBase") Else C_Stip.StipendioBase = 0
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("Vacanza")) = False Then C_Stip.Vacanza = BdsImportiStipendiDirigenti.Current("Vacanza") Else C_Stip.Vacanza = 0
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("Contingenza")) = False Then C_Stip.Contingenza = BdsImportiStipendiDirigenti.Current("Contingenza") Else C_Stip.Contingenza = 0
-                C_Stip.RetribuzionePosizione_Fissa = BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Fissa")
-                C_Stip.RetribuzionePosizione_Variabile = BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Variabile")
-                C_Stip.RetribuzioneRisultato = BdsImportiStipendiDirigenti.Current("RetribuzioneRisultato")
+                If IsDBNull(BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Fissa")) = False Then C_Stip.RetribuzionePosizione_Fissa = BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Fissa") Else C_Stip.RetribuzionePosizione_Fissa = 0
+                If IsDBNull(BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Variabile")) = False Then C_Stip.RetribuzionePosizione_Variabile = BdsImportiStipendiDirigenti.Current("RetribuzionePosizione_Variabile") Else C_Stip.RetribuzionePosizione_Variabile = 0
+                If IsDBNull(BdsImportiStipendiDirigenti.Current("RetribuzioneRisultato")) = False Then C_Stip.RetribuzioneRisultato = BdsImportiStipendiDirigenti.Current("RetribuzioneRisultato") Else C_Stip.RetribuzioneRisultato = 0
 
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("AdPersonam")) = False Then C_Stip.AdPersonam = BdsImportiStipendiDirigenti.Current("AdPersonam") Else C_Stip.AdPersonam = 0
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("AltreVoci_Stipendio")) = False Then C_Stip.AltreVoci_Stipendio = BdsImportiStipendiDirigenti.Current("AltreVoci_Stipendio") Else C_Stip.AltreVoci_Stipendio = 0

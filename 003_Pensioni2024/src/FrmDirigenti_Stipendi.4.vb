@@ -231,6 +231,8 @@ Partial Public Class FrmDirigenti_Stipendi
         ' failed.
         Try
             CmbMeseStipendio.SelectedValue = 9
+            ' Under Mono the month shown reaches the new row only when picked: it is written here.
+            BdsImportiStipendiDirigenti.Current("NumeroMese") = 9
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Caselle testo parzialmente aggiornate", "")
         End Try

@@ -277,21 +277,30 @@ Public Class InquadramentiTests
                 If TypeOf F Is FrmDirigenti_Stipendi Then
                     Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
                     Esito("Inizio") = Paga.EtiDataInizioCarrieraDirigente.Text
-                    ' Every amount box is filled: under Mono an empty one fails validation and keeps
-                    ' the form from closing.
-                    Digita(Paga.MTxtAnnoStipendio, "2024")
+                    ' The form opens on a month of the start year: March is picked. Every amount box
+                    ' is filled: under Mono an empty one fails validation and keeps the form from closing.
                     Paga.CmbMeseStipendio.Focus()
-                    Paga.CmbMeseStipendio.SelectedIndex = 0
-                    For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori, Paga.TxtAdPersonam, Paga.TxtAltreVoci_Stipendio, Paga.TxtIndennitaReggenza, Paga.TxtCompensiAccessori_Altri}.Zip({"3000", "20", "500", "1000", "800", "300", "100", "0", "0", "0", "0"}, Function(C, V) New With {C, V})
-                        Digita(Importo.C, Importo.V)
-                    Next
+                    Paga.CmbMeseStipendio.SelectedIndex = 2
+                    Esito("Valuta") = Paga.EtiCodiceValuta.Text & " " & Paga.EtiDataInizioCarrieraDirigente.Text
+                    Importi(Paga, "3000")
                     Clic(Paga.CmdCalcola)
                     Esito("Totale") = Paga.EtiTotale_Complessivo.Text
+                    Clic(Paga.CmdElimina)
+                    Clic(Paga.CmdNuovo)
+                    ' The next month: the year typed key by key, the month left as proposed. The caret
+                    ' is left where the last year ended, so the box is selected before typing.
+                    Paga.MTxtAnnoStipendio.SelectAll()
+                    Tasti(Paga.MTxtAnnoStipendio, "2009")
+                    Esito("Mese") = Paga.CmbMeseStipendio.Text
+                    Importi(Paga, "2900")
                     Clic(Paga.CmdSalva)
                     Clic(Paga.CmdInserisci)
                     Clic(Paga.CmdStampa)
-                    Clic(Paga.CmdElimina)
                     Clic(Paga.CmdNuovo)
+                    Esito("Nuovo") = Paga.MTxtAnnoStipendio.Text & " " & Paga.CmbMeseStipendio.Text
+                    ' An empty year fails validation and keeps the focus in its box.
+                    Paga.MTxtAnnoStipendio.SelectAll()
+                    Tasti(Paga.MTxtAnnoStipendio, "2011")
                     Clic(Paga.CmdAnnulla)
                     F.Close()
                 Else
@@ -300,18 +309,53 @@ Public Class InquadramentiTests
                 End If
             End Sub, "Elimino")
         Assert.Equal("01/09/2010", Esito("Inizio"))
+        ' March 2010 is in euro.
+        Assert.Equal("Eu Euro", Esito("Valuta"))
         ' 3000 + 20 + 500 + 1000 + 800 + 300 + 100.
         Assert.Equal("5.720,00", Esito("Totale"))
+        Assert.Equal("Settembre", Esito("Mese"))
         Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
-        Assert.Equal(3000D, CDec(Leggi("SELECT StipendioBase FROM CompensiMensiliDirigenti WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
-        ' "Inserisci" copies the month into the monthly pay: base 3000 + 20, IIS 500, position and
-        ' result pay 2100, accessory 100.
-        Assert.Equal(3020D, CDec(Leggi("SELECT Stipendio FROM CompensiMensiliTotali WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
-        Assert.Equal(2100D, CDec(Leggi("SELECT AltriCompensi02 FROM CompensiMensiliTotali WHERE Anno = 2024 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ003")))
-        Assert.Equal(5720D, CDec(DsArcPensDip.CompensiMensiliTotali.Select("CodiceLavoratore = 'TSTJ003'")(0)("TotaleStipendio")))
-        ' "Elimina" answered "No" keeps the month; "Nuovo" then "Annulla" add nothing.
-        Assert.Contains("Elimino il record corrente. Continuo?", Testi)
-        Assert.Single(DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ003'"))
+        Assert.Equal(3000D, CDec(Leggi("SELECT StipendioBase FROM CompensiMensiliDirigenti WHERE Anno = 2010 AND NumeroMese = 3 AND CodiceValuta = 'Eu' AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(2900D, CDec(Leggi("SELECT StipendioBase FROM CompensiMensiliDirigenti WHERE Anno = 2009 AND NumeroMese = 9 AND CodiceValuta = 'Eu' AND CodiceLavoratore = ?", "TSTJ003")))
+        ' "Inserisci" copies the months with their currency into the monthly pay: base 3000 + 20,
+        ' IIS 500, position and result pay 2100, accessory 100.
+        Assert.Equal(3020D, CDec(Leggi("SELECT Stipendio FROM CompensiMensiliTotali WHERE Anno = 2010 AND NumeroMese = 3 AND CodiceValuta = 'Eu' AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(2100D, CDec(Leggi("SELECT AltriCompensi02 FROM CompensiMensiliTotali WHERE Anno = 2010 AND NumeroMese = 3 AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(2920D, CDec(Leggi("SELECT Stipendio FROM CompensiMensiliTotali WHERE Anno = 2009 AND NumeroMese = 9 AND CodiceValuta = 'Eu' AND CodiceLavoratore = ?", "TSTJ003")))
+        Assert.Equal(5720D, CDec(DsArcPensDip.CompensiMensiliTotali.Select("CodiceLavoratore = 'TSTJ003' AND Anno = 2010")(0)("TotaleStipendio")))
+        ' No message on the way but the question of "Elimina", answered "No", which keeps the
+        ' month; "Nuovo" starts an empty month that "Annulla" drops.
+        Assert.Equal({"Elimino il record corrente. Continuo?"}, Testi)
+        Assert.Equal(" Settembre", Esito("Nuovo"))
+        Assert.Equal(2, DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ003'").Length)
+
+        ' Another manager: "Nuovo" on the empty month the form opens with keeps it and starts the next.
+        Nuovo("TSTJ001", "Neri", "01/09/1995", 13)
+        Dialoghi(Sub() Base.MnuDirigente_DataIniziale.PerformClick(),
+            Sub(F)
+                Digita(DirectCast(F, FrmDirigente_DataIniziale).MtxtDataInizioCarrieraDirigente, "01/09/2010")
+                DirectCast(F, FrmDirigente_DataIniziale).CmdInserisci.PerformClick()
+            End Sub)
+        Assert.Empty(Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(),
+                              Sub(F)
+                                  Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
+                                  Clic(Paga.CmdNuovo)
+                                  ' The new month is filled, as the form closes only with every box valid.
+                                  Digita(Paga.MTxtAnnoStipendio, "2011")
+                                  Importi(Paga, "3100")
+                                  F.Close()
+                              End Sub))
+        Dim Mese As DataRow = DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ001'", "Anno")(0)
+        Assert.Equal("2010 9 Eu", Mese("Anno") & " " & Mese("NumeroMese") & " " & Mese("CodiceValuta"))
+    End Sub
+
+    ''' <summary>
+    ''' The amounts of a manager's month typed box by box, the base pay given.
+    ''' </summary>
+    Private Shared Sub Importi(Paga As FrmDirigenti_Stipendi, Base As String)
+        For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori, Paga.TxtAdPersonam, Paga.TxtAltreVoci_Stipendio, Paga.TxtIndennitaReggenza, Paga.TxtCompensiAccessori_Altri}.Zip({Base, "20", "500", "1000", "800", "300", "100", "0", "0", "0", "0"}, Function(C, V) New With {C, V})
+            Digita(Importo.C, Importo.V)
+        Next
     End Sub
 
     <Fact>
@@ -386,8 +430,16 @@ Public Class InquadramentiTests
         Dim Testi As New List(Of String)
         Dim Fatti As New HashSet(Of Form)
         Dim Timer As New Timer With {.Interval = 100}
+        Dim Scadenza As Date = Now.AddSeconds(60)
+        Dim Scaduta As String = Nothing
         AddHandler Timer.Tick, Sub()
                                    Dim Dialogo As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                   ' A window that a box failing validation keeps open is closed after a minute, and the test fails.
+                                   If Dialogo IsNot Nothing AndAlso Now > Scadenza Then
+                                       Scaduta = Dialogo.Name
+                                       Dialogo.Dispose()
+                                       Return
+                                   End If
                                    If Dialogo Is Nothing OrElse Fatti.Contains(Dialogo) Then Return
                                    Fatti.Add(Dialogo)
                                    Dim Campo As FieldInfo = Dialogo.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -405,6 +457,7 @@ Public Class InquadramentiTests
         Finally
             Timer.Dispose()
         End Try
+        If Scaduta IsNot Nothing Then Throw New TimeoutException(Scaduta & " non si chiude")
         Return Testi
     End Function
 
