@@ -190,7 +190,8 @@ Public Class FrmPosizioneEconomica
         If BdsPosizione.Current.isnew = True Then
             MsgBox("Il dato è nuovo", MsgBoxStyle.Critical, "Aggiungi nuovo")
         Else
-            BdsPosizione.AddNew()
+            ' Under Mono the empty row is sorted before the positions, so the list is moved onto it.
+            BdsPosizione.Position = BdsPosizione.IndexOf(BdsPosizione.AddNew())
             MtxtDataIniziale.Focus()
         End If
     End Sub
@@ -246,6 +247,9 @@ Public Class FrmPosizioneEconomica
 
         Try
 
+            ' Under Mono the position and amount shown may never reach the row: they are written here.
+            If IsDBNull(BdsPosizione.Current.Item("CodiceMotivazione")) AndAlso CmbPosizioneEconomica.SelectedIndex >= 0 Then BdsPosizione.Current.Item("CodiceMotivazione") = CmbPosizioneEconomica.SelectedValue
+            If Val(BdsPosizione.Current.Item("ImportoAdPersonam").ToString) = 0 AndAlso IsNumeric(TxtImportoPosizione.Text) Then BdsPosizione.Current.Item("ImportoAdPersonam") = CDec(TxtImportoPosizione.Text)
             ' Null checks come first, because the comparisons below would throw on DBNull.
             If IsDBNull(BdsPosizione.Current.Item("CodiceMotivazione")) Then
                 MsgBox("E' necessario il tipo di posizione economica", MsgBoxStyle.Critical, "Attenzione")
@@ -556,7 +560,7 @@ Public Class FrmPosizioneEconomica
             Dim ColonnaCodice As New DataColumn
             Dim ColonnaNome As New DataColumn
             With ColonnaCodice
-                .DataType = System.Type.GetType("System.Int16")
+                .DataType = System.Type.GetType("System.Int32") ' like ServiziRuolo's CodiceMotivazione, or the combo shows no saved position
                 .ColumnName = "CodiceMotivazione"
                 .ReadOnly = False
                 .Unique = False

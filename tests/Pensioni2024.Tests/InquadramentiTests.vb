@@ -372,36 +372,53 @@ Public Class InquadramentiTests
 
     <Fact>
     Public Sub Job32_ATA_economic_position()
-        Nuovo("TSTJ004", "Gialli", "01/09/2001", 2)
+        Nuovo("TSTJ004", "Gialli", "01/09/1990", 2)
         Assert.Contains("Per inserire le posizioni economiche è necessario inserire i servizi di ruolo", Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(), Sub(F) F.Close(), "I dati sono cambiati"))
         Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
                  Sub(F)
                      DirectCast(F, FrmImmissioneRuolo).CmdInserisci.PerformClick()
                      F.Close()
                  End Sub)
-        Dim Prima As Integer = Conta("ServiziRuolo", "TSTJ004")
+        Dim Prima As Integer = Conta("ServiziRuolo", "TSTJ004"), Rifiutata As Integer = 0, Sparsi As String = ""
         Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(),
             Sub(F)
                 Dim Posizione As FrmPosizioneEconomica = DirectCast(F, FrmPosizioneEconomica)
+                ' The combo already shows the first position: chosen again, the row gets it all the same.
                 Posizione.CmbPosizioneEconomica.Focus()
                 Posizione.CmbPosizioneEconomica.SelectedIndex = 0
                 Digita(Posizione.TxtImportoPosizione, "600")
                 Digita(Posizione.MtxtDataIniziale, "01/09/2008")
-                Posizione.ValidateChildren()
-                Posizione.CmdSalva.PerformClick()
-                Posizione.CmdChiudi.PerformClick()
+                Clic(Posizione.CmdSalva)
+                Rifiutata = Conta("ServiziRuolo", "TSTJ004")
+                Digita(Posizione.MtxtDataIniziale, "01/09/2010")
+                Clic(Posizione.CmdSalva)
+                Clic(Posizione.CmdChiudi)
             End Sub, "I dati sono cambiati")
         ' A date before 2009 is refused and nothing is saved.
         Assert.Contains("La data sembra errata, è precedente all'inizio posizione economica", Testi)
-        Assert.Equal(Prima, Conta("ServiziRuolo", "TSTJ004"))
+        Assert.Equal(Prima, Rifiutata)
         ' "Chiudi" disposed the form: it is made again over the service rows now in memory.
         Dim Mansione As String = ""
         Assert.Empty(Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(),
                               Sub(F)
-                                  Mansione = DirectCast(F, FrmPosizioneEconomica).EtiNomeMansione.Text
-                                  F.Close()
+                                  Dim Posizione As FrmPosizioneEconomica = DirectCast(F, FrmPosizioneEconomica)
+                                  Mansione = Posizione.EtiNomeMansione.Text
+                                  Clic(Posizione.CmdNuovo)
+                                  Posizione.CmbPosizioneEconomica.Focus()
+                                  Posizione.CmbPosizioneEconomica.SelectedIndex = 1
+                                  Digita(Posizione.TxtImportoPosizione, "1200")
+                                  Digita(Posizione.MtxtDataIniziale, "01/09/2016")
+                                  Clic(Posizione.CmdSalva)
+                                  ' "aGgiorna" spreads each amount up to the next position.
+                                  Clic(Posizione.CmdAggiorna)
+                                  Sparsi = String.Join(" ", DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTJ004' And DataInizio > #1/1/2010#", "DataInizio").Select(Function(R) Year(R("DataInizio")) & ":" & R("ImportoAdPersonam")))
+                                  Clic(Posizione.CmdChiudi)
                               End Sub, "I dati sono cambiati").Where(Function(T) Not T.StartsWith("I dati sono cambiati")))
         Assert.Equal("Assistente amministrativo", Mansione)
+        ' Both positions saved, each with its amount, and spread.
+        Assert.Equal(Prima + 2, Conta("ServiziRuolo", "TSTJ004"))
+        Assert.Equal("2010:120:600 2016:121:1200", Leggi("SELECT group_concat(strftime('%Y', DataInizio) || ':' || CodiceMotivazione || ':' || ImportoAdPersonam, ' ') FROM (SELECT * FROM ServiziRuolo WHERE CodiceLavoratore = ? AND CodiceMotivazione IN (120, 121) ORDER BY DataInizio)", "TSTJ004"))
+        Assert.Equal("2010:600 2012:600 2016:1200 2020:1200 2027:1200", Sparsi)
     End Sub
 
     <Fact>
@@ -429,6 +446,7 @@ Public Class InquadramentiTests
     Private Shared Function Dialoghi(Azione As Action, Finestra As Action(Of Form), Optional No As String = Nothing) As List(Of String)
         Dim Testi As New List(Of String)
         Dim Fatti As New HashSet(Of Form)
+        Dim Errore As Exception = Nothing
         Dim Timer As New Timer With {.Interval = 100}
         Dim Scadenza As Date = Now.AddSeconds(60)
         Dim Scaduta As String = Nothing
@@ -444,7 +462,16 @@ Public Class InquadramentiTests
                                    Fatti.Add(Dialogo)
                                    Dim Campo As FieldInfo = Dialogo.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                    If Campo Is Nothing Then
-                                       Dialogo.BeginInvoke(Sub() Finestra(Dialogo))
+                                       Dialogo.BeginInvoke(Sub()
+                                                               Try
+                                                                   Finestra(Dialogo)
+                                                               Catch ex As Exception
+                                                                   ' A step that fails leaves its window open: closed (hidden if it can't), the test ends.
+                                                                   Errore = ex
+                                                                   Dialogo.Close()
+                                                                   If Dialogo.Visible Then Dialogo.Hide()
+                                                               End Try
+                                                           End Sub)
                                    Else
                                        Dim Testo As String = CStr(Campo.GetValue(Dialogo)).Trim
                                        Testi.Add(Testo)
@@ -458,6 +485,7 @@ Public Class InquadramentiTests
             Timer.Dispose()
         End Try
         If Scaduta IsNot Nothing Then Throw New TimeoutException(Scaduta & " non si chiude")
+        If Errore IsNot Nothing Then Throw Errore
         Return Testi
     End Function
 
