@@ -15,7 +15,9 @@ Public Class FrmPosizioneEconomica
     Private Sub CmdChiudi_Click(sender As Object, e As EventArgs) Handles CmdChiudi.Click
 #Enable Warning IDE1006 ' Stili di denominazione
         ' Close raises FormClosed, which may offer to save pending changes before Dispose.
+        If BdsPosizione.Position >= 0 AndAlso BdsPosizione.Current.IsNew Then BdsPosizione.CancelEdit() ' the empty row of "Nuovo" is neither checked nor saved
         Close()
+        BdsPosizione.DataSource = Nothing ' under Mono Dispose leaves this form's list and grid on the table's shared view
         Dispose()
     End Sub
     Private Sub InizializzaBinding()
@@ -204,6 +206,7 @@ Public Class FrmPosizioneEconomica
         Dim _CodiceDipende = DatiAnagrafe.CodiceDipende
         Dim RigaFiltro As DataRowView
         For Each RigaFiltro In BdsPosizione
+            If RigaFiltro.IsNew Then Continue For ' the empty row of "Nuovo" has nothing to spread
             Dim DataInizio As Date = RigaFiltro.Item("DataInizio")
             Dim Importo As Decimal = RigaFiltro.Item("ImportoAdPersonam")
             Dim CodiceMot As Integer = RigaFiltro.Item("CodiceMotivazione")

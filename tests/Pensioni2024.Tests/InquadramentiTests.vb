@@ -379,7 +379,7 @@ Public Class InquadramentiTests
                      DirectCast(F, FrmImmissioneRuolo).CmdInserisci.PerformClick()
                      F.Close()
                  End Sub)
-        Dim Prima As Integer = Conta("ServiziRuolo", "TSTJ004"), Rifiutata As Integer = 0, Sparsi As String = ""
+        Dim Prima As Integer = Conta("ServiziRuolo", "TSTJ004"), Rifiutata As Integer = 0
         Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdPosizioniEconomicheATA.PerformClick(),
             Sub(F)
                 Dim Posizione As FrmPosizioneEconomica = DirectCast(F, FrmPosizioneEconomica)
@@ -409,16 +409,19 @@ Public Class InquadramentiTests
                                   Digita(Posizione.TxtImportoPosizione, "1200")
                                   Digita(Posizione.MtxtDataIniziale, "01/09/2016")
                                   Clic(Posizione.CmdSalva)
-                                  ' "aGgiorna" spreads each amount up to the next position.
+                                  ' "aGgiorna" spreads each amount up to the next position, with the empty row of "Nuovo" pending.
+                                  Clic(Posizione.CmdNuovo)
                                   Clic(Posizione.CmdAggiorna)
-                                  Sparsi = String.Join(" ", DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'TSTJ004' And DataInizio > #1/1/2010#", "DataInizio").Select(Function(R) Year(R("DataInizio")) & ":" & R("ImportoAdPersonam")))
                                   Clic(Posizione.CmdChiudi)
-                              End Sub, "I dati sono cambiati").Where(Function(T) Not T.StartsWith("I dati sono cambiati")))
+                              End Sub).Where(Function(T) Not T.StartsWith("I dati sono cambiati")))
         Assert.Equal("Assistente amministrativo", Mansione)
+        ' Closed with the empty row pending, the window gives the main window back.
+        Assert.True(Base.Enabled)
         ' Both positions saved, each with its amount, and spread.
         Assert.Equal(Prima + 2, Conta("ServiziRuolo", "TSTJ004"))
         Assert.Equal("2010:120:600 2016:121:1200", Leggi("SELECT group_concat(strftime('%Y', DataInizio) || ':' || CodiceMotivazione || ':' || ImportoAdPersonam, ' ') FROM (SELECT * FROM ServiziRuolo WHERE CodiceLavoratore = ? AND CodiceMotivazione IN (120, 121) ORDER BY DataInizio)", "TSTJ004"))
-        Assert.Equal("2010:600 2012:600 2016:1200 2020:1200 2027:1200", Sparsi)
+        ' Closing saves the spread amounts, without the empty row.
+        Assert.Equal("2010:600 2012:600 2016:1200 2020:1200 2027:1200", Leggi("SELECT group_concat(strftime('%Y', DataInizio) || ':' || ImportoAdPersonam, ' ') FROM (SELECT * FROM ServiziRuolo WHERE CodiceLavoratore = ? AND DataInizio > '2010-01-01' ORDER BY DataInizio)", "TSTJ004"))
     End Sub
 
     <Fact>
