@@ -99,6 +99,13 @@ Partial Public Class FrmDirigenti_Stipendi
             EtiTotaleBase.DataBindings.Add("Text", BdsImportiStipendiDirigenti, "TotaleBase")
             EtiTotale_CompensiAccessori.DataBindings.Add("Text", BdsImportiStipendiDirigenti, "Totale_CompensiAccessori")
 
+            ' The form shows a zero optional amount as an empty box (AggiornaCaselleTesto): an empty
+            ' amount box holds no amount. Under Mono every box is validated on closing, and an empty
+            ' one that failed to parse kept the form from closing.
+            For Each Casella As TextBox In Panel3.Controls.OfType(Of TextBox)()
+                AddHandler Casella.DataBindings("Text").Parse, AddressOf ImportoVuoto
+            Next
+
             '----------------------------------------------------------------------------
             AddHandler BdsImportiStipendiDirigenti.PositionChanged, AddressOf BdsImportiStipendiDirigenti_CambiaPosizione
         Catch ex As Exception
@@ -106,6 +113,10 @@ Partial Public Class FrmDirigenti_Stipendi
             ' handler are left unset.
             MostraErrore(ex, "Inizializza collegamenti", "")
         End Try
+    End Sub
+
+    Private Sub ImportoVuoto(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 
     Private Sub FrmStipendiDirigenti_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

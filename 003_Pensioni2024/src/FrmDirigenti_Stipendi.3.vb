@@ -275,8 +275,7 @@ Partial Public Class FrmDirigenti_Stipendi
 
         MsgBar("Salva dati", 1)
         Try
-            ' Under Mono the currency shown never reaches the row from its label: it is written here.
-            If BdsImportiStipendiDirigenti.Count > 0 Then BdsImportiStipendiDirigenti.Current("CodiceValuta") = C_Stip.CodiceValuta
+            If BdsImportiStipendiDirigenti.Count > 0 Then ScriviValoriMostrati()
             ' EndEdit pushes the row being edited into the DataSet so Update includes it.
             BdsImportiStipendiDirigenti.EndEdit()
             CnPensDip.Open()
@@ -290,6 +289,17 @@ Partial Public Class FrmDirigenti_Stipendi
         MsgBar("", 0)
     End Sub
 
+    ''' <summary>
+    ''' Under Mono EndEdit takes no value from the boxes and the label: the currency and the
+    ''' amounts shown, typed or proposed by the form, are written into the current row here.
+    ''' </summary>
+    Private Sub ScriviValoriMostrati()
+        BdsImportiStipendiDirigenti.Current("CodiceValuta") = C_Stip.CodiceValuta
+        For Each Casella As TextBox In Panel3.Controls.OfType(Of TextBox)()
+            Casella.DataBindings("Text").WriteValue()
+        Next
+    End Sub
+
     Friend Sub BdsImportiStipendiDirigenti_CambiaPosizione(ByVal sender As Object, ByVal e As System.EventArgs)
         'Occorre fare così perchè il textbox che è legato al contratto, spesso dà problemi
         Try
@@ -299,6 +309,9 @@ Partial Public Class FrmDirigenti_Stipendi
             If BdsImportiStipendiDirigenti.Current.ISNEW = True Then
                 BdsImportiStipendiDirigenti.Current("CodiceLavoratore") = DatiAnagrafe.CodiceDipende
                 AggiornaCaselleTesto(True)
+                ' Under Mono the bindings refresh the boxes from the row after this handler: the amounts
+                ' just shown are written into the new row first.
+                ScriviValoriMostrati()
             Else
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("StipendioBase")) = False Then C_Stip.StipendioBase = BdsImportiStipendiDirigenti.Current("StipendioBase") Else C_Stip.StipendioBase = 0
                 If IsDBNull(BdsImportiStipendiDirigenti.Current("Vacanza")) = False Then C_Stip.Vacanza = BdsImportiStipendiDirigenti.Current("Vacanza") Else C_Stip.Vacanza = 0

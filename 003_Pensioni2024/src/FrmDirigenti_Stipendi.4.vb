@@ -147,8 +147,7 @@ Partial Public Class FrmDirigenti_Stipendi
             If VB.IsDBNull(BdsImportiStipendiDirigenti.Current("CodiceLavoratore")) = True Then
                 BdsImportiStipendiDirigenti.Current("CodiceLavoratore") = VbAvvioPensione.DatiAnagrafe.CodiceDipende
             End If
-            ' Under Mono the currency shown never reaches the row from its label: it is written here.
-            BdsImportiStipendiDirigenti.Current("CodiceValuta") = C_Stip.CodiceValuta
+            ScriviValoriMostrati()
             'Se il codice lavoratore è diverso da qullo del Dipendente è un errore....
             If (BdsImportiStipendiDirigenti.Current("CodiceLavoratore") <> VbAvvioPensione.DatiAnagrafe.CodiceDipende) _
                 Or (VbAvvioPensione.DatiAnagrafe.CodiceDipende = "") Then

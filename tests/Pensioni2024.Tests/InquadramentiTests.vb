@@ -277,8 +277,7 @@ Public Class InquadramentiTests
                 If TypeOf F Is FrmDirigenti_Stipendi Then
                     Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
                     Esito("Inizio") = Paga.EtiDataInizioCarrieraDirigente.Text
-                    ' The form opens on a month of the start year: March is picked. Every amount box
-                    ' is filled: under Mono an empty one fails validation and keeps the form from closing.
+                    ' The form opens on a month of the start year: March is picked.
                     Paga.CmbMeseStipendio.Focus()
                     Paga.CmbMeseStipendio.SelectedIndex = 2
                     Esito("Valuta") = Paga.EtiCodiceValuta.Text & " " & Paga.EtiDataInizioCarrieraDirigente.Text
@@ -329,31 +328,69 @@ Public Class InquadramentiTests
         Assert.Equal(" Settembre", Esito("Nuovo"))
         Assert.Equal(2, DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ003'").Length)
 
-        ' Another manager: "Nuovo" on the empty month the form opens with keeps it and starts the next.
+        ' Another manager, from 01/09/2009. "Chiudi" at once, answered "No", closes the form with the
+        ' optional amounts empty as the form shows them.
         Nuovo("TSTJ001", "Neri", "01/09/1995", 13)
         Dialoghi(Sub() Base.MnuDirigente_DataIniziale.PerformClick(),
             Sub(F)
-                Digita(DirectCast(F, FrmDirigente_DataIniziale).MtxtDataInizioCarrieraDirigente, "01/09/2010")
+                Digita(DirectCast(F, FrmDirigente_DataIniziale).MtxtDataInizioCarrieraDirigente, "01/09/2009")
                 DirectCast(F, FrmDirigente_DataIniziale).CmdInserisci.PerformClick()
             End Sub)
-        Assert.Empty(Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(),
-                              Sub(F)
-                                  Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
-                                  Clic(Paga.CmdNuovo)
-                                  ' The new month is filled, as the form closes only with every box valid.
-                                  Digita(Paga.MTxtAnnoStipendio, "2011")
-                                  Importi(Paga, "3100")
-                                  F.Close()
-                              End Sub))
-        Dim Mese As DataRow = DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ001'", "Anno")(0)
-        Assert.Equal("2010 9 Eu", Mese("Anno") & " " & Mese("NumeroMese") & " " & Mese("CodiceValuta"))
+        Dim Domanda As String = "Dati non inseriti" & Chr(13) & "Li inserisco?"
+        Assert.Equal({Domanda}, Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(), Sub(F) Clic(DirectCast(F, FrmDirigenti_Stipendi).CmdChiudi), "Dati non"))
+        Assert.True(Base.Enabled)
+        ' Opened again: "Nuovo" on the empty month the form opens with keeps it and starts the next,
+        ' whose year is typed. November picked there: the form proposes the base pay of its tables,
+        ' and "Salva" stores what it shows, which "Inserisci" copies. "Nuovo" starts a month showing
+        ' the same amounts, January 2016 with its own base pay, which "Nuovo" keeps and "Salva"
+        ' stores; "Chiudi" after saving closes too.
+        Testi = Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(),
+            Sub(F)
+                Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
+                Clic(Paga.CmdNuovo)
+                Paga.MTxtAnnoStipendio.SelectAll()
+                Tasti(Paga.MTxtAnnoStipendio, "2009")
+                Paga.CmbMeseStipendio.Focus()
+                Paga.CmbMeseStipendio.SelectedIndex = 10
+                Esito("Proposta") = Paga.CmbMeseStipendio.Text & " " & Paga.TxtStipendioBase.Text & " " & Paga.TxtAdPersonam.Text & "."
+                Clic(Paga.CmdCalcola)
+                Esito("Totale") = Paga.EtiTotale_Complessivo.Text
+                Clic(Paga.CmdSalva)
+                Clic(Paga.CmdInserisci)
+                Clic(Paga.CmdNuovo)
+                Paga.MTxtAnnoStipendio.SelectAll()
+                Tasti(Paga.MTxtAnnoStipendio, "2016")
+                Paga.CmbMeseStipendio.Focus()
+                Paga.CmbMeseStipendio.SelectedIndex = 0
+                Esito("Nuovo") = Paga.TxtStipendioBase.Text & " " & Paga.TxtRetribuzionePosizione_Fissa.Text & " " & Paga.EtiTotale_Complessivo.Text
+                ' January kept by "Nuovo" before it is saved: a month started and dropped.
+                Clic(Paga.CmdNuovo)
+                Paga.MTxtAnnoStipendio.SelectAll()
+                Tasti(Paga.MTxtAnnoStipendio, "2010")
+                Clic(Paga.CmdAnnulla)
+                Clic(Paga.CmdSalva)
+                Clic(Paga.CmdChiudi)
+            End Sub, "Dati non")
+        ' The other amounts are those of the last month entered (Bruni's), which a new month proposes;
+        ' the optional ones stay empty.
+        Assert.Equal("Novembre 3331,61 .", Esito("Proposta"))
+        Assert.Equal("5.551,61", Esito("Totale"))
+        Assert.Equal("3347,61 1000 5.567,61", Esito("Nuovo"))
+        Assert.Equal({Domanda}, Testi)
+        Assert.True(Base.Enabled)
+        Assert.Equal("3331.61 1000 ", CStr(Leggi("SELECT StipendioBase || ' ' || RetribuzionePosizione_Fissa || ' ' || IFNULL(AdPersonam, '') FROM CompensiMensiliDirigenti WHERE Anno = 2009 AND NumeroMese = 11 AND CodiceLavoratore = ?", "TSTJ001")))
+        Assert.Equal(3351.61D, CDec(Leggi("SELECT Stipendio FROM CompensiMensiliTotali WHERE Anno = 2009 AND NumeroMese = 11 AND CodiceLavoratore = ?", "TSTJ001")))
+        Assert.Equal("3347.61 1000", CStr(Leggi("SELECT StipendioBase || ' ' || RetribuzionePosizione_Fissa FROM CompensiMensiliDirigenti WHERE Anno = 2016 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ001")))
+        Dim Mese As DataRow = DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ001'", "Anno, NumeroMese")(0)
+        Assert.Equal("2009 9 Eu", Mese("Anno") & " " & Mese("NumeroMese") & " " & Mese("CodiceValuta"))
     End Sub
 
     ''' <summary>
-    ''' The amounts of a manager's month typed box by box, the base pay given.
+    ''' The amounts of a manager's month typed box by box, the base pay given; the optional ones the
+    ''' form shows empty (ad personam, other items, regency, other accessory pay) are left so.
     ''' </summary>
     Private Shared Sub Importi(Paga As FrmDirigenti_Stipendi, Base As String)
-        For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori, Paga.TxtAdPersonam, Paga.TxtAltreVoci_Stipendio, Paga.TxtIndennitaReggenza, Paga.TxtCompensiAccessori_Altri}.Zip({Base, "20", "500", "1000", "800", "300", "100", "0", "0", "0", "0"}, Function(C, V) New With {C, V})
+        For Each Importo In {Paga.TxtStipendioBase, Paga.TxtVacanza, Paga.TxtContingenza, Paga.TxtRetribuzionePosizione_Fissa, Paga.TxtRetribuzionePosizione_Variabile, Paga.TxtRetribuzioneRisultato, Paga.TxtCompensiAccessori}.Zip({Base, "20", "500", "1000", "800", "300", "100"}, Function(C, V) New With {C, V})
             Digita(Importo.C, Importo.V)
         Next
     End Sub
