@@ -71,6 +71,7 @@ Public Class FrmEmolumenti
 
             '-----------------Prepariamo la colonna per i nomi dei Mesi ------------------
             Dim CmCombo As New DataGridViewComboBoxColumn
+            CmCombo.CellTemplate = New CellaMese
 
             ' The combo shows NomeMese from DatiMesi but stores NumeroMese in the row, the same
             ' field the hidden NumeroMese text column is bound to.
@@ -117,6 +118,20 @@ Public Class FrmEmolumenti
             MostraErrore(ex, "Apre Form Emolumenti", "InizializzaBinding")
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The month combo's cell. Mono's DataGridViewComboBoxCell parses the month's name shown as the
+    ''' number itself ("Marzo is not a valid value for Int32") and raises no CellParsing, so only the
+    ''' starting month 1 was ever stored: the name is looked up in the combo's list here.
+    ''' </summary>
+    Private Class CellaMese
+        Inherits DataGridViewComboBoxCell
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle,
+                                                      formattedValueTypeConverter As System.ComponentModel.TypeConverter,
+                                                      valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            Return CType(DataSource, DataTable).Select(DisplayMember & " = '" & formattedValue & "'")(0)(ValueMember)
+        End Function
+    End Class
 
     Private Sub FrmStipendiAnno_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '' -----------------------------Memorizza il codice dipende,salva la data di pensione
@@ -377,6 +392,9 @@ Public Class FrmEmolumenti
                 MostraErrore(ex, "Evento Showing", "GrdCompensiMensili_EditingControlShowing")
             End Try
         End If
+        ' Mono's combo editor opens on the list's shared position (the first month or the last one
+        ' picked), not on the row's month, and leaving the cell stores the month shown.
+        If GrdCompensiMensili.CurrentCell.ColumnIndex = 2 Then CType(e.Control, ComboBox).SelectedValue = GrdCompensiMensili.CurrentCell.Value
     End Sub
 
 

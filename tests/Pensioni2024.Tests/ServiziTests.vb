@@ -226,7 +226,8 @@ Public Class ServiziTests
         Dim Tabella As DataTable = DsArcPensDip.CompensiMensiliTotali
         Dim Totali As New List(Of String)
         Dim Totale As Func(Of String) = Function() CStr(Leggi("SELECT IFNULL(group_concat(NumeroMese || ':' || Anno || ':' || Stipendio || ':' || CodiceMotivazione, ' '), '') FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002"))
-        Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
+        ' No message box in the form: the deletion's question is answered inside.
+        Assert.Empty(Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
                  Sub(F)
                      Dim Emolumenti As FrmEmolumenti = CType(F, FrmEmolumenti)
                      Dim Griglia As DataGridView = CType(F.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
@@ -236,19 +237,29 @@ Public Class ServiziTests
                                                                    Griglia.EditingControl.Text = Testo
                                                                    Griglia.EndEdit()
                                                                End Sub
-                     ' January typed into the grid's new row, February after "Aggiungi nuovo".
+                     ' The month picked in the list of the combo's editor; moving to the next cell ends the edit.
+                     Dim Mese As Action(Of String) = Sub(Nome)
+                                                         Griglia.CurrentCell = Griglia.CurrentRow.Cells("NomeMese")
+                                                         Griglia.BeginEdit(True)
+                                                         Dim Elenco As ComboBox = CType(Griglia.EditingControl, ComboBox)
+                                                         Elenco.SelectedIndex = Elenco.FindStringExact(Nome)
+                                                     End Sub
+                     ' February typed into the grid's new row, March after "Aggiungi nuovo".
                      Griglia.Focus()
                      Griglia.CurrentCell = Griglia.Rows(Griglia.NewRowIndex).Cells("Anno")
                      Scrivi("Anno", "2024")
+                     Mese("Febbraio")
                      Scrivi("Stipendio", "2000")
                      Emolumenti.BindingNavigatorAddNewItem.PerformClick()
                      Scrivi("Anno", "2024")
-                     Griglia.CurrentCell = Griglia.CurrentRow.Cells("NomeMese")
-                     Griglia.CurrentCell.Value = 2
+                     Mese("Marzo")
                      Scrivi("Stipendio", "2100")
                      Clic(Emolumenti.CmdSalva)
                      Totali.Add(Totale())
-                     ' February picked by its row, then deleted after the question.
+                     ' February's month opened in the editor and left as it is stays February.
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("NomeMese")
+                     Griglia.BeginEdit(True)
+                     ' March picked by its row, then deleted after the question.
                      Griglia.Focus()
                      Griglia.CurrentCell = Griglia.Rows(1).Cells("Stipendio")
                      Griglia.Rows(1).Selected = True
@@ -256,11 +267,11 @@ Public Class ServiziTests
                      Totali.AddRange(Rispondi(Sub() Clic(Emolumenti.CmdElimina)))
                      Totali.Add(Totale())
                      Risposta = DialogResult.No
-                 End Sub)
+                 End Sub))
         ' A month already there is refused by the table's key.
-        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 1)))
+        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 2)))
         Assert.IsType(Of ConstraintException)(Doppio)
-        Assert.Equal({"1:2024:2000:100 2:2024:2100:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "1:2024:2000:100"}, Totali)
+        Assert.Equal({"2:2024:2000:100 3:2024:2100:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "2:2024:2000:100"}, Totali)
     End Sub
 
     <Fact>
