@@ -241,6 +241,20 @@ Public Class FrmEmolumenti
         End Try
 
     End Sub
+    ' Mono's grid writes the year (1) or month (2) straight into a saved row, and one that moved the
+    ' row in the sorted view had the grid rebuild its rows while it was still ending the edit and
+    ' moving to the cell clicked: the grid now hears of it once it is done. A new row moves only
+    ' when it is left.
+    Private Sub GrdCompensiMensili_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles GrdCompensiMensili.CellValidating
+        If e.ColumnIndex > 2 OrElse DvCompensiMensiliTotali(e.RowIndex).IsNew Then Exit Sub
+        BdsCompensiMensiliTotali.RaiseListChangedEvents = False
+        BeginInvoke(New MethodInvoker(AddressOf RiordinaGriglia))
+    End Sub
+    ' A month refused by the table's key leaves its editor open: rebuilding would commit it again.
+    Private Sub RiordinaGriglia()
+        BdsCompensiMensiliTotali.RaiseListChangedEvents = True
+        If Not GrdCompensiMensili.IsCurrentCellInEditMode Then BdsCompensiMensiliTotali.ResetBindings(False)
+    End Sub
     Private Sub GrdCompensiMensili_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles GrdCompensiMensili.RowValidated
         Try
             If GrdCompensiMensili.Focused = False Then Exit Sub

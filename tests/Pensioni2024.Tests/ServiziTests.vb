@@ -259,19 +259,27 @@ Public Class ServiziTests
                      ' February's month opened in the editor and left as it is stays February.
                      Griglia.CurrentCell = Griglia.Rows(0).Cells("NomeMese")
                      Griglia.BeginEdit(True)
+                     ' February moved to April, after March: stored on its row and saved; the grid shows the
+                     ' new order once the click is over.
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Mese("Aprile")
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Application.DoEvents()
+                     Clic(Emolumenti.CmdSalva)
+                     Totali.Add(Totale())
                      ' March picked by its row, then deleted after the question.
                      Griglia.Focus()
-                     Griglia.CurrentCell = Griglia.Rows(1).Cells("Stipendio")
-                     Griglia.Rows(1).Selected = True
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Griglia.Rows(0).Selected = True
                      Risposta = DialogResult.Yes
                      Totali.AddRange(Rispondi(Sub() Clic(Emolumenti.CmdElimina)))
                      Totali.Add(Totale())
                      Risposta = DialogResult.No
                  End Sub))
         ' A month already there is refused by the table's key.
-        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 2)))
+        Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 4)))
         Assert.IsType(Of ConstraintException)(Doppio)
-        Assert.Equal({"2:2024:2000:100 3:2024:2100:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "2:2024:2000:100"}, Totali)
+        Assert.Equal({"2:2024:2000:100 3:2024:2100:100", "3:2024:2100:100 4:2024:2000:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "4:2024:2000:100"}, Totali)
     End Sub
 
     <Fact>
