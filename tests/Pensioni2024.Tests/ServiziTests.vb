@@ -226,8 +226,9 @@ Public Class ServiziTests
         Dim Tabella As DataTable = DsArcPensDip.CompensiMensiliTotali
         Dim Totali As New List(Of String)
         Dim Totale As Func(Of String) = Function() CStr(Leggi("SELECT IFNULL(group_concat(NumeroMese || ':' || Anno || ':' || Stipendio || ':' || CodiceMotivazione, ' '), '') FROM CompensiMensiliTotali WHERE CodiceLavoratore = ?", "TSTK002"))
-        ' No message box in the form: the deletion's question is answered inside.
-        Assert.Empty(Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
+        ' The form's only message box is the refusal of the month entered twice; the deletion's
+        ' question is answered inside.
+        Totali.AddRange(Rispondi(Sub() Base.MnuEmolumenti.PerformClick(),
                  Sub(F)
                      Dim Emolumenti As FrmEmolumenti = CType(F, FrmEmolumenti)
                      Dim Griglia As DataGridView = CType(F.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
@@ -267,10 +268,24 @@ Public Class ServiziTests
                      Application.DoEvents()
                      Clic(Emolumenti.CmdSalva)
                      Totali.Add(Totale())
+                     ' March made April too is refused by the table's key; Esc puts March back.
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Mese("Aprile")
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Application.DoEvents()
+                     Griglia.CancelEdit()
+                     Totali.Add(Griglia.Rows(0).Cells("NomeMese").Value & " " & Griglia.Rows(0).ErrorText)
+                     ' March's year typed as 2025: stored on its row alone, which then comes after April.
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Anno")
+                     Scrivi("Anno", "2025")
+                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
+                     Application.DoEvents()
+                     Clic(Emolumenti.CmdSalva)
+                     Totali.Add(Totale())
                      ' March picked by its row, then deleted after the question.
                      Griglia.Focus()
-                     Griglia.CurrentCell = Griglia.Rows(0).Cells("Stipendio")
-                     Griglia.Rows(0).Selected = True
+                     Griglia.CurrentCell = Griglia.Rows(1).Cells("Stipendio")
+                     Griglia.Rows(1).Selected = True
                      Risposta = DialogResult.Yes
                      Totali.AddRange(Rispondi(Sub() Clic(Emolumenti.CmdElimina)))
                      Totali.Add(Totale())
@@ -279,7 +294,7 @@ Public Class ServiziTests
         ' A month already there is refused by the table's key.
         Dim Doppio As Exception = Record.Exception(Sub() Tabella.Rows.Add(Mese2024(Tabella, 4)))
         Assert.IsType(Of ConstraintException)(Doppio)
-        Assert.Equal({"2:2024:2000:100 3:2024:2100:100", "3:2024:2100:100 4:2024:2000:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "4:2024:2000:100"}, Totali)
+        Assert.Equal({"2:2024:2000:100 3:2024:2100:100", "3:2024:2100:100 4:2024:2000:100", "3 Errore: ", "4:2024:2000:100 3:2025:2100:100", "Elimino il record corrente. Impossibile annullare.   Continuo?", "4:2024:2000:100", "Errore nell'inserimento nel dataset 02"}, Totali)
     End Sub
 
     <Fact>
