@@ -1,4 +1,5 @@
 Imports System.Data
+Imports System.Globalization
 
 Public Class ClsDetrazioniLavPens
 
@@ -70,7 +71,7 @@ Public Class ClsDetrazioniLavPens
 
         ' The # literal must be written as M/dd/yyyy, because DataTable expressions read date
         ' literals in that fixed format whatever the culture.
-        Dim Sel As String = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & ImportoLordo & " and  ImportoIniziale <= " & ImportoLordo & ""
+        Dim Sel As String = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & " and  ImportoIniziale <= " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & ""
         Dim R() As DataRow
 
         R = TabDetrazioniLav.Select(Sel)
@@ -223,7 +224,7 @@ Public Class ClsDetrazioniLavPens
                     If _DetrazPensDa12000 < 713 Then
                         Return 713
                     Else
-                        Return _DetrazPensDa12000 / 12
+                        Return _DetrazPensDa12000
                     End If
 
                 Case 8500 To 28000
@@ -254,7 +255,7 @@ Public Class ClsDetrazioniLavPens
                     If _DetrazPensDa12000 < 690 Then
                         Return 690
                     Else
-                        Return _DetrazPensDa12000 / 12
+                        Return _DetrazPensDa12000
                     End If
 
                 Case 15000 To 28000
