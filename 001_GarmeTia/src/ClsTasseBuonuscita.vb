@@ -43,10 +43,10 @@ Partial Public Class ClsTasseBuonuscita
             ImportoIrpefTFS = ImponibileIrpefBuonuscita * PercMed / 100
 
             ' The debt and the tax come off the full severance amount, not the taxable part.
-            ImportoTFSNetto = Math.Round(ImportoBuonuscita - ImportoIrpefTFS - DebitoOpera, 2)
             If ImportoIrpefTFS < 0 Then
                 ImportoIrpefTFS = 0
             End If
+            ImportoTFSNetto = Math.Round(ImportoBuonuscita - ImportoIrpefTFS - DebitoOpera, 2)
 
         Catch ex As Exception
             Return False
