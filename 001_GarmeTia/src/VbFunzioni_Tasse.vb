@@ -176,8 +176,8 @@ Module VbFunzioni_Tasse
                 CnArcIrpef.Open()
             End If
 
-            ' If one Fill fails, the later ones in the same block are skipped without notice. The
-            ' tables already filled stay.
+            ' If one Fill fails, the later ones in the same block are skipped and the error is
+            ' shown. The tables already filled stay.
             DatTab.Fill(DsIrpef, "AliquoteIrpef")
             DatTabApprev.Fill(DsIrpef, "DateIrpef")
             DatTabNoTax.Fill(DsIrpef, "NoTaxFamiglia")
@@ -187,6 +187,7 @@ Module VbFunzioni_Tasse
             DatTabApprevRegione.Fill(DsIrpef, "DateIrpefRegione")
             DatTabPensMin.Fill(DsIrpef, "PensioneMinima")
         Catch ex As Exception
+            MostraErrore_Tasse(ex, "Caricamento tabelle Irpef", "CaricaDsIrpef")
 
         Finally
             CnArcIrpef.Close()
@@ -236,6 +237,7 @@ Module VbFunzioni_Tasse
             DatTabAltriFam.Fill(DsIrpef, "DetrazioniAltriFam")
             DatTabAppRevDFamAltri.Fill(DsIrpef, "DateDetrazioniAltriFam")
         Catch ex As Exception
+            MostraErrore_Tasse(ex, "Caricamento tabelle Detrazioni", "CaricaDsIrpef")
 
         Finally
             CnArcIrpef.Close()
