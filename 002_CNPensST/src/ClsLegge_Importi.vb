@@ -100,7 +100,7 @@ L0:
         Dim Anno As Integer = 0
         Dim Liv As Integer
         Liv = LivelloStipendio(CodiceMansione)
-        If Liv = 0 Then
+        If Liv <= 0 Then
             Stato = -1
             Return 0
 
@@ -134,7 +134,7 @@ L0:
         On Error GoTo L5
 
         MessaggioErrore = ""
-        Dim Liv As Byte
+        Dim Liv As Integer
         Liv = LivelloStipendio(Mansione)
         ' Before 1 Sep 1995 the class is forced to 0, so only rows with anno <= 0 can match.
         If DataCalcolo < DateSerial(1995, 9, 1) Then
@@ -193,7 +193,7 @@ L5:
         On Error GoTo L1
 
         MessaggioErrore = ""
-        Dim Liv As Byte
+        Dim Liv As Integer
         Liv = LivelloStipendio(Mansione)
         If DataCalcolo < DateSerial(1995, 9, 1) Then
             Classe = 0
@@ -348,7 +348,7 @@ L1:
             Return 0
 
         End If
-        Dim Liv As Byte
+        Dim Liv As Integer
         Liv = LivelloStipendio(Mansione)
         Dim StringaFiltro As String
         ' Unlike ImpStipendi, rows with any year up to Anno qualify, and the row must still be
@@ -384,7 +384,7 @@ L2:
             Return 0
 
         End If
-        Dim Liv As Byte
+        Dim Liv As Integer
         Liv = LivelloStipendio(Mansione)
         Dim StringaFiltro As String
         StringaFiltro = "anno <= " & Anno & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
