@@ -399,7 +399,7 @@ Public Class ClsCalcoloRicongiunzione_Legge29
 
 
     Friend Function CalcolaRicongiunzione() As Boolean
-        Quota_A()
+        Return Quota_A()
     End Function
     Private Function Quota_A() As Boolean
         Quota_A = False
@@ -465,18 +465,20 @@ Public Class ClsCalcoloRicongiunzione_Legge29
             Dim righe As DataRow() = DsRiscatto.Percentuali_Ricongiunzione.Select(Filtro, Ordine)
 
 
-            ' If no row matches, Last throws. The message is shown, PercentualeRiserva keeps its
-            ' previous value (0 on a fresh instance), and the calculation goes on.
+            ' If no row matches, Last throws. The message is shown and the calculation stops,
+            ' returning False.
             PercentualeRiserva = righe.Last()("Percentuale")
 
         Catch ex As Exception
             EtiMsg("Impossibile trovare Percentuali riscatto", 12, MdiFrmBase)
+            Quota_A = False
+            Exit Function
         End Try
 
         PercentualiPensione.AnniDataCalcolo = AnniTotaliArrotondati
         PercentualiPensione.MesiDataCalcolo = MesiTotaliArrotondati
-        ' This local hides the field of the same name, so the field keeps its value.
-        Dim TotaleMesi As Integer = AnniRichiestiArrotondati * 12 + MesiRichiestiArrotondati
+        ' The total of requested months is stored in the field.
+        TotaleMesi = AnniRichiestiArrotondati * 12 + MesiRichiestiArrotondati
         ' Two percent per year of requested period. Example: 5 years 6 months is 66 months, so 66
         ' * 2 / 12 = 11.
         PercentualePensione = TotaleMesi * 2 / 12
