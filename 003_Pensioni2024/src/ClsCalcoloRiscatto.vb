@@ -296,9 +296,9 @@ Public Class ClsCalcoloRiscatto
                 Return CalcolaRiscatto82()
             Case "Domanda97StudioDopo96"
                 Return CalcolaRiscattoDomanda97StudioDopo96()
-            Case Is < DataOttobre82
+            Case Is < DataOttobre82.ToString
                 Return False
-            Case DataOttobre82 To DataLuglio97
+            Case DataOttobre82.ToString To DataLuglio97.ToString
                 Return False
             Case Else
                 Return False
@@ -361,6 +361,7 @@ Public Class ClsCalcoloRiscatto
         Catch ex As Exception
             Dim MessaggioErr As String = "Impossibile trovare Percneutali ricatto"
             EtiMsg(MessaggioErr, 12, MdiFrmBase)
+            Return False
         End Try
 
         PercentualiPensione.AnniDataCalcolo = AnniTotaliArrotondati
