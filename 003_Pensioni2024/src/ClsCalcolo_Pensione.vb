@@ -464,15 +464,15 @@ Public Class ClsCalcolo_Pensione
             _Perc_Riduzione_Legge95 = 0
 
             ' The early-retirement reduction is computed by pension date. From 31/12/2008 up to
-            ' 31/12/2011 it is 0. A date of exactly 31/12/2008, 31/12/2011, or from 31/12/2017 to
-            ' 1/1/2018 matches no branch and also keeps 0.
+            ' 31/12/2011 it is 0. A date of exactly 31/12/2008 or 31/12/2011 matches no branch
+            ' and also keeps 0.
             If _DataScelta < DateSerial(2008, 12, 31) Then
                 _Perc_Riduzione_Legge95 = Perc_Rid(_MesiPensione, _etaAffineAnnoPensione, _DataScelta, _FlagTipoCalcoloRid)
             ElseIf _DataScelta > DateSerial(2008, 12, 31) And _DataScelta < DateSerial(2011, 12, 31) Then
                 _Perc_Riduzione_Legge95 = 0
             ElseIf _DataScelta > DateSerial(2011, 12, 31) And _DataScelta < DateSerial(2017, 12, 31) Then
                 _Perc_Riduzione_Legge95 = Perc_Rid(_MesiPensione, _etaAffineAnnoPensione, _DataScelta, _FlagTipoCalcoloRid)
-            ElseIf _DataScelta > DateSerial(2018, 1, 1) Then
+            ElseIf _DataScelta >= DateSerial(2017, 12, 31) Then
                 _Perc_Riduzione_Legge95 = Perc_Rid(_MesiPensione, _etaAffineAnnoPensione, _DataScelta, _FlagTipoCalcoloRid)
             End If
 
@@ -564,10 +564,10 @@ Public Class ClsCalcolo_Pensione
 
                 ' Determinazione degli Importi della QUOTA A
                 ImpPensQuotaA = ImpPensQuotaA_0(_DataNonControll, _PercPensRet92, StipFinaleQuotaA, _PensioneQuotaA_fino_2011)
-                ' For cessation before the end of 2001, amounts are divided by 1936.27.
+                ' For cessation before the end of 2001, amounts are multiplied by 1936.27.
                 If _DataNonControll < #12/31/2001# Then
-                    ImpPensQuotaA /= 1936.27
-                    StipFinaleQuotaA /= 1936.27
+                    ImpPensQuotaA *= 1936.27
+                    StipFinaleQuotaA *= 1936.27
                 End If
 
                 PercentualeQuotaB = _PercQuotaB
@@ -662,8 +662,8 @@ Public Class ClsCalcolo_Pensione
             Dim _ImpPensioneMinimo As Decimal
 
             ' The Quota 103 cap is five times the yearly minimum. Example: a minimum of 600 gives
-            ' a cap of 3,000. The cap changes only ImpPensioneTotale, while pensioneTotaleBase
-            ' below starts again from the uncapped sum.
+            ' a cap of 3,000. The capped ImpPensioneTotale is the starting point for
+            ' pensioneTotaleBase below.
             _ImpPensioneMinimo = VBLeggeImporti.ImpMinimoPensione(DataPensione)
             _ImpPensioneMinimo *= 5
             If PensioneConQuota103 = True Then
@@ -678,15 +678,15 @@ Public Class ClsCalcolo_Pensione
 
             ' Reductions, the war-orphan increase and the survivor share are applied to this copy
             ' in that order. Reordering them changes the result.
-            pensioneTotaleBase = ImpPensioneTotale1
+            pensioneTotaleBase = ImpPensioneTotale
 
             If _Perc_Riduzione_Legge95 > 0 Then
 
                 ' Example: an annual total of 30,000 with a 3 percent reduction loses 900 a year.
                 ' That is 75 a month, which goes into ImpDetrazLegge95.
-                Dim ImpDiminuzLegge335 As Decimal = ImpPensioneTotale1 * _Perc_Riduzione_Legge95 / 100
+                Dim ImpDiminuzLegge335 As Decimal = ImpPensioneTotale * _Perc_Riduzione_Legge95 / 100
 
-                ImpBaseLegge95 = ImpPensioneTotale1 / 12 ' serve poi per il DataView PensioneProspetto
+                ImpBaseLegge95 = ImpPensioneTotale / 12 ' serve poi per il DataView PensioneProspetto
 
                 PercentualeRiduzioneLegge95 = _Perc_Riduzione_Legge95
                 ImpDetrazLegge95 = ImpDiminuzLegge335 / 12
@@ -725,9 +725,9 @@ Public Class ClsCalcolo_Pensione
             ' Calcolo dell'irpef sulla pensione 
 
             CAV_CalcoloTasse_Dll.DataCalcolo(True) = _DataScelta
-            ' The tax engine receives ImpPensioneTotale1, the sum before the Quota 103 cap, the
+            ' The tax engine receives ImpPensioneTotaleLorda, the sum after the Quota 103 cap, the
             ' reduction, the orphan increase and the survivor share.
-            CAV_CalcoloTasse_Dll.ImponibileLordo(True) = ImpPensioneTotale1
+            CAV_CalcoloTasse_Dll.ImponibileLordo(True) = ImpPensioneTotaleLorda
             CAV_CalcoloTasse_Dll.DatoConiuge = DatiAnagrafe.DatoConiuge
 
             CAV_CalcoloTasse_Dll.NumeroFigliMin3 = DatiAnagrafe.NumeroFigliMin3
@@ -761,7 +761,7 @@ Public Class ClsCalcolo_Pensione
             ' from the net amount.
             If MeseIrpefRegionale >= 2 And MeseIrpefRegionale < 12 Then
 
-                IrpefRegionaleMensile = CAV_CalcoloTasse_Dll.CalcoloIrpefRegionale(CodiceRegione.ToString, ImpPensioneTotale1, _DataCalcoloEtaTemporanea)
+                IrpefRegionaleMensile = CAV_CalcoloTasse_Dll.CalcoloIrpefRegionale(CodiceRegione.ToString, ImpPensioneTotaleLorda, _DataCalcoloEtaTemporanea)
                 ' The amount returned for the year is divided over 11 months. Example: 1,100
                 ' becomes 100 a month.
                 IrpefRegionaleMensile /= 11
@@ -827,6 +827,7 @@ Public Class ClsCalcolo_Pensione
 
         Catch ex As Exception
             MostraErrore(ex, "00", "CalcoloPensione_Normale")
+            Return False
         End Try
         Return True
 
@@ -1057,9 +1058,9 @@ Public Class ClsCalcolo_Pensione
         ' the name, the value is a count of months. Example: 36 months gives 1/1/1993, and 18
         ' months gives 1/7/1994.
         DataContributivo = DateAdd("m", -AnniContributivo, CDate(#12/31/1995#).AddDays(1))
-        ' The first salary row must fall before the window start, otherwise no figurative montante
+        ' The first salary row must fall no later than the window start, otherwise no figurative montante
         ' is built. The caller treats -1, like any value of 0 or below, as a failure.
-        If DataContributivo <= DateSerial(VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Rows(0).Item("Anno"), VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Rows(0).Item("Mese"), 1) Then
+        If DataContributivo < DateSerial(VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Rows(0).Item("Anno"), VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Rows(0).Item("Mese"), 1) Then
 
             MsgBox("Data Inizio Stipendi troppo recente - Non è stato calcolato il montante figurativo", MsgBoxStyle.Critical, "Calcolo montante contributivo")
             Return -1
@@ -1214,11 +1215,11 @@ Public Class ClsCalcolo_Pensione
         ImpMontanteContributivoFigurativo95_Riepilogo = _SommaPrecedenteMontante
         Exit Function
 
-' Any error is shown and execution resumes at the next statement, so the function carries on with
-' whatever values it had.
+' Any error is shown and the function returns -1, which the caller treats as a failure.
 chk:
         ShowError()
-        Resume Next
+        ImpMontanteContributivoFigurativo95_Riepilogo = -1
+        Exit Function
 
     End Function
     ''' <summary>
@@ -1886,7 +1887,7 @@ chk:
             Dim ImpMensileTecnico As Decimal
 
             ' Determinazione dell'importo tecnico 
-            ImpMensileTecnico = _TotaleAnnoConMaggiore18 * _CoeffAnno * _CoeffAnno * _CoeffRivalutazione
+            ImpMensileTecnico = _TotaleAnnoConMaggiore18 * _CoeffAnno * _CoeffRivalutazione
             MyRow("StipendioRivalutato") = ImpMensileTecnico
             Dim _SommaStipendioAnno As Decimal
             _SommaStipendioAnno = ImpMensileTecnico * _MyRowArrayAnno.Length
@@ -2116,7 +2117,7 @@ chk:
                 IndiceIstatRival = IndiceIstatAnno
             End If
 
-            CoeffRivalutazione = IndiceIstatFinale / IndiceIstatAnno
+            CoeffRivalutazione = IndiceIstatFinale / IndiceIstatRival
             MyRow("IndiceIstatAnno") = IndiceIstatRival
             MyRow("IndiceIstatIniziale") = IndiceIstatFinale
             MyRow("CoefRivalutazione") = CoeffRivalutazione
@@ -2399,7 +2400,7 @@ chk:
             Return False
         End If
 
-        AnniPensione95 = _MesiTotaliPensione95 \ 30
+        AnniPensione95 = _MesiTotaliPensione95 \ 12
 
         AnniEta = MesiEta \ 12
         MesiEtaResto = MesiEta Mod 12
