@@ -217,6 +217,7 @@ Public Class ClsDatiFormAnagrafe
         Set(value As String)
             _AnnoPensione = Convert.ToInt16(value)
             _DataPensione = DateSerial(_AnnoPensione, _MesePensione, 1)
+            If _DataPensione <= _DataImmissioneEconomica Then _DataPensione = DataErrata
             ' Same order as in MesePensione. When month and year are both set with recalculation,
             ' the first call works with the other part still holding its previous value.
             If EffettuaRicalcolo Then
@@ -428,9 +429,10 @@ Public Class ClsDatiFormAnagrafe
             _DataCessazioneCalcolata = _DataPensione.AddDays(-1) 'la cessazione si verifica il giorno prima della pensione
         Else
             _DataPensione = DataErrata
+            _DataCessazioneCalcolata = DataErrata
         End If
         ' A cessation on or before the economic hire date is rejected. If the pension date is not
-        ' valid, the previous calculated value is what gets tested here.
+        ' valid, the calculated cessation is cleared as well.
         If _DataCessazioneCalcolata <= _DataImmissioneEconomica Then
             _DatoErrore = "La data di fine servizio sembra errata"
             _DataCessazioneCalcolata = DataErrata
@@ -477,9 +479,9 @@ Public Class ClsDatiFormAnagrafe
         ' A cessation on or before 31/12/2011 returns 80 exactly. That includes the 1/1/1900 error
         ' date, so an unknown cessation never raises the percentage.
         If _DataCessazioneLavoro > #12/31/2011# Then
-            ' Worked example: a man ending work in 2024 needs 525 months, so Fascia2 = 525+480 =
-            ' 1005 and the result is 80 + 1005/6 = 80 + 167.5 = 247.5.
-            Dim Fascia2 As Integer = TotMesi + (12 * 40)
+            ' Worked example: a man ending work in 2024 needs 525 months, so Fascia2 = 525-480 =
+            ' 45 and the result is 80 + 45/6 = 80 + 7.5 = 87.5.
+            Dim Fascia2 As Integer = TotMesi - (12 * 40)
             Dim Percentuale As Single = 1 / 6 'al massimo permessoper cui l'ultimo inserito non viene calcolato
             Fascia1 += Math.Round(Percentuale * Fascia2, 2)
         End If
@@ -589,7 +591,7 @@ Public Class ClsDatiFormAnagrafe
                     Data = DateAdd("m", 804, _DataNascita)
                 ElseIf DateAdd("m", 807, _DataNascita) <= #12/31/2022# Then
                     Data = DateAdd("m", 807, _DataNascita)
-                ElseIf DateAdd("m", 809, _DataNascita) <= #12/31/2024# Then
+                ElseIf DateAdd("m", 810, _DataNascita) <= #12/31/2024# Then
                     Data = DateAdd("m", 810, _DataNascita)
                 ElseIf DateAdd("m", 813, _DataNascita) <= #12/31/2026# Then
                     Data = DateAdd("m", 813, _DataNascita)
