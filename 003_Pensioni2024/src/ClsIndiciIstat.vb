@@ -587,7 +587,7 @@ Public Class ClsIndiciIstat
 	Friend Function RivalutaCoefficiente() As Single
 		Dim AnnoIniziale As Integer = _AnnoIniziale
 		Dim AnnoFinale As Integer = _AnnoFinale
-		Dim Condizione As String = "AnnoBase > " & AnnoIniziale
+		Dim Condizione As String = "AnnoBase > " & AnnoIniziale & " And AnnoBase < " & AnnoFinale
 		Dim ArrayRighe() As System.Data.DataRow = TabellaRaccordi.Select(Condizione)
 		Dim Coefficiente As Single = 1
 
@@ -640,16 +640,16 @@ Public Class ClsIndiciIstat
 
 		Dim _Anno As Integer = _Annoin
 
-		' Rebuilds the revalued table from _Annoin when it differs from the stored start year; the
-		' call at the end goes back to the stored one.
-		If _Annoin <> _AnnoIniziale Then
-			RivalutaIstat(_Annoin)
-		End If
-
 		'Ritorna Falso se l'annofin in una data quota B è minore dell'anno 
 		'della decorrenza
 		If _AnnoFin < _Anno Then
 			Return False
+		End If
+
+		' Rebuilds the revalued table from _Annoin when it differs from the stored start year; the
+		' call at the end goes back to the stored one.
+		If _Annoin <> _AnnoIniziale Then
+			RivalutaIstat(_Annoin)
 		End If
 
 		' Every ratio uses the year before _AnnoFin as numerator; this is -1 if that year has no
@@ -730,13 +730,15 @@ Public Class ClsIndiciIstat
 				Dato = Riga("IndiceINPS")
 
 				' A -1 INPS marker (years outside 1993 to 2019) sends the search to earlier years,
-				' one at a time, until a value of 1 or more.
+				' one at a time, until a value of 1 or more or a year with no row.
 				If Dato < 0 Then
 					Dim j As Integer = 1
 					Do
 						Dim RigaPrecedente As System.Data.DataRow = TabellaIstatRivalutato.Rows.Find(_Anno - j)
-						If Not IsNothing(Riga) Then
+						If Not IsNothing(RigaPrecedente) Then
 							Dato = RigaPrecedente("IndiceINPS")
+						Else
+							Exit Do
 						End If
 						j += 1
 					Loop Until Dato >= 1
@@ -755,7 +757,7 @@ Public Class ClsIndiciIstat
 		Dim Coeff_anno, Coeff_Calc As Single
 		Dim Indice_Finale As Single
 		Dim _UsaIndice1 As Integer = 2
-		If _UsaIndiciINPS = True Then _UsaIndice1 = 1
+		If _UsaIndiciINPS = True Then _UsaIndice1 = 3
 
 		If _AnnoFinale < Anno Then Return False
 		' Month 0 asks Indice_Istat for column 13 of the year before _AnnoFinale.
