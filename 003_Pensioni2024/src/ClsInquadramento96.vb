@@ -292,6 +292,7 @@ Public Class ClsInquadramento96
                 Dim ClasseStipendio95 As String
                 Dim DataProssimoCambio95 As Date
                 Dim ScattiFunzione As Integer
+                Dim AnniStipendioFunzione As Integer
                 Dim AnniFunzioneEcon As Integer
                 Dim MesiCambioFunzione As Integer
                 Dim Opzione As Integer
@@ -302,7 +303,7 @@ Public Class ClsInquadramento96
                 ' Days are counted on a 30-day month. For example, 151 months gives 4530 days.
                 GiorniGiuridici95 = MesiComplessivi * 30
                 GiorniEconomici95 = MesiComplessivi95 * 30
-                GiorniGiuridiciFunzione = MesiComplessivi * 30
+                GiorniGiuridiciFunzione = MesiComplessiviMansioneSuperiore * 30
                 GiorniEconomiciFunzione = MesiComplessivi95 * 30
                 ClasseStipendio96 = 0
                 ClasseStipendio95 = ""
@@ -310,7 +311,7 @@ Public Class ClsInquadramento96
                 ' Both calls are given the same ClasseStipendio95, DataProssimoCambio95 and
                 ' Opzione variables, so whatever the first call leaves there is what the second
                 ' call receives. Classe95 below is read only after the second call.
-                CalcolaPosizStipGiorni(#12/31/1995#, GiorniGiuridiciFunzione, GiorniEconomiciFunzione, MansioneStipendio95, _AnniFunzione, ClasseStipendio95, ScattiFunzione, AnniFunzioneEcon, MesiCambioFunzione, DataProssimoCambio95, Opzione)
+                CalcolaPosizStipGiorni(#12/31/1995#, GiorniGiuridiciFunzione, GiorniEconomiciFunzione, MansioneStipendio95, AnniStipendioFunzione, ClasseStipendio95, ScattiFunzione, AnniFunzioneEcon, MesiCambioFunzione, DataProssimoCambio95, Opzione)
                 CalcolaPosizStipGiorni(#12/31/1995#, GiorniGiuridici95, GiorniEconomici95, Mansione, AnniStipendio95, ClasseStipendio95, ScattiStipendio95, MesiCambioGiuridico, MesiCambioEconomico, DataProssimoCambio95, Opzione)
                 Classe95 = ClasseStipendio95
                 Anni95 = AnniStipendio95
@@ -401,7 +402,7 @@ Public Class ClsInquadramento96
                 psk = ""
                 ValoreAdPersona = ImpAdPersona(#12/31/1995#, 0)
                 Stipendio95Senza = ImpStipendi(AnniStipendio95, Mansione, #12/31/1995#) + ImpAumentiStip(#12/31/1995#, Mansione, CByte(ScattiStipendio95), 1)
-                Funzione95 = ImpFunzione(AnniFunzione, MansioneStipendio95, #12/31/1995#) + ImpAumentiFunz(#12/31/1995#, MansioneStipendio95, CByte(ScattiFunzione))
+                Funzione95 = ImpFunzione(AnniStipendioFunzione, MansioneStipendio95, #12/31/1995#) + ImpAumentiFunz(#12/31/1995#, MansioneStipendio95, CByte(ScattiFunzione))
                 'Aumento
                 AumentiContratto95 = VacanzAumento(#12/31/1995#, AnniStipendio95, Mansione, psk)
                 '=========STIPENDIO TOTALE 31.12.1995=======
@@ -484,15 +485,18 @@ Public Class ClsInquadramento96
                 ' From here on it holds CInt of the months divided by 12, and CInt rounds halves
                 ' to even: 150/12 = 12.5 gives 12, while 162/12 = 13.5 gives 14.
                 AnniA = CInt(MesiGiuridiciA / 12)
-                MesiMaturatiA = MesiDifferenza - AnniStipendio95 * 12
+                MesiMaturatiA = MesiComplessivi - AnniStipendio95 * 12
                 MesiComplessiviA = (AnniA - AnniStipendio95) * 12
                 If MesiMaturatiA > MesiComplessiviA Then
                     MesiMaturatiA = MesiMaturatiA - MesiComplessiviA
                 End If
                 ' The two 18s cancel, so RateoA = IncrementoA × MesiMaturatiA / MesiComplessiviA.
-                ' For example, 360000 × 8 / 24 = 120000. If MesiComplessiviA is 0, the Double
-                ' division gives Infinity or NaN and CDec throws OverflowException.
-                RateoA = CDec(18 * CDbl(IncrementoA) * CDbl(MesiMaturatiA) / CDbl(MesiComplessiviA * 18))
+                ' For example, 360000 × 8 / 24 = 120000. If MesiComplessiviA is 0, the rateo
+                ' stays 0.
+                RateoA = 0
+                If MesiComplessiviA > 0 Then
+                    RateoA = CDec(18 * CDbl(IncrementoA) * CDbl(MesiMaturatiA) / CDbl(MesiComplessiviA * 18))
+                End If
                 ' DateAdd clamps the day to the end of the month. For example, MesiCambioEconomico
                 ' = 5 adds 4 months to 31.12.1995 and gives 30.4.1996, not 31.4.
                 DataCambioA = DateAdd("m", MesiCambioEconomico - 1, #12/31/1995#)
@@ -584,7 +588,9 @@ Public Class ClsInquadramento96
                             IncrementoCalc97 = IncrementoB - IncrementoA
                             MesiComplessiviCalc97 = CInt(MesiComplessiviA)
                             MesiMaturatiCalc97 = MesiMaturatiB
-                            RateoCalc97 = CDec(18 * CDbl(IncrementoCalc97) * MesiMaturatiCalc97 / (MesiComplessiviCalc97 * 12))
+                            If MesiComplessiviCalc97 > 0 Then
+                                RateoCalc97 = CDec(18 * CDbl(IncrementoCalc97) * MesiMaturatiCalc97 / (MesiComplessiviCalc97 * 12))
+                            End If
                         End If
                     ElseIf DataCambioA > DateSerial(1996, 12, 31) And DataCambioA <= DateSerial(1997, 12, 31) Then
                         RateoCalc97 = RateoA
@@ -703,6 +709,12 @@ Public Class ClsInquadramento96
         MesiMaturati96 = ValoreErrato
         MesiComplessivi96 = ValoreErrato
         Rateo96Annuale = ValoreErrato
+        Incremento97 = ValoreErrato
+        MesiMaturati97 = ValoreErrato
+        MesiComplessivi97 = ValoreErrato
+        Rateo97Annuale = ValoreErrato
+        ImportoAdPersona9601 = ValoreErrato
+        ImportoAdPersona97 = ValoreErrato
     End Sub
 
 End Class
