@@ -225,9 +225,8 @@ Public Class ClsInquadramentoDSGA
 
         Rel4Livello = GiorniGiuridici
 
-        ' Written with False so the store does not start this calculation again. Years are folded
-        ' into MesiEconomici: 2 years and 3 months give 27.
-        MesiEconomici(False) = AnniEconomici * 12 + MesiEconomici
+        ' Years are folded into the economic months passed on: 2 years and 3 months give 27.
+        Dim MesiEconomiciTot As Integer = AnniEconomici * 12 + MesiEconomici
 
         ' Cleared first, so any early exit leaves the table with no row rather than an earlier
         ' one.
@@ -237,7 +236,7 @@ Public Class ClsInquadramentoDSGA
         Dim Riga As DataRow
 
         Riga = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").NewRow()
-        InquadramentoDSGA_2000(Rel3Livello, Rel4Livello, MesiEconomici, Giorni, Rel1Livello, Rel2Livello,
+        InquadramentoDSGA_2000(Rel3Livello, Rel4Livello, MesiEconomiciTot, Giorni, Rel1Livello, Rel2Livello,
                                 DECORRENZA, Riga)
 
         Return True
@@ -342,7 +341,7 @@ Public Class ClsInquadramentoDSGA
 
         ' Time is handed to the class lookup in 30-day months: 45 months are 1350 days.
         _GiorniRuolo = MesiMancantiCambio * 30
-        GiorniEconomici(False) = MesiEconomici * 30
+        GiorniEconomici(False) = _MesiEconomici * 30
 
         ClasseSuccessiva = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
 
@@ -423,7 +422,7 @@ Public Class ClsInquadramentoDSGA
         AnnMaturat = 0
         ' Zeroed so the search starts from the lowest class with no seniority.
         MesiMancantiCambio = 0
-        MesiEconomici(False) = 0
+        GiorniEconomici(False) = 0
         _GiorniRuolo = 0
         ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, DolceVecchio, TipoCarriera, "")
         ' Walks up one class at a time until the next class pays more than StipTotAssegn. The cap
@@ -431,11 +430,11 @@ Public Class ClsInquadramentoDSGA
         ' 0.
         Do Until StipSupDir > StipTotAssegn Or ClasseDirInf >= 35
             StipSupDir = VBLeggeImporti.ImpStipendi(TipoCarriera, _MansioneNuova, DataDecorDsgaNew)
-            StipSupDir = StipSupDir + VBLeggeImporti.VacanzAumento(DataDecorDsgaNew, ClasseDirInf, _MansioneNuova, "AuNo")
+            StipSupDir = StipSupDir + VBLeggeImporti.VacanzAumento(DataDecorDsgaNew, TipoCarriera, _MansioneNuova, "AuNo")
 
             If StipSupDir > StipTotAssegn Then
                 StipInfDir = VBLeggeImporti.ImpStipendi(ClasseDirInf, _MansioneNuova, DataDecorDsgaNew)
-                StipInfDir = StipInfDir + VBLeggeImporti.VacanzAumento(DataDecorDsgaNew, AnnMaturat, _MansioneNuova, "AuNo")
+                StipInfDir = StipInfDir + VBLeggeImporti.VacanzAumento(DataDecorDsgaNew, ClasseDirInf, _MansioneNuova, "AuNo")
                 Exit Do
             Else
 
@@ -444,7 +443,7 @@ Public Class ClsInquadramentoDSGA
                 MesiMancantiCambio = TipoCarriera * 12 + 10
                 _GiorniRuolo = MesiMancantiCambio * 30
 
-                ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
+                ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, DolceVecchio, TipoCarriera, "")
 
             End If
         Loop
@@ -519,7 +518,7 @@ Public Class ClsInquadramentoDSGA
         If GiorniTot > 15 Then
             MesiMancantiCambio = MesiMancantiCambio + 1
         End If
-        MesiEconomici(False) = 0
+        GiorniEconomici(False) = 0
         _GiorniRuolo = MesiMancantiCambio * 30
         ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
 
