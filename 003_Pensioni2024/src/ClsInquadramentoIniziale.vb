@@ -441,15 +441,15 @@ Public Class ClsInquadramentoIniziale
 
             CalcDiffDate(_DataImmissioneGiuridica, _DataConfermaInRuolo, Anni, Mesi, Giorni, False)
 
-            ' 2013 is left out of the months of service. Which correction applies depends on which
-            ' of the two dates falls in 2013. For example, immission in September 2013 with
+            ' 2013 is left out of the months of service. Which correction applies depends on where
+            ' the two dates fall relative to 2013. For example, immission in September 2013 with
             ' confirmation in September 2014 and a gap of 1 year 0 months gives Mesi = 0 - (12 -
             ' 8) = -4, so 360 - 120 = 240 days.
             If _DataImmissioneGiuridica.Year = 2013 Then
                 Mesi = Mesi - (12 - (_DataConfermaInRuolo.Month - 1))
             ElseIf _DataConfermaInRuolo.Year = 2013 Then
                 Mesi = Mesi - (_DataImmissioneGiuridica.Month - 1)
-            ElseIf _DataImmissioneGiuridica.Year < 2013 And _DataConfermaInRuolo.Year = 2013 Then
+            ElseIf _DataImmissioneGiuridica.Year < 2013 And _DataConfermaInRuolo.Year > 2013 Then
                 Mesi = Mesi - 12
             End If
             ' The count uses 30-day months and 360-day years, and any leftover day rounds the
