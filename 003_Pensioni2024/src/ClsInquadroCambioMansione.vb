@@ -438,14 +438,14 @@ Public Class ClsInquadroCambioMansione
         'inserisce nell'anno successivo 15/11/2014
         '05/03/2014
         If _GiorniGiuridici > 15 Then
-            _MesiGiuridici = _MesiGiuridici + 1
+            Mesi = Mesi + 1
         End If
 
         Ang = AnniEconomici * 12 + Ang
 
         '05/03/2014
         If _GiorniEconomici > 15 Then
-            _MesiEconomici = _MesiEconomici + 1
+            Ang = Ang + 1
         End If
 
         max_mesi = Mesi + Ang
@@ -461,9 +461,9 @@ Public Class ClsInquadroCambioMansione
             mesi1 = mesi1 + 1
         End If
 
-        data_varstipendio = Datascatto
-        ClassePrecedente = CodiceMansionePrecedente
-        classedaassegnare = CodiceMansioneSuccessiva
+        data_varstipendio = _DataCalcolo
+        ClassePrecedente = _MansioneVecchia
+        classedaassegnare = _MansioneNuova
         ClasseNuova = 0
 
         If data_varstipendio < #12/31/1995# Then
@@ -551,13 +551,12 @@ Public Class ClsInquadroCambioMansione
 
         Return True
 
-' Resume Next carries on at the statement after the one that failed. This means the function can
-' still reach Return True after an error has been shown.
+' After the error has been shown the function returns False.
 err_frmCalcoloTemporizzazione:
         Select Case Err
             Case Else
                 VBGenerali.ShowError()
-                Resume Next
+                Return False
         End Select
 
     End Function
