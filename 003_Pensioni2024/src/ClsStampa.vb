@@ -193,6 +193,7 @@ Public Class ClsStampa
             VBGenerali.MostraErrore(ex, ex.StackTrace, "")
             Return False
         Catch ex As Exception
+            DatoErrore = ex.Message
             Return False
         End Try
 
@@ -764,6 +765,7 @@ Public Class ClsStampa
 
 
             e.Graphics.DrawString("Pagina n." & NumPagina, FontCorpo, Brushes.Black, PosiXFin, PosiYFin)
+            FontCorpo.Dispose()
 
             ' With 60 grid rows, page 1 starts at row 0 (0 + 25 < 60, go on) and page 2 at row 26
             ' (26 + 25 < 60). Page 3 starts at row 52 (52 + 25 >= 60, last page). The step is
