@@ -126,7 +126,8 @@ Partial Public Class ClsStampaCorpoReporter
             ' fixed layout fills 1 to 27, then the three item loops take pairs 28 to 45, 46 to 53
             ' and 54 to 67, so L_DatiStampa needs at least 68 elements. With too few, the fixed
             ' part fails and the method returns False. Inside the item loops the inner Try
-            ' swallows the error and the remaining rows are not placed.
+            ' passes the error on, so the method also returns False, except in the reduction
+            ' loop: there it swallows it, as an empty reduction slot holds nulls.
             Dim Rigacor As Integer = 1
             Dim YCor As Double
             '********************************************************************************************************************************************
@@ -556,9 +557,8 @@ Partial Public Class ClsStampaCorpoReporter
                     Rigacor += 1
                     Dim ValoreNumerico As Decimal
                     ' A missing column or a DBNull value throws here after Rigacor has already
-                    ' moved on once. That entry keeps its reset text, and every later pair shifts
-                    ' by one entry. Positions stay right because each entry gets its own PosiX and
-                    ' PosiY.
+                    ' moved on once. The error is passed on to the outer Catch, which reports it
+                    ' and returns False.
                     ValoreNumerico = StipendioMensile01(NomeCampo(Indice))
                     L_DatiStampa(Rigacor).Testo = ValoreNumerico.ToString("N2")
                     L_DatiStampa(Rigacor).PosiY = YSTIPENDIO + Indice * YPASSODRIGORE
@@ -575,7 +575,7 @@ Partial Public Class ClsStampaCorpoReporter
                     L_DatiStampa(Rigacor).Larghezza = DimCor
 
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Next
 
@@ -672,7 +672,7 @@ Partial Public Class ClsStampaCorpoReporter
                     L_DatiStampa(Rigacor).Larghezza = DimCor
 
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Next
 
