@@ -153,6 +153,7 @@ Partial Public Class ClsStampaCorpoReporter
 
             Catch EX As Exception
                 VBGenerali.MostraErrore(EX)
+                Exit Do
             End Try
 
         Loop
@@ -606,6 +607,10 @@ Partial Public Class ClsStampaCorpoReporter
         Catch ex As Exception
             MostraErrore(ex)
             Return False
+        Finally
+            FonteTesto.Dispose()
+            FonteTestoSpecifico.Dispose()
+            Penna.Dispose()
         End Try
 
         Return True
