@@ -285,7 +285,6 @@ Partial Public Class ClsStampaCorpoReporter
                 .PosiX = OrigX(Ik)
                 .PosiY = PosiYrigaStampa
             End With
-            IndiceRigaStampa = IndiceRigaStampa + 1
 
         Next
 
@@ -340,7 +339,7 @@ Partial Public Class ClsStampaCorpoReporter
                             .PosiY = PosiYrigaStampa
                         End With
                     Catch ex As Exception
-
+                        VBGenerali.MostraErrore(ex, "Colonne" & IndiceColonna & " Riga " & IndiceRigaStampa, "")
                     End Try
 
                 Next
@@ -458,7 +457,7 @@ Partial Public Class ClsStampaCorpoReporter
                             With DatiStampa(IndiceRigaStampa, IndiceColonna)
                                 ' FormattedValue gives the text as the grid displays it, so the
                                 ' grid's formatting carries onto paper.
-                                .Testo = Colonna.FormattedValue.ToString
+                                .Testo = Convert.ToString(Colonna.FormattedValue)
                                 .Nome = IndiceColonna.ToString
                                 .Font = Font8
                                 .Coloretesto = Brushes.Black
