@@ -202,7 +202,7 @@ Partial Public Class ClsStampaCorpoReporter
 
         PosizioneIniziale = PuntoAltoAreaStampa.X
 
-        Dim LarghezzaPaginaStampae As Integer = -2000
+        Dim LarghezzaPaginaStampae As Integer = DatiGriglia.Rows.Count + 1
         Dim DatiStampaColonne(ColonneStamp) As VbStampaFunzioni.TipoDatiStampa
         Dim PosX(ColonneStamp) As Integer
         Dim Larghezza(ColonneStamp) As Integer
@@ -282,6 +282,9 @@ Partial Public Class ClsStampaCorpoReporter
         ' Header cells are drawn on the page immediately, unlike the data cells, which are only
         ' stored in DatiStampa. This loop stops at ColonneStamp - 1.
         For Cont1 = 1 To ColonneStamp - 1
+            DatiStampaColonne(Cont1).Nome = NomeColonneTesto(Cont1 - 1)
+            DatiStampaColonne(Cont1).Testo = NomeColonneTestoInt(Cont1 - 1)
+            DatiStampaColonne(Cont1).Larghezza = Larghezza(Cont1)
             With DatiStampaRighe
                 .Nome = DatiStampaColonne(Cont1).Nome
                 .Testo = DatiStampaColonne(Cont1).Testo
@@ -327,7 +330,7 @@ Partial Public Class ClsStampaCorpoReporter
         Dim PosXX As Integer
         Dim dgvc As DataGridViewCell
         Dim AllineaTesto As StringAlignment
-        Dim DXX As DataTable
+        Dim DXX As DataTable = TryCast(DatiGriglia.DataSource, DataTable)
         Dim CampoDbl As Double
 
         Try
@@ -609,28 +612,16 @@ Partial Public Class ClsStampaCorpoReporter
                                 AllineaTesto = StringAlignment.Center
 
                             Case 4
-                                ' If CBool throws, for example on DBNull, the empty catch swallows
+                                ' If CStr throws, for example on DBNull, the empty catch swallows
                                 ' it. That cell then gets neither text nor the layout fields
                                 ' below.
-                                Dim v1 As Boolean = CBool(DataGridViewRow1.Item(NomeColonneTestoInt(ColonnaCorrente)))
-
-                                If v1 Then
-                                    DatiStampa(ColonnaCorrente, RigaStamp).Testo = "SI"
-                                Else
-                                    DatiStampa(ColonnaCorrente, RigaStamp).Testo = "N"
-                                End If
+                                DatiStampa(ColonnaCorrente, RigaStamp).Testo = CStr(DataGridViewRow1.Item(NomeColonneTestoInt(ColonnaCorrente)))
 
 
                                 AllineaTesto = StringAlignment.Center
 
                             Case 5
-                                Dim v2 As Boolean = CBool(DataGridViewRow1.Item(NomeColonneTestoInt(ColonnaCorrente)))
-
-                                If v2 Then
-                                    DatiStampa(ColonnaCorrente, RigaStamp).Testo = "SI"
-                                Else
-                                    DatiStampa(ColonnaCorrente, RigaStamp).Testo = "N"
-                                End If
+                                DatiStampa(ColonnaCorrente, RigaStamp).Testo = CStr(DataGridViewRow1.Item(NomeColonneTestoInt(ColonnaCorrente)))
 
 
                                 AllineaTesto = StringAlignment.Center
