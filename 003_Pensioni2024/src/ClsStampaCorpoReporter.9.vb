@@ -328,10 +328,12 @@ Public Class StampaDataGridView
         SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
         For Each col As DataGridViewColumn In DataGridView.Columns
             Dim HeaderCell As New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, col.HeaderCell.Size.Width, col.HeaderCell.Size.Height)
-            gr.Graphics.FillRectangle(New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), HeaderCell)
-            gr.Graphics.DrawRectangle(New Pen(DataGridView.GridColor), HeaderCell)
-            Dim str As String = col.HeaderText
-            gr.Graphics.DrawString(str, FontIntestazione, New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor), HeaderCell, SF)
+            Using PennelloSfondo As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), PennaGriglia As New Pen(DataGridView.GridColor), PennelloTesto As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor)
+                gr.Graphics.FillRectangle(PennelloSfondo, HeaderCell)
+                gr.Graphics.DrawRectangle(PennaGriglia, HeaderCell)
+                Dim str As String = col.HeaderText
+                gr.Graphics.DrawString(str, FontIntestazione, PennelloTesto, HeaderCell, SF)
+            End Using
             CurrentOrigin = New Point(CurrentOrigin.X + col.HeaderCell.Size.Width, CurrentOrigin.Y)
         Next
         CurrentOrigin = New Point(Origin.X, CurrentOrigin.Y + DataGridView.ColumnHeadersHeight)
@@ -412,8 +414,10 @@ Public Class StampaDataGridView
                     CellBackColor = cell.Style.BackColor
                 End If
 
-                gr.FillRectangle(New SolidBrush(CellBackColor), CellRect)
-                gr.DrawRectangle(New Pen(DataGridView.GridColor), CellRect)
+                Using PennelloSfondo As New SolidBrush(CellBackColor), PennaGriglia As New Pen(DataGridView.GridColor)
+                    gr.FillRectangle(PennelloSfondo, CellRect)
+                    gr.DrawRectangle(PennaGriglia, CellRect)
+                End Using
 
                 Dim CellFont As Font = DataGridView.DefaultCellStyle.Font
                 If col.DefaultCellStyle.Font IsNot Nothing Then
@@ -444,7 +448,9 @@ Public Class StampaDataGridView
                 SF.Trimming = StringTrimming.EllipsisCharacter
                 SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
                 Dim str As String = cell.FormattedValue.ToString()
-                gr.DrawString(str, CellFont, New SolidBrush(CellFore), CellRect, SF)
+                Using PennelloTesto As New SolidBrush(CellFore)
+                    gr.DrawString(str, CellFont, PennelloTesto, CellRect, SF)
+                End Using
                 CurrentOrigin = New Point(CurrentOrigin.X + cell.Size.Width, CurrentOrigin.Y)
 
             Next
@@ -463,10 +469,10 @@ Public Class StampaDataGridView
         Dim H As Integer = 0
         Dim i = RigaIniziale
 
-        y = y + DataGridView.RowHeadersWidth
-        ' The last row index is never measured. If every earlier row fits, i ends at Rows.Count -
-        ' 1 and StampaPagina still prints that last row.
-        While i < DataGridView.Rows.Count - 1
+        y = y + DataGridView.ColumnHeadersHeight
+        ' Every row is measured, the last included. If every row fits, i ends at Rows.Count - 1
+        ' and StampaPagina prints up to that last row.
+        While i < DataGridView.Rows.Count
             Dim row As DataGridViewRow = DataGridView.Rows(i)
             Dim Altezza As Integer = row.Height
             y = y + Altezza
@@ -478,6 +484,7 @@ Public Class StampaDataGridView
 
             i = i + 1
         End While
+        If i >= DataGridView.Rows.Count Then i = DataGridView.Rows.Count - 1
         ' Counts the rows after RigaIniziale, not including it. StampaPagina then prints from
         ' RigaIniziale to RigaIniziale plus this value, both ends included. Example: starting at
         ' row 0, if row 30 is the first to reach the limit, i steps back to 29, this gives 29, and
@@ -516,8 +523,10 @@ Public Class StampaDataGridView
                     CellBackColor = cell.Style.BackColor
                 End If
 
-                gr.Graphics.FillRectangle(New SolidBrush(CellBackColor), CellRect)
-                gr.Graphics.DrawRectangle(New Pen(DataGridView.GridColor), CellRect)
+                Using PennelloSfondo As New SolidBrush(CellBackColor), PennaGriglia As New Pen(DataGridView.GridColor)
+                    gr.Graphics.FillRectangle(PennelloSfondo, CellRect)
+                    gr.Graphics.DrawRectangle(PennaGriglia, CellRect)
+                End Using
 
                 Dim CellFont As Font = DataGridView.DefaultCellStyle.Font
                 If col.DefaultCellStyle.Font IsNot Nothing Then
@@ -552,7 +561,9 @@ Public Class StampaDataGridView
                 SF.Trimming = StringTrimming.EllipsisCharacter
                 SF.FormatFlags = StringFormatFlags.NoWrap Or FormatoTestoStampa
                 Dim str As String = cell.FormattedValue.ToString()
-                gr.Graphics.DrawString(str, CellFont, New SolidBrush(CellFore), CellRect, SF)
+                Using PennelloTesto As New SolidBrush(CellFore)
+                    gr.Graphics.DrawString(str, CellFont, PennelloTesto, CellRect, SF)
+                End Using
                 CurrentOrigin = New Point(CurrentOrigin.X + cell.Size.Width, CurrentOrigin.Y)
 
             Next
