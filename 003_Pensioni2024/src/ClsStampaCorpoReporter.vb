@@ -76,8 +76,15 @@ Partial Public Class ClsStampaCorpoReporter
         PosiY = PosiY + Altezza9 * 2.5
         i += 1
 
+        Dim Inizio As Integer = IndiceCor
         Try
             For Each riga In DatiGriglia.Rows
+                If riga.Index < Inizio Then Continue For
+                If riga.Index > Inizio AndAlso PosiY + Altezza9 * 1.2 > UltimaRiga Then
+                    IndiceCor = riga.Index
+                    e.HasMorePages = True
+                    Return True
+                End If
                 For c = 1 To NCol - 1
                     CelDG = riga.Cells(c)
                     ' A failure here skips only the current cell. The row still advances, so the
@@ -122,6 +129,7 @@ Partial Public Class ClsStampaCorpoReporter
                 ' The step matches RapportoAltezzaRiga 1.2, so consecutive row boxes abut.
                 PosiY = PosiY + Altezza9 * 1.2
             Next
+            IndiceCor = 0
 
         Catch ex As Exception
             MostraErrore(ex, "", "")
