@@ -72,9 +72,10 @@ Public Class ClsStampaRicostruzione
                 Select Case _Nometabella
                     Case "StampaRicostruzioneCarriera"
                         .DocumentName = DatiAnagrafe.Cognome & " " & DatiAnagrafe.Nome & " Stampa Ricostruzione Carriera"
-                        ' AddHandler runs on every call. Each further assignment of Nometabella on
-                        ' this instance therefore attaches one more handler to the same PrintPage
+                        ' The handler is detached before it is attached, so every assignment of
+                        ' Nometabella on this instance leaves exactly one handler on the PrintPage
                         ' event.
+                        RemoveHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                         AddHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                     Case Else
                         DatoErrore = "NomeTabella errata"
@@ -309,10 +310,12 @@ Public Class ClsStampaRicostruzione
 
                     End Try
                 ' Reached when a call follows page 9 with PaginaStampata already at 10. The page
-                ' this call produces stays empty, and only PaginaStampata is reset.
+                ' this call produces stays empty, and all three counters are reset.
                 Case Else
                     e.HasMorePages = False
                     PaginaStampata = 1
+                    IniziaModelloB = 1
+                    PartenzaStipendio = 0
                     Exit Sub
             End Select
 
@@ -725,7 +728,7 @@ Public Class ClsStampaRicostruzione
     ''' lands on row 2.
     ''' </summary>
     Private Function StampaInizioReportPagina2(ByRef DatiStampaInizioReport() As VbStampaFunzioni.TipoDatiStampa, ByRef Testo01 As String, ByVal Testo02 As String, ByRef e As Drawing.Printing.PrintPageEventArgs) As Boolean
-        Dim PenCorBlack As Pen = New Pen(Drawing.Color.Black, 0.05)
+        Dim PenCorBlack As Pen = PennaCor
 
         Dim Allineamentoorizz As StringAlignment = StringAlignment.Center
         Dim AllineamentoVert As StringAlignment = StringAlignment.Near
@@ -1026,11 +1029,11 @@ Public Class ClsStampaRicostruzione
 
                             Select Case ColonnaStampata
                                 Case 1 To 4
-                                    DatiStampa(ColonnaStampata, RigaStampata).Testo = row(NomeColonnaDB(ColonnaStampata))
+                                    DatiStampa(ColonnaStampata, RigaStampata).Testo = row(NomeColonnaDB(ColonnaStampata)).ToString
                                     allineamento = StringAlignment.Center
                                     DatiStampa(ColonnaStampata, RigaStampata).AllineamentoF = StringAlignment.Center
                                 Case 5
-                                    DatiStampa(ColonnaStampata, RigaStampata).Testo = row(NomeColonnaDB(ColonnaStampata))
+                                    DatiStampa(ColonnaStampata, RigaStampata).Testo = row(NomeColonnaDB(ColonnaStampata)).ToString
                                     allineamento = StringAlignment.Near
                             End Select
 
@@ -1052,6 +1055,7 @@ Public Class ClsStampaRicostruzione
                             DatiStampa(ColonnaStampata, RigaStampata).PosiX = PosizioneColonna(ColonnaStampata)
                             DatiStampa(ColonnaStampata, RigaStampata).PosiY = PosizioneVerticale
                         Catch ex As Exception
+                            MostraErrore(ex, "Colonne" & ColonnaStampata & " Riga " & RigaStampata, "")
                         End Try
 
                     Next ColonnaStampata
@@ -1847,9 +1851,8 @@ Public Class ClsStampaRicostruzione
 
         Try
             ' The range starts at IndiceCor, which is the row after the last one printed on the
-            ' previous page because the caller adds 1. If the previous page filled exactly on the
-            ' last row, this range is empty and the page carries only its headings before the
-            ' section ends.
+            ' previous page because the caller adds 1. If the table has no rows, this range is
+            ' empty and the page carries only its headings before the section ends.
             For RigaRileggere As Integer = IndiceCor To DatiTabella.Rows.Count - 1
                 Dim Riga As DataRow = DatiTabella.Rows(RigaRileggere)
 
@@ -1917,10 +1920,9 @@ Public Class ClsStampaRicostruzione
                     MostraErrore(ex, "Righe Tabella Stipendi", "")
                 End Try
 
-                ' The page-full test runs before the end-of-rows test. When it fires on the last
-                ' row, IndiceCor is that row's index rather than Rows.Count, so one more salary
-                ' page follows.
-                If PosizioneVert > StampaY Then
+                ' The page-full test is skipped on the last row, so that row is always reported
+                ' through the end-of-rows test below.
+                If PosizioneVert > StampaY AndAlso RigaRileggere < DatiTabella.Rows.Count - 1 Then
                     IndiceCor = RigaRileggere
                     Return True
                 End If
