@@ -65,6 +65,7 @@ Public Class ClsStampaRiepiloghi
                 Select Case _Nometabella
                     Case "StampaRicostruzioneCarriera"
                         .DocumentName = DatiAnagrafe.Cognome & " " & DatiAnagrafe.Nome & " Stampa Ricostruzione Carriera"
+                        RemoveHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                         AddHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
 
                     Case Else
@@ -79,7 +80,8 @@ Public Class ClsStampaRiepiloghi
 
 
         Catch ex As Exception
-            ' Exceptions return False without filling DatoErrore.
+            ' Exceptions return False and record the message in DatoErrore.
+            DatoErrore = _DatoErrore & ex.Message
             Return False
         End Try
         Return True
@@ -185,7 +187,6 @@ Public Class ClsStampaRiepiloghi
                 .PosiX = PosiColonneX(j)
                 .PosiY = Y
             End With
-            Riga += 1
         Next
         ' The header cells are two lines high (RapportoAltezzaRiga = 2), so the first data row
         ' starts two 8-point lines lower.
