@@ -55,9 +55,9 @@ Public Class ClsTFR
             Return False
         End If
 
-        ' Rejects equal start and end dates, a start before legal entry, and a start year before
-        ' 1970.
-        If Date.Compare(MyDataInizio, MyDataFine) = 0 Then
+        ' Rejects a start date equal to or later than the end date, a start before legal entry,
+        ' and a start year before 1970.
+        If Date.Compare(MyDataInizio, MyDataFine) >= 0 Then
             VBGenerali.MsgBar("ERRORE:  Date errate, calcolo TFR non effettuato", 0)
             Return False
         End If
@@ -157,6 +157,10 @@ Public Class ClsTFR
             If KAnno = MyDataInizio.Year Then
                 PrimoGiorno = MyDataInizio
                 DataSelezione = "Anno = " & KAnno & " and mese >= " & PrimoGiorno.Month & ""
+                If KAnno = MyDataFine.Year Then
+                    UltimoGiorno = MyDataFine
+                    DataSelezione &= "  and Mese <= " & UltimoGiorno.Month & ""
+                End If
             ElseIf KAnno = MyDataFine.Year Then
                 UltimoGiorno = MyDataFine
                 DataSelezione = "Anno = " & KAnno & "  and Mese <= " & UltimoGiorno.Month & ""
