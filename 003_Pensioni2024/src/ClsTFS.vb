@@ -89,9 +89,10 @@ Public Class ClsTFS
         FiltroDataStipendio = "Anno = " & DataTFS.Year & " and mese =" & DataTFS.Month & ""
         Dim qDett() As DataRow = Tab_ImportiStipendiMensili.Select(FiltroDataStipendio)
 
-        ' Stops only when both lookups are empty. qDett(0) is read for any date after 1995 and,
+        ' Stops when both lookups are empty or qDett is empty. qDett(0) is read for any date after 1995 and,
         ' for the IIS, before 1 July 2003; qWRiep(0) is read only up to 31 December 1995.
         If qWRiep.Length = 0 And qDett.Length = 0 Then Return False
+        If qDett.Length = 0 Then Return False
 
         '--  Importo della I.I.S.
         Dim ContingenzaMensile As Decimal = 0
@@ -116,7 +117,7 @@ Public Class ClsTFS
         MesiPrerruoloRiscattati = VbCarriera.MesiPreruoloBuon()
         ' Assigning the Double result to Integer rounds half to even: 30 - 18 / 12 = 28.5 becomes
         ' 28.
-        Dim AnniRuolo As Integer = AnniValidi - MesiPrerruoloRiscattati / 12
+        AnniRuolo = AnniValidi - MesiPrerruoloRiscattati / 12
 
 
         ' 80% of the annual base plus 80% of 60% of the IIS, scaled by 13/12. A base of 24,000 and
@@ -175,7 +176,7 @@ L0:
             End If
 
             Dim Riga As DataRow
-            Riga = Tab_TFS.NewRow
+            Riga = TabellaDatiTFS.NewRow
             Riga("CodiceDipende") = VbAvvioPensione.DatiAnagrafe.CodiceDipende
             With Riga
                 .Item("DataTFS") = VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataCalcoloTFS
@@ -194,8 +195,8 @@ L0:
                 .Item("BuonuscitaLorda") = ImpBuonuscitaLorda
             End With
             ' Marking the result as recorded here makes a second call return at the flag check.
-            VbAvvioPensione.FlagCalcolaBuonuscita = 1
             TabellaDatiTFS.Rows.Add(Riga)
+            VbAvvioPensione.FlagCalcolaBuonuscita = 1
 
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Aggiorna tabella TFS", "")
