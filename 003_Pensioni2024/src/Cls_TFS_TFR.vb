@@ -103,8 +103,8 @@ Public Class Cls_TFS_TFR
             Return False
         End If
         ' AUT picks the scheme from the role date: from 1 January 2001 it runs only the TFR and
-        ' sets the flag to 1, earlier dates run only the TFS. TFS returns False, and TFR returns
-        ' False only when its start date is missing.
+        ' sets the flag to 1, earlier dates run only the TFS. TFS and TFR run their own
+        ' calculation, and TFR returns False only when its start date is missing.
         Select Case TipoCalcoloTFS_TFR
             Case "AUT"
                 If DataImmissioneGiuridica >= DateSerial(2001, 1, 1) Then
@@ -121,13 +121,14 @@ Public Class Cls_TFS_TFR
             Case "TFS"
                 Dim callDeep As String = "Calcola solo TFS - TFR non calcolato"
                 VBGenerali.MsgBar(callDeep, 0)
-                Return False
+                C_TFS.CalcolaTFS()
             Case "TFR"
                 If VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR = DataErrata Then
                     Dim callDeep As String = "Manca la data di inizio calcolo TFR"
                     VBGenerali.MsgBar(callDeep, 0)
                     Return False
                 End If
+                C_TFR.CalcolaIlTFR()
 
         End Select
         Return True
@@ -190,13 +191,13 @@ Public Class Cls_TFS_TFR
 
         ' DataTable expressions read #...# literals as month/day/year, so the date is written in
         ' that order whatever the user's culture.
-        Dim RiferimentoDataTFS As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy") & "#"
+        Dim RiferimentoDataTFS As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim RDRiepilogoImpStipendi As DataRow() = VbAvvioPensione.DsRiepilogoStipendi.RiepilogoImportiStipendi.Select(RiferimentoDataTFS)
         Dim RiferimentoImportiMensili As String = "Anno = " & DataTFS.Year & " and mese =" & DataTFS.Month & ""
         Dim RDTotaliStipendio() As DataRow = VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Select(RiferimentoImportiMensili)
 
-        ' This returns False only when both selections are empty.
-        If RDRiepilogoImpStipendi.Length = 0 And RDTotaliStipendio.Length = 0 Then Return False
+        ' This returns False when the monthly selection is empty.
+        If RDTotaliStipendio.Length = 0 Then Return False
 
         Dim RDRDatiCalcoli As DataRow = RDTotaliStipendio(0)
 
@@ -311,12 +312,12 @@ Errore_:
         Else
             Datafinerapporto = VbAvvioPensione.DsCalcoli.DatiCalcolati.Rows(0).Item("Datacorrente")
         End If
-        Dim RiferimentoDataTFS As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy") & "#"
+        Dim RiferimentoDataTFS As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim RDRiepilogoImpStipendi As DataRow() = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Select(RiferimentoDataTFS)
         Dim RiferimentoImportiMensili As String = "Anno = " & DataTFS.Year & " and mese =" & DataTFS.Month & ""
         Dim RDTotaliStipendio() As DataRow = VbAvvioPensione.DsCalcoli.ImportiStipendiMensili.Select(RiferimentoImportiMensili)
 
-        If RDRiepilogoImpStipendi.Length = 0 And RDTotaliStipendio.Length = 0 Then Return False
+        If RDTotaliStipendio.Length = 0 Or (RDRiepilogoImpStipendi.Length = 0 And DataTFS <= #12/31/1995#) Then Return False
 
         Dim RDRDatiCalcoli As DataRow = RDTotaliStipendio(0)
 
@@ -332,9 +333,9 @@ Errore_:
         ' For dates after 1995 the amount comes from the monthly row for the TFS month and year.
         ' Earlier dates use the summary row matched on the exact TFS date.
         If DataTFS > #12/31/1995# Then
-            StipendioBase = RDRDatiCalcoli.Item("Totale") - StipendioIIS
+            StipendioBase = RDRDatiCalcoli.Item("Totale") - StipendioIIS / 12
         Else
-            StipendioBase = RDRiepilogoImpStipendi(0).Item("Totale") - StipendioIIS
+            StipendioBase = RDRiepilogoImpStipendi(0).Item("Totale") - StipendioIIS / 12
         End If
         ' This figure is yearly despite its name. 2000 a month gives 24000.
         Dim StipendioMensileBase As Decimal = StipendioBase * 12
@@ -342,7 +343,7 @@ Errore_:
         Dim MesiPreruoloUsati As Integer
         MesiPreruoloUsati = VbCarriera.MesiPreruoloBuon()
 
-        Dim AnniRuolo As Integer = Anni - (MesiPreruoloUsati / 12)
+        AnniRuolo = Anni - (MesiPreruoloUsati / 12)
         Dim ImpStipendioUtileConIIS As Decimal = ((StipendioMensileBase * 0.8) + (StipendioIIS * 0.6 * 0.8)) * 13 / 12
         Dim TotaleLordo As Decimal = (ImpStipendioUtileConIIS * CDec(Anni)) / 12
         Dim TotaleLordoRuolo As Decimal = (ImpStipendioUtileConIIS * CDec(AnniRuolo)) / 12
@@ -366,7 +367,7 @@ Errore_:
         Select Case Err.Number
         End Select
         Dim Errore As String = "Errore # " & Str(Err.Number) & " generato da " & Err.Source & Chr(13) & Err.Description
-        Resume Next
+        Return False
     End Function
     Friend Function CalcolaIlTFR() As Boolean
         ' ***************************
@@ -512,6 +513,10 @@ Errore_:
             If Anni = DtInizioTf.Year Then
                 DataInizio = DtInizioTf
                 WstrFiltro = "Anno = " & Anni & " and mese >= " & DataInizio.Month & ""
+                If Anni = DataTfr.Year Then
+                    DataFine = DataTfr
+                    WstrFiltro = WstrFiltro & "  and Mese <= " & DataFine.Month & ""
+                End If
             ElseIf Anni = DataTfr.Year Then
                 DataFine = DataTfr
                 WstrFiltro = "Anno = " & Anni & "  and Mese <= " & DataFine.Month & ""
@@ -561,12 +566,13 @@ Errore_:
     Friend Function AggiornaTabellaTFS(ByRef TabellaDatiTFS As DataTable) As Boolean
         Try
 
-            ' With flag 0 a message is shown but the row is still written. With flag 1 nothing is
+            ' With flag 0 or 1 a message is shown and nothing is
             ' written. Setting 1 after writing means a second call adds no further row until a new
             ' TFS run sets 2.
             If VbAvvioPensione.FlagCalcolaBuonuscita = 0 Then
                 Dim Messaggio As String = "La buonuscita non è stata calcolata, calcolo solo TFR"
                 VBGenerali.MsgBar(Messaggio, 0)
+                Return True
             ElseIf VbAvvioPensione.FlagCalcolaBuonuscita = 1 Then
                 Dim Messaggio As String = "La buonuscita non è stata calcolata, calcolo solo TFR"
                 VBGenerali.MsgBar(Messaggio, 0)
@@ -646,7 +652,7 @@ Errore_:
             R.Item("C_ImportoTFsNetto") = VbAvvioPensione.DsResoconti.TFS.Rows(0).Item("ImportoNettoBuon")
             R.Item("ImportoTotaleTFS_TFR_Netto") = VbAvvioPensione.DsResoconti.TFS.Rows(0).Item("ImportoNettoBuon")
 
-        ElseIf VbAvvioPensione.DsResoconti.TFS.Rows.Count = 0 Or VbAvvioPensione.DsResoconti.TFR.Rows.Count > 0 Then
+        ElseIf VbAvvioPensione.DsResoconti.TFS.Rows.Count = 0 And VbAvvioPensione.DsResoconti.TFR.Rows.Count > 0 Then
             If VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("DataTFR") > DataErrata Then R.Item("C_DataTFR") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("DataTFR")
             R.Item("AnniTFS_TFR") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("AnniTFR")
             R.Item("C_ImportoTFrNetto") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("ImportoTotaleNetto")
@@ -655,7 +661,7 @@ Errore_:
         ElseIf VbAvvioPensione.DsResoconti.TFS.Rows.Count > 0 And VbAvvioPensione.DsResoconti.TFR.Rows.Count > 0 Then
             If VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("DataTFR") > DataErrata Then R.Item("C_DataTFR") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("DataTFR")
             R.Item("C_ImportoTFRNetto") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("ImportoTotaleNetto")
-            R.Item("ImportoTotaleTFS_TFR_Netto") = VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("ImportoTotaleTFS_TFR_Netto")
+            R.Item("ImportoTotaleTFS_TFR_Netto") = VbAvvioPensione.DsResoconti.TFS.Rows(0).Item("ImportoNettoBuon") + VbAvvioPensione.DsResoconti.TFR.Rows(0).Item("ImportoTotaleNetto")
 
         End If
 
@@ -812,7 +818,7 @@ Errore_:
                 RDCalcoloTFS.Item("PERCirpefbuon") = PercIIrpefBuon
                 RDCalcoloTFS.Item("ImportoIrpefBuon") = ImpIrpefBuon
 
-                RDCalcoloTFS.Item("ImportoEsente") = EsenteMM
+                RDCalcoloTFS.Item("ImportoEsente") = Math.Round(EsenteMM, 2)
                 RDCalcoloTFS.Item("Importoriduzione") = ImpRiduzione
                 RDCalcoloTFS.Item("ImportoNettoBuon") = ImpTFSNetto
                 RDCalcoloTFS.Item("ImportoTotaleNetto_TFR_TFS") = ImpTFSNetto
