@@ -285,6 +285,7 @@ Public Class CslTabellaDatiUtiliPensione
 
         AnniPensione_FineAnnoPensione = 0
         MesiPensione_FineAnnoPensione = 0
+        GiorniPensione_FineAnnoPensione = 0
 
         AnniPensioneConCumulo_DataPensione = 0
         MesiPensioneConCumulo_DataPensione = 0
@@ -816,7 +817,7 @@ Public Class CslTabellaDatiUtiliPensione
             ElseIf VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < New Date(2011, 12, 31) And Not VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
 
                 VbAvvioPensione.DatiAnagrafe.DataInizioContributivo = VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro
-                VbAvvioPensione.DatiAnagrafe.DataInizioContributivo.AddYears(10)
+                VbAvvioPensione.DatiAnagrafe.DataInizioContributivo = VbAvvioPensione.DatiAnagrafe.DataInizioContributivo.AddYears(10)
             ElseIf VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
 
 
