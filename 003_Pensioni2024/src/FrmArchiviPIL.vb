@@ -30,6 +30,7 @@ Public Class FrmArchiviPIL
             ' Commits the cell still being edited, so its value reaches the table before Update
             ' reads the changed rows.
             GrdIndiciPIL.EndEdit()
+            Me.BindingContext(DvIndice).EndCurrentEdit()
             Call VbAvvioPensione.CnStipendi.Open()
             DaIndice.Update(VbAvvioPensione.DsStipendi, "IndicePIL")
             VbAvvioPensione.DsStipendi.Tables("IndicePIL").AcceptChanges()
