@@ -46,6 +46,7 @@ Public Class FrmArchiviRipristina
                 VbAvvioPensione.DaCompensiMensiliDirigenti.Update(VbAvvioPensione.DsArcPensDip, "CompensiMensiliDirigenti")
             Catch ex As Exception
                 MostraErrore(ex, "Errore in salvataggio Servizi", "")
+                Exit Sub
             End Try
         Catch ex As Exception
 
@@ -77,6 +78,7 @@ Public Class FrmArchiviRipristina
         Dim FiltroPerScelta As String = ""
         ' Both buttons share this handler and are told apart by control name.
         If sender.name = "CmdScegli" Then
+            If AnagrafeBindingSource.Current Is Nothing Then Exit Sub
             CodiceDipende = AnagrafeBindingSource.Current("CodiceLavoratore")
             FiltroPerScelta = "Codicelavoratore like '" & CodiceDipende & "'"
             CmdRipristina.Enabled = False
@@ -185,10 +187,10 @@ Public Class FrmArchiviRipristina
                                 RigaAna.Item("AnnoCalcoloStipendio") = DataStipendio.Year.ToString
                                 RigaAna.Item("MeseCalcoloStipendio") = DataStipendio.Month.ToString
                             Else
-                                RigaAna.Item("AnnoCalcoloStipendio") = DataPensione.Year.ToString
+                                RigaAna.Item("AnnoCalcoloStipendio") = DataPensione.AddMonths(-1).Year.ToString
                                 ' The salary month is taken from one month before DataPensione, so
-                                ' a pension in March 2024 gives "2"; the year is copied from
-                                ' DataPensione unchanged.
+                                ' a pension in March 2024 gives "2"; the year is taken from that
+                                ' same earlier month.
                                 RigaAna.Item("MeseCalcoloStipendio") = DataPensione.AddMonths(-1).Month.ToString
 
                             End If
@@ -307,14 +309,19 @@ Public Class FrmArchiviRipristina
                     VbAvvioPensione.DaServiziPreRuolo.Update(VbAvvioPensione.DsArcPensDip, "ServiziPreRuolo")
                 Catch ex As Exception
                     MostraErrore(ex, "Errore in salvataggio Servizi", "")
+                    Exit Sub
                 End Try
                 Try
                     VbAvvioPensione.DaCompensiMensiliTotali.Update(VbAvvioPensione.DsArcPensDip, "CompensiMensiliTotali")
                 Catch ex As Exception
+                    MostraErrore(ex, "Errore in salvataggio Compensi", "")
+                    Exit Sub
                 End Try
                 Try
                     VbAvvioPensione.DaCompensiMensiliDirigenti.Update(VbAvvioPensione.DsArcPensDip, "CompensiMensiliDirigenti")
                 Catch ex As Exception
+                    MostraErrore(ex, "Errore in salvataggio Compensi", "")
+                    Exit Sub
                 End Try
                 ' The restore buttons come back only after the Anagrafe update succeeds.
                 CmdScegli.Enabled = True
