@@ -104,13 +104,16 @@ Public Class FrmCalcoloRiscattoDal97
             Select Case sender.name
                 Case "MtxtDataPresentazioneDomanda"
                     C_RiscattoUniversita.DataPresentazioneDomanda = Date.Parse(sender.text)
-                    ' After 31/12/2000 the Lire option is cleared, which through
+                    ' After 31/12/2001 the Lire option is cleared, which through
                     ' CkLire_CheckedChanged gives the salary box its decimal mask. Dates after
-                    ' 1/1/1970 up to the end of 2000 select Lire. Earlier dates remove the mask.
-                    If C_RiscattoUniversita.DataPresentazioneDomanda > #12/31/2000# Then
+                    ' 1/1/1970 up to the end of 2001 select Lire. Earlier dates remove the mask,
+                    ' which a later date gives back even when the Lire option stays as it was.
+                    If C_RiscattoUniversita.DataPresentazioneDomanda > #12/31/2001# Then
                         CkLire.Checked = False
+                        If MTxtStipLordoDataDomanda.Mask = "" Then CkLire_CheckedChanged(CkLire, EventArgs.Empty)
                     ElseIf C_RiscattoUniversita.DataPresentazioneDomanda > #1/1/1970# Then
                         CkLire.Checked = True
+                        If MTxtStipLordoDataDomanda.Mask = "" Then CkLire_CheckedChanged(CkLire, EventArgs.Empty)
                     Else
                         MTxtStipLordoDataDomanda.Mask = ""
                     End If
@@ -237,8 +240,7 @@ Public Class FrmCalcoloRiscattoDal97
 
             Dim Tipo As Integer
             Tipo = 0
-            ' Tipo switches at 1/1/2002, not at the 31/12/2000 cutoff used for the Lire option. A
-            ' 2001 date therefore gets the decimal mask but Tipo 0.
+            ' Tipo switches at 1/1/2002, the same cutoff used for the Lire option.
             If C_RiscattoUniversita.DataPresentazioneDomanda < #1/1/2002# Then
                 Tipo = 0
             Else
