@@ -84,8 +84,8 @@ Public Class FrmConfrontoPensione
 
         With StampaConfronto
             .PrinterSettings = DocumentoCampione.PrinterSettings
+            .DefaultPageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone(), Drawing.Printing.PageSettings)
             .DefaultPageSettings.Landscape = False
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
             .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & "     - Confronto Pensioni"
             ' The document is a field reused on every click. Removing the handler before adding it
             ' keeps one subscription, so each page is not drawn once per earlier click.
@@ -95,6 +95,7 @@ Public Class FrmConfrontoPensione
         End With
         PrintPrev.Document = StampaConfronto
         PrintPrev.ShowDialog()
+        PrintPrev.Dispose()
 
 
         Exit Sub
@@ -254,19 +255,19 @@ Public Class FrmConfrontoPensione
         AnnoIniziale2 = AnnoPensioneIniziale
         AnnoInizCal = AnnoFinale - 1
 
-        ' Every projected year is computed with salary month 8 and pension month 9, so rows differ
-        ' only by year.
-        VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio = 8
-        VbAvvioPensione.DatiAnagrafe.MesePensione(True) = 9
-
-        VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio = VbAvvioPensione.DatiAnagrafe.AnnoPensione(True)
-
         ' With a start year of 2024 and a final year of 2030 the bar gets 6 steps. A final year
         ' not after the start year adds no rows.
         AnniPensione = AnnoFinale - AnnoIniziale
         If AnniPensione <= 0 Then
             Exit Sub
         End If
+
+        ' Every projected year is computed with salary month 8 and pension month 9, so rows differ
+        ' only by year.
+        VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio = 8
+        VbAvvioPensione.DatiAnagrafe.MesePensione(True) = 9
+
+        VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio = VbAvvioPensione.DatiAnagrafe.AnnoPensione(True)
 
         BarraProgresso.Maximum = AnniPensione
         BarraProgresso.Minimum = 0
@@ -330,7 +331,7 @@ Public Class FrmConfrontoPensione
 
         MsgBar("", 1)
 
-        FrmPrevisioni.CmdStampa.Enabled = True
+        CmdStampa.Enabled = True
 
 
         Exit Sub
@@ -350,6 +351,11 @@ errore:
                 End If
             Case Else : ShowError()
         End Select
+        VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio = AnnoIniziale1
+        VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio = MesCalcoloStipendio
+        VbAvvioPensione.DatiAnagrafe.AnnoPensione(True) = AnnoPensioneIniziale
+        VbAvvioPensione.DatiAnagrafe.MesePensione(True) = MesePensioneIniziale
+        AggiornaCarriera()
         Exit Sub
 
     End Sub
