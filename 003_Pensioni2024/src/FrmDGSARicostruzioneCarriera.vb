@@ -142,11 +142,12 @@ Public Class FrmDGSARicostruzioneCarriera
     Private mPrintBitMap As Bitmap
     Private Sub CmdStampaQuadro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampaQuadro.Click
 
-        mPrintBitMap = New Drawing.Bitmap(Me.Width, Me.Width)
+        If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
+        mPrintBitMap = New Drawing.Bitmap(Me.Width, Me.Height)
 
         Dim rectangle As New Rectangle
         rectangle.Width = Me.Width
-        rectangle.Height = Me.Width
+        rectangle.Height = Me.Height
 
         Me.DrawToBitmap(mPrintBitMap, rectangle)
 
