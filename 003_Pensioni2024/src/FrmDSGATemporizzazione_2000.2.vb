@@ -54,6 +54,7 @@ ErrorHandler:
             .DataRiferimento = DateSerial(2000, 9, 1)
             .MesiTot = 0
             .AnniTot = 0
+            .MesiGiur = 0
             .AnniGiur = 0
             .MesiEcon = 0
             .AnniEcon = 0
@@ -294,8 +295,7 @@ Errore:
         Exit Sub
 Errore:
         ' Both codes are treated as "date already present" and stop the save. This can happen
-        ' after the first row was already added. Any other error is shown, and Resume Next
-        ' continues after the failing statement, so later rows can still be added.
+        ' after the first row was already added. Any other error is shown and the save stops.
         Select Case Err.Number
             Case -214732571, 3022
                 MsgBox("Impossibile inserire la data è già presente in memoria", MsgBoxStyle.Critical, "Attenzione")
@@ -303,7 +303,7 @@ Errore:
         End Select
         If Err.Number = -214732571 Then Exit Sub
         VBGenerali.ShowError()
-        Resume Next
+        Exit Sub
     End Sub
     ''' <summary>
     ''' Returns False only when there is no employee code. A missing Anagrafe record is created and
