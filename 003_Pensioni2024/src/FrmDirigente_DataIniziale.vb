@@ -27,7 +27,7 @@ Public Class FrmDirigente_DataIniziale
             ' ci sono due periodi (un errore, elimina il preruolo)
             '
             For i = 0 To RwsServiziRuolo.Length - 1
-                RwsServiziRuolo(0).Delete()
+                RwsServiziRuolo(i).Delete()
             Next
         End If
         MtxtDataInizioCarrieraDirigente.Focus()
@@ -50,7 +50,7 @@ Public Class FrmDirigente_DataIniziale
             Dim ParRic As String = "CodiceLavoratore = '" & CodiceDipe & "' and CodiceMansione =  '" & CodMans & "'"
             '
             Dim RwsServiziRuolo() As DataRow = VbAvvioPensione.DsArcPensDip.ServiziRuolo.Select(ParRic)
-            ' This path returns before SalvaDatiRuolo and AggiornaCarriera; Finally still closes
+            ' This path saves and updates the career before returning; Finally still closes
             ' the form.
             If RwsServiziRuolo.Length = 1 Then
                 RwsServiziRuolo(0)("DataInizio") = DataInizioCarriera
@@ -58,6 +58,8 @@ Public Class FrmDirigente_DataIniziale
                 ' ha comunque raggiunto la anzianità di servizio
                 '
                 ControllaMemorizzazioneDirigente(CodiceDipe)
+                SalvaDatiRuolo()
+                AggiornaCarriera()
                 '
                 Exit Sub
             ElseIf RwsServiziRuolo.Length > 1 Then
@@ -65,10 +67,13 @@ Public Class FrmDirigente_DataIniziale
                 ' ci sono due periodi (un errore, elimina il preruolo)
                 '
                 Dim RwsServiziPreRuolo() As DataRow = VbAvvioPensione.DsArcPensDip.ServiziPreruolo.Select(ParRic)
-                ' Preruolo rows matching the same filter are removed, then a new ruolo row is
-                ' added below.
+                ' Preruolo and ruolo rows matching the same filter are removed, then a new ruolo
+                ' row is added below.
                 For Each RwsServiziZ In RwsServiziPreRuolo
                     RwsServiziZ.Delete()
+                Next
+                For Each RwsServiziR In RwsServiziRuolo
+                    RwsServiziR.Delete()
                 Next
             End If
             '
