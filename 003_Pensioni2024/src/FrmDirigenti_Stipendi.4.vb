@@ -68,11 +68,12 @@ Partial Public Class FrmDirigenti_Stipendi
                 NewRow("CodiceValuta") = roww("CodiceValuta")
 
                 ' A row that breaks a table constraint, such as a duplicate key, is reported and
-                ' not added. Any other error skips the row without a message.
+                ' not added. Any other error is reported and the row is skipped.
                 VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.Rows.Add(NewRow)
             Catch eDup As InvalidConstraintException
                 VBGenerali.MostraErrore(eDup, "Inserimento dati, Duplicazione Riga", "")
             Catch ex As Exception
+                VBGenerali.MostraErrore(ex, "Inserimento dati", "")
             End Try
         Next
 
@@ -83,6 +84,8 @@ Partial Public Class FrmDirigenti_Stipendi
             VbAvvioPensione.DaCompensiMensiliTotali.Update(VbAvvioPensione.DsArcPensDip, "CompensiMensiliTotali")
             ' Reached only if Update did not throw.
             FlagInserito = True
+            ' Only after a successful Update the table is left with no pending changes.
+            VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.AcceptChanges()
         Catch eDup As DuplicateNameException
             VBGenerali.MostraErrore(eDup, "", "")
         Catch ex As Exception
@@ -91,9 +94,6 @@ Partial Public Class FrmDirigenti_Stipendi
             ' Chiudo il Database
             VbAvvioPensione.CnPensDip.Close()
         End Try
-        ' Runs whether or not Update succeeded. Afterwards the table has no pending changes left
-        ' for a later Update.
-        VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.AcceptChanges()
 
     End Sub
 
