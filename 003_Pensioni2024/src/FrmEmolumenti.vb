@@ -148,8 +148,9 @@ Public Class FrmEmolumenti
             EtiDataPensione.Text = DatiAnagrafe.DataPensione
         Else
             MsgBox("La data di pensione sembra errata", MsgBoxStyle.Critical, "Attenzione")
-            ' Close does not leave this method, so the remaining steps below still run.
+            ' Close does not leave this method, so Exit Sub skips the remaining steps below.
             Me.Close()
+            Exit Sub
         End If
 
         ' A bad entry date only warns, and the form stays open.
@@ -399,7 +400,9 @@ Public Class FrmEmolumenti
             Try
                 Dim txt As TextBox = CType(e.Control, TextBox)
                 If Not txt Is Nothing Then
+                    RemoveHandler txt.KeyPress, AddressOf txtbox_KeyPress
                     AddHandler txt.KeyPress, AddressOf txtbox_KeyPress
+                    RemoveHandler txt.KeyDown, AddressOf txtbox_KeyDown
                     AddHandler txt.KeyDown, AddressOf txtbox_KeyDown
                 End If
             Catch ex As Exception
@@ -637,7 +640,7 @@ Public Class FrmEmolumenti
         Dim Riga2 As DataRow = DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Find(DataKey)
         '    ********************Se la riga non è stata trovata il salvataggio non è avvenuto---------
 
-        If Riga2 IsNot Nothing Then
+        If Riga2 Is Nothing Then
 
             MsgBar("Savataggio non effettuato", 0)
 
@@ -741,6 +744,7 @@ Public Class FrmEmolumenti
 
         '------------------------------------------------------------------------------------------
 
+        RemoveHandler StampaTabella.PrintPage, AddressOf StampaTabella_PrintPage
         AddHandler StampaTabella.PrintPage, AddressOf StampaTabella_PrintPage
         ' The preview drives StampaTabella_PrintPage through the handler added just above.
         Anteprima.Document = StampaTabella
@@ -1134,7 +1138,7 @@ Public Class FrmEmolumenti
         Dim Formato As New StringFormat
         ' Definisi pèer ogni Item la ricerca del valore attivo (Appartiene alla data attualla )
         Formato.Alignment = StringAlignment.Center
-        Dim MyColoreTesto As New SolidBrush(Color.Red)
+        Dim MyColoreTesto As SolidBrush = myBrushRed
 
         ' ---------------- Cerca il record della data attiva
         MyRiga = C_Emolumenti.TabAnniConEmolumentiForniti.Rows.Find(DatoRiga)
@@ -1246,7 +1250,7 @@ Public Class FrmEmolumenti
     End Function
     ''' <summary>
     ''' Evaluates one binary operation typed in an amount cell. '.' becomes ',' before parsing, and
-    ''' Convert.ToSingle parses with the current culture. Text without an operator is returned
+    ''' Convert.ToDecimal parses with the current culture. Text without an operator is returned
     ''' unchanged with False, so the caller leaves the cell alone. Parse failures also return False.
     ''' </summary>
     Private Function ImportoCalcolato(Dato As String, ByRef Risultato As String) As Boolean
@@ -1256,8 +1260,8 @@ Public Class FrmEmolumenti
 
         Dim PT As String
         PT = Dato
-        Dim Primo As Single = 0
-        Dim Secondo As Single = 0
+        Dim Primo As Decimal = 0
+        Dim Secondo As Decimal = 0
         Dim SegnoMat As String = ""
         Dim Posizione As Integer = -1
 
@@ -1279,8 +1283,8 @@ Public Class FrmEmolumenti
             Dim Valori() As String = PT.Split(SegnoMat)
             Try
 
-                Primo = Convert.ToSingle(Valori(0))
-                Secondo = Convert.ToSingle(Valori(1))
+                Primo = Convert.ToDecimal(Valori(0))
+                Secondo = Convert.ToDecimal(Valori(1))
             Catch
                 Return False
             End Try
@@ -1294,7 +1298,7 @@ Public Class FrmEmolumenti
                     Risultato = (Primo - Secondo).ToString
 
                 Case "/"
-                    ' A Single division by zero yields infinity, not an exception.
+                    ' A Decimal division by zero throws, and the caller's Catch reports it.
                     Risultato = (Primo / Secondo).ToString
                 Case Else
                     Return False
@@ -1305,8 +1309,8 @@ Public Class FrmEmolumenti
     End Function
 
     Public Function ExQuery(ByVal sSQL As String) As Long
+        Dim strConn As String, m_objConn As OleDbConnection = Nothing, m_objCmd As OleDbCommand
         Try
-            Dim strConn As String, m_objConn As OleDbConnection, m_objCmd As OleDbCommand
 
             'Nome del provider Microsoft
             strConn = "Provider=Microsoft.Jet.OLEDB.4.0;"
@@ -1334,6 +1338,8 @@ Public Class FrmEmolumenti
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
             ' 0 after an error cannot be told apart from zero rows affected.
             Return 0
+        Finally
+            If m_objConn IsNot Nothing Then m_objConn.Close()
         End Try
     End Function
 
@@ -1469,7 +1475,7 @@ Public Class FrmEmolumenti
                 P = CType(RigagGv("Anno"), Integer)
                 PRic = LstAnniNecessari.FindString(P.ToString.Trim)
                 ' ---------------------- solo se l'anno è stato trovato si procede ---------------
-                If PRic > 0 Then
+                If PRic >= 0 Then
                     ' ---------------------- riempe la lista dell'Anno ----------------------
                     LstAnniNecessari.Items().Remove(P.ToString)
                     LstAnniNecessari.Items().Add(P.ToString)
