@@ -109,8 +109,8 @@ Public Class FrmImmissioneRuolo
             Select Case sender.name
                 Case "MtxtDataCalcoloRicostruzione"
                     DatiAnagrafe.C_Carriera.DataCalcoloRicostruzione = ""
-                Case "MtxtDataDataConfermaRuolo"
-                    DatiAnagrafe.C_Carriera.DataCalcoloRicostruzione = ""
+                Case "MTxtDataConfermaRuolo"
+                    DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(DatiAnagrafe.CodiceMansione(True))
             End Select
         End Try
 
@@ -314,8 +314,12 @@ Public Class FrmImmissioneRuolo
                     VbAvvioPensione.DaServiziRuolo.Update(VbAvvioPensione.DsArcPensDip, "ServiziRuolo")
                 Catch eDup As DuplicateNameException
                     MostraErrore(eDup, "", "")
+                    VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").RejectChanges()
+                    Exit Sub
                 Catch eDbConc As System.Exception
                     MostraErrore(eDbConc, "", "")
+                    VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").RejectChanges()
+                    Exit Sub
 
                 End Try
             Finally
@@ -349,7 +353,7 @@ Public Class FrmImmissioneRuolo
                 MostraErrore(ECV, "Inserimento dati, Duplicazione Riga", "")
 
             Catch ex As Exception
-
+                MostraErrore(ex, "Inserimento dati", "")
             End Try
         Next
 
@@ -383,7 +387,6 @@ Public Class FrmImmissioneRuolo
                         ricostruzione("OreAggiuntive") = 0
                         ricostruzione("ImportoAdPersonam") = 0
                         VbAvvioPensione.DsArcPensDip.ServiziRuolo.Rows.Add(ricostruzione)
-                        VbAvvioPensione.DsArcPensDip.ServiziRuolo.AcceptChanges()
                     End If
                 End If
 
@@ -403,8 +406,10 @@ Public Class FrmImmissioneRuolo
                 VbAvvioPensione.DaServiziRuolo.Update(VbAvvioPensione.DsArcPensDip, "ServiziRuolo")
             Catch eDup As DuplicateNameException
                 MostraErrore(eDup, "", "")
+                Exit Sub
             Catch eDbConc As System.Exception
                 MostraErrore(eDbConc, "", "")
+                Exit Sub
 
             End Try
         Finally
