@@ -76,9 +76,9 @@ Partial Public Class FrmInquadramentoCambioMansione
     Private Sub Tasto_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbMansionePrecedente.KeyDown, CmbMansioneSuccessiva.KeyDown, TxtAnniEconomici.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                ' With forward set to False, Enter moves focus to the previous control in tab
+                ' With forward set to True, Enter moves focus to the next control in tab
                 ' order and wraps around at the end.
-                Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
+                Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             Case Keys.Down
 
         End Select
