@@ -197,7 +197,11 @@ Partial Public Class FrmInquadramentoCambioMansione
 		' Credit in the new role is the share of the pay gap already covered, times the days
 		' between the two classes. E.g. assigned 1250, next 1350, kk 720, adjusted 1300: 50 * 720
 		' / 100 = 360 days.
-		MesiEtaAdeguamento = CInt(DifferenzaStipClassePrec * kk / (ImportoStipClasseSupNuovaMans - ImportoStipClasseAssegnataNuovaMans))
+		If ImportoStipClasseSupNuovaMans = ImportoStipClasseAssegnataNuovaMans Then
+			MesiEtaAdeguamento = 0
+		Else
+			MesiEtaAdeguamento = CInt(DifferenzaStipClassePrec * kk / (ImportoStipClasseSupNuovaMans - ImportoStipClasseAssegnataNuovaMans))
+		End If
 		MesiRestantiClasseSuperiore = kk - MesiEtaAdeguamento
 
 		' Split the days into years, 30-day months and days: 400 becomes 1 year, 1 month, 10 days.
@@ -207,7 +211,7 @@ Partial Public Class FrmInquadramentoCambioMansione
 		ClasseSucc = AnniEtaAdeguamento + ClasseAssegnataNuovaMans
 
 		ii = MesiRestantiClasseSuperiore \ 30
-		If CInt(ii Mod 30) > 15 Then
+		If CInt(MesiRestantiClasseSuperiore Mod 30) > 15 Then
 			ii += 1
 		End If
 
@@ -295,6 +299,7 @@ errore:
 				.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
 			End With
 
+			RemoveHandler StampaCambioMansione.PrintPage, AddressOf StampaCambioMansione_StampaPagina
 			AddHandler StampaCambioMansione.PrintPage, AddressOf StampaCambioMansione_StampaPagina
 
 			mStampa.Document = StampaCambioMansione
