@@ -140,14 +140,15 @@ Public Class FrmIrpef
             Da14.Fill(Ds_Archivi, "DateDetrazioniAltriF")
 
         Catch ex As Exception
-
+            MostraErrore(ex, "Archivi", "")
+            Return False
         Finally
 
             CnIrpef.Close()
 
         End Try
 
-        ' The result is always True, so it does not report a failed load.
+        ' The result is False when a load fails.
         Return True
     End Function
     Public Sub InizializzaBinding()
@@ -229,9 +230,9 @@ Public Class FrmIrpef
         ' CkTutti_CheckedChanged with False, which enables LstDate and hides the date columns.
         CkPerData.Checked = True
         ScegliTabellaDate()
-        ' The text is written month first. CmdCalcola parses it with Date.TryParse in the current
+        ' The text is written day first. CmdCalcola parses it with Date.TryParse in the current
         ' culture's order.
-        MtxtData.Text = DatiAnagrafe.DataPensione.ToString("MM/dd/yyyy")
+        MtxtData.Text = DatiAnagrafe.DataPensione.ToString("dd/MM/yyyy")
 
     End Sub
 
