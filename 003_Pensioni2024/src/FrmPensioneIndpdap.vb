@@ -90,14 +90,16 @@ Errore_Load:
     Private WithEvents mPrintDocument As New Printing.PrintDocument
     Dim mPrintBitMap As Bitmap
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles CmdStampa.Click
+        If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
         mPrintBitMap = New Bitmap(Me.Width, Me.Height)
         Dim rect As New Rectangle
         rect.Width = Me.Width
-        rect.Height = Me.Width
+        rect.Height = Me.Height
         Me.DrawToBitmap(mPrintBitMap, rect)
         ' Assigning a WithEvents field rewires the PrintPage handler to the new document.
+        If mPrintDocument IsNot Nothing Then mPrintDocument.Dispose()
         mPrintDocument = New Printing.PrintDocument
-        MdiFrmBase.StampaDialogoBase.ShowDialog()
+        If MdiFrmBase.StampaDialogoBase.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         mPrintDocument.PrinterSettings = MdiFrmBase.StampaDialogoBase.PrinterSettings
         mPrintDocument.DefaultPageSettings.Landscape = True
         mPrintDocument.DocumentName = "Stipendi Anno"
