@@ -123,7 +123,7 @@ Public Class FrmPercentualiContributivo
                 ' Coloro que han sido borrado después del último update.
 
                 Dim RigheCancellate() As DataRow
-                ' EffettuaDelete clears and reloads the whole table on each call.
+                ' EffettuaDelete removes each row from the table once it is deleted in the database.
                 RigheCancellate = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Select("", "", DataViewRowState.Deleted)
                 For Each Riga As DataRow In RigheCancellate
                     EffettuaDelete(Riga)
@@ -163,8 +163,8 @@ Public Class FrmPercentualiContributivo
         Dim Risp As DialogResult = MsgBox("Sicuro di voler eliminare il dato ", MsgBoxStyle.OkCancel, "ATTENZIONE")
         If Risp = DialogResult.Cancel Then Exit Sub
 
-        ' Nothing is deleted when the current row is the first one in the view.
-        If BdsPercentualePensioneContributivo.Position = 0 Then Exit Sub
+        ' Nothing is deleted when there is no current row in the view.
+        If BdsPercentualePensioneContributivo.Position < 0 Then Exit Sub
 
         Dim RigaVistaPercentuale As DataRowView = BdsPercentualePensioneContributivo.Current()
         Dim Riga As DataRow = RigaVistaPercentuale.Row
@@ -177,11 +177,12 @@ Public Class FrmPercentualiContributivo
 
         ' Rows.Find needs a primary key on the DataTable and takes the values in key order:
         ' DataInizio, Eta.
+        Dim Versione As DataRowVersion = If(Riga.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
         Dim Chiave(1) As Object
-        Chiave(0) = Riga("DataInizio")
-        Chiave(1) = Riga("Eta")
-        Dim DataInizio As Date = Riga("DataInizio")
-        Dim Eta As Integer = Riga("Eta")
+        Chiave(0) = Riga("DataInizio", Versione)
+        Chiave(1) = Riga("Eta", Versione)
+        Dim DataInizio As Date = Riga("DataInizio", Versione)
+        Dim Eta As Integer = Riga("Eta", Versione)
 
 
         If VbAvvioPensione.CnStipendi.State = ConnectionState.Closed Then VbAvvioPensione.CnStipendi.Open()
@@ -202,15 +203,16 @@ Public Class FrmPercentualiContributivo
             End With
 
             With CmdDelOrario
-                ' The date is passed as M/dd/yyyy text, not as a Date.
-                .Parameters("@DataInizio").Value = DataInizio.ToString("M/dd/yyyy")
+                ' The date is passed as a Date, not as text.
+                .Parameters("@DataInizio").Value = DataInizio
                 .Parameters("@eta").Value = Eta
             End With
 
             CmdDelOrario.Connection = VbAvvioPensione.CnStipendi
-            CmdDelOrario.ExecuteNonQuery()
-            VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Clear()
-            VbAvvioPensione.DaPercentualePensioneContributivo.Fill(VbAvvioPensione.DsStipendi, "PercentualePensioneContributivo")
+            If CmdDelOrario.ExecuteNonQuery() > 0 OrElse Riga.RowState = DataRowState.Added Then
+                If Riga.RowState <> DataRowState.Deleted Then Riga.Delete()
+                If Riga.RowState = DataRowState.Deleted Then Riga.AcceptChanges()
+            End If
 
             VbAvvioPensione.CnStipendi.Close()
 
@@ -219,8 +221,8 @@ Public Class FrmPercentualiContributivo
 
         End Try
 
-        ' The table was reloaded from the database above, so a missing key means the row is gone
-        ' there.
+        ' The row is removed from the table above only after the database delete, so a missing key
+        ' means the row is gone there.
         Dim RigaX As DataRow = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Rows.Find(Chiave)
 
         If RigaX Is Nothing Then
@@ -296,7 +298,7 @@ Public Class FrmPercentualiContributivo
             End With
 
             CmdAggPercentuale.Connection = VbAvvioPensione.CnStipendi
-            CmdAggPercentuale.ExecuteNonQuery()
+            If CmdAggPercentuale.ExecuteNonQuery() > 0 Then Riga.AcceptChanges()
 
             VbAvvioPensione.CnStipendi.Close()
 
@@ -308,7 +310,7 @@ Public Class FrmPercentualiContributivo
 
         Dim RigaX As DataRow = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Rows.Find(Chiave)
 
-        If RigaX IsNot Nothing Then
+        If RigaX IsNot Nothing AndAlso Riga.RowState <> DataRowState.Unchanged Then
 
 
             Dim Posizione As Integer
