@@ -149,8 +149,8 @@ Public Class FrmPrevisioni
         Dim PrintPreviewDialog1 As New ClsPrintPreviewDialogSelectPrinter
         With StampaPrevisione
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings.Landscape = False
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings.Landscape = False
             StampaPrevisione.DocumentName = DatiAnagrafe.Cognome & " " & DatiAnagrafe.Nome & "     - Previsione Pensione"
             ' Removing before adding keeps a single handler attached after several clicks;
             ' otherwise each page would be drawn once per click.
