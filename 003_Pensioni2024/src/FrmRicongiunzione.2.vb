@@ -254,7 +254,7 @@ Partial Public Class FrmRicongiunzione
 
             Case "TxtGiorniRiscattoRichiesti"
 
-                C_Ricongiunzione.GiorniRiscattoRichiesti_Fine92 = C_Ricongiunzione.ValoreErrato
+                C_Ricongiunzione.GiorniRiscattoRichiesti = C_Ricongiunzione.ValoreErrato
 
 
             Case Else
