@@ -236,6 +236,7 @@ Partial Public Class FrmRiepilogoPensione
 
         DialogoStampa.Document = StampaTabella
         DialogoStampa.ShowDialog()
+        DialogoStampa.Dispose()
     End Sub
 
     Private Sub CmdStampaMedia_Click(sender As Object, e As EventArgs)
@@ -295,7 +296,7 @@ Partial Public Class FrmRiepilogoPensione
         Dim MOntanteRighe As Integer = 0
 
         Dim DialogoStampa As New ClsPrintPreviewDialogSelectPrinter
-        FlagStampaTabella = 1
+        FlagStampaTabella = 0
 
         With StampaTabella
             .DocumentName = DatiAnagrafe.Cognome + " " + DatiAnagrafe.Nome + " Montante Contributivo"
