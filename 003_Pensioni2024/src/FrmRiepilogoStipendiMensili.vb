@@ -48,8 +48,8 @@ Public Class FrmRiepilogoStipendiMensili
     End Sub
     Private Sub StampaTabella_PrintPage(sender As Object, e As Printing.PrintPageEventArgs)
         ' These statics survive between PrintPage calls and between print jobs of this form; they
-        ' are reset only when the last page is reached.
-        Static Pagina As Integer = 1
+        ' are reset when the last page is reached or when printing a page fails.
+        Static Pagina As Integer = 0
         Static ContaPagine As Integer
         Dim Carattere As Font = New Font("Arial", 9, FontStyle.Regular)
         Dim Altezza As Integer
@@ -73,6 +73,7 @@ Public Class FrmRiepilogoStipendiMensili
         Dim CaratteriStampa(,) As TipoDatiStampa
 
         Altezza = Carattere.Height
+        Carattere.Dispose()
         Contatore = 0
         NumeroPagine = DsRiepilogoStipendi.ImportiStipendiMensili.Rows.Count
         FontCorrente = GrdStipendiMensili.DefaultCellStyle.Font
@@ -174,6 +175,8 @@ Public Class FrmRiepilogoStipendiMensili
         Catch ex As Exception
             MostraErrore(ex, "Errore nella stampa", "")
             ' Leaving here keeps HasMorePages False, so the job ends after this page.
+            Pagina = 0
+            ContaPagine = 0
             Exit Sub
         End Try
 
