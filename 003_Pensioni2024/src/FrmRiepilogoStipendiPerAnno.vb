@@ -67,9 +67,9 @@ Public Class FrmRiepilogoStipendiPerAnno
 
     Private Sub StampaTabella_PerAnno(sender As Object, e As Printing.PrintPageEventArgs)
         ' These statics outlive a single page and the whole print job. Each PrintPage call resumes
-        ' from RigaPartenza, and both values are reset only when the last page is printed.
+        ' from RigaPartenza, and both values are reset when the last page is printed or printing fails.
         Static NumeroPagine As Integer
-        Static RigaPartenza As Integer = 1
+        Static RigaPartenza As Integer = 0
 
 
         Dim RigaCorrente As Integer
@@ -214,6 +214,8 @@ Public Class FrmRiepilogoStipendiPerAnno
         Catch ex As Exception
 
             MostraErrore(ex, "Errore nella stampa", "")
+            RigaPartenza = 0
+            NumeroPagine = 0
 
             ' Leaving here ends the job, because HasMorePages keeps its default of False.
             Exit Sub
