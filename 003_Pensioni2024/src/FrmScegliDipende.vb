@@ -147,9 +147,10 @@ Public Class FrmScegliDipende
         Try
             CnPensDip.Open()
             DaServiziRuolo.Fill(DsArcPensDip, "ServiziRuolo")
-            CnPensDip.Close()
         Catch ex As Exception
             MostraErrore(ex, "Apre archivio anagrafe", "")
+        Finally
+            CnPensDip.Close()
         End Try
 
 
@@ -234,10 +235,9 @@ Public Class FrmScegliDipende
             ' Doubling single quotes keeps names such as O'Neil inside the filter literal.
             Filtro = ToolStripTextBox1.Text.Replace("'", "''")
             DvAnagrafe.RowFilter = ""
-            ' This replaces the load-time filter, so the two excluded codes can appear again while
-            ' a surname is typed. An empty box gives "Like '%'", which lists every row with a
-            ' non-null surname.
-            DvAnagrafe.RowFilter = "Cognome Like '" & Filtro & "%'"
+            ' This keeps the load-time exclusion of the two codes while a surname is typed. An
+            ' empty box gives "Like '%'", which lists every remaining row with a non-null surname.
+            DvAnagrafe.RowFilter = "(codicelavoratore not like 'NESSUNO') and (codicelavoratore not like 'CoBak') and (Cognome Like '" & Filtro & "%')"
         Catch ex As Exception
             MostraErrore(ex, "Filtra per cognome", "")
             DvAnagrafe.RowFilter = ""
