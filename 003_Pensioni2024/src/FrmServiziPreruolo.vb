@@ -9,6 +9,7 @@ Public Class FrmServiziPreruolo
     Private DvServiziPreRuolo As New DataView, DvMansione As New DataView
     Private BdsServiziPreruolo As New BindingSource
     Private BmbServiziPreRuolo As BindingManagerBase
+    Private SalvataggioRiuscito As Boolean
     ''' <summary>
     ''' Index 0 is never set; 1 to 6 hold the label columns created by CreaEtichette.
     ''' </summary>
@@ -80,8 +81,8 @@ Public Class FrmServiziPreruolo
         Catch ex As Exception
             MostraErrore(ex, "Legge Preruolo", "")
         End Try
-        ' CalcolaTotali returns at once on an empty view, so a worker with no periods sees the
-        ' column numbers CreaEtichette wrote into the total labels.
+        ' On an empty view CalcolaTotali sets every total label to zero, so a worker with no
+        ' periods sees zero totals.
         CalcolaTotali()
         ' The sort is by worker then start date, so the last position is this worker's latest
         ' period. An empty list starts a new period at once.
@@ -210,7 +211,14 @@ Public Class FrmServiziPreruolo
     Sub CalcolaTotali() Handles CmdCalcola.Click
         ' Calcola i totali della tabella del preruolo
         '--------------------------------------------
-        If DvServiziPreRuolo.Count = 0 Then Exit Sub
+        If DvServiziPreRuolo.Count = 0 Then
+            For Ind As Integer = 1 To 6
+                EtiAnni(Ind).Text = "0" : EtiMesi(Ind).Text = "0" : EtiGiorni(Ind).Text = "0"
+            Next
+            EtiAnni29.Text = "0" : EtiMesi29.Text = "0" : EtiGiorni29.Text = "0"
+            EtiMesiConvenzionali.Text = "0"
+            Exit Sub
+        End If
         Dim COMP As Integer = 0, Comp2 As Integer = 0
         Dim SERI As Integer = 0
         Dim Totano(6) As Integer
@@ -366,7 +374,7 @@ Public Class FrmServiziPreruolo
         ElseIf IsDate(MtxtDataFinale.Text) = False Then
             MsgBox("Impossibile memorizzare La data iniziale non è esatta", MsgBoxStyle.Critical, "Attenzione")
             MtxtDataFinale.Focus()
-        ElseIf DbcMansione.ValueMember = "" Then
+        ElseIf IsNothing(DbcMansione.SelectedValue) OrElse DbcMansione.SelectedValue.ToString = "" Then
             MsgBox("Impossibile non è stato indicato il tipo di mansione", MsgBoxStyle.Critical, "Attenzione")
             DbcMansione.Focus()
         ElseIf Val(MOrarioSvolto.Text) <= 0 Then
@@ -401,6 +409,7 @@ Public Class FrmServiziPreruolo
                 VbAvvioPensione.DaServiziPreRuolo.Update(VbAvvioPensione.DsArcPensDip, "ServiziPreRuolo")
                 DvServiziPreRuolo.Table.AcceptChanges()
                 GrdServiziPreruolo.Refresh()
+                SalvataggioRiuscito = True
                 ' Nuovo is enabled again only after a successful save or Annulla.
                 CmdNuovo.Enabled = True
             Catch ex As Exception
@@ -848,8 +857,9 @@ Public Class FrmServiziPreruolo
     End Sub
 
     Private Sub CmdSalva_e_Nuovo_Click(sender As Object, e As EventArgs) Handles CmdSalva_e_Nuovo.Click
-        ' AggiungiNuovo is called once the save handler returns, whatever its outcome.
+        ' AggiungiNuovo is called once the save handler returns, only if the save succeeded.
+        SalvataggioRiuscito = False
         CmdSalva_Click(sender, e)
-        AggiungiNuovo()
+        If SalvataggioRiuscito Then AggiungiNuovo()
     End Sub
 End Class
