@@ -33,6 +33,8 @@ Public Class FrmServiziRuolo
         DvMansione.RowFilter = "TipoContratto ='1' or TipoContratto ='4'"
         DvMansione.Sort = "NomeMansione ASC"
         ' adesso inizializz. navigatore esterno
+        ServiziRuoloBindingSource.DataSource = DvServiziRuolo
+        ServiziRuoloBindingSource.AllowNew = False
         BdvServiziRuolo.BindingSource = ServiziRuoloBindingSource
         GrdServizi.AutoGenerateColumns = False
         ' The grid and every bound control use this same DataView as binding key, so they all
@@ -76,6 +78,7 @@ Public Class FrmServiziRuolo
         ' The handler is attached after all bindings exist, so its first call already sees filled
         ' controls. It also fires when Load moves to the last row.
         AddHandler BmbServiziRuolo.PositionChanged, AddressOf Bmb_PositionChanged
+        AddHandler ServiziRuoloBindingSource.PositionChanged, AddressOf Navigatore_PositionChanged
     End Sub
 
     Private Sub CmdChiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdChiudi.Click
@@ -146,7 +149,11 @@ Public Class FrmServiziRuolo
             If BmbServiziRuolo.Count > 0 Then
                 ' With no saved periods, a blank row is opened at once so the first one can be
                 ' entered.
-                BmbServiziRuolo.Position = BmbServiziRuolo.Count - 1
+                If BmbServiziRuolo.Position = BmbServiziRuolo.Count - 1 Then
+                    Bmb_PositionChanged(BmbServiziRuolo, EventArgs.Empty)
+                Else
+                    BmbServiziRuolo.Position = BmbServiziRuolo.Count - 1
+                End If
             Else
                 ' l'utente inserisce la prima mansione
                 AggiungiNuovo()
@@ -224,7 +231,7 @@ Public Class FrmServiziRuolo
             ' "12/__/____" fails CDate with InvalidCastException. The handler then ends quietly
             ' until the date is complete.
             DataCorrente = CDate(MtxtDataIniziale.Text)
-            If DbcMansione.SelectedValue.ToString > "" Then
+            If DbcMansione.SelectedValue IsNot Nothing AndAlso DbcMansione.SelectedValue.ToString > "" Then
                 CodiceMans = Val(DbcMansione.SelectedValue.ToString)
 
                 AggiornaTabellaPosizioni(DataCorrente, CodiceMans)
@@ -523,9 +530,9 @@ Public Class FrmServiziRuolo
         Select Case nomecampo
             Case "MtxtDataIniziale"
                 Me.Text = "Indicare la data corrente"
-            Case "CmbPosizioneStipendio"
+            Case "CmbAnnoClasseStipendio"
                 Me.Text = "Indicare la classe di stipendio (gradoni)"
-            Case "CmbTipoMansione"
+            Case "DbcMansione"
                 Me.Text = "Scegliere la qualifica posseduta alla data indicata"
         End Select
 
@@ -713,6 +720,7 @@ Public Class FrmServiziRuolo
         EtiFunzione.Text = ""
         EtiContingenza.Text = ""
         If indice < 0 Then Exit Sub
+        ServiziRuoloBindingSource.Position = indice
         Try
 
             ' Rows just added have no saved date or role yet and are skipped.
@@ -755,6 +763,12 @@ Public Class FrmServiziRuolo
 
     End Sub
 
+    Private Sub Navigatore_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ServiziRuoloBindingSource.Position >= 0 AndAlso ServiziRuoloBindingSource.Position <> BmbServiziRuolo.Position Then
+            BmbServiziRuolo.Position = ServiziRuoloBindingSource.Position
+        End If
+    End Sub
+
     Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
         If sender.focused = False Then Return
 
@@ -765,6 +779,7 @@ Public Class FrmServiziRuolo
             .PrinterSettings = VbStampaFunzioni.DocumentoCampione.PrinterSettings
             .DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
             .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " Dati Utili Stipendi "
+            RemoveHandler StampaDatiRuolo.PrintPage, AddressOf StampaDatiRuolo_StampaPagina
             AddHandler StampaDatiRuolo.PrintPage, AddressOf StampaDatiRuolo_StampaPagina
         End With
 
