@@ -140,7 +140,7 @@ Partial Public Class FrmServiziUtiliPensione
         Dim str = NomeControl.Split("_")
 
         Dim NomeTXt As String = str(0).ToString
-        Dim Posizione As Int16 = Convert.ToInt16(str(1))
+        Dim Posizione As Int16 = CShort(Val(str(1)))
 
         Select Case e.KeyValue
 
