@@ -51,12 +51,14 @@ Partial Public Class FrmServiziUtiliPensione
                 ' The document is named from the surname and first name, followed by the report
                 ' title.
                 .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " Dati Utili Pensione "
+                RemoveHandler StampaDatiUtiliPensione.PrintPage, AddressOf StampaDatiUtiliPensione_StampaPagina
                 AddHandler StampaDatiUtiliPensione.PrintPage, AddressOf StampaDatiUtiliPensione_StampaPagina
             End With
 
             Ie.Document = StampaDatiUtiliPensione
             ' Printing happens from within this modal dialog, which blocks until it is closed.
             Ie.ShowDialog()
+            Ie.Dispose()
 
 
         Catch ex As Exception
