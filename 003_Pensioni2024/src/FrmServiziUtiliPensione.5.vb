@@ -27,12 +27,14 @@ Partial Public Class FrmServiziUtiliPensione
         'creo un BitMap di stampa
         Dim vRect As Rectangle
 
-        mPrintBitMap = New Bitmap(Width, Width)
+        If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
+        mPrintBitMap = New Bitmap(Width, Height)
         vRect.Width = Width
-        vRect.Height = Width
+        vRect.Height = Height
         DrawToBitmap(mPrintBitMap, vRect)
 
         'assegno la bitmap di stampa
+        If mPrintDocument IsNot Nothing Then mPrintDocument.Dispose()
         mPrintDocument = New PrintDocument
 
         ' Set before Print so the margin bounds passed to PrintPage are the landscape ones.
