@@ -25,7 +25,7 @@ Public Class FrmTabelleDatePensione
             '  Memorizzo dati della stamp.pers.
             '''''''''''''''''''''''''''''''''''''''''
             .PrinterSettings = VbStampaFunzioni.DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DirectCast(VbStampaFunzioni.DocumentoCampione.DefaultPageSettings.Clone(), System.Drawing.Printing.PageSettings)
             .DefaultPageSettings.Landscape = True
             ' Margins are in hundredths of an inch.
             .DefaultPageSettings.Margins.Left = 15
@@ -56,7 +56,7 @@ Public Class FrmTabelleDatePensione
         Dim fontCella As Font = GrdPensione.DefaultCellStyle.Font
 
 
-        StampaTabella.DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
+        StampaTabella.DefaultPageSettings = e.PageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
         nPage = nPage + 1
         PrintPos = contaRigheProspetto
@@ -64,10 +64,10 @@ Public Class FrmTabelleDatePensione
         dg.Draw(e)
         contaRigheProspetto = dg.RigaFinale
 
+        e.Graphics.DrawString("Pagina n." & nPage, fontCella, Brushes.Black, 100, 20)
         ' More pages follow while the last row drawn is before the grid's final row.
         If contaRigheProspetto < righe - 1 Then
 
-            e.Graphics.DrawString("Pagina n." & nPage, fontCella, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
