@@ -55,7 +55,7 @@ Public Class FrmTabelleReversibilità
             Ad2.Fill(DS, "PensioneMinima")
 
         Catch EX As Exception
-
+            MostraErrore(EX, "Errore in caricamento", "")
         Finally
             CnIrpef.Close()
         End Try
@@ -100,10 +100,13 @@ Public Class FrmTabelleReversibilità
                 ' A DataTable's ToString returns its TableName, so this yields the table name. It
                 ' is used both in the SELECT and as the DataSet key, so each grid must stay bound
                 ' to a DataTable named exactly like its database table.
+                If GrdMisuraPensioneSuperstiti.DataSource Is Nothing Then Exit Sub
                 tabletodelete = GrdMisuraPensioneSuperstiti.DataSource.ToString
             Case "Tab02"
+                If GrdRiduzionePensioneSuperstiti.DataSource Is Nothing Then Exit Sub
                 tabletodelete = GrdRiduzionePensioneSuperstiti.DataSource.ToString
             Case "Tab03"
+                If GrdPensioneMinima.DataSource Is Nothing Then Exit Sub
                 tabletodelete = GrdPensioneMinima.DataSource.ToString
             Case Else
                 Exit Sub
@@ -122,11 +125,11 @@ Public Class FrmTabelleReversibilità
         Try
             CnIrpef.Open()
             Ad.Update(DS, tabletodelete)
+            DS.Tables(tabletodelete).AcceptChanges()
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio", "")
         Finally
             CnIrpef.Close()
-            DS.Tables(tabletodelete).AcceptChanges()
         End Try
 
     End Sub
