@@ -54,7 +54,7 @@ Partial Public Class MdiFrmBase
         End If
 
         ' Exactly one of the two panels is shown.
-        TlpAltraAmministrazione.Visible = Not TlpScuola.Visible
+        TlpAltraAmministrazione.Visible = Not (FlagSettoreLavoro = "Scuola")
 
         ' Replaces the title set above with the name and version.
         Me.Text = RegApplicazione & "  - Versione  n:  " & My.Application.Info.Version.ToString
