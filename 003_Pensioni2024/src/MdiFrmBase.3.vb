@@ -268,7 +268,7 @@ Partial Public Class MdiFrmBase
           Dim DocPrint As Printing.PrintDocument = Me.StampaTabella
           With DocPrint
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone(), Printing.PageSettings)
             .DefaultPageSettings.Landscape = True
             ' Margins are in hundredths of an inch: 15 gives 0.15 in at the sides, 40 gives 0.4 in
             ' at top and bottom.
