@@ -316,7 +316,7 @@ Partial Public Class MdiFrmBase
             cmd.CommandType = CommandType.Text
             cmd.ExecuteNonQuery()
 
-            Sql = "SELECT * FROM CompensiMensiliDirigenti"
+            Sql = "DELETE * From CompensiMensiliDirigenti"
             cmd = New OleDbCommand(Sql, CnPensDip)
             cmd.CommandType = CommandType.Text
             cmd.ExecuteNonQuery()
@@ -397,7 +397,7 @@ Partial Public Class MdiFrmBase
                 .Multiselect = False
                 .ShowReadOnly = True
                 .DefaultExt = FiltroFileOpen
-                .ShowDialog()
+                If .ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 If .FileName = "" Then Exit Sub
 
 
