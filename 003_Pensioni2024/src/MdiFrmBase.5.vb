@@ -324,8 +324,8 @@ Partial Public Class MdiFrmBase
 
     Friend Sub CalcolaStipPensTFR()
 
-        ' Error 424 (object required) is reported and then resumed on the same statement, so the
-        ' run goes on only once that statement succeeds. Any other error is reported and the
+        ' Error 424 (object required) is reported and the run stops there, since a missing
+        ' object cannot appear by retrying. Any other error is reported and the
         ' failing statement is skipped, so later steps still run.
         On Error GoTo ErroreFunz
 
@@ -499,7 +499,7 @@ ErroreFunz:
         Select Case Err.Number
             Case 424
                 ShowError()
-                Resume
+                Exit Sub
         End Select
 
         ShowError()
