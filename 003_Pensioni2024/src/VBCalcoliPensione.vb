@@ -138,7 +138,7 @@ Module VBCalcoliPensione
 
 
         ' Controlla i contributi minimi
-        If Not IsNothing(DataFine95) And DataFine95 < #12/31/1992# Then
+        If IndiceEsplicito >= 0 And DataFine95 < #12/31/1992# Then
             ContribMin = 15
         Else
             ContribMin = CAV_CalcoloPensione.AnzianitaMinimaPensione(_DataPensione)
@@ -421,6 +421,10 @@ Module VBCalcoliPensione
 
 
                 ImpStipContingenza = riga(0).Item("Contingenza") * 12
+                If _DataCessazione < #12/31/2001# Then
+                    StipendioAnno = StipendioAnno * 1936.27
+                    ImpStipContingenza = ImpStipContingenza * 1936.27
+                End If
 
                 ' After 2001, an annual contingency above 1,000,000 is divided by 1936.27, the
                 ' inverse of the factor applied to earlier amounts.
@@ -500,6 +504,7 @@ Module VBCalcoliPensione
         ' Pre-service capital always starts from zero here; the figurative capital is added
         ' separately.
         Dim ImpMontagePreruolo As Decimal = ImpMontanteContributivoPreruolo(0)
+        If ImpMontagePreruolo < 0 Then ImpMontagePreruolo = 0
 
         ' The starting capital for the service period is the figurative capital plus the
         ' pre-service one.
@@ -743,8 +748,8 @@ Module VBCalcoliPensione
 
         Select Case _DataPensione
             Case DateSerial(2003, 12, 31) To DateSerial(2006, 12, 31)
-                RigaRisultatiPensione.Item("DeduzBase").Value = DeduzBase
-                RigaRisultatiPensione.Item("DeduzFam").Value = DeduzFam
+                RigaRisultatiPensione.Item("DeduzBase") = DeduzBase
+                RigaRisultatiPensione.Item("DeduzFam") = DeduzFam
             Case Else
                 RigaRisultatiPensione.Item("detlavdip") = DetLavDip
                 RigaRisultatiPensione.Item("detconiuge") = DetConiuge
@@ -753,12 +758,12 @@ Module VBCalcoliPensione
 
         ' Scrittura dei dati sulla pensione
         ' Scrive in archivio il valore della pensione
-        ImpPensPrivOrfani = ImpPensPrivOrfani + ((DetConiuge + DetLavDip + DetFigli) * 12)
+        ImpPensPrivOrfani = ImpPensPrivOrfani + ((DetConiuge + DetLavDip + DetFigli + DetAltre) * 12)
         ' Monthly tax after detrazioni; never negative, because of the adjustment made after
         ' CalcoloIrpef.
         RigaRisultatiPensione.Item("IrpefSuPens") = (ImpPensPosIrpef / 12 - TotaleDetrazioni)
-        ' ImpPensPrivOrfani has just been raised by 12 times DetConiuge, DetLavDip and
-        ' DetFigli. The net is therefore the pension / 12, less (tax / 12 - detrazioni), less
+        ' ImpPensPrivOrfani has just been raised by 12 times DetConiuge, DetLavDip, DetFigli
+        ' and DetAltre. The net is therefore the pension / 12, less (tax / 12 - detrazioni), less
         ' the regional figure. A pension of 24000, tax of 4800, detrazioni of 100 and regional
         ' 20 give (25200 - 4800 - 240) / 12 = 1680.
         RigaRisultatiPensione.Item("ImpPensioneNetta") = (ImpPensPrivOrfani - (ImpPensPosIrpef + (ImpIrpefRegionale * 12))) / 12
@@ -1183,7 +1188,7 @@ gesterr:
             Dim DataFineAnno As Date = DateSerial(AnnoInizio, 12, 31)
             Dim StringaData As String = "Anno = " & AnnoInizio
 
-            Dim NumeroMesiTrovati As Integer = -1
+            Dim NumeroMesiTrovati As Integer = 0
             If AnnoInizio = DataInizioMedia.Year Then
                 DataCorrente = DataInizioMedia
 
@@ -1534,14 +1539,13 @@ gesterr:
     Friend Function AnniPensioneVecchiaiaDonne(ByVal DataPensione As Date) As Integer
 
         AnniPensioneVecchiaiaDonne = 0
-        ' A date of exactly 01/01/2012 matches no case and returns 0, because the last test is
-        ' strictly later.
+        ' Dates from 01/01/2012 on return 65.
         Select Case DataPensione
             Case Is < DateSerial(2010, 1, 1)
                 AnniPensioneVecchiaiaDonne = 60
             Case DateSerial(2010, 1, 1) To DateSerial(2011, 12, 31)
                 AnniPensioneVecchiaiaDonne = 61
-            Case Is > DateSerial(2012, 1, 1)
+            Case Is >= DateSerial(2012, 1, 1)
                 AnniPensioneVecchiaiaDonne = 65
         End Select
 
@@ -1665,7 +1669,7 @@ gesterr:
                         End If
                 End Select
                 DsPensione.Pensione.Rows(0).Item("TipoPensione") = "Non si può andare - Calcolo fatto per anzianità"
-                PercRiduzione = VecchiaPossibilita(AnniPens, PercRiduzione)
+                VecchiaPossibilita(AnniPens, PercRiduzione)
             ElseIf AnnoPensionamento >= 1998 And TipoPensione <> "Con" Then
                 ' From 1998 on, 8 or more leftover months round the years up.
                 If Not MesiPens < 8 Then AnniPens = AnniPens + 1
