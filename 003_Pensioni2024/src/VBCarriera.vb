@@ -1,4 +1,5 @@
 Imports Pensioni_2024.VBClassiPensione
+Imports System.Globalization
 Module VbCarriera
     ''' <summary>
     ''' Fills the single-row tables Date_Calcolate and DatiCalcolati from DatiAnagrafe and the
@@ -271,7 +272,7 @@ Module VbCarriera
     ''' Rebuilds the whole career timeline. It clears the earlier results, validates the personal
     ''' data, computes the part-time periods and the pension dates, then loads ServiziRuolo into
     ''' DatiCarriera. It places the fixed dates and fills roles, classes and hours forward along the
-    ''' dates. Errors are shown and execution resumes at the next statement.
+    ''' dates. Errors are shown and the rebuild then returns False.
     ''' </summary>
     Public Function AggiornaCarriera() As Boolean
 
@@ -644,11 +645,10 @@ Module VbCarriera
         End If
 
         Return True
-' Any runtime error is shown, and execution resumes at the statement after the one that failed. A
-' later step may therefore run on partial data.
+' Any runtime error is shown, and the rebuild then stops and returns False.
 Errore:
         ShowError()
-        Resume Next
+        Return False
 
     End Function
 
@@ -760,7 +760,7 @@ Errore:
 
         'QueCompensiMensiliTotali
         Dim Srt As String = ""
-        Srt = "Datainizio < = #" & CStr(DataIniziale) & "#"
+        Srt = "Datainizio < = #" & DataIniziale.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
 
         ' Select is called without a sort, and the last match is taken as the latest start. This
         ' relies on the table rows already being in ascending DataInizio order.
@@ -776,7 +776,7 @@ Errore:
         End If
 
 
-        Srt = "Datainizio > #" & CStr(DataFinale) & "#"
+        Srt = "Datainizio > #" & DataFinale.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Selezionati = DsArcPensDip.Tables("QueCompensiMensiliTotali").Select(Srt)
         If Selezionati.Length > 0 Then
             ' When no row starts after DataFinale, DataFinPrec keeps 01/01/0001, and the
@@ -787,9 +787,9 @@ Errore:
 
         '----------     30/09/2008  selezione dei periodi compresi
         If DataIniPrec <= DataIniziale And DataFinPrec >= DataFinale Then
-            Srt = "Datainizio > = #" & CStr(DataIniPrec) & "# and Datainizio < #" & CStr(DataFinPrec) & "#"
+            Srt = "Datainizio > = #" & DataIniPrec.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# and Datainizio < #" & DataFinPrec.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         ElseIf DataIniPrec <= DataIniziale And DataFinPrec = DCP Then
-            Srt = "Datainizio > = #" & CStr(DataIniPrec) & "#"
+            Srt = "Datainizio > = #" & DataIniPrec.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         End If
 
 
@@ -870,7 +870,7 @@ Errore:
 
         'inserimento di codice la cui data deve essere compresa fra ImmissioneRuolo e data
         If DataCessazione > Datamin And DataCor > DataCessazione Then
-            If IndiceMotivo < 49 And IndiceMotivo > 50 Then
+            If IndiceMotivo <> 49 And IndiceMotivo <> 50 Then
                 MsgBar("Attenzione: La data corrente è successiva alla data di pensionamento")
                 Exit Sub
             End If
@@ -885,7 +885,7 @@ Errore:
 
         '   Ricerca la data uguale
         Index = -1
-        Index = DVC.Find("#" & DataCor.ToShortDateString & "#")
+        Index = DVC.Find(DataCor)
         ' An event falling on a date already in the career: the same code, 41 or 45 over 46, and
         ' 50 over 3 leave the row as it is. A 50 on any other code relabels that row instead of
         ' adding a new one.
@@ -1417,6 +1417,11 @@ Errore:
         End If
 
 
+        If Ris1 < 0 Or Ris1 > DsStipendi.Tables("PosizioniRetributive").DefaultView.Count - 1 Then
+            Errore = "TrovaFasciaStip: Posizione non trovata"
+            MsgBar(Errore)
+            Return False
+        End If
         FasciaTrovata = DsStipendi.Tables("PosizioniRetributive").DefaultView(Ris1).Item("posizione")
         ' The gap in positions is also the number of years. For example, from position 8 to the
         ' next position 14 the move is dated 6 years after DataIniziale.
@@ -1535,6 +1540,7 @@ Errore:
         If DvDatiCarriera.Count > 0 Then
             DataUltimaAmm = DvDatiCarriera(0)("DataCorrente")
         Else
+            DvDatiCarriera.RowFilter = Nothing
             DataUltimaAmm = DvDatiCarriera(0)("DataCorrente")
         End If
 
@@ -2207,8 +2213,13 @@ Errore:
         Dim NumMesi As Integer = DsCalcoli.Tables("StipendioTotaleAnno").Rows(0).Item("NumeroMesi")
 
         ' A year with NumMesi months is taken to start on the first day of the month NumMesi
-        ' before year end. For example, 12 months gives 01/01 and 5 months gives 01/08.
-        DIniziale = DateSerial(AnnoRif, 12 - (NumMesi - 1), 1)
+        ' before year end. For example, 12 months gives 01/01 and 5 months gives 01/08. The last
+        ' year, which ends at cessation, counts back from the cessation month instead.
+        If DsCalcoli.Tables("StipendioTotaleAnno").Rows.Count = 1 Then
+            DIniziale = DateSerial(AnnoRif, DataUscita.Month - (NumMesi - 1), 1)
+        Else
+            DIniziale = DateSerial(AnnoRif, 12 - (NumMesi - 1), 1)
+        End If
 
         Dim I As Integer = 0
         Do While I <= DsCalcoli.Tables("StipendioTotaleAnno").Rows.Count - 1
@@ -2257,6 +2268,11 @@ Errore:
                     Drif = Dfin
                     I1 += 1
                 Loop
+                Dim MeserUlt As Integer = DateDiff("m", Drif, DF)
+                ContRata += Rcs(I1).Item("TotaleStipendio") * MeserUlt
+                If Not IsDBNull(Rcs(I1).Item("CompensiAccessori")) Then
+                    ContAccessoriUltimoMese += Rcs(I1).Item("Compensiaccessori") * MeserUlt
+                End If
             ElseIf Ccc = 1 Then
                 Dim Meser As Integer = DateDiff("m", Drif, Dfin)
                 ContRata += Rcs(I1).Item("TotaleStipendio") * Meser
@@ -2279,7 +2295,11 @@ Errore:
                 NumMesi = CInt(DsCalcoli.Tables("StipendioTotaleAnno").Rows(I).Item("NumeroMesi"))
                 'Numero dei mesi nell'anno
 
-                DIniziale = DateSerial(AnnoRif, 12 - (NumMesi - 1), 1)
+                If I = DsCalcoli.Tables("StipendioTotaleAnno").Rows.Count - 1 Then
+                    DIniziale = DateSerial(AnnoRif, DataUscita.Month - (NumMesi - 1), 1)
+                Else
+                    DIniziale = DateSerial(AnnoRif, 12 - (NumMesi - 1), 1)
+                End If
             End If
         Loop
 
