@@ -63,6 +63,8 @@ Module VBClassiStampa
 
             _AllineamentoVerticale = "Alto"
             _AllineamentoOrizzontale = "Vicino"
+            _StAllineamentoVertTesto = StringAlignment.Near
+            _StAllineamentoOrizTesto = StringAlignment.Near
             ' The font is assigned to the field, not through the Font property, so the font
             ' measures below stay zero. Text width and height remain 0 until Font is set.
             _Font = New Font("Arial", 8, FontStyle.Regular)
@@ -90,8 +92,7 @@ Module VBClassiStampa
                     Case Else
                         Throw New Exception("Valori Errati.")
                 End Select
-                _Testo = value
-                _LarghezzaTesto = _LarghezzaFont * _Testo.Length
+                _LarghezzaTesto = _LarghezzaFont * Len(_Testo)
                 AggiornaDimensioniTesto()
             End Set
         End Property
@@ -102,7 +103,7 @@ Module VBClassiStampa
             End Get
             Set(value As String)
                 _Testo = value
-                _LarghezzaTesto = _LarghezzaFont * _Testo.Length
+                _LarghezzaTesto = _LarghezzaFont * Len(_Testo)
                 AggiornaDimensioniTesto()
             End Set
 
@@ -318,6 +319,8 @@ Module VBClassiStampa
                 ' Failures are not propagated. After MostraErrore the caller only sees False.
                 MostraErrore(ex, "Stampa Testo", "")
                 Return False
+            Finally
+                StrAllineamento.Dispose()
             End Try
             Return True
 
