@@ -155,7 +155,7 @@ Module VBLeggeImporti
         ' amount for their pay level.
         If Mansione = DirigSco Then Return 0
 
-        Dim Livello As Byte = LivelloStipendio(Mansione)
+        Dim Livello As Integer = LivelloStipendio(Mansione)
         ' Date literals inside # in a DataTable expression are read month first whatever the
         ' machine culture, hence the fixed M/dd/yyyy format. An unknown role gives Livello -1,
         ' which matches no row.
@@ -190,7 +190,7 @@ errore_Compensi:
         If DataCalcolo < #4/1/2018# Then Return 0
         If Mansione = DirigSco Then Return 0
 
-        Dim Livello As Byte = LivelloStipendio(Mansione)
+        Dim Livello As Integer = LivelloStipendio(Mansione)
         Dim varCondizione As String = "anno <= " & Classe & " and " &
          "livello =" & Livello & " and " &
             "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
@@ -215,7 +215,7 @@ errore_Compensi:
         On Error GoTo errore_Vacanza
         Dim DataInizioAumento As Date
         Dim ImportoAumento As Decimal
-        Dim Livello As Byte = LivelloStipendio(Mansione)
+        Dim Livello As Integer = LivelloStipendio(Mansione)
         ' Before this date only class-0 rows are eligible.
         If DataCalcolo < #9/1/1995# Then Classe = 0
 
@@ -344,8 +344,8 @@ errore_Stipendi:
 
     End Function
 
-    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByVal DetMoglie As Single, ByVal DetFigli As Single,
-      ByVal DetFam As Single, ByVal DetLav As Single) As Boolean
+    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByRef DetMoglie As Single, ByRef DetFigli As Single,
+      ByRef DetFam As Single, ByRef DetLav As Single) As Boolean
         Dim ImpCorrente As Decimal = ImportoCor   'in milioni
         Dim ImpCor As Decimal = ImpCorrente
 
@@ -424,7 +424,7 @@ errore_Stipendi:
             Dim foundRowsAltriFam() As System.Data.DataRow = myDS.Tables("DetrazioniAltriFam").Select(FiltroSelect)
             Dim DetrazioneAltri As Single = foundRowsAltriFam.Last()("importodetrazione") / DSGA
             Dim NumAltriMag3 As Integer = DatiAnagrafe.NumeroAltriFam
-            DetFam = NumAltriMag3 * DetrazioneAltri / 12
+            DetFam = NumAltriMag3 * DetrazioneAltri
         End If
 
         Dim DatoConiuge As Integer = DatiAnagrafe.DatoConiuge
