@@ -10,7 +10,6 @@ Partial Module VBStampaReport
         ' Stampa Corpo con griglia
         ' ----------------------------------------
         Dim FontStampaPiccolo As Font = New Font("Arial", 9, FontStyle.Regular)
-        Dim FontStampaCorsivo As Font = New Font("Arial", 9, FontStyle.Italic)
         Dim PenStampa As Pen = New Pen(Color.Black, 0.05)
         ' Font.Height is the font's line spacing in pixels. Every vertical step below is a
         ' multiple of it.
@@ -39,10 +38,10 @@ Partial Module VBStampaReport
         NomiCampi(3) = "Mansione"
         NomiCampi(4) = "Posiz Retrib."
         NomiCampi(5) = "Scatto"
-        NomiCampi(6) = "Ore Fatte"
-        NomiCampi(7) = "Ore Mansione"
-        NomiCampi(8) = "Posiz Retrib."
-        NomiCampi(9) = "Posiz Retrib."
+        NomiCampi(6) = "Posiz Retrib."
+        NomiCampi(7) = "Ore Fatte"
+        NomiCampi(8) = "Ore Aggiuntive"
+        NomiCampi(9) = "Ore Mansione"
         NomiCampi(10) = "Imp. ad Pers."
 
         ' Larghezza Colonne
@@ -180,7 +179,6 @@ Partial Module VBStampaReport
         ' Stampa Corpo con griglia
         ' ----------------------------------------
         Dim FontStampaPiccolo As Font = New Font("Arial", 9, FontStyle.Regular)
-        Dim FontStampaCorsivo As Font = New Font("Arial", 9, FontStyle.Italic)
         Dim PenStampa As Pen = New Pen(Color.Black, 0.05)
         Dim AltezzaRiga As Integer = FontStampaPiccolo.Height
         Dim AltezzaBase As Integer = FoglioStampa.BaseAreaStampa()
@@ -240,9 +238,9 @@ Partial Module VBStampaReport
         PuntoYIniIntest = PuntoIniCor.Y + TrasformainCentPollici(60)
         ' Header cells get twice the normal row-height ratio, so the two-word titles have room.
         RapportoAltezzaRiga = 2
-        For NumCol = 1 To 10
+        For NumCol = 1 To 9
             ' RigaCor advances per column as in StampaCorpoDatiRuolo. Header cell n is at (n, n)
-            ' and RigaCor ends at 11.
+            ' and RigaCor ends at 10.
             DatiStampa(NumCol, RigaCor).Testo = NomiCampi(5)
             With DatiStampa(NumCol, RigaCor)
                 .Nome = "NOme"
@@ -267,7 +265,7 @@ Partial Module VBStampaReport
         ' The data start two row heights below the header top, matching the double-height header
         ' cells.
         PuntoYIniIntest = PuntoYIniIntest + (AltezzaRiga * RapportoAltezzaRiga)
-        ' The first record goes to row index 12, so the second bound of DatiStampa must reach 11
+        ' The first record goes to row index 11, so the second bound of DatiStampa must reach 10
         ' plus the record count.
         RigaCor = RigaCor + 1
         Try
@@ -275,7 +273,7 @@ Partial Module VBStampaReport
             ' alignment chosen for its own column.
             Dim AllineamentoRiga As StringAlignment = StringAlignment.Center
             For Each Row As DataRow In DatiPreRuolo.Rows
-                For NumCol = 1 To 10
+                For NumCol = 1 To 9
                     ' A failure in one cell is swallowed here, and the rest of the row is still
                     ' filled.
                     Try
