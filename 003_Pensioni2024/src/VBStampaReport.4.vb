@@ -47,7 +47,6 @@ Partial Module VBStampaReport
     ''' </summary>
     Friend Function StampaCorpoDatiTabelle(ByRef DatiStampa As VbStampaFunzioni.TipoDatiStampa(,), DatiTabella As DataTable, ByRef IndiceCor As Integer, _NumeroRighe As Integer, e As PrintPageEventArgs) As Boolean
         Dim FontNormale As New Font("Arial", 9, FontStyle.Regular)
-        Dim FontCorsivo As New Font("Arial", 9, FontStyle.Italic)
         Dim Penna As New Pen(Color.Black, 0.05F)
         Dim AltezzaRiga As Integer = FontNormale.Height
         Dim BaseArea As Integer = VbStampaFunzioni.FoglioStampa.BaseAreaStampa()
@@ -101,8 +100,8 @@ Partial Module VBStampaReport
         PosiY = PosiY + AltezzaIntestazione + AltezzaRiga
 
         Try
-            ' Both bounds are inclusive, so the loop covers NumeroRighe + 1 indexes.
-            For Indice As Integer = IndiceIniziale To IndiceIniziale + NumeroRighe
+            ' Both bounds are inclusive, so the loop covers NumeroRighe indexes.
+            For Indice As Integer = IndiceIniziale To IndiceIniziale + UltimaRiga
                 ' Running off the table sets IndiceCor to Rows.Count, one past the last index,
                 ' and ends the page with True.
                 If Indice > DatiTabella.Rows.Count - 1 Then
@@ -160,8 +159,8 @@ Partial Module VBStampaReport
             VBGenerali.MostraErrore(ex, "", "")
             Return False
         End Try
-        ' Reached only when the page fills before the end of the table.
-        IndiceCor = IndiceFinale
+        ' Reached when the page fills; IndiceCor moves to the first row not yet printed.
+        IndiceCor = IndiceFinale + 1
         Return True
     End Function
 
