@@ -798,6 +798,8 @@ Partial Module VBStampaReport
         DatiStampa(i).Nome = "PensioneAnticipata"
         If IsDBNull(RigaDatiUtiliPensione("DataPensioneAnticipata_Q100")) = False Then
             DatiStampa(i).Testo = RigaDatiUtiliPensione("DataPensioneAnticipata_Q100").ToString
+        Else
+            DatiStampa(i).Testo = ""
         End If
         DatiStampa(i).PosiX = TrasformainCentPollici(40) + PosiX1
         DatiStampa(i).PosiY = PosiY
