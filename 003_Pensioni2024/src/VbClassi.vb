@@ -330,7 +330,7 @@ Module VbClassi
 
             Dim Imp_StipendiTabellari() As Decimal =
             {1446.04D,
-             12866.92D,
+             2866.92D,
              2945.92D,
              3005.92D,
              3086.92D,
