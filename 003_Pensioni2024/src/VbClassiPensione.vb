@@ -280,12 +280,13 @@ Module VbClassiPensione
                 DataInizioContributivo = C_Anagrafe.C_Pensione_CalcoliDatiUtili.DataFigurativaInizioPreruolo
                 If DataInizioContributivo < #1/1/1996# Then DataInizioContributivo = #1/1/1996#
             End If
-            If DataInizioContributivo > DataCessazione Then DataFineRetributivo = DataCessazione
+            If DataInizioContributivo > DataCessazione Then
+                DataFineRetributivo = DataCessazione
             ' The retributive period ends the day before the contributory start when that start is
             ' later than the economic hire. For example, a start of 1/1/2012 gives 31/12/2011.
-            ' Otherwise it ends on 31/12/1995. Both outcomes are dates the Select Case below
+            ' Otherwise it ends on 31/12/1995. Each outcome is a date the Select Case below
             ' recognises.
-            If DataInizioContributivo > C_Anagrafe.DataImmissioneEconomica Then
+            ElseIf DataInizioContributivo > C_Anagrafe.DataImmissioneEconomica Then
                 DataFineRetributivo = DataInizioContributivo.AddDays(-1)
             Else
                 DataFineRetributivo = #12/31/1995#
