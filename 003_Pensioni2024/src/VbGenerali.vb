@@ -218,7 +218,7 @@ Module VBGenerali
             Dim Msg As String
 
             Msg = "Errore verificatosi in: " & NomeFunzione & vbCr
-            Msg = Msg & "Tipo Errore: " & Err.Number.ToString & vbCr
+            Msg = Msg & "Tipo Errore: " & numErr.ToString & vbCr
             Msg = Msg & " L'Applicazione può comportarsi non adeguatamente."
 
             MsgBox(Msg, MsgBoxStyle.OkOnly + MsgBoxStyle.OkOnly, "Errore in esecuzione")
