@@ -299,7 +299,8 @@ ErrTrovaFascia:
             Return "NN"
         End Try
         ' Rows are sorted newest contract first, so the name comes from the latest contract not
-        ' after DataCalcolo. Only an error while building the filter gives "NN".
+        ' after DataCalcolo. An error while building the filter, or no matching row, gives "NN".
+        If Vis.Count = 0 Then Return "NN"
         Return Vis.Item(0).Item("Classe")
     End Function
     ''' <summary>
@@ -657,7 +658,7 @@ ErrInquadraDSGA:
         With TBInquadro96
             .Columns.Add("DataCorrente", Type.GetType("System.DateTime"))
             ' dipendente
-            .Columns.Add("Mansione", Type.GetType("System.String"), 60)
+            .Columns.Add("Mansione", Type.GetType("System.String")).MaxLength = 60
             ' di mobilita giuridica
             .Columns.Add("AnniGiuridEcon", Type.GetType("System.Int16"))
             .Columns.Add("MesiGiuridEcon", Type.GetType("System.Single"))
@@ -672,14 +673,14 @@ ErrInquadraDSGA:
             .Columns.Add("Posiz95", Type.GetType("System.Int16"))
 
             .Columns.Add("Classe96", Type.GetType("System.Int16"))
-            .Columns.Add("Classe96Assegnata", Type.GetType("System.String"), 10)
+            .Columns.Add("Classe96Assegnata", Type.GetType("System.String")).MaxLength = 10
             .Columns.Add("AnniNellaClasse", Type.GetType("System.Int16"))
             .Columns.Add("AnniMancanti", Type.GetType("System.Int16"))
             .Columns.Add("OreAggiornamento", Type.GetType("System.Int16"))
             ' DataProssimoCambio è la data successiva al cambio
             .Columns.Add("DataProssimoCambio", Type.GetType("System.DateTime"))
             .Columns.Add("ClasseSuccessiva", Type.GetType("System.Int16"))
-            .Columns.Add("ClasseSuccessivaAssegnata", Type.GetType("System.String"), 10)
+            .Columns.Add("ClasseSuccessivaAssegnata", Type.GetType("System.String")).MaxLength = 10
             .Columns.Add("Stip95", Type.GetType("System.Decimal"))
             .Columns.Add("Funz95", Type.GetType("System.Decimal"))
             .Columns.Add("Aumenti95", Type.GetType("System.Decimal"))
@@ -1087,12 +1088,12 @@ ErrInquadraDSGA:
         Exit Sub
 
 Errinquadramento:
-        ' Error 5 retries the failing statement with Resume. Errors 91 and 430 are shown and 3021
-        ' is ignored, and these all end the sub.
+        ' Error 5 is shown and execution resumes after the failing statement. Errors 91 and 430
+        ' are shown and 3021 is ignored, and these end the sub.
         Select Case Err.Number
             Case 5 ' ERRORE CHIAMATA NON VALIDA USATA DA DELFUTOT
                 ShowError()
-                Resume
+                Resume Next
             Case 91, 430
                 ShowError()
             Case 3021
