@@ -252,10 +252,10 @@ Module VbStampaFunzioni
                 e.Graphics.DrawRectangle(TeSt.PennaRettangolo, r0)
                 StampaTestoCor = True : Exit Function
             End If
-            'Disegna il rettangolo
-            If TeSt.DisegnaRettangolo Then e.Graphics.DrawRectangle(TeSt.PennaRettangolo, r0)
             ' Colora il rettangolo.
             If TeSt.ColoraRettangolo Then e.Graphics.FillRectangle(TeSt.ColoreRettangolo, r0)
+            'Disegna il rettangolo
+            If TeSt.DisegnaRettangolo Then e.Graphics.DrawRectangle(TeSt.PennaRettangolo, r0)
 
             If TeSt.Testo <> "" Then e.Graphics.DrawString(TeSt.Testo, TeSt.Font, TeSt.Coloretesto, rt1, startFormat)
 
@@ -265,6 +265,9 @@ Module VbStampaFunzioni
         Catch ex As Exception
             Call MostraErrore(ex, "Stampa", "")
             StampaTestoCor = False
+        Finally
+            startFormat.Dispose()
+            StartFormatCor.Dispose()
         End Try
 
     End Function
@@ -1380,7 +1383,7 @@ Module VbStampaFunzioni
         End Try
     End Function
 
-    Friend Function DatiColonneGriglia(ByRef DatiColonne() As TipoDatiStampa, DatiGriglia As DataGridView, Optional _LarghezzaTotale As Integer = 0,
+    Friend Function DatiColonneGriglia(ByRef DatiColonne() As TipoDatiStampa, DatiGriglia As DataGridView, Optional ByRef _LarghezzaTotale As Integer = 0,
                                        Optional ByRef ColonneVisibili As Integer = 0, Optional TestoConIndice As Boolean = False) As Boolean
         ' Inizializza i dati di stampa per ogni colonna 
         ' Restituisce le colonne visibili e la larghezza totale
@@ -1481,6 +1484,7 @@ Module VbStampaFunzioni
                 ' The preview shows two pages side by side.
                 PrePag.PrintPreviewControl.Columns = 2
                 PrePag.ShowDialog()
+                PrePag.Dispose()
             End If
             Exit Sub
 
@@ -1527,13 +1531,27 @@ Module VbStampaFunzioni
         format.Alignment = StringAlignment.Near
         ' Disegna il testo, e ritorna il nuovo punto, a capo
         PuntoFoglio.Y += TrasformainCentPollici(1)
+        With Daticolonna
+            .Font = FtNormale
+            .Coloretesto = Brushes.Black
+            .RapportoAltezzaRiga = 1
+            .LarghezzaF = LarghezzaFoglio
+            .Larghezza = LarghezzaFoglio
+            .PosiY = PuntoFoglio.Y
+        End With
         TestoStampa = Date.Today.ToShortDateString
+        Daticolonna.PosiX = PuntoFoglio.X
+        Daticolonna.Testo = TestoStampa
         Call StampaTestoCor(Daticolonna, e)
         PuntoFoglio.X = TrasformainCentPollici(140)
         TestoStampa = "pag. " & PaginaCorrente.ToString
+        Daticolonna.PosiX = PuntoFoglio.X
+        Daticolonna.Testo = TestoStampa
         Call StampaTestoCor(Daticolonna, e)
         PuntoFoglio.X = TrasformainCentPollici(155)
         TestoStampa = "di  " & PagineTotali.ToString
+        Daticolonna.PosiX = PuntoFoglio.X
+        Daticolonna.Testo = TestoStampa
         Call StampaTestoCor(Daticolonna, e)
 
         Return True
