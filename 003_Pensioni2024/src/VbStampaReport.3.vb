@@ -2155,6 +2155,11 @@ Partial Module VBStampaReport
             Exit Function
         Finally
 
+            FontCorCaratteNormale12.Dispose()
+            FontCorCaratteregrassetto12Corsivo.Dispose()
+            FontCorCaratteBold14Italic.Dispose()
+            FontCorCaratteNormale14.Dispose()
+            FontCorCaratteItalic14.Dispose()
             ' This also runs after the Exit Function in the Catch above. Clearing removes every
             ' row in the table. That is only the placeholder, because each flag is False only when
             ' its table was empty on entry. Tables that held data on entry are left untouched.
