@@ -115,7 +115,7 @@ Module Vb_Classi_Pensione
             Dim Ordinata_Retributivo_PresceltaFaseB As Single = Math.Round(AscissaRetributivoPrescelta * MesiTotali + OrdinataRetributivoPrescelta, 4)
             With DataCorrente
                 If .CompareTo(#1/1/1995#) < 0 Then
-                    ' This early return never assigns PercTot, so the caller's value is left as
+                    ' These early returns never assign PercTot, so the caller's value is left as
                     ' passed in.
                     If MesiTotali < 180 Then
                         'primo mini :  tutti  retributivo
@@ -123,6 +123,7 @@ Module Vb_Classi_Pensione
                     Else
                         'secondo mini :retributivo > al 95
                         Dim RetributivoPrima95 As Single = Math.Round(CoeffContributivoPrescelta * MesiTotali, 4)
+                        Return PercContributivoPresceltaFaseB
 
                     End If
 
@@ -172,21 +173,21 @@ Module Vb_Classi_Pensione
             Dim CoeffContriProfessionale As Single = 15 / 100
 
             ' Up to 180 months the rate is 0.19444445 per month, giving 35 at 180. Above that,
-            ' only months Mod 12 add 0.15 each: 200 months give 35 + 8 * 0.15 = 36.2.
+            ' each month beyond 180 adds 0.15: 200 months give 35 + 20 * 0.15 = 38.
             If _MesiAnzianitaA <= 180 Then
                 Return CoeffRetProfessiona * _MesiAnzianitaA
             Else
-                Return 35 + CoeffContriProfessionale * (_MesiAnzianitaA Mod 12)
+                Return 35 + CoeffContriProfessionale * (_MesiAnzianitaA - 180)
             End If
         End Function
         Private Function QuotaB1() As Single
             Dim CoeffRetProfessiona As Single = 19.444445 / 100
             Dim CoeffContriProfessionale As Single = 15 / 100
 
-            If _MesiAnzianitaA <= 180 Then
-                Return CoeffRetProfessiona * _MesiAnzianitaA
+            If _MesiAnzianitaB1 <= 180 Then
+                Return CoeffRetProfessiona * _MesiAnzianitaB1
             Else
-                Return 35 + CoeffContriProfessionale * (_MesiAnzianitaA Mod 12)
+                Return 35 + CoeffContriProfessionale * (_MesiAnzianitaB1 - 180)
             End If
         End Function
 
