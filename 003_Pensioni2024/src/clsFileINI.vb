@@ -63,6 +63,7 @@ Public Class ClsFileINI
     Private Sub ReadFile(ByVal File As String)
 
         Dim sr As StreamReader = New StreamReader(File)
+        Try
         Dim strTemp As String
         ' Starts at -1, so the first header brings it to 0.
         Dim count As Short = -1
@@ -78,7 +79,9 @@ Public Class ClsFileINI
                     count += 1S
 
                     strTemp = strTemp.Remove(0, 1)
-                    strTemp = strTemp.Remove(strTemp.Length - 1, 1)
+                    If strTemp.Length > 0 Then
+                        strTemp = strTemp.Remove(strTemp.Length - 1, 1)
+                    End If
 
                 Else
 
@@ -102,7 +105,9 @@ Public Class ClsFileINI
 
         End While
 
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
 
     End Sub
 
