@@ -299,13 +299,13 @@ Public Class ClsCalcolo_Tasse
             ' returns 0.
             Select Case ImponibileLordo
                 Case 0 To 8500
-                    ' Example: an income of 4250 gives 1955 × 4250 / 8500 = 977.5 a year, 81.46 a
-                    ' month. Below 713 the 713 floor is used.
+                    ' Example: an income of 4250 gives 1955 × 4250 / 8500 = 977.5 a year. Below 713
+                    ' the 713 floor is used.
                     Dim ImportoBC As Decimal = CDec(1955 * (8500 - ImponibileLordo()) / 8500)
                     If ImportoBC < 713 Then
-                        Return 713 / 12
+                        Return 713
                     Else
-                        Return ImportoBC / 12
+                        Return ImportoBC
                     End If
                 Case 8500 To 28000
                     'Prevedo anche l'agevolazione
@@ -329,13 +329,13 @@ Public Class ClsCalcolo_Tasse
         ElseIf _CodiceTipoLavoro = "LavDip" Then
             Select Case ImponibileLordo
                 Case 0 To 15000
-                    ' Example: 7500 gives 1880 × 7500 / 15000 = 940 a year, 78.33 a month. Below
-                    ' 690 the 690 floor is used.
+                    ' Example: 7500 gives 1880 × 7500 / 15000 = 940 a year. Below 690 the 690 floor
+                    ' is used.
                     Dim ImportoBC As Decimal = CDec(1880 * (15000 - ImponibileLordo()) / 15000)
                     If ImportoBC < 690 Then
-                        Return 690 / 12
+                        Return 690
                     Else
-                        Return ImportoBC / 12
+                        Return ImportoBC
                     End If
                 Case 15000 To 28000
                     'Prevedo anche l'agevolazione
