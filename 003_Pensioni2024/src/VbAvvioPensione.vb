@@ -785,7 +785,7 @@ pd:
 
     ''' <summary>
     ''' The ORDER BY clauses fix the row order in the DataTables, so code that walks the brackets
-    ''' sees them by start date and then by ImportoFinale. Load errors are swallowed, and an
+    ''' sees them by start date and then by ImportoFinale. A load error is shown, and an
     ''' affected table is then missing or partly filled.
     ''' </summary>
     Friend Sub CaricaDsIrpef()
@@ -843,6 +843,7 @@ pd:
             daPensioneMinima.Fill(DsIrpef, "PensioneMinima")
 
         Catch ex As Exception
+            VBGenerali.MostraErrore(ex, "Caricamento tabelle Irpef", "CaricaDsIrpef")
 
         Finally
             CnIrpef.Close()
@@ -890,6 +891,7 @@ pd:
             DaDetrazioniAltriFam.Fill(DsIrpef, "DetrazioniAltriFam")    'Dataset data adapter riempito.
             DaDateDetrazAltriFam.Fill(DsIrpef, "DateDetrazioniAltriFam")
         Catch ex As Exception
+            VBGenerali.MostraErrore(ex, "Caricamento tabelle Detrazioni", "CaricaDsIrpef")
 
         Finally
             CnIrpef.Close()
