@@ -79,6 +79,10 @@ Public Class GarmeTiaTests
         Assert.Equal(0D, Tasse.DetFigli)
         Assert.Equal(0D, Tasse.FamilyDeduction)
         Assert.Equal(3385.13D, Math.Round(Tasse.ImpIrpefNetto, 2))
+        ' Under 8500 the yearly floor of 713 comes off the yearly tax: 1840 - 713.
+        Tasse.ImponibileLordo(True) = 8000D
+        Tasse.Ricalcola()
+        Assert.Equal(1127D, Math.Round(Tasse.ImpIrpefNetto, 2))
     End Sub
 
     <Fact>
@@ -151,6 +155,8 @@ Public Class GarmeTiaTests
         Assert.Equal(110.625D, Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 18250D, "Pens", ""))
         ' From 2024, employee 15000-28000: 1910 + 1190 * 8000 / 13000 a year.
         Assert.Equal(2642.31D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 20000D, "LavDip", ""), 2))
+        ' Pensioner under 8500, a year as in the other bands: 1955 * 3500 / 8500.
+        Assert.Equal(805D, Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 5000D, "Pens", ""))
     End Sub
 
     <Fact>
