@@ -363,10 +363,14 @@ Public Class InquadramentiTests
                 Paga.CmbMeseStipendio.Focus()
                 Paga.CmbMeseStipendio.SelectedIndex = 0
                 Esito("Nuovo") = Paga.TxtStipendioBase.Text & " " & Paga.TxtRetribuzionePosizione_Fissa.Text & " " & Paga.EtiTotale_Complessivo.Text
-                ' January kept by "Nuovo" before it is saved: a month started and dropped.
+                ' January kept by "Nuovo" before it is saved: a month started (June 2002, with its
+                ' tables' base pay) and dropped.
                 Clic(Paga.CmdNuovo)
                 Paga.MTxtAnnoStipendio.SelectAll()
-                Tasti(Paga.MTxtAnnoStipendio, "2010")
+                Tasti(Paga.MTxtAnnoStipendio, "2002")
+                Paga.CmbMeseStipendio.Focus()
+                Paga.CmbMeseStipendio.SelectedIndex = 5
+                Esito("2002") = Paga.TxtStipendioBase.Text
                 Clic(Paga.CmdAnnulla)
                 Clic(Paga.CmdSalva)
                 Clic(Paga.CmdChiudi)
@@ -376,6 +380,7 @@ Public Class InquadramentiTests
         Assert.Equal("Novembre 3331,61 .", Esito("Proposta"))
         Assert.Equal("5.551,61", Esito("Totale"))
         Assert.Equal("3347,61 1000 5.567,61", Esito("Nuovo"))
+        Assert.Equal("2866,92", Esito("2002"))
         Assert.Equal({Domanda}, Testi)
         Assert.True(Base.Enabled)
         Assert.Equal("3331.61 1000 ", CStr(Leggi("SELECT StipendioBase || ' ' || RetribuzionePosizione_Fissa || ' ' || IFNULL(AdPersonam, '') FROM CompensiMensiliDirigenti WHERE Anno = 2009 AND NumeroMese = 11 AND CodiceLavoratore = ?", "TSTJ001")))
