@@ -99,13 +99,15 @@ Public Class FrmCalcoloRiscatto8297
                     ' An incomplete "00/00/0000" mask throws FormatException, which is handled
                     ' below.
                     C_RiscattoUniversita.DataPresentazioneDomanda = DateTime.Parse(sender.text)
-                    ' Dates after 31/12/2000 switch to euro, dates after 1/1/1970 to lire, and
+                    ' Dates after 31/12/2001 switch to euro, dates after 1/1/1970 to lire, and
                     ' anything earlier clears the amount mask. Changing CkLire.Checked raises
-                    ' CkLire_CheckedChanged, which resets the mask.
-                    If C_RiscattoUniversita.DataPresentazioneDomanda > (#12/31/2000#) Then
+                    ' CkLire_CheckedChanged, which resets the mask; a cleared mask is reset too.
+                    If C_RiscattoUniversita.DataPresentazioneDomanda > (#12/31/2001#) Then
                         CkLire.Checked = False
+                        If MTxtStipLordoDataDomanda.Mask = "" Then CkLire_CheckedChanged(CkLire, EventArgs.Empty)
                     ElseIf C_RiscattoUniversita.DataPresentazioneDomanda > (#1/1/1970#) Then
                         CkLire.Checked = True
+                        If MTxtStipLordoDataDomanda.Mask = "" Then CkLire_CheckedChanged(CkLire, EventArgs.Empty)
                     Else
                         MTxtStipLordoDataDomanda.Mask = ""
 
@@ -264,8 +266,7 @@ Public Class FrmCalcoloRiscatto8297
 
 
             Nd = 0
-            ' Amounts from 1/1/2002 show 2 decimals; earlier amounts show none. This threshold
-            ' differs from the 31/12/2000 one used to switch the input mask.
+            ' Amounts from 1/1/2002 show 2 decimals; earlier amounts show none, as the input mask.
             If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
                 Nd = 2
 

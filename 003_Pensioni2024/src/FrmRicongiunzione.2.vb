@@ -118,11 +118,11 @@ Partial Public Class FrmRicongiunzione
 
                     C_Ricongiunzione.DataPresentazioneDomanda = CType(sender.text, Date)
 
-                    ' The application date picks the salary input format: after 1/1/2000 euro with
+                    ' The application date picks the salary input format: after 31/12/2001 euro with
                     ' decimals, after 1/1/1970 lire without decimals, otherwise no mask. Setting
                     ' CkLire also fires CkLire_CheckedChanged, which sets the same masks, so both
                     ' places must stay in step.
-                    If C_Ricongiunzione.DataPresentazioneDomanda > #1/1/2000# Then
+                    If C_Ricongiunzione.DataPresentazioneDomanda > #12/31/2001# Then
 
                         CkLire.Checked = False
 
@@ -364,7 +364,7 @@ Partial Public Class FrmRicongiunzione
             Dim TipoFormatoEuro As Integer = 0
 
             ' Amounts use format 2 only for applications dated 1/1/2002 or later; earlier dates
-            ' use 0. This threshold differs from the one that sets the input mask.
+            ' use 0, as the input mask.
             If Not (C_Ricongiunzione.DataPresentazioneDomanda < #1/1/2002#) Then
                 TipoFormatoEuro = 2
 
