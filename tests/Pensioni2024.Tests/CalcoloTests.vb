@@ -167,6 +167,9 @@ Public Class CalcoloTests
         Assert.Equal(39, CInt(Pensione("AnniPensione")))
         Assert.Equal(11, CInt(Pensione("MesiPensione")))
         Assert.True(CAV_CalcoloPensione.ImpPensioneNettaMensile > 0)
+        ' The quota B average weighs each earlier year once by its yearly point (1% a year).
+        Dim Anno As DataRow = DsPensione.ImportiStipendiMedi.Select("Anno = 2000")(0)
+        Assert.Equal(1.24, CDbl(Anno("StipendioRivalutato")) / CDbl(Anno("TotaleAnnoCon18")) / CDbl(Anno("CoefRivalutazione")), 3)
 
         ' Hired before 2001: TFS, no TFR; the total is the net TFS.
         Assert.Equal(1, DsResoconti.TFS.Rows.Count)
