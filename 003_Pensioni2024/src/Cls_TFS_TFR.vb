@@ -224,7 +224,7 @@ Public Class Cls_TFS_TFR
         ' Dividing with / gives a Double, and the assignment to Integer rounds it half to even.
         ' With 30 years and 18 months, 30 - 1.5 = 28.5 becomes 28. AnniPreruoloRiscattati below
         ' uses \ instead, which truncates (18 \ 12 = 1).
-        Dim AnniRuolo As Integer = Anni - (MesiPreruoloUsati / 12)
+        AnniRuolo = Anni - (MesiPreruoloUsati / 12)
         ' The base counts at 80% and the IIS at 60% of 80%, then both are scaled by 13/12 for the
         ' thirteenth month. A base of 24000 with no IIS gives 24000 * 0.8 * 13 / 12 = 20800.
         Dim ImpStipendioUtileConIIS As Decimal = ((StipendioBase * 0.8) + (StipendioIIS * 0.6 * 0.8)) * 13 / 12
