@@ -414,9 +414,9 @@ Errore_:
             Return False
         End If
 
-        ' The start must differ from the end date, must not come before the role date and must not
+        ' The start must come before the end date, must not come before the role date and must not
         ' be before 1970.
-        If DtInizioTf.CompareTo(DataTfr) = 0 Then
+        If DtInizioTf.CompareTo(DataTfr) >= 0 Then
             Dim callDeep As String = "ERRORE:  Date errate, calcolo TFR non effettuato"
             VBGenerali.MsgBar(callDeep, 0)
             Return False
