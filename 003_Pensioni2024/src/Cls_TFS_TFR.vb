@@ -135,8 +135,7 @@ Public Class Cls_TFS_TFR
     End Function
     Friend Function CalcolaTFS_Riepilogo() As Boolean
         Dim ImpDetrazioni As Decimal
-        ' On error, execution resumes at the statement after the one that failed, and the function
-        ' can still return True.
+        ' On error the function returns False.
         On Error GoTo Errore_
         ' Questa funzione Effetua il calcolo della Buonuscita e se possibile del TFR
         ' ************************************************
@@ -253,7 +252,7 @@ Errore_:
         Select Case Err.Number
         End Select
         Dim Errore As String = "Errore # " & Str(Err.Number) & " generato da " & Err.Source & Chr(13) & Err.Description
-        Resume Next
+        Return False
     End Function
     Friend Function CalcolaTFS() As Boolean
         Dim ImpDetrazioni As Decimal
