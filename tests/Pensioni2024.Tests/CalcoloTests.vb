@@ -176,6 +176,8 @@ Public Class CalcoloTests
         Assert.Equal(0, DsResoconti.TFR.Rows.Count)
         Assert.Equal(Math.Round(Valore(DsResoconti.TFS, "ImportoNettoBuon"), 2), Math.Round(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto"), 2))
         Assert.Equal("Aut. TFS 31/08/2025", Base.BarraStato.Panels("BpTFS_TFR").Text)
+        ' No preruolo: all the TFS years are role years.
+        Assert.Equal(Valore(DsResoconti.TFS, "AnniTFS"), Valore(DsResoconti.TFS, "AnniRuolo"))
 
         ' The four tabs of the results panel.
         Dim Resoconti As FrmResoconti = Pensioni_2024.My.MyProject.Forms.FrmResoconti
