@@ -255,6 +255,15 @@ Public Class CalcoloTests
         Assert.Empty(Calcola())
         Assert.Equal({1, 0}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
         Assert.Equal("Solo TFS ", Base.BarraStato.Panels("BpTFS_TFR").Text)
+        ' "TFR" from 01/01/2010: the TFS up to the day before and the TFR from it; the total is both nets.
+        Rispondi(Sub() Base.MnuDataTFS_TFR.PerformClick(), Sub(F)
+                                                               CType(F, FrmSceltaData).MDataScelta.Text = "01/01/2010"
+                                                               CType(F, FrmSceltaData).CmdInserisci.PerformClick()
+                                                           End Sub)
+        Assert.Empty(Calcola())
+        Assert.Equal({1, 1}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
+        Assert.Equal(Valore(DsResoconti.TFS, "ImportoNettoBuon") + Valore(DsResoconti.TFR, "ImportoTFRNetto"), Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto"))
+        DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR_Fornita = DatiAnagrafe.DataErrata
         Base.MnuAutomaticoTFS_TFR.PerformClick()
         Assert.Equal("AUT", DatiAnagrafe.C_DateTFS_TFR.CodiceTipoCalcoloTFS_TFR)
     End Sub
