@@ -269,6 +269,7 @@ Partial Public Class FrmRiepilogoPensione
 
         DialogoStampa.Document = StampaTabella
         DialogoStampa.ShowDialog()
+        DialogoStampa.Dispose()
     End Sub
 
     Private Sub CmdStampaMontanteContributivo_Click(sender As Object, e As EventArgs) Handles CmdStampaMedia.Click, CmdStampaMontanteContributivo.Click
