@@ -200,11 +200,9 @@ Partial Public Class FrmRiepilogoPensione
         Stampa.Draw(e)
         RigaFinale = Stampa.RigaFinale
 
-        ' The page label is drawn only while more rows remain, so the last page of a job carries
-        ' no "Pagina n." text.
+        ' The label at y=20 falls inside the 40-unit top margin, above the table.
+        e.Graphics.DrawString("Pagina n." & NumeroPagina, FontStampa, Brushes.Black, 100, 20)
         If RigaFinale < MOntanteRighe - 1 Then
-            ' The label at y=20 falls inside the 40-unit top margin, above the table.
-            e.Graphics.DrawString("Pagina n." & NumeroPagina, FontStampa, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             ' Resetting both counters on the last page lets the next print job start again from
