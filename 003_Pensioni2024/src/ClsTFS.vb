@@ -83,7 +83,7 @@ Public Class ClsTFS
 
         Dim ImpTrattamentoBuon As Decimal = 0
         ' DataTable expressions read #...# literals as month/day/year.
-        Dim FiltroDataStipendio As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy") & "#"
+        Dim FiltroDataStipendio As String = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim qWRiep() As DataRow = Tab_RiepilogoImportiStipendi.Select(FiltroDataStipendio)
 
         FiltroDataStipendio = "Anno = " & DataTFS.Year & " and mese =" & DataTFS.Month & ""

@@ -290,7 +290,7 @@ Public Class FrmIrpef
             Dim FilterExpression As String
             ' DataView filter expressions read dates between # month first, whatever the current
             ' culture. For example, #03/01/2024# is March 1.
-            FilterExpression = "DataInizio = #" & _DataCorrente.ToString("MM/dd/yyyy") & "#"
+            FilterExpression = "DataInizio = #" & _DataCorrente.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             Select Case Sscelta.SelectedIndex
                 Case 0
