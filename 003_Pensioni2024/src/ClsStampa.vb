@@ -258,7 +258,8 @@ Public Class ClsStampa
 
 
     ''' <summary>
-    ''' Single page: HasMorePages is never set, so the whole career must fit on one page.
+    ''' The career body sets HasMorePages and moves RigaRif on when the grid goes past the page;
+    ''' RigaRif keeps the next row between pages and is back at 0 after the last.
     ''' </summary>
     Private Sub StampaCarriera_StampaPagina(sender As Object, e As Printing.PrintPageEventArgs)
 
@@ -305,7 +306,7 @@ Public Class ClsStampa
 
         Dim StampaCarrieraNotabene((7)) As TipoDatiStampa
 
-        Dim RigaRif As Integer = 0
+        Static RigaRif As Integer = 0
 
         Dim Etichette(20) As TipoDatiStampa
 
