@@ -87,6 +87,20 @@ Public Class StampeTests
         Dim Tabella(DsCarriera.DatiCarriera.Columns.Count, DsCarriera.DatiCarriera.Rows.Count + 5) As TipoDatiStampa
         Assert.True(New ClsStampa().StampaCorpoCarriera(Tabella, Griglia, 0, NuovaPagina()))
         Assert.Equal({"01/09/1998", "Immissione economica"}, {Griglia.Rows(0).Cells(1).FormattedValue, Griglia.Rows(0).Cells(2).FormattedValue})
+        ' A career longer than a page goes on over more pages, each from the first row not yet
+        ' printed, and the preview shows as many.
+        For i As Integer = 1 To 80
+            Aggiungi("ServiziRuolo", "DataInizio", #9/1/1998#.AddMonths(3 * i), "CodiceMotivazione", 49, "CodiceMansione", 8, "OrarioSvolto", 18 - i Mod 2, "PosizioneStipendio", 0, "AnnoClasseStipendio", 0)
+        Next
+        Assert.Empty(Rispondi(Sub() Base.CmdCalcola.PerformClick()))
+        Dim Pagine As Integer = 0, Riga As Integer = 0, Pagina As PrintPageEventArgs
+        Do
+            Pagina = NuovaPagina()
+            Pagine += 1
+            Assert.True(New ClsStampa().StampaCorpoCarriera(Tabella, Griglia, Riga, Pagina))
+        Loop While Pagina.HasMorePages
+        Assert.True(Pagine > 1)
+        Assert.Equal(Pagine, Stampa(Base.MnuStampaCarriera).Pagine)
     End Sub
 
     <Fact>
