@@ -210,7 +210,7 @@ Public Class FrmRiepilogoStipendiMensili
         e.Graphics.DrawString("Pagina n." & ContaPagine, FontCorrente, Brushes.Black, PosizioneX, 15)
         ' On the last page the counters are cleared, so a later print does not continue from this
         ' job's position.
-        If Pagina < NumeroPagine - 1 Then
+        If Pagina < NumeroPagine Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -284,9 +284,9 @@ Public Class FrmRiepilogoStipendiPerAnno
 
         Next IndiceColonna
 
-        ' More pages follow while the resume row is below RigaFinale - 1. For example, with 40
-        ' rows the job continues until RigaPartenza reaches 39.
-        If RigaPartenza < RigaFinale - 1 Then
+        ' More pages follow while the resume row is below RigaFinale. For example, with 40 rows
+        ' the job continues until RigaPartenza reaches 40.
+        If RigaPartenza < RigaFinale Then
             e.Graphics.DrawString("Pagina n." & NumeroPagine, FontStampa, Brushes.Black, 100, 20)
 
             e.HasMorePages = True
