@@ -117,10 +117,6 @@ Partial Public Class MdiFrmBase
         Dim NumRighe As Integer = FrmResoconti.GrdCarriera.Rows.Count
         Dim FontGriglia As Font = FrmResoconti.GrdCarriera.DefaultCellStyle.Font
 
-        ' Each page takes the page settings of the sample document, so changes made in page setup
-        ' apply to the table printout.
-        StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
-
         With e
             .PageSettings.PrinterSettings = StampaTabella.PrinterSettings
         End With
