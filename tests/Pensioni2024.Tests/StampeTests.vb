@@ -196,8 +196,8 @@ Public Class StampeTests
 
     <Fact>
     Public Sub Job61_Results_grid_prints_landscape_and_its_counters_start_again()
-        ' The grid document takes the sample page's settings object itself, so what it sets there
-        ' is put back afterwards.
+        ' The sample page, which the other reports take, keeps its settings (put back should the
+        ' grid print change them).
         Dim Pagina As PageSettings = DocumentoCampione.DefaultPageSettings, Margini As Margins = CType(Pagina.Margins.Clone, Margins), Orizzontale As Boolean = Pagina.Landscape
         Try
             Dim Esito As Anteprima = Stampa(Sub() Base.MnuStampaGriglia.PerformClick())
@@ -206,6 +206,7 @@ Public Class StampeTests
             Assert.Equal({Registrazione}, Esito.Messaggi)
             Assert.True(Base.StampaTabella.DefaultPageSettings.Landscape)
             Assert.Equal({15, 15, 40, 40}, {Base.StampaTabella.DefaultPageSettings.Margins.Left, Base.StampaTabella.DefaultPageSettings.Margins.Right, Base.StampaTabella.DefaultPageSettings.Margins.Top, Base.StampaTabella.DefaultPageSettings.Margins.Bottom})
+            Assert.Equal({Orizzontale, True}, {Pagina.Landscape, Pagina.Margins.Equals(Margini)})
             ' After the last page the page and row counters are back at 0.
             For Each Campo As String In {"cp", "cq"}
                 Assert.Equal(0, CInt(GetType(MdiFrmBase).GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Base)))
