@@ -316,14 +316,27 @@ Public Class CalcoloTests
         ' 44: the career summary, one row per change of pay.
         Rispondi(Sub() Base.MnuRiepilogoStipendi.PerformClick(),
                  Sub(F) Assert.Equal(DsCalcoli.RiepilogoImportiStipendi.Rows.Count, Righe(Griglia(F, "GrdRiepilogoStipendi"))))
-        ' 45: the thirteen monthly payments of 2024 (December's tredicesima included).
-        Rispondi(Sub() Base.MnuRiepilogoStipendiMensili.PerformClick(),
+        ' 45: the thirteen monthly payments of 2024 (December's tredicesima included). "Stampa"
+        ' prints every month once, 54 a page: a page hands the 55th on to the next one.
+        Dim Pagine As Integer
+        Assert.Empty(Rispondi(Sub() Base.MnuRiepilogoStipendiMensili.PerformClick(),
                  Sub(F)
                      Dim G As DataGridView = Griglia(F, "GrdStipendiMensili")
                      Assert.Equal(DsRiepilogoStipendi.ImportiStipendiMensili.Rows.Count, Righe(G))
                      CType(F, FrmRiepilogoStipendiMensili).ToolStripFiltraDateStipendi.Text = "2024"
                      Assert.Equal(13, Righe(G))
-                 End Sub)
+                     CType(F, FrmRiepilogoStipendiMensili).CmdStampa.PerformClick()
+                 End Sub,
+                 Sub(P)
+                     Dim Anteprima As New Printing.PreviewPrintController
+                     CType(P, PrintPreviewDialog).Document.PrintController = Anteprima
+                     CType(P, PrintPreviewDialog).Document.Print()
+                     Pagine = Anteprima.GetPreviewPageInfo().Length
+                 End Sub))
+        Assert.Equal(CInt(Math.Ceiling(DsRiepilogoStipendi.ImportiStipendiMensili.Rows.Count / 54)), Pagine)
+        Dim Riga As Integer = 0
+        Assert.True(VBStampaReport.StampaCorpoDatiTabelle(New TipoDatiStampa(0, 1) {}, DsRiepilogoStipendi.ImportiStipendiMensili, Riga, 54, Nothing))
+        Assert.Equal(54, Riga)
         ' 46: the yearly totals ("Ruolo"); the year filter leaves the one row of 2024.
         Rispondi(Sub() Base.MnuRiepilogoStipendiAnnuali.PerformClick(),
                  Sub(F)
