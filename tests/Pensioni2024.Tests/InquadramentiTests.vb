@@ -388,6 +388,13 @@ Public Class InquadramentiTests
         Assert.Equal("3347.61 1000", CStr(Leggi("SELECT StipendioBase || ' ' || RetribuzionePosizione_Fissa FROM CompensiMensiliDirigenti WHERE Anno = 2016 AND NumeroMese = 1 AND CodiceLavoratore = ?", "TSTJ001")))
         Dim Mese As DataRow = DsArcPensDip.CompensiMensiliDirigenti.Select("CodiceLavoratore = 'TSTJ001'", "Anno, NumeroMese")(0)
         Assert.Equal("2009 9 Eu", Mese("Anno") & " " & Mese("NumeroMese") & " " & Mese("CodiceValuta"))
+        ' The start date corrected on the form opened again is stored.
+        Dialoghi(Sub() Base.MnuDirigente_DataIniziale.PerformClick(),
+            Sub(F)
+                Digita(DirectCast(F, FrmDirigente_DataIniziale).MtxtDataInizioCarrieraDirigente, "01/10/2009")
+                DirectCast(F, FrmDirigente_DataIniziale).CmdInserisci.PerformClick()
+            End Sub)
+        Assert.Equal(#10/1/2009#, CDate(Leggi("SELECT DataInizio FROM ServiziRuolo WHERE CodiceMansione = 13 AND CodiceLavoratore = ?", "TSTJ001")))
     End Sub
 
     ''' <summary>
