@@ -258,6 +258,11 @@ Public Class UtilitaTests
                         Assert.Equal(2, Risposte.Visti.Count)
                         Assert.Equal("Attenzione|Errore, manca la tabella anagrafe", Risposte.Visti(1))
                     End Using
+                    ' The file dialog cancelled: nothing more is asked or restored.
+                    Using Risposte As New Dialoghi("Cancel")
+                        ChiamaMdi("MnuRipristinaArchivi_Click", Pensioni_2024.My.MyProject.Forms.MdiFrmBase.MnuRipristinaArchivi)
+                        Assert.Single(Risposte.Visti)
+                    End Using
                 End Sub)
         Finally
             VbAvvioPensione.CodiceDipende = Codice
