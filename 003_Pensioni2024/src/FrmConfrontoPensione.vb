@@ -513,12 +513,12 @@ errore:
         Exit Sub
 
 errore:
-        ' Error 424 is reported and the same statement runs again. Any other error is reported and
+        ' Error 424 is reported and the run stops there. Any other error is reported and
         ' execution goes on with the next statement.
         Select Case Err.Number
             Case 424
                 ShowError()
-                Resume
+                Exit Sub
         End Select
         ShowError()
         Resume Next
