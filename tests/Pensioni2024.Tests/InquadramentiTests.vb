@@ -34,6 +34,17 @@ Public Class InquadramentiTests
 
     <Fact>
     Public Sub Job23_Career_reconstruction_saves_the_career_rows()
+        ' Hired 1/9/1995, confirmed 1/9/1996: the row of 1/1/1996 (motive 110) is added, and all are archived.
+        Nuovo("TSTJ002", "Verdi", "01/09/1995", 8)
+        Dim Righe As Integer = 0
+        Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
+                 Sub(F)
+                     Righe = DsCarriera.CarrieraRuolo.Rows.Count
+                     If TypeOf F Is FrmImmissioneRuolo Then DirectCast(F, FrmImmissioneRuolo).CmdInserisci.PerformClick()
+                     F.Close()
+                 End Sub)
+        Assert.Equal(Righe + 1, Conta("ServiziRuolo", "TSTJ002"))
+        Assert.Equal(1, CInt(Leggi("SELECT COUNT(*) FROM ServiziRuolo WHERE CodiceMotivazione = 110 AND CodiceLavoratore = ?", "TSTJ002")))
         Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
         Dim Mansione As Object = Nothing, Anteprime As Integer = 0, Stipendi As Boolean = False
         Dim Carriera As DataRow() = Nothing
