@@ -300,6 +300,13 @@ Public Class TabelleArchiviTests
                 Assert.Equal(120, Bds.Count)
                 Assert.Equal(120, Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM PercentualePensioneContributivo").Rows.Count)
                 Assert.Null(Tabella.Rows.Find(New Object() {#1/1/2030#, 57}))
+                ' A saved row deleted in the grid (its Canc key) goes with the next Salva.
+                Tabella.Rows.Add(#1/1/2030#, 57, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12)
+                Rispondendo(DialogResult.OK, Sub() Frm.CmdSalva.PerformClick())
+                Bds.Position = DirectCast(Bds.List, DataView).Find(New Object() {#1/1/2030#, 57})
+                Bds.RemoveCurrent()
+                Assert.Empty(Rispondendo(DialogResult.OK, Sub() Frm.CmdSalva.PerformClick()))
+                Assert.Equal(120, Archivio(VbAvvioPensione.CnStipendi, "SELECT * FROM PercentualePensioneContributivo").Rows.Count)
 
                 ' Stampa opens the preview of the grid.
                 ApreDialogo(Sub() Frm.StampaToolStripButton.PerformClick(),
