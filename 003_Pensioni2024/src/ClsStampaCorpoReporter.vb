@@ -76,11 +76,10 @@ Partial Public Class ClsStampaCorpoReporter
         PosiY = PosiY + Altezza9 * 2.5
         i += 1
 
-        Dim Inizio As Integer = IndiceCor
         Try
             For Each riga In DatiGriglia.Rows
-                If riga.Index < Inizio Then Continue For
-                If riga.Index > Inizio AndAlso PosiY + Altezza9 * 1.2 > UltimaRiga Then
+                If riga.Index < IndiceCor Then Continue For
+                If riga.Index > IndiceCor AndAlso PosiY + Altezza9 * 1.2 > UltimaRiga Then
                     IndiceCor = riga.Index
                     e.HasMorePages = True
                     Return True

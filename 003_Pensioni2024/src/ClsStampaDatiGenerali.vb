@@ -346,7 +346,6 @@ Public Class ClsStampaDatiGenerali
     ''' </summary>
     Friend Function StampaInizioReportPaginaSucc(ByRef Testo01 As String, Testo02 As String, ByRef e As Printing.PrintPageEventArgs) As Boolean
         Try
-            Dim PennaCor As Pen = Me.PennaCor
             Dim Allineamento As StringAlignment = StringAlignment.Center
             Dim Allineamento8 As StringAlignment = StringAlignment.Near
             Dim MargSIn As Integer = FoglioStampa.BaseAreaStampa
