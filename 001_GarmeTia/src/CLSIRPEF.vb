@@ -66,9 +66,9 @@ Public Class ClsIrpef
         Dim DataTrovata As DataRow() 'determina la data per selezionare la tabella con
         DataTrovata = TabDateIrpef.Select(Operazione)
         ' Last is the latest start date because ArrDate is loaded in ascending order.
-        Dim DataTrovup As DateTime = DataTrovata.Last.Item("DataInizio")
+        Dim DataInizioTrovata As DateTime = DataTrovata.Last.Item("DataInizio")
 
-        Operazione = "datainizio = #" & DataTrovup.ToString("MM/dd/yyyy") & "#" _
+        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy") & "#" _
                         & " and ImportoIniziale <= " & ImponibileStringa & ""
         ' Within a table, brackets are loaded by ascending ImportoIniziale, so Last is the highest
         ' bracket whose lower bound the amount reaches.
@@ -123,9 +123,9 @@ Public Class ClsIrpef
         ' prendo le tabelle corrette rispetto alla data di calcolo
         Dim DataTrovata As DataRow() 'determina la data per selezionare la tabella con
         DataTrovata = TabDateIrpef.Select(Operazione)
-        Dim DataTrovup As DateTime = DataTrovata.Last.Item("DataInizio")
+        Dim DataInizioTrovata As DateTime = DataTrovata.Last.Item("DataInizio")
 
-        Operazione = "datainizio = #" & DataTrovup.ToString("MM/dd/yyyy") & "#" _
+        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy") & "#" _
                         & " and ImportoIniziale <= " & ImponibileStringa & ""
         Riga = TabPercIrpef.Select(Operazione)
 

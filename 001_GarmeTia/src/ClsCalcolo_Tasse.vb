@@ -370,14 +370,14 @@ Public Class ClsCalcolo_Tasse
         Dim Reddito As Decimal = ImponibileLordo
 
         Dim Stringa, Ord As String
-        Dim NumGiorni, IntDattori As Integer
+        Dim NumGiorni, IntAltriFam As Integer
         Dim ImpFigliTotali As Decimal
 
         ImpFigliTotali = 0
         Data = DataCalcolo
         IntColSel = DatoConiuge
         IntDataSel = NumeroFigliMag3 + NumeroFigliMin3
-        IntDattori = NumeroAltriFam
+        IntAltriFam = NumeroAltriFam
 
         Dim DatoNoTaxArea As Integer
 
@@ -448,7 +448,7 @@ Public Class ClsCalcolo_Tasse
                 DetrazioneAltri = ColSel.Last.Item("detrazionealtri")
 
                 ' One DetrazioneAltri is counted per other family member, so zero members give 0.
-                FamilyDeduction = IntDattori * DetrazioneAltri
+                FamilyDeduction = IntAltriFam * DetrazioneAltri
                 DetFam = FamilyDeduction
 
             End If
@@ -647,7 +647,7 @@ Public Class ClsCalcolo_Tasse
 
         For Each R As DataRow In Ds_Irpef.Tables("QRiduzioni").Select(Condizione)
             Dim RE As New ClsRiduzione
-            Dim MeninaStip, MeninaAggiunte As Decimal
+            Dim BaseStipendio, BaseAggiunte As Decimal
 
             RE.CodiceRiduzione = CStr(R.Item("CodiceRiduzione"))
             RE.NomeRiduzione = CStr(R.Item("NomeRiduzione"))
@@ -661,34 +661,34 @@ Public Class ClsCalcolo_Tasse
             ' and Aggiunte into the salary base.
             Select Case RE.TipoRiduzione
                 Case "TES", "INP"
-                    MeninaStip = Stipendio + RetribuzProfessionale + Aggiunte
-                    MeninaAggiunte = 0
+                    BaseStipendio = Stipendio + RetribuzProfessionale + Aggiunte
+                    BaseAggiunte = 0
                 Case "OPR"
-                    MeninaStip = Stipendio
-                    MeninaAggiunte = Aggiunte
+                    BaseStipendio = Stipendio
+                    BaseAggiunte = Aggiunte
 
                 Case "FCR"
-                    MeninaStip = Stipendio + RetribuzProfessionale + Aggiunte
-                    MeninaAggiunte = 0
+                    BaseStipendio = Stipendio + RetribuzProfessionale + Aggiunte
+                    BaseAggiunte = 0
 
                 Case "GES", "ASS"
-                    MeninaStip = Stipendio + RetribuzProfessionale + Aggiunte
-                    MeninaAggiunte = 0
+                    BaseStipendio = Stipendio + RetribuzProfessionale + Aggiunte
+                    BaseAggiunte = 0
 
                 Case "ENA"
                     If Rit_aggiunte = False Then
                         Continue For
                     Else
-                        MeninaStip = Stipendio + RetribuzProfessionale + Aggiunte
-                        MeninaAggiunte = 0
+                        BaseStipendio = Stipendio + RetribuzProfessionale + Aggiunte
+                        BaseAggiunte = 0
                     End If
                 Case Else
-                    MeninaStip = Stipendio + RetribuzProfessionale + Aggiunte
-                    MeninaAggiunte = 0
+                    BaseStipendio = Stipendio + RetribuzProfessionale + Aggiunte
+                    BaseAggiunte = 0
 
             End Select
 
-            RE.Calcolo(MeninaStip, Contingenza, Mens, Cont, MeninaAggiunte)
+            RE.Calcolo(BaseStipendio, Contingenza, Mens, Cont, BaseAggiunte)
             TotaleRid = TotaleRid + RE.TotaleRiduz
             TotaleRid13 = TotaleRid13 + RE.TotaleRiduz13
             TotaleRitAggiunte = TotaleRitAggiunte + RE.RiduzioneAggiunte
@@ -1105,7 +1105,7 @@ Public Class ClsCalcolo_Tasse
         'Valido dal 2007.
         Dim IntColSel As Integer = DatoConiuge
         Dim IntDataSel As Integer = NumeroFigliMag3 + NumeroFigliMin3
-        Dim IntDattori As Integer = NumeroAltriFam
+        Dim IntAltriFam As Integer = NumeroAltriFam
 
         Dim dtDetrFigli As DataView = New DataView(Ds_Irpef.Tables("DetrazioniFigli"))
         Dim dtDateDetrFigli As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniFigli"))
@@ -1173,7 +1173,7 @@ Public Class ClsCalcolo_Tasse
             If ColSelAltroDet.Length > 0 Then
                 DetrazioneAltroBase = ColSelAltroDet.Last.Item("detrazionealtri")
 
-                DetFam = IntDattori * DetrazioneAltroBase
+                DetFam = IntAltriFam * DetrazioneAltroBase
 
             End If
 

@@ -76,7 +76,7 @@ Module VbFunzioni_Tasse
     ''' </summary>
     Friend Function PercMaxsuIrpef(_DataCalcolo As Date, _Importo As Decimal, _TabDateIrpef As DataTable, _TabAliquoteIrpef As DataTable, ByRef _PercMed As Single,
                                    ByRef _MessaggioErrore As String, Optional ByVal _ValoreErrato As Integer = -1) As Decimal
-        Dim PercentualeCreditoIracondo As Decimal = 0
+        Dim Ritorno As Decimal = 0
         If _TabDateIrpef.Rows.Count = 0 Then  ' non ci sono dati per la regione
             Return 0
         End If
@@ -121,7 +121,7 @@ Module VbFunzioni_Tasse
             _PercMed = 0
         End If
 
-        Return PercentualeCreditoIracondo
+        Return Ritorno
 
 
     End Function

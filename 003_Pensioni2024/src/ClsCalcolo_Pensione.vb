@@ -1026,7 +1026,7 @@ Public Class ClsCalcolo_Pensione
         Dim _AliquotaMedia_OrdinariaCassa As Single
         Dim _MontanteContributAliquotaMedia95 As Single
         Dim _ContribuzioneAliquotaMedia92 As Single
-        Dim _AnotherLoop As Integer
+        Dim AnnoAliquota As Integer
 
         Dim _GiorniTotaliFigurativi As Integer
         Dim _GiorniServizio92 As Integer
@@ -1170,8 +1170,8 @@ Public Class ClsCalcolo_Pensione
         AnniTotali = AnnoOpzione - 9
         _SommaAliquotaMedia = 0
 
-        For _AnotherLoop = AnniTotali To AnnoOpzione
-            _CoeffDiContribuzione = VBLeggeArchivi.AliquotaContribuzione(_AnotherLoop, "LavDip_Statali")
+        For AnnoAliquota = AnniTotali To AnnoOpzione
+            _CoeffDiContribuzione = VBLeggeArchivi.AliquotaContribuzione(AnnoAliquota, "LavDip_Statali")
 
             _SommaAliquotaMedia += _CoeffDiContribuzione
         Next
@@ -1184,8 +1184,8 @@ Public Class ClsCalcolo_Pensione
         AnnoLimite = 1992
         _SommaAliquotaMedia = 0
 
-        For _AnotherLoop = AnniTotali To AnnoLimite
-            _AliquotaMedia_OrdinariaCassa = VBLeggeArchivi.AliquotaContribuzione(_AnotherLoop, "LavDip_Statali")
+        For AnnoAliquota = AnniTotali To AnnoLimite
+            _AliquotaMedia_OrdinariaCassa = VBLeggeArchivi.AliquotaContribuzione(AnnoAliquota, "LavDip_Statali")
             _SommaAliquotaMedia = _SommaAliquotaMedia + _AliquotaMedia_OrdinariaCassa
 
         Next
@@ -1920,15 +1920,15 @@ chk:
         ' Nuova modifica 4 novembre 2013
         Dim _ImportoMedio As Decimal = ImpImponibileTot / MesiComplessivi
         ImpStipendioMedio_0 = _ImportoMedio
-        Dim _MyRowSterile As DataRow
-        _MyRowSterile = VbAvvioPensione.DsPensione.StipendioMedio.NewRow
-        _MyRowSterile("CodiceDipende") = CodiceDipende
-        _MyRowSterile("TipoCalcolo") = TipoCalcoloMedio
-        _MyRowSterile("MesiComplessivi") = _MesicomplessiviN
-        _MyRowSterile("ImportoComplessivoTecnico") = _ImpComplessivo
-        _MyRowSterile("Contingenza") = _ContingenzaFinale
-        _MyRowSterile("ImportoMedio") = _ImportoMedio
-        VbAvvioPensione.DsPensione.StipendioMedio.Rows.Add(_MyRowSterile)
+        Dim _MyRowStipendioMedio As DataRow
+        _MyRowStipendioMedio = VbAvvioPensione.DsPensione.StipendioMedio.NewRow
+        _MyRowStipendioMedio("CodiceDipende") = CodiceDipende
+        _MyRowStipendioMedio("TipoCalcolo") = TipoCalcoloMedio
+        _MyRowStipendioMedio("MesiComplessivi") = _MesicomplessiviN
+        _MyRowStipendioMedio("ImportoComplessivoTecnico") = _ImpComplessivo
+        _MyRowStipendioMedio("Contingenza") = _ContingenzaFinale
+        _MyRowStipendioMedio("ImportoMedio") = _ImportoMedio
+        VbAvvioPensione.DsPensione.StipendioMedio.Rows.Add(_MyRowStipendioMedio)
 
 
         Exit Function
@@ -2161,15 +2161,15 @@ chk:
         ' Nuova modifica 4 novembre 2013
         Dim _ImportoMedio As Decimal = ImpImponibileTot / MesiComplessivi
         ImpStipendioMedio_Inabilita = _ImportoMedio
-        Dim _MyRowSterile As DataRow
-        _MyRowSterile = VbAvvioPensione.DsPensione.StipendioMedio.NewRow
-        _MyRowSterile("CodiceDipende") = CodiceDipende
-        _MyRowSterile("TipoCalcolo") = TipoCalcoloMedio
-        _MyRowSterile("MesiComplessivi") = _MesicomplessiviN
-        _MyRowSterile("ImportoComplessivoTecnico") = _ImpComplessivo
-        _MyRowSterile("Contingenza") = _ContingenzaFinale
-        _MyRowSterile("ImportoMedio") = _ImportoMedio
-        VbAvvioPensione.DsPensione.StipendioMedio.Rows.Add(_MyRowSterile)
+        Dim _MyRowStipendioMedio As DataRow
+        _MyRowStipendioMedio = VbAvvioPensione.DsPensione.StipendioMedio.NewRow
+        _MyRowStipendioMedio("CodiceDipende") = CodiceDipende
+        _MyRowStipendioMedio("TipoCalcolo") = TipoCalcoloMedio
+        _MyRowStipendioMedio("MesiComplessivi") = _MesicomplessiviN
+        _MyRowStipendioMedio("ImportoComplessivoTecnico") = _ImpComplessivo
+        _MyRowStipendioMedio("Contingenza") = _ContingenzaFinale
+        _MyRowStipendioMedio("ImportoMedio") = _ImportoMedio
+        VbAvvioPensione.DsPensione.StipendioMedio.Rows.Add(_MyRowStipendioMedio)
 
 
         Exit Function

@@ -435,9 +435,9 @@ Public Class ClsEmolumenti
                 Col.DataType = System.Type.GetType("System.Int16")
                 Col.Unique = True
                 .Columns.Add(Col)
-                Dim can_tastPrimaryKey(0) As DataColumn
-                can_tastPrimaryKey(0) = .Columns("Anno")
-                .PrimaryKey = can_tastPrimaryKey
+                Dim ChiavePrimaria(0) As DataColumn
+                ChiavePrimaria(0) = .Columns("Anno")
+                .PrimaryKey = ChiavePrimaria
             End With
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Crea tabella Anni Emolumenti" & ex.StackTrace, "")

@@ -65,11 +65,11 @@ Partial Public Class ClsStampaCorpoReporter
             YINPartiteRidAnn = YINPartiteRidDef + YINICoRiga * 14
 
 
-            Dim RigaTele As DataRow
+            Dim RigaTfs As DataRow
             ' Row 0 of both tables is read, so an empty table throws and the function returns
             ' False before any cell is placed. The totals below are converted implicitly to
             ' Decimal, so a DBNull in any of them also ends the layout with False.
-            RigaTele = TabellaTFS(0)
+            RigaTfs = TabellaTFS(0)
             Dim RigaTfr As DataRow
             RigaTfr = TabellaTFR(0)
 
@@ -274,7 +274,7 @@ Partial Public Class ClsStampaCorpoReporter
             IndicePro += 1
 
             ' The amount has no rectangle and is drawn inside the taller Competenze box.
-            Dim ImpTotaleOrario As Decimal = RigaTele("BuonuscitaLorda")
+            Dim ImpTotaleOrario As Decimal = RigaTfs("BuonuscitaLorda")
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
@@ -385,7 +385,7 @@ Partial Public Class ClsStampaCorpoReporter
 
             End With
             IndicePro += 1
-            Dim TotalRitenute As Decimal = RigaTele("ImportoRiduzione")
+            Dim TotalRitenute As Decimal = RigaTfs("ImportoRiduzione")
             ' The amount has no rectangle and sits inside the Ritenute column box.
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
@@ -495,7 +495,7 @@ Partial Public Class ClsStampaCorpoReporter
             End With
             IndicePro += 1
 
-            Dim ImpTotalIrpef As Decimal = RigaTele("ImportoIrpefBuon")
+            Dim ImpTotalIrpef As Decimal = RigaTfs("ImportoIrpefBuon")
             With L_DatiStampa(IndicePro)
                 .TipoDati = "T"
                 .Nome = "NN" + IndicePro.ToString
@@ -525,7 +525,7 @@ Partial Public Class ClsStampaCorpoReporter
 
             End With
             IndicePro += 1
-            Dim StipendioNetto As Decimal = RigaTele("ImportoNettoBuon")
+            Dim StipendioNetto As Decimal = RigaTfs("ImportoNettoBuon")
             ' Unlike the other totals, the TFS net draws its own rectangle across both total columns,
             ' because the tall column boxes end above it.
             With L_DatiStampa(IndicePro)
@@ -572,7 +572,7 @@ Partial Public Class ClsStampaCorpoReporter
                     ' throws, only the amount slot has been taken. The next item then starts in
                     ' this item's label slot, and every later cell shifts back by one.
                     IndicePro += 1
-                    Dim Importo As Decimal = RigaTele(E_Importo(Indice))
+                    Dim Importo As Decimal = RigaTfs(E_Importo(Indice))
                     L_DatiStampa(IndicePro).Testo = Importo.ToString("N2")
                     L_DatiStampa(IndicePro).PosiY = YINPartiteFisse + Indice * YINICoRiga
                     L_DatiStampa(IndicePro).PosiX = PosiXImp
@@ -604,7 +604,7 @@ Partial Public Class ClsStampaCorpoReporter
             For Indice = 1 To 4
                 Try
                     IndicePro += 1
-                    Dim Importo As Decimal = RigaTele(E_Importo(Indice))
+                    Dim Importo As Decimal = RigaTfs(E_Importo(Indice))
                     L_DatiStampa(IndicePro).Testo = Importo.ToString("N2")
                     L_DatiStampa(IndicePro).PosiY = YINPartiteRidDef + Indice * YINICoRiga
                     L_DatiStampa(IndicePro).PosiX = PosiXImp
@@ -613,8 +613,8 @@ Partial Public Class ClsStampaCorpoReporter
                     IndicePro += 1
                     ' Reduction labels are read from the row, not fixed text. A DBNull label
                     ' throws after the amount slot is filled, which shifts the following cells.
-                    Dim EtiRiduz As String = RigaTele(E_Descrizione(Indice))
-                    L_DatiStampa(IndicePro).Testo = RigaTele(E_Descrizione(Indice))
+                    Dim EtiRiduz As String = RigaTfs(E_Descrizione(Indice))
+                    L_DatiStampa(IndicePro).Testo = RigaTfs(E_Descrizione(Indice))
                     L_DatiStampa(IndicePro).PosiY = YINPartiteRidDef + Indice * YINICoRiga
                     L_DatiStampa(IndicePro).PosiX = PosiXDesc
                     L_DatiStampa(IndicePro).AllineamentoOrizzontale = "V"
@@ -652,7 +652,7 @@ Partial Public Class ClsStampaCorpoReporter
                         Contatore += 1
                     End If
                     IndicePro += 1
-                    Dim Importo As Decimal = RigaTele(E_Importo(Indice))
+                    Dim Importo As Decimal = RigaTfs(E_Importo(Indice))
 
 
                     L_DatiStampa(IndicePro).Testo = Importo.ToString("N2")

@@ -1698,7 +1698,7 @@ Public Class ClsStampaRicostruzione
 
         Dim NomeColonnaDB(QuanteColonne) As String
         Dim NomeColonnaStampa(QuanteColonne) As String
-        Dim DatiLordinica(QuanteColonne) As String
+        Dim IntestazioniColonne(QuanteColonne) As String
         Dim DatiTitolo As VbStampaFunzioni.TipoDatiStampa
         Dim DatiStampaColonna(QuanteColonne) As VbStampaFunzioni.TipoDatiStampa
 
@@ -1739,20 +1739,20 @@ Public Class ClsStampaRicostruzione
 
         StampaTestoCor(DatiTitolo, e)
 
-        DatiLordinica(1) = "Data"
-        DatiLordinica(2) = "Motivazione"
-        DatiLordinica(3) = "Classe"
-        DatiLordinica(4) = "Scatto"
-        DatiLordinica(5) = "Valuta"
-        DatiLordinica(6) = "Totale"
-        DatiLordinica(7) = "Stipendio"
-        DatiLordinica(8) = "Indennita Funzione"
-        DatiLordinica(9) = "Compenso Aggiuntivo"
-        DatiLordinica(10) = "Elemento Perequativo"
-        DatiLordinica(11) = "Contingenza"
-        DatiLordinica(12) = "Vacanza"
-        DatiLordinica(13) = "AdPersonam"
-        DatiLordinica(14) = "Aumento"
+        IntestazioniColonne(1) = "Data"
+        IntestazioniColonne(2) = "Motivazione"
+        IntestazioniColonne(3) = "Classe"
+        IntestazioniColonne(4) = "Scatto"
+        IntestazioniColonne(5) = "Valuta"
+        IntestazioniColonne(6) = "Totale"
+        IntestazioniColonne(7) = "Stipendio"
+        IntestazioniColonne(8) = "Indennita Funzione"
+        IntestazioniColonne(9) = "Compenso Aggiuntivo"
+        IntestazioniColonne(10) = "Elemento Perequativo"
+        IntestazioniColonne(11) = "Contingenza"
+        IntestazioniColonne(12) = "Vacanza"
+        IntestazioniColonne(13) = "AdPersonam"
+        IntestazioniColonne(14) = "Aumento"
 
         DimensioneColonna(1) = VBGenerali.TrasformainCentPollici(19)
         DimensioneColonna(2) = VBGenerali.TrasformainCentPollici(27)
@@ -1819,7 +1819,7 @@ Public Class ClsStampaRicostruzione
 
             With DatiStampaColonna(ColonnaStampata)
                 .Nome = "Nome"
-                .Testo = DatiLordinica(ColonnaStampata)
+                .Testo = IntestazioniColonne(ColonnaStampata)
                 .Font = Font8
                 .Coloretesto = Brushes.Black
                 .PennaRettangolo = PennaCor

@@ -93,13 +93,13 @@ Public Class Cls_TFS_TFR
     Friend Function CalcolaTFS_TFR() As Boolean
 
         If Not VbAvvioPensione.DsCalcoli.DatiCalcolati.Rows.Count > 0 Then
-            Dim calldeep As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(calldeep, 0)
+            Dim Messaggio As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If Not VbAvvioPensione.DsCalcoli.Date_Calcolate.Rows.Count > 0 Then
-            Dim callDeep As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         ' AUT picks the scheme from the role date: from 1 January 2001 it runs only the TFR and
@@ -108,24 +108,24 @@ Public Class Cls_TFS_TFR
         Select Case TipoCalcoloTFS_TFR
             Case "AUT"
                 If DataImmissioneGiuridica >= DateSerial(2001, 1, 1) Then
-                    Dim callDeep As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
-                    VBGenerali.MsgBar(callDeep, 0)
+                    Dim Messaggio As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
+                    VBGenerali.MsgBar(Messaggio, 0)
                     C_TFR.CalcolaIlTFR()
                     VbAvvioPensione.FlagCalcolaBuonuscita = 1
                     Return True
                 Else
-                    Dim callDeep As String = "La data di immissione in ruolo è precedente al 2000, calcolo solo TFS"
-                    VBGenerali.MsgBar(callDeep, 0)
+                    Dim Messaggio As String = "La data di immissione in ruolo è precedente al 2000, calcolo solo TFS"
+                    VBGenerali.MsgBar(Messaggio, 0)
                     C_TFS.CalcolaTFS()
                 End If
             Case "TFS"
-                Dim callDeep As String = "Calcola solo TFS - TFR non calcolato"
-                VBGenerali.MsgBar(callDeep, 0)
+                Dim Messaggio As String = "Calcola solo TFS - TFR non calcolato"
+                VBGenerali.MsgBar(Messaggio, 0)
                 C_TFS.CalcolaTFS()
             Case "TFR"
                 If VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR = DataErrata Then
-                    Dim callDeep As String = "Manca la data di inizio calcolo TFR"
-                    VBGenerali.MsgBar(callDeep, 0)
+                    Dim Messaggio As String = "Manca la data di inizio calcolo TFR"
+                    VBGenerali.MsgBar(Messaggio, 0)
                     Return False
                 End If
                 C_TFR.CalcolaIlTFR()
@@ -150,18 +150,18 @@ Public Class Cls_TFS_TFR
         ' ************************
 
         If VbAvvioPensione.DsCalcoli.DatiCalcolati.Rows.Count = 0 Then
-            Dim callDeep As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If VbAvvioPensione.DsCalcoli.Date_Calcolate.Rows.Count = 0 Then
-            Dim callDeep As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If TipoCalcolo = "AUT" And VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica >= DateSerial(2001, 1, 1) Then
-            Dim callDeep As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
+            VBGenerali.MsgBar(Messaggio, 0)
             VbAvvioPensione.FlagCalcolaBuonuscita = 1
             Return True
         End If
@@ -275,18 +275,18 @@ Errore_:
         ' ************************
 
         If VbAvvioPensione.DsCalcoli.DatiCalcolati.Rows.Count = 0 Then
-            Dim callDeep As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Nessuna carriera. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If VbAvvioPensione.DsCalcoli.Date_Calcolate.Rows.Count = 0 Then
-            Dim callDeep As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Nessuna Data TFR/TFR calcolata. Impossibile calcolare la buonuscita"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If TipoCalcolo = "AUT" And VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica >= DateSerial(2001, 1, 1) Then
-            Dim callDeep As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "La data di immissione in ruolo è successiva al 2000, calcolo solo TFR"
+            VBGenerali.MsgBar(Messaggio, 0)
             VbAvvioPensione.FlagCalcolaBuonuscita = 1
             Return True
         End If
@@ -381,19 +381,19 @@ Errore_:
         Dim TipoCalcolo As String = VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.CodiceTipoCalcoloTFS_TFR
 
         If TipoCalcolo = "TFS" Then
-            Dim callDeep As String = "Calcola solo TFS - TFR non calcolato"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Calcola solo TFS - TFR non calcolato"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If TipoCalcolo = "AUT" And VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica < DateSerial(2001, 1, 1) Then
-            Dim callDeep As String = "La data di immissione in ruolo è precedente al 2000, calcolo solo TFS"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "La data di immissione in ruolo è precedente al 2000, calcolo solo TFS"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If TipoCalcolo = "TFR" And VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR = DataErrata Then
 
-            Dim callDeep As String = "Manca la data di inizio calcolo TFR"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "Manca la data di inizio calcolo TFR"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
 
@@ -408,26 +408,26 @@ Errore_:
         If DtInizioTf = DataErrata Or DataTfr = DataErrata Then Return True
         If VbAvvioPensione.DsRiepilogoStipendi.ImportiStipendiMensili.Rows.Count = 0 Then
 
-            Dim callDeep As String = "ERRORE:  mancano stipendi mensili calcolo TFR non effettuato"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "ERRORE:  mancano stipendi mensili calcolo TFR non effettuato"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
 
         ' The start must come before the end date, must not come before the role date and must not
         ' be before 1970.
         If DtInizioTf.CompareTo(DataTfr) >= 0 Then
-            Dim callDeep As String = "ERRORE:  Date errate, calcolo TFR non effettuato"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "ERRORE:  Date errate, calcolo TFR non effettuato"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If DtInizioTf.CompareTo(DataImmissioneRuolo) < 0 Then
-            Dim callDeep As String = "ERRORE:  Date errate, calcolo TFR non effettuato"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "ERRORE:  Date errate, calcolo TFR non effettuato"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
         If DtInizioTf.Year < 1970 Then
-            Dim callDeep As String = "ERRORE:  Date inizo calcolo:" & DtInizioTf.Year.ToString & "  sembra errata, TFR non effettuato"
-            VBGenerali.MsgBar(callDeep, 0)
+            Dim Messaggio As String = "ERRORE:  Date inizo calcolo:" & DtInizioTf.Year.ToString & "  sembra errata, TFR non effettuato"
+            VBGenerali.MsgBar(Messaggio, 0)
             Return False
         End If
 

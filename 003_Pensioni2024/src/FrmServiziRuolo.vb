@@ -795,20 +795,20 @@ Public Class FrmServiziRuolo
         Dim margineInf As Integer = VbStampaFunzioni.FoglioStampa.MargineInferiore
         StampaDatiRuolo.DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
 
-        ' Index 0 of riga, colonna and CassaMatem is never printed, because the loops start at 1.
+        ' Index 0 of riga, colonna and DatiNotaBene is never printed, because the loops start at 1.
         ' Example: 10 grid columns and 5 rows give colonne = 11 and righe = 26.
         Dim riga(35) As VbStampaFunzioni.TipoDatiStampa
         Dim colonne As Integer = GrdServizi.Columns.Count + 1
         Dim righe As Integer = DvServiziRuolo.Count + 1 + 20
         Dim colonna(colonne, righe) As VbStampaFunzioni.TipoDatiStampa
-        Dim CassaMatem(7) As VbStampaFunzioni.TipoDatiStampa
+        Dim DatiNotaBene(7) As VbStampaFunzioni.TipoDatiStampa
         Dim mese As Integer
 
         VbStampaFunzioni.RptInizioReport(riga, "Dati Stipendi", "Forniti")
 
 
         VBStampaReport.StampaCorpoDatiRuolo(colonna, DvServiziRuolo.ToTable, mese, e)
-        VbStampaFunzioni.StampaNotaBene(CassaMatem, e)
+        VbStampaFunzioni.StampaNotaBene(DatiNotaBene, e)
 
         For indice As Integer = 1 To 35
             Dim dato As VbStampaFunzioni.TipoDatiStampa = riga(indice)
@@ -826,7 +826,7 @@ Public Class FrmServiziRuolo
         Next
         For indice As Integer = 1 To 6
 
-            Dim dato As VbStampaFunzioni.TipoDatiStampa = CassaMatem(indice)
+            Dim dato As VbStampaFunzioni.TipoDatiStampa = DatiNotaBene(indice)
             If dato.Nome > "" Then VbStampaFunzioni.StampaTestoCor(dato, e)
         Next
 

@@ -692,10 +692,10 @@ Module VBCalcoli
         'modifica 30 settembre 2014
         '*********************************
         If DatiAnagrafe.OpzioneTuttoContributivo = True And DatiAnagrafe.Sesso = "F" Then
-            Dim DataDalMindo As Date
+            Dim DataPrimoStipendio As Date
             VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Sort = "DataCorrente ASC"
-            DataDalMindo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView(0).Item("DataCorrente")
-            If DataDalMindo > #12/31/1992# Then
+            DataPrimoStipendio = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView(0).Item("DataCorrente")
+            If DataPrimoStipendio > #12/31/1992# Then
                 Dim RigaDonne As DataRow
                 Dim IRiga As Integer
                 VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Sort = "CodiceMotivazione"

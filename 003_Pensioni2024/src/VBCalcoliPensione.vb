@@ -1410,7 +1410,7 @@ gesterr:
         ' Invalid dates or an invalid sex show a message and return False. Passing needs an
         ' age of at least 57 years by DateDiff. It also needs service months plus months to
         ' year end at or above the threshold for the year and sex.
-        Dim PercentualeLeggerType As Integer
+        Dim MesiSoglia As Integer
         Dim Etalegge As Integer
         Dim AnniServizio As Integer
 
@@ -1475,43 +1475,43 @@ gesterr:
             ' take the last one. Dates before 2012 match no case and leave 0.
             Select Case DataPensione
                 Case DateSerial(2012, 1, 1) To DateSerial(2012, 12, 31)
-                    PercentualeLeggerType = 505
+                    MesiSoglia = 505
                 Case DateSerial(2013, 1, 1) To DateSerial(2013, 12, 31)
-                    PercentualeLeggerType = 509
+                    MesiSoglia = 509
                 Case DateSerial(2014, 1, 1) To DateSerial(2015, 12, 31)
-                    PercentualeLeggerType = 510
+                    MesiSoglia = 510
                 Case DateSerial(2016, 1, 1) To DateSerial(2018, 12, 31)
-                    PercentualeLeggerType = 514
+                    MesiSoglia = 514
                 Case DateSerial(2019, 1, 1) To DateSerial(2026, 12, 31)
-                    PercentualeLeggerType = 514
+                    MesiSoglia = 514
                 Case DateSerial(2027, 1, 1) To DateSerial(2028, 12, 31)
-                    PercentualeLeggerType = 531
+                    MesiSoglia = 531
                 Case DateSerial(2029, 1, 1) To DateSerial(2030, 12, 31)
-                    PercentualeLeggerType = 533
+                    MesiSoglia = 533
                 Case Is >= DateSerial(2030, 1, 1)
-                    PercentualeLeggerType = 535
+                    MesiSoglia = 535
             End Select
         ElseIf UCase(Sesso) = "F" Then
             Select Case DataPensione
                 Case DateSerial(2012, 1, 1) To DateSerial(2012, 12, 31)
-                    PercentualeLeggerType = 493
+                    MesiSoglia = 493
                 Case DateSerial(2013, 1, 1) To DateSerial(2013, 12, 31)
-                    PercentualeLeggerType = 497
+                    MesiSoglia = 497
                 Case DateSerial(2014, 1, 1) To DateSerial(2015, 12, 31)
-                    PercentualeLeggerType = 498
+                    MesiSoglia = 498
                 Case DateSerial(2016, 1, 1) To DateSerial(2018, 12, 31)
-                    PercentualeLeggerType = 502
+                    MesiSoglia = 502
                 Case DateSerial(2019, 1, 1) To DateSerial(2026, 12, 31)
-                    PercentualeLeggerType = 502
+                    MesiSoglia = 502
                 Case DateSerial(2027, 1, 1) To DateSerial(2028, 12, 31)
-                    PercentualeLeggerType = 519
+                    MesiSoglia = 519
                 Case DateSerial(2029, 1, 1) To DateSerial(2030, 12, 31)
-                    PercentualeLeggerType = 521
+                    MesiSoglia = 521
                 Case Is >= DateSerial(2030, 1, 1)
-                    PercentualeLeggerType = 523
+                    MesiSoglia = 523
             End Select
         End If
-        If EtaMesiPensione >= Eta2012Uomo * 12 And MesiPensioneTotale >= PercentualeLeggerType Then
+        If EtaMesiPensione >= Eta2012Uomo * 12 And MesiPensioneTotale >= MesiSoglia Then
             If Not AnniServizio < Etalegge * 12 Then Return True
         End If
         Return False

@@ -492,7 +492,7 @@ errore_Stipendi:
 
         Dim myDS As New DataSet
         Dim Cmd As OleDbCommand, Da As New OleDbDataAdapter, Da2 As New OleDbDataAdapter, myCSQL As String
-        Dim DVMama As DataView, DVDateMama As DataView, DVLav As DataView, DVDateLav As DataView
+        Dim DVMoglie As DataView, DVDateMoglie As DataView, DVLav As DataView, DVDateLav As DataView
         Dim DVFigli As DataView, DVDateFigli As DataView, DVAltriFam As DataView, DVDateAltriFam As DataView
         Dim foundRowsLav() As System.Data.DataRow, foundRowsMoglie() As System.Data.DataRow, foundRowsFigli() As System.Data.DataRow, foundRowsAltriFam() As System.Data.DataRow
 
@@ -560,9 +560,9 @@ errore_Stipendi:
         DVDateLav = New DataView(myDS.Tables("DateDetrazioniLav"))
         NumDateLav = DVDateLav.Count
 
-        DVMama = New DataView(myDS.Tables("DetrazioniMoglie"))
-        DVDateMama = New DataView(myDS.Tables("DateDetrazioniMoglie"))
-        NumDateMogli = DVDateMama.Count
+        DVMoglie = New DataView(myDS.Tables("DetrazioniMoglie"))
+        DVDateMoglie = New DataView(myDS.Tables("DateDetrazioniMoglie"))
+        NumDateMogli = DVDateMoglie.Count
 
         DVFigli = New DataView(myDS.Tables("DetrazioniFigli"))
         DVDateFigli = New DataView(myDS.Tables("DateDetrazioniFigli"))
@@ -652,9 +652,9 @@ errore_Stipendi:
         DVAltriFam.Dispose()
         DVDateLav.Dispose()
         DVDateAltriFam.Dispose()
-        DVMama.Dispose()
+        DVMoglie.Dispose()
         DVFigli.Dispose()
-        DVDateMama.Dispose()
+        DVDateMoglie.Dispose()
         DVDateFigli.Dispose()
         DVAltriFam.Dispose()
         DVDateAltriFam.Dispose()
