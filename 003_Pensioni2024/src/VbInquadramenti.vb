@@ -553,23 +553,23 @@ ErrTrovaFascia:
         RigaInquadroDSGA("StipTotAssegn") = StipTotAssegn
         anniDir = 0
         ImpoMesi = 0
-        MesiEconomici = 0
+        Giornieconomici = 0
         GiorniRuolo = 0
 
         ClasseCor = ClasseStipendioGiorni(DataInizio, GiorniRuolo, Giornieconomici, MansioneNuova, MesiClasse, AnniNellaClasse, ClasseSucc)
         ' Looks for the first class of the new grade whose salary exceeds the total, never going
         ' past class 35. StipClasseFineDirAmm starts at 0, so the body runs at least once.
         Do Until StipClasseFineDirAmm > StipTotAssegn Or ClasseCor >= 35
-            StipClasseFineDirAmm = ImpStipendi(ClasseSucc, MansioneNuova, DataInizio) + VacanzAumento(DataInizio, ClasseCor, MansioneNuova)
+            StipClasseFineDirAmm = ImpStipendi(ClasseSucc, MansioneNuova, DataInizio) + VacanzAumento(DataInizio, ClasseSucc, MansioneNuova)
             If StipClasseFineDirAmm > StipTotAssegn Then
-                ClasseMediaOggi = ImpStipendi(ClasseCor, MansioneNuova, DataInizio) + VacanzAumento(DataInizio, anniDir, MansioneNuova)
+                ClasseMediaOggi = ImpStipendi(ClasseCor, MansioneNuova, DataInizio) + VacanzAumento(DataInizio, ClasseCor, MansioneNuova)
                 Exit Do
             End If
             ' Places the count ten months into the next class so the call lands inside it.
             ' Example: next class 9 gives 118 months, which is 9 years 10 months.
             ImpoMesi = ClasseSucc * 12 + 10
             GiorniRuolo = ImpoMesi * 30
-            ClasseCor = ClasseStipendioGiorni(DataInizio, GiorniRuolo, Giornieconomici, MansioneVecchia, MesiClasse, AnniNellaClasse, ClasseSucc)
+            ClasseCor = ClasseStipendioGiorni(DataInizio, GiorniRuolo, Giornieconomici, MansioneNuova, MesiClasse, AnniNellaClasse, ClasseSucc)
         Loop
         anniCLasse = ClasseSucc - ClasseCor
         giorniDir = anniCLasse * 360
@@ -624,7 +624,7 @@ ErrTrovaFascia:
 
         ImpoMesi = GiorniMaturati + (AnniMaturati * 12)
         If GiorniFinali > 15 Then ImpoMesi = ImpoMesi + 1
-        MesiEconomici = 0
+        Giornieconomici = 0
         GiorniRuolo = ImpoMesi * 30
         ClasseCor = ClasseStipendioGiorni(DataInizio, GiorniRuolo, Giornieconomici, MansioneVecchia, MesiClasse, AnniNellaClasse, ClasseSucc)
         ' Counted from 1/9/2000, not from DataCalcolo.
