@@ -545,7 +545,7 @@ Public Class ClsInquadroCambioMansione
 
         'prossimo cambio dopo tanto tempo
         gruppo = GiorniMancantiClasse \ 30
-        If (gruppo Mod 30) > 15 Then
+        If (GiorniMancantiClasse Mod 30) > 15 Then
             gruppo = gruppo + 1
         End If
 
