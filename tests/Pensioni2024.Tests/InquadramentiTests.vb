@@ -45,9 +45,18 @@ Public Class InquadramentiTests
                  End Sub)
         Assert.Equal(Righe + 1, Conta("ServiziRuolo", "TSTJ002"))
         Assert.Equal(1, CInt(Leggi("SELECT COUNT(*) FROM ServiziRuolo WHERE CodiceMotivazione = 110 AND CodiceLavoratore = ?", "TSTJ002")))
+        ' Entered in 2012, confirmed in 2014: 2013 does not count, so class 9 comes on 1/9/2022.
+        Nuovo("TSTJ001", "Rossi", "10/09/2012", 8)
+        Dim Carriera As DataRow() = Nothing
+        Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
+            Sub(F)
+                Digita(DirectCast(F, FrmImmissioneRuolo).MTxtDataConfermaRuolo, "01/09/2014")
+                Carriera = DsCarriera.CarrieraRuolo.Select("AnnoClasseStip = 9")
+                F.Close()
+            End Sub)
+        Assert.Equal(#9/1/2022#, CDate(Carriera.Single()("DataCorrente")))
         Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
         Dim Mansione As Object = Nothing, Anteprime As Integer = 0, Stipendi As Boolean = False
-        Dim Carriera As DataRow() = Nothing
         Dim Testi As List(Of String) = Dialoghi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
             Sub(F)
                 If TypeOf F Is FrmImmissioneRuolo Then
