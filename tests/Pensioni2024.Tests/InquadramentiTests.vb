@@ -258,6 +258,23 @@ Public Class InquadramentiTests
         Assert.Equal(#9/1/2000#, CDate(Righe(0)("DataInizio")))
         Assert.Equal(12, CInt(Righe(0)("CodiceMansione")))
         Assert.Equal(CInt(Esito("EtiClasseAssegnata")), CInt(Righe(0)("AnnoClasseStipendio")))
+        ' "Dati Iniziali" opened again starts from no legal months, not from those typed before.
+        Dim Mesi As New List(Of String)
+        For Each Volta As Integer In {1, 2}
+            Dialoghi(Sub() Base.MnuDGSATemporizzazione.PerformClick(),
+                Sub(F)
+                    If TypeOf F Is FrmDatiInizialiInput Then
+                        Dim Iniziali As FrmDatiInizialiInput = DirectCast(F, FrmDatiInizialiInput)
+                        Mesi.Add(Iniziali.TxtMesiGiuridici.Text)
+                        Iniziali.TxtMesiGiuridici.Text = "4"
+                        Iniziali.CmdInserisci.PerformClick()
+                    Else
+                        DirectCast(F, FrmDSGATemporizzazione_2000).CmdDatiInizialiCarriera.PerformClick()
+                        DirectCast(F, FrmDSGATemporizzazione_2000).CmdChiudi.PerformClick()
+                    End If
+                End Sub)
+        Next
+        Assert.Equal({"0", "0"}, Mesi)
 
         ' Job 28 is open only in the trial mode that CambiaSettore switches on.
         Assert.Contains("Attenzione: quadro non attivo", Dialoghi(Sub() Base.MnuDGSARicostruzioneCarriera.PerformClick(), Sub(F) F.Close())(0))
