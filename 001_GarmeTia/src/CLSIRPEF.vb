@@ -61,14 +61,14 @@ Public Class ClsIrpef
         Giorno = _DataCalcolo.Day
         ' Filter expressions read #...# dates month first whatever the culture. A date before the
         ' first table start, 1/1/1994, matches nothing, and Last then throws.
-        Operazione = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Operazione = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' prendo le tabelle corrette rispetto alla data di calcolo
         Dim DataTrovata As DataRow() 'determina la data per selezionare la tabella con
         DataTrovata = TabDateIrpef.Select(Operazione)
         ' Last is the latest start date because ArrDate is loaded in ascending order.
         Dim DataInizioTrovata As DateTime = DataTrovata.Last.Item("DataInizio")
 
-        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy") & "#" _
+        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" _
                         & " and ImportoIniziale <= " & ImponibileStringa & ""
         ' Within a table, brackets are loaded by ascending ImportoIniziale, so Last is the highest
         ' bracket whose lower bound the amount reaches.
@@ -119,13 +119,13 @@ Public Class ClsIrpef
         ImponibileStringa = Importo.ToString
         ImponibileStringa = Replace(ImponibileStringa, ",", ".")
         Giorno = DataCalcolo.Day
-        Operazione = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Operazione = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' prendo le tabelle corrette rispetto alla data di calcolo
         Dim DataTrovata As DataRow() 'determina la data per selezionare la tabella con
         DataTrovata = TabDateIrpef.Select(Operazione)
         Dim DataInizioTrovata As DateTime = DataTrovata.Last.Item("DataInizio")
 
-        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy") & "#" _
+        Operazione = "datainizio = #" & DataInizioTrovata.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" _
                         & " and ImportoIniziale <= " & ImponibileStringa & ""
         Riga = TabPercIrpef.Select(Operazione)
 

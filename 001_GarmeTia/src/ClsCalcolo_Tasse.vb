@@ -207,7 +207,7 @@ Public Class ClsCalcolo_Tasse
         End If
 
         NumGiorni = DataCalcolo.Day
-        Data = DataCalcolo.ToString("M/dd/yyyy")
+        Data = DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         Stringa = "Datainizio <= " & "#" & Data & "#" & " and  " & _
                   "ImportoFinale " & "> " & Str(Reddito) & " and  " & _
@@ -258,14 +258,14 @@ Public Class ClsCalcolo_Tasse
 
         ' Needs at least one start date on or before DataCalcolo; with none, ColDateDetrazioni(0)
         ' throws IndexOutOfRangeException.
-        ColDateDetrazioni = TabDateInizio.Select("DataInizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#", _
+        ColDateDetrazioni = TabDateInizio.Select("DataInizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#", _
                                                                "DataInizio DESC")
 
         Data = CDate(ColDateDetrazioni(0).Item("DataInizio"))
 
 
         Ord = "DataInizio ASC"
-        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
+        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & " and  " & _
                   "ImportoFinale " & "> '" & ImponibileLordo & "' and  " & _
                   "ImportoIniziale " & "<= '" & ImponibileLordo & "'"
 
@@ -393,7 +393,7 @@ Public Class ClsCalcolo_Tasse
 
         NumGiorni = DataCalcolo.Day
         Data = DataCalcolo
-        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
+        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & " and  " & _
                   "ImportoFinale " & "> " & Str(ImponibileLordo) & " and  " & _
                   "ImportoIniziale " & "<= " & Str(ImponibileLordo)
         Ord = "DataInizio ASC"
@@ -467,7 +467,7 @@ Public Class ClsCalcolo_Tasse
         Dim Condizione As String
 
         ' The filter date comes from the _DataCalcolo field.
-        Condizione = "Datainizio <= " & "#" & _DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
+        Condizione = "Datainizio <= " & "#" & _DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & " and  " & _
                    "ImportoFinale " & "> " & Str(_Imponibile) & " and  " & _
                    "ImportoIniziale " & "<= " & Str(_Imponibile)
 
@@ -554,7 +554,7 @@ Public Class ClsCalcolo_Tasse
 
         NumGiorni = DataCalcolo.Day
 
-        Stringa = "DataInizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy") & _
+        Stringa = "DataInizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & _
         "# And CodiceRegione Like '" & Replace(CodiceRegione, "'", "''") & "'"
 
         ' Needs a DateIrpefRegione row for the region starting on or before the date; otherwise
@@ -562,7 +562,7 @@ Public Class ClsCalcolo_Tasse
         Data = CDate(Ds_Irpef.Tables("DateIrpefRegione").Select(Stringa).Last.Item("DataInizio"))
 
 
-        Stringa = "datainizio = " & "#" & Data.ToString("MM/dd/yyyy") & "#" & _
+        Stringa = "datainizio = " & "#" & Data.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & _
             " and ImportoIniziale <= " & Imponibile & " And CodiceRegione Like '" & _
             Replace(CodiceRegione, "'", "''") & "'"
 
@@ -638,12 +638,12 @@ Public Class ClsCalcolo_Tasse
                 Rit_aggiunte = True
         End Select
 
-        Condizione = "datainizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Condizione = "datainizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         ' The last row returned on or before the date gives the start date of the reduction set.
         ' Last throws when there is none.
         DataApp = CDate(Ds_Irpef.Tables("DateRiduzioni").Select(Condizione).Last.Item("DataInizio"))
-        Condizione = "DataInizio = " & "#" & DataApp.ToString("MM/dd/yyyy") & "#"
+        Condizione = "DataInizio = " & "#" & DataApp.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         For Each R As DataRow In Ds_Irpef.Tables("QRiduzioni").Select(Condizione)
             Dim RE As New ClsRiduzione
@@ -741,11 +741,11 @@ Public Class ClsCalcolo_Tasse
 
         Dim NumGiorni As Integer = DataCalcolo.Day
 
-        Stringa = "DataInizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Stringa = "DataInizio <= " & "#" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         Data = CDate(Ds_Irpef.Tables("DateIrpef").Select(Stringa).Last.Item("DataInizio"))
 
-        Stringa = "datainizio = " & "#" & Data.ToString("MM/dd/yyyy") & "#" & _
+        Stringa = "datainizio = " & "#" & Data.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & _
             " and ImportoIniziale <= " & Imponibile
 
         Dim ColSel As DataRow() = Ds_Irpef.Tables("AliquoteIrpef").Select(Stringa)
@@ -1025,7 +1025,7 @@ Public Class ClsCalcolo_Tasse
 
         NumGiorni = DataCalcolo.Day
         Data = DataCalcolo
-        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
+        Stringa = "Datainizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & " and  " & _
                   "ImportoFinale " & "> " & Str(Reddito) & " and  " & _
                   "ImportoIniziale " & "<= " & Str(Reddito)
 
@@ -1123,7 +1123,7 @@ Public Class ClsCalcolo_Tasse
         Dim DetrazioneFiglioBase As Single
         Dim DetrazioneAltroBase As Single
 
-        Stringa = "Datainizio <= " & "#" & _DataCalcolo.ToString("M/dd/yyyy") & "#" & " and  " & _
+        Stringa = "Datainizio <= " & "#" & _DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" & " and  " & _
                   "ImportoFinale " & "> " & Imp & " and  " & _
                   "ImportoIniziale " & "<= " & Imp
         Ord = "DataInizio ASC"

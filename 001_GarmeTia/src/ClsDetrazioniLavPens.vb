@@ -71,7 +71,7 @@ Public Class ClsDetrazioniLavPens
 
         ' The # literal must be written as M/dd/yyyy, because DataTable expressions read date
         ' literals in that fixed format whatever the culture.
-        Dim Sel As String = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & " and  ImportoIniziale <= " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & ""
+        Dim Sel As String = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and  ImportoFinale > " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & " and  ImportoIniziale <= " & ImportoLordo.ToString(CultureInfo.InvariantCulture) & ""
         Dim R() As DataRow
 
         R = TabDetrazioniLav.Select(Sel)
@@ -106,12 +106,12 @@ Public Class ClsDetrazioniLavPens
 
         ' Indexing (0) throws when no period starts on or before the date, and the caller's Catch
         ' turns that into -1.
-        DataPeriodoCalcolo = ElencoDateTemp.Select("DataInizio <= #" & _DataCalcolo.ToString("M/dd/yyyy") & "#", "DataInizio DESC")(0)("DataInizio")
+        DataPeriodoCalcolo = ElencoDateTemp.Select("DataInizio <= #" & _DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#", "DataInizio DESC")(0)("DataInizio")
 
         ' Bands are half-open: ImportoIniziale <= income < ImportoFinale. Every period that
         ' started on or before the date can match, and the DataInizio ASC sort makes R.Last() the
         ' latest one.
-        Sel = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy") & _
+        Sel = "Datainizio <= #" & _DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & _
         "# and  ImportoFinale > '" & ImportoLordo & _
         "' and  ImportoIniziale <= '" & ImportoLordo & "'"
 

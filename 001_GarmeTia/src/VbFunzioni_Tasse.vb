@@ -45,14 +45,14 @@ Module VbFunzioni_Tasse
         Dim _GiornoFiltro As Integer = _DataCalcolo.Day
 
         ' A date between # in a filter expression is read month first.
-        Dim FiltroData As String = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Dim FiltroData As String = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim m_dr = _TabDateIrpef.Select(FiltroData)
         ' Last() relies on the rows staying in ascending DataInizio order, as loaded. It then
         ' takes the latest table in force on the date. If no row matches, Last() throws.
         Dim DataInizio As Date = m_dr.Last()("DataInizio")
 
 
-        Dim Filtro As String = "datainizio = #" & DataInizio.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & StImporto & ""
+        Dim Filtro As String = "datainizio = #" & DataInizio.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & StImporto & ""
         ' cerca perc max e il 
         m_dr = _TabPercIrpef.Select(Filtro)
         Dim ImportoFinale As Decimal = m_dr.Last()("ImportoFinale")
@@ -87,12 +87,12 @@ Module VbFunzioni_Tasse
 
         Dim _GiornoFiltro As Integer = _DataCalcolo.Day
 
-        Dim FiltroData As String = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Dim FiltroData As String = "DataInizio <= #" & _DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim m_dr = _TabDateIrpef.Select(FiltroData)
         Dim DataInizio As Date = m_dr.Last()("DataInizio")
 
 
-        Dim Filtro As String = "datainizio = #" & DataInizio.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & StImporto & ""
+        Dim Filtro As String = "datainizio = #" & DataInizio.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & StImporto & ""
         ' cerca perc max e il 
         m_dr = _TabAliquoteIrpef.Select(Filtro)
         Dim ImportoFinale As Decimal = m_dr.Last()("ImportoFinale")

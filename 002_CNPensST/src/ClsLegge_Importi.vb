@@ -73,7 +73,7 @@ Public Class ClsLegge_Importi
         Dim StringaFiltro As String
         ' The #...# date literal in a DataTable filter is read month first, so the date is
         ' formatted M/dd/yyyy rather than in the user's day-first order.
-        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim StringaOrdinamento As String = "DataInizio ASC"
         ' Sorting by DataInizio ascending makes the last row the most recent rate that started on
         ' or before DataCalcolo.
@@ -107,7 +107,7 @@ L0:
         End If
         Dim MyDV As New DataView(Ds_Stipendi.Tables("Contingenza"))
         Dim StringaFiltro As String
-        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         MyDV.RowFilter = StringaFiltro
         If MyDV.Count > 0 Then
             ' The sort is applied after filtering, so index Count - 1 is the row with the latest
@@ -143,7 +143,7 @@ L0:
         Dim StringaFiltro As String
         ' A row is valid for datainizio <= DataCalcolo < dataFine. The end date itself is
         ' excluded.
-        StringaFiltro = "anno <= " & Classe & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno <= " & Classe & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' No sort is given, so Last is the last matching row in the order Select returns them.
         Dim rr As DataRow() = Ds_Stipendi.Tables("VacaAumenti").Select(StringaFiltro)
         If rr.Length > 0 Then
@@ -202,7 +202,7 @@ L5:
         Dim StringaFiltro As String
         ' Rows already marked Recuperata are skipped, so a recovered gap amount is not counted
         ' again.
-        StringaFiltro = "anno <= " & Classe & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "# and Recuperata = false"
+        StringaFiltro = "anno <= " & Classe & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Recuperata = false"
         Dim rr As DataRow() = Ds_Stipendi.Tables("Vacanza_Contratto").Select(StringaFiltro)
         If rr.Length > 0 Then
             Dim DataInizio As Date
@@ -353,7 +353,7 @@ L1:
         Dim StringaFiltro As String
         ' Unlike ImpStipendi, rows with any year up to Anno qualify, and the row must still be
         ' open at DataCalcolo.
-        StringaFiltro = "anno <= " & Anno & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno <= " & Anno & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim StringaOrdinamento As String = "DataInizio ASC"
         Dim rr As DataRow() = Ds_Stipendi.Tables("ElementoPerequativo").Select(StringaFiltro, StringaOrdinamento)
         If rr.Length > 0 Then
@@ -387,7 +387,7 @@ L2:
         Dim Liv As Integer
         Liv = LivelloStipendio(Mansione)
         Dim StringaFiltro As String
-        StringaFiltro = "anno <= " & Anno & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno <= " & Anno & " and livello = " & Liv & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and dataFine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim StringaOrdinamento As String = "DataInizio ASC"
         Dim rr As DataRow() = Ds_Stipendi.Tables("CompensoAggiuntivo").Select(StringaFiltro, StringaOrdinamento)
         If rr.Length > 0 Then
@@ -453,7 +453,7 @@ L2:
         Dim Liv As Integer
         Liv = LivelloStipendio(CodiceMansione)
         Dim StringaFiltro As String
-        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        StringaFiltro = "anno = " & Anno & " and livello =" & Liv & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim StringaOrdinamento As String = "DataInizio ASC"
         Dim rr As DataRow() = Ds_Stipendi.Tables("Funzione").Select(StringaFiltro, StringaOrdinamento)
         If rr.Length > 0 Then

@@ -912,7 +912,7 @@ Public Class ClsInquadramentoIniziale
         ' #...# date literals in a RowFilter are read in US order, which is why the date is
         ' formatted M/dd/yyyy. This changes the filter and sort of the shared DefaultView, and
         ' other readers of that view see the change.
-        Dim Sel As String = "livello =" & livello & " and datainizio = #" & DataInizio.ToString("M/dd/yyyy") & "#"
+        Dim Sel As String = "livello =" & livello & " and datainizio = #" & DataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DsStipendi.Tables("Stipendi").DefaultView.RowFilter = Sel
         DsStipendi.Tables("Stipendi").DefaultView.Sort = "Anno"
 

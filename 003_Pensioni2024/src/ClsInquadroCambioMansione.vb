@@ -495,7 +495,7 @@ Public Class ClsInquadroCambioMansione
         DataStipendi = data_varstipendio
         Ordine = "DataInizio ASC"
         ' DataTable filter expressions read #...# dates month first.
-        Filtro = "DataInizio <= #" & data_varstipendio.ToString("M/dd/yyyy") & "#"
+        Filtro = "DataInizio <= #" & data_varstipendio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Righe = VbAvvioPensione.DsStipendi.Tables("QDateStipendi").Select(Filtro, Ordine)
         ' No salary table is dated on or before this date, so the function returns False and
         ' leaves DatoErrore unchanged.
@@ -508,7 +508,7 @@ Public Class ClsInquadroCambioMansione
         livello = VBLeggeImporti.LivelloStipendio(classedaassegnare)
         rsparti = New DataView(VbAvvioPensione.DsStipendi.Tables("Stipendi"))
         rsparti.RowFilter = Nothing
-        rsparti.RowFilter = "livello = " & livello & " and DataInizio = #" & DataStipendi.ToString("M/dd/yyyy") & "#"
+        rsparti.RowFilter = "livello = " & livello & " and DataInizio = #" & DataStipendi.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         rsparti.Sort = "Anno"
         ' No rows for this level and date: the error is shown in the message bar and the function
         ' returns False.

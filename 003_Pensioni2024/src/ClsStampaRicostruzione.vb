@@ -162,7 +162,7 @@ Public Class ClsStampaRicostruzione
                     ' M/dd/yyyy pattern. The filter stays on
                     ' DsCarriera.DatiUtiliPreruolo.DefaultView after printing, so anything bound
                     ' to that view sees it.
-                    DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & "' and   C_DataInizio < #" & DataRiferimentoRic.ToString("M/dd/yyyy") & "#"
+                    DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & "' and   C_DataInizio < #" & DataRiferimentoRic.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                     ' ToTable returns a copy, so the C_Mesi and C_giorni values derived on page 1
                     ' never reach DsCarriera.
                     TabellaScatti = DsCarriera.DatiUtiliPreruolo.DefaultView.ToTable

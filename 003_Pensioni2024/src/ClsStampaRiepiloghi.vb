@@ -319,7 +319,7 @@ Public Class ClsStampaRiepiloghi
                 ' read date literals in that invariant form.
                 VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & _
                                                                                      "' and " & _
-                                                                                     "  C_DataInizio < #" & DataCalc.ToString("M/dd/yyyy") & "#"
+                                                                                     "  C_DataInizio < #" & DataCalc.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
 
                 DatiCarriera = VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.ToTable

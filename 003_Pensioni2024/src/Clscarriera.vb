@@ -357,7 +357,7 @@ SaltaCalcoloPrima96:
             Try
                 Motivazione = 105 ' carriera di ricostruzione
                 ' A date inside # in a RowFilter is read month-first, hence M/dd/yyyy.
-                Dim Filter As String = " dataCorrente <= #" & _DataCalcoloRicostruzione.ToString("M/dd/yyyy") & "#"
+                Dim Filter As String = " dataCorrente <= #" & _DataCalcoloRicostruzione.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
                 ' Sorting descending under the filter makes Item(0) the latest row on or before
                 ' the reconstruction date. With no such row Item(0) throws, the Catch shows the
@@ -908,7 +908,7 @@ MettiinGrado:
         Dim datacheck As Date = CDate(FineStip)
         ' Table-change dates are taken from the first career date up to, but not including, the
         ' last one. Select reads # dates month-first.
-        Dim Filter As String = "DataInizio >= #" & datacheck.ToString("MM/dd/yyyy") & "# AND DataInizio < #" & InizioStip.ToString("MM/dd/yyyy") & "#"
+        Dim Filter As String = "DataInizio >= #" & datacheck.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND DataInizio < #" & InizioStip.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim _DrS() As DataRow = DsStipendi.Tables("QDateStipendi").Select(Filter)
 
         For Each dr As DataRow In _DrS

@@ -214,7 +214,7 @@ Errore:
         Dim ContrattoSvolto As Integer = 36
 
         '*** controllo se già presente una data....
-        Dim query1 = "CodiceLavoratore like '" & CodiceLavoratore.Replace("'", "''") & "' and datainizio >=#" & DatainizioRuolo.ToString("M/dd/yyyy") & "#"
+        Dim query1 = "CodiceLavoratore like '" & CodiceLavoratore.Replace("'", "''") & "' and datainizio >=#" & DatainizioRuolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim ArrRichiesti = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select(query1)
 
         '*** Se la trova non è possibile memorizzare

@@ -147,7 +147,7 @@ Partial Public Class FrmInquadramentoCambioMansione
 		DateStip = data1
 		ordine = "DataInizio ASC"
 		' The date is written month first, as the #...# literal of the filter expects.
-		FiltroStip = "DataInizio <= #" & data1.ToString("M/dd/yyyy") & "#"
+		FiltroStip = "DataInizio <= #" & data1.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
 		RowStipendio = DsStipendi.Tables("QDateStipendi").Select(FiltroStip, ordine)
 		' With no pay table in force on that date, nothing is filled and the function returns
@@ -170,7 +170,7 @@ Partial Public Class FrmInquadramentoCambioMansione
 		DVStipendi = New DataView
 		DVStipendi.Table = DsStipendi.Tables("Stipendi")
 		DVStipendi.RowFilter = Nothing
-		DVStipendi.RowFilter = "livello = " & NumLivello & " and DataInizio = #" & DateStip.ToString("M/dd/yyyy") & "#"
+		DVStipendi.RowFilter = "livello = " & NumLivello & " and DataInizio = #" & DateStip.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 		DVStipendi.Sort = "Anno"
 		If DVStipendi.Count = 0 Then
 			Dim ErrMsg As String = "ERRORE nel calcolo della temporizzazione"

@@ -54,7 +54,7 @@ Public Class FrmPercentualiContributivo
             ' The filter literal is built as M/dd/yyyy because a DataView expression reads #...#
             ' dates in invariant month/day order, whatever the display culture. Choosing "Tutti"
             ' fails the date conversion, and the catch then clears the filter.
-            stringaFiltro = "DataInizio =#" & DataFiltro.ToString("M/dd/yyyy") & "#"
+            stringaFiltro = "DataInizio =#" & DataFiltro.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             BdsPercentualePensioneContributivo.Filter = stringaFiltro
         Catch ex As Exception
             BdsPercentualePensioneContributivo.RemoveFilter()

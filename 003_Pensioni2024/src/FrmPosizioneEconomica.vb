@@ -226,7 +226,7 @@ Public Class FrmPosizioneEconomica
         ' The bounds are strict here: rows starting exactly on _datainizio or on _DataFine are not
         ' changed. Dates use M/dd/yyyy because DataTable # literals are read month-first whatever
         ' the culture. For example, 5 March 2021 becomes #3/05/2021#.
-        Dim Filtro As String = "codicelavoratore like '" & _CodiceDipende & "' and DataInizio > #" & _datainizio.ToString("M/dd/yyyy") & "# and DataInizio < #" & _DataFine.ToString("M/dd/yyyy") & "#"
+        Dim Filtro As String = "codicelavoratore like '" & _CodiceDipende & "' and DataInizio > #" & _datainizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and DataInizio < #" & _DataFine.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim Ordinamento As String = "DataInizio ASC"
         ' dato che data inizio è 30 giorni prima dell'effettivo cambiamento, bisogna allungare l'arco temporale
         Dim TabellaRuolo() As DataRow
@@ -312,7 +312,7 @@ Public Class FrmPosizioneEconomica
                 'Copia il record precedente
 
 
-                Dim Filtro As String = "codicelavoratore like '" & DatiAnagrafe.CodiceDipende & "' and DataInizio < #" & _DataInizio.ToString("M/dd/yyyy") & "#"
+                Dim Filtro As String = "codicelavoratore like '" & DatiAnagrafe.CodiceDipende & "' and DataInizio < #" & _DataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 Dim TabellaRuolo() As DataRow
                 ' The rows are sorted DESC, so index 0 is the closest earlier service. If no
                 ' earlier row exists, TabellaRuolo(0) throws, the outer Catch reports it, and
@@ -599,7 +599,7 @@ Public Class FrmPosizioneEconomica
     End Sub
     Private Sub AggiornaImporti(ByVal _CodiceDipende As String, ByVal _DataInizio As Date, ByVal _DataFine As Date, ByVal _Importo As Decimal)
         ' Unlike CambiaImportoAdPersonam, the start bound is inclusive (>=).
-        Dim Filtro As String = "codicelavoratore like '" & _CodiceDipende & "' and DataInizio >= #" & _DataInizio.ToString("M/dd/yyyy") & "# and DataInizio < #" & _DataFine.ToString("M/dd/yyyy") & "#"
+        Dim Filtro As String = "codicelavoratore like '" & _CodiceDipende & "' and DataInizio >= #" & _DataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and DataInizio < #" & _DataFine.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim Ordinamento As String = "DataInizio ASC"
         Dim TabellaRuolo() As DataRow
         TabellaRuolo = DsArcPensDip.ServiziRuolo.Select(Filtro, Ordinamento)

@@ -78,11 +78,11 @@ Module VBCalcoli
             '***********
             'modifica del 26.04.2018 per calcolare anche le successioni iniziali
             '***********
-            Dim cond As String = "DataCorrente = #" & #1/1/1992#.ToString("M/dd/yyyy") & "#"
+            Dim cond As String = "DataCorrente = #" & #1/1/1992#.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Dim RigheCar92 As DataRow()
             RigheCar92 = VbAvvioPensione.DsCarriera.DatiCarriera.Select(cond)
 
-            cond = "DataCorrente = #" & #1/1/1996#.ToString("M/dd/yyyy") & "#"
+            cond = "DataCorrente = #" & #1/1/1996#.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Dim RigheCar96 As DataRow()
             RigheCar96 = VbAvvioPensione.DsCarriera.DatiCarriera.Select(cond)
 
@@ -209,8 +209,8 @@ Module VBCalcoli
 
             ' DataTable expressions read #...# dates month first, hence MM/dd/yyyy. Both ends are
             ' inclusive here.
-            Filtro = "DataCorrente >= #" & DataInizioCalcolo.ToString("MM/dd/yyyy") &
-                "# AND DataCorrente <= #" & DataFinale.ToString("MM/dd/yyyy") & "#"
+            Filtro = "DataCorrente >= #" & DataInizioCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) &
+                "# AND DataCorrente <= #" & DataFinale.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             MotivazioneRiga = 0
             '*********************
             'effettua il ciclo sulla tabella della carriera
@@ -325,7 +325,7 @@ Module VBCalcoli
             If DatiAnagrafe.TipoCalcoloTFS_TFR = 2 And Not MotivazioneRiga = 46 Then
                 Dim DataLiqTFR As DateTime
                 DataLiqTFR = DatiAnagrafe.DataInizioTFR
-                Filtro = "Datacorrente = #" & DataLiqTFR.ToString("MM/dd/yyyy") & "#"
+                Filtro = "Datacorrente = #" & DataLiqTFR.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 DiffMese = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Find(DataLiqTFR)
                 If Not DiffMese < 0 Then
                     MotivazioneRiga = 45
@@ -363,9 +363,9 @@ Module VBCalcoli
             'Cerco tutti gli stipendi inseriti dall'inizio fino alla data stabilita
 
             Filtro = "DataInizio >= #" &
-                    DataInizioCalcolo.ToString("MM/dd/yyyy") &
+                    DataInizioCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) &
                     "# AND DataInizio < #" &
-                    DataFinale.ToString("MM/dd/yyyy") &
+                    DataFinale.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) &
                     "#"
 
             ' Unlike the career filter, this one excludes DataFinale itself.
@@ -584,9 +584,9 @@ Module VBCalcoli
         'devo prendere gli ultimi emolumenti
         '*********************
         If DatiAnagrafe.DataInizioUsoEmolumenti < DatiAnagrafe.DataPensione Then
-            Filtro = "DataCorrente >= #" & DataInizioUso.ToString("MM/dd/yyyy") &
+            Filtro = "DataCorrente >= #" & DataInizioUso.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) &
             "#  AND DataCorrente <= #" &
-            DataPensione.ToString("MM/dd/yyyy") & "#"
+            DataPensione.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             'prendi dalla carriera tutte le voci riferite al periodo degli emolumenti
             For Each RigoCorrente As DataRow In VbAvvioPensione.DsCarriera.DatiCarriera.Select(Filtro)
@@ -749,7 +749,7 @@ Module VBCalcoli
         '******************************
         'Le righe precedenti all'immissione giuridica non sono di ruolo
         '******************************
-        Filtro = "DataCorrente < #" & DatiAnagrafe.DataImmissioneGiuridica.ToString("MM/dd/yyyy") & "#"
+        Filtro = "DataCorrente < #" & DatiAnagrafe.DataImmissioneGiuridica.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         For Each Rigo As DataRow In VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Select(Filtro)
             Rigo.Item("Ruolo") = False
         Next
@@ -1604,7 +1604,7 @@ GestisciErrore:
         CAV_StipendioMensile = New ClsStipendioMensile
         Dim DataStip As DateTime = DatiAnagrafe.DataCalcoloStipendio
         Dim Filtro As String
-        Filtro = "DataCorrente = #" & DataStip.ToString("MM/dd/yyyy") & "#"
+        Filtro = "DataCorrente = #" & DataStip.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim RigheRiepStip, RigheCar As DataRow()
         RigheRiepStip = VbAvvioPensione.DsRiepilogoStipendi.RiepilogoImportiStipendi.Select(Filtro)
 

@@ -1579,14 +1579,14 @@ gesterr:
                     Mese = 0
             End Select
 
-            Dim FiltroDate As String = "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "# "
+            Dim FiltroDate As String = "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
             Dim Ordinamento As String = "DataInizio ASC"
             ' Versions are sorted by start date, so Last() gives the latest one not after
             ' DataCalcolo. With none, Last() throws and the general handler returns 0. The
             ' first column of the query must be DataInizio.
             Dim RigheDate As DataRow() = DsStipendi.Tables("QDatePercentualePensioneContributivo").Select(FiltroDate, Ordinamento)
             Dim DataInizio As Date = RigheDate.Last()(0)
-            Dim FiltroPercentuale As String = "DataInizio = #" & DataInizio.ToString("MM/dd/yyyy") & "# and eta = " & Eta
+            Dim FiltroPercentuale As String = "DataInizio = #" & DataInizio.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and eta = " & Eta
             Dim RighePercentuale As DataRow() = DsStipendi.Tables("PercentualePensioneContributivo").Select(FiltroPercentuale)
             If RighePercentuale.Length > 0 Then
                 ' The column named by the month number, "0" to "11", holds the percentage. A

@@ -1523,7 +1523,7 @@ Errore:
         Dim ClasseCOM As Integer
 
         Dim FineMotivaz100 As Date = #12/31/1995#.AddDays(1)
-        Srt = "datacorrente = #" & FineMotivaz100.ToString("MM/dd/yyyy") & "#"
+        Srt = "datacorrente = #" & FineMotivaz100.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         DvDatiCarriera.RowFilter = Srt
 
         If DvDatiCarriera.Count = 1 Then

@@ -161,7 +161,7 @@ Module VBLeggeImporti
         ' which matches no row.
         Dim varCondizione As String = "anno <= " & Classe & " and " &
          "livello =" & Livello & " and " &
-            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         Dim varOrdine As String = "DataInizio ASC"
         Dim foundRows() As System.Data.DataRow
@@ -193,7 +193,7 @@ errore_Compensi:
         Dim Livello As Integer = LivelloStipendio(Mansione)
         Dim varCondizione As String = "anno <= " & Classe & " and " &
          "livello =" & Livello & " and " &
-            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         Dim varOrdine As String = "DataInizio ASC"
         Dim foundRows() As System.Data.DataRow
@@ -222,8 +222,8 @@ errore_Compensi:
         Dim Tipo As String
         Dim varCondizione As String = "anno <= " & Classe & " and " &
             "livello = " & Livello & " and " &
-            "datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and " &
-            "dataFine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " &
+            "dataFine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' No sort order is given here, so Last() takes the last match in table order. Only rows
         ' whose period holds DataCalcolo (start <= date < end) match.
         Dim foundRows() As System.Data.DataRow = DsStipendi.Tables("VacaAumenti").Select(varCondizione)
@@ -279,7 +279,7 @@ errore_Vacanza:
         ' anno is always 0 here, so only class-0 rows are read.
         Dim StringaSelect As String = "anno = " & anno & " and " &
             "livello =" & Livello & " and " &
-            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         'Trovare l'importo e le relative date
         Dr.RowFilter = StringaSelect   'cerco importo cat e data inizio
         If Dr.Count > 0 Then
@@ -331,7 +331,7 @@ errore_PensioneMinima:
         ' The class must match exactly here, while the other lookups accept anno <= Classe.
         Dim FiltroSelect As String = "anno = " & Anno & " and " &
             "livello =" & Livello & " and " &
-            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim Ordine As String = "DataInizio ASC"
         Dim FoundRows() As System.Data.DataRow = DsStipendi.Tables("Stipendi").Select(FiltroSelect, Ordine)
         If FoundRows.Length > 0 Then
@@ -404,7 +404,7 @@ errore_Stipendi:
         ' ImpCor comes from a Long, so its text has no fractional part and no decimal separator
         ' for the expression parser to misread. The bracket rule is ImportoIniziale <= income <
         ' ImportoFinale.
-        Dim FiltroSelect As String = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and " &
+        Dim FiltroSelect As String = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " &
          " ImportoFinale > " & ImpCor & " and " &
          " ImportoIniziale <= " & ImpCor & ""
         ' A bracket covering ImpCor at this date must exist in each of these tables, because
@@ -572,7 +572,7 @@ errore_Stipendi:
         DVDateAltriFam = New DataView(myDS.Tables("DateDetrazionialtrifamiliari"))
         NumDateALtriFam = DVDateAltriFam.Count
 
-        Filtro = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and " &
+        Filtro = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " &
          " ImportoFinale > " & ImpCor & " and " &
          " ImportoIniziale <= " & ImpCor & ""
         Ordinamento = "DataInizio ASC"
@@ -673,7 +673,7 @@ errore_Stipendi:
         Dim Livello As Integer = LivelloStipendio(CodiceMansione)
         Dim FiltroSelect As String = "anno = " & Anno & " and " &
             "livello =" & Livello & " and " &
-            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            "datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim Ordine As String = "DataInizio ASC"
         Dim FoundRows() As System.Data.DataRow = DsStipendi.Tables("Funzione").Select(FiltroSelect, Ordine)
         If FoundRows.Length > 0 Then

@@ -54,7 +54,7 @@ Module VbCalcoli_DatasetRiepilogo
                 'il mese 13 (tredicesima) ha la data di dicembre
                 Dim DataMese As Date = DateSerial(Anno, Math.Min(Mese, 12), 1)
                 If Not DataMese < DataLimite Then Exit Do
-                Dim Filtro As String = "DataCorrente < #" & DataMese.AddMonths(1).ToString("MM/dd/yyyy") & "#"
+                Dim Filtro As String = "DataCorrente < #" & DataMese.AddMonths(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 Dim Righe As DataRow() = Riepilogo.Select(Filtro, "DataCorrente ASC")
                 Dim R As DataRow = Righe(Righe.Length - 1)
                 Dim Divisore As Decimal = 12

@@ -439,7 +439,7 @@ Module VbClassi
             ' The date goes inside # in M/dd/yyyy form because DataTable expressions read #
             ' literals that way whatever the machine culture; a local day-first format would match
             ' the wrong rows.
-            StrFiltro = "datainizio <=#" & DataWork.ToString("M/dd/yyyy") & "#"
+            StrFiltro = "datainizio <=#" & DataWork.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             StrSort = "DataInizio ASC"
 
             ' Sorting ascending and then taking Last picks the row with the latest start date not

@@ -625,7 +625,7 @@ Module VBGenerali
         Try
             ' Both bounds are inclusive, and only the date part of DataCor is used. DataTable
             ' filter expressions read # date literals month first.
-            StringaDiOrdinamento = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy") & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy") & "#"
+            StringaDiOrdinamento = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
 
             Record = VbAvvioPensione.DsStipendi.Tables("AnniScolastici").Select(StringaDiOrdinamento)
             ' If school-year ranges overlap, the first row returned is used.

@@ -99,7 +99,7 @@ Module VbInquadramenti
                 ' DataView expressions read #...# dates in invariant, month-first form, hence
                 ' M/dd/yyyy whatever the Windows culture. impoGiur is the contract date returned
                 ' by the legal-days call, so both Find calls search rows of the same contract.
-                FilrSt = "livello =" & SelLiv & " and datainizio = #" & impoGiur.ToString("M/dd/yyyy") & "#"
+                FilrSt = "livello =" & SelLiv & " and datainizio = #" & impoGiur.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 DsStipendi.Tables("Stipendi").DefaultView.RowFilter = FilrSt
                 DsStipendi.Tables("Stipendi").DefaultView.Sort = "Anno"
 
@@ -244,7 +244,7 @@ Module VbInquadramenti
         ' always the 1/1/1996 contract.
         If DataCalcolo <= #12/31/1995# Then
             FilrSt = "DataInizio ASC"
-            NomeFilrstip = "DataInizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            NomeFilrstip = "DataInizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             RigheDate = DsStipendi.Tables("QDateStipendi").Select(NomeFilrstip, FilrSt)
             If RigheDate.Length <= 0 Then Return False
             dataInizio = RigheDate.Last()("DataInizio")
@@ -256,7 +256,7 @@ Module VbInquadramenti
 
         vista = New DataView(DsStipendi.Tables("Stipendi"))
         vista.RowFilter = Nothing
-        vista.RowFilter = "livello = " & livellist & " and DataInizio = #" & dataInizio.ToString("M/dd/yyyy") & "#"
+        vista.RowFilter = "livello = " & livellist & " and DataInizio = #" & dataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         vista.Sort = "Anno"
         IndiceCorr = vista.Count - 1
         ' Scans from the highest year down, so the first match is the current band.
@@ -292,7 +292,7 @@ ErrTrovaFascia:
         Vis = New DataView(DsStipendi.Tables("Stipendi"))
         Try
             Vis.RowFilter = Nothing
-            Vis.RowFilter = "livello = " & SelLiv & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            Vis.RowFilter = "livello = " & SelLiv & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Vis.Sort = "datainizio DESC"
         Catch ex As Exception
             MostraErrore(ex, "Nome Fascia Stipendio", "")
