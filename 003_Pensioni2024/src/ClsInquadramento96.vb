@@ -398,13 +398,13 @@ Public Class ClsInquadramento96
                 Dim AumentiContratto95 As Decimal
                 Dim StipendioTot95 As Decimal
                 Dim ValoreAdPersona As Decimal
-                Dim psk As String
-                psk = ""
+                Dim TipoAumento As String
+                TipoAumento = ""
                 ValoreAdPersona = ImpAdPersona(#12/31/1995#, 0)
                 Stipendio95Senza = ImpStipendi(AnniStipendio95, Mansione, #12/31/1995#) + ImpAumentiStip(#12/31/1995#, Mansione, CByte(ScattiStipendio95), 1)
                 Funzione95 = ImpFunzione(AnniStipendioFunzione, MansioneStipendio95, #12/31/1995#) + ImpAumentiFunz(#12/31/1995#, MansioneStipendio95, CByte(ScattiFunzione))
                 'Aumento
-                AumentiContratto95 = VacanzAumento(#12/31/1995#, AnniStipendio95, Mansione, psk)
+                AumentiContratto95 = VacanzAumento(#12/31/1995#, AnniStipendio95, Mansione, TipoAumento)
                 '=========STIPENDIO TOTALE 31.12.1995=======
                 '=========STIPENDIO TOTALE 31.12.1995=======
                 '=========STIPENDIO TOTALE 31.12.1995=======

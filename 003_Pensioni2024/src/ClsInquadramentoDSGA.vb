@@ -185,7 +185,6 @@ Public Class ClsInquadramentoDSGA
     Friend DiffStipIn70 As Decimal = ValoreErrato
     Friend DifStipClasRes As Decimal = ValoreErrato
     Friend StipInquadroInizDirAmm As Decimal = ValoreErrato
-    Friend StipGoFriendRespAmm As Decimal = ValoreErrato
     Friend StipClasseSuccRes As Decimal = ValoreErrato
     Friend StipAnzianMatRes As Decimal = ValoreErrato
     Friend MesiClasse As Integer = ValoreErrato
@@ -262,7 +261,7 @@ Public Class ClsInquadramentoDSGA
         Const _AumentoDsga2 As Double = 0.7
 
         Dim TipoCarriera As Byte
-        Dim DolceVecchio As Byte
+        Dim AnniFattiNellaClasse As Byte
         Dim TIntero As Integer
         Dim StipSupDir As Decimal
         Dim StipInfDir As Decimal
@@ -343,7 +342,7 @@ Public Class ClsInquadramentoDSGA
         _GiorniRuolo = MesiMancantiCambio * 30
         GiorniEconomici(False) = _MesiEconomici * 30
 
-        ClasseSuccessiva = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
+        ClasseSuccessiva = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, AnniFattiNellaClasse, TipoCarriera, "")
 
         ' Class 0 gives each role's starting salary at 1 September 2000. Each figure adds the
         ' VacanzAumento amount for the same date.
@@ -390,7 +389,7 @@ Public Class ClsInquadramentoDSGA
         ' c'è la data della decorrenza è successiva al 15. In questo caso se nella
         ' decorrenza è 1 lo conta perchè è immesso il calcolo corretto e lo maturi
 
-        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
+        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, AnniFattiNellaClasse, TipoCarriera, "")
 
         StipClasseSuccRes = VBLeggeImporti.ImpStipendi(TipoCarriera, _MansioneVecchia, DataDecorDsgaNew)
         StipClasseSuccRes = StipClasseSuccRes + VBLeggeImporti.VacanzAumento(DataDecorDsgaNew, TipoCarriera, _MansioneVecchia, "AuNo")
@@ -424,7 +423,7 @@ Public Class ClsInquadramentoDSGA
         MesiMancantiCambio = 0
         GiorniEconomici(False) = 0
         _GiorniRuolo = 0
-        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, DolceVecchio, TipoCarriera, "")
+        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, AnniFattiNellaClasse, TipoCarriera, "")
         ' Walks up one class at a time until the next class pays more than StipTotAssegn. The cap
         ' at class 35 bounds the loop, and if the cap is reached without a match StipInfDir stays
         ' 0.
@@ -443,7 +442,7 @@ Public Class ClsInquadramentoDSGA
                 MesiMancantiCambio = TipoCarriera * 12 + 10
                 _GiorniRuolo = MesiMancantiCambio * 30
 
-                ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, DolceVecchio, TipoCarriera, "")
+                ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneNuova, TIntero, AnniFattiNellaClasse, TipoCarriera, "")
 
             End If
         Loop
@@ -520,7 +519,7 @@ Public Class ClsInquadramentoDSGA
         End If
         GiorniEconomici(False) = 0
         _GiorniRuolo = MesiMancantiCambio * 30
-        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, DolceVecchio, TipoCarriera, "")
+        ClasseDirInf = VbInquadramenti.ClasseStipendioGiorni(DataDecorDsgaNew, _GiorniRuolo, GiorniEconomici(False), _MansioneVecchia, TIntero, AnniFattiNellaClasse, TipoCarriera, "")
 
         ' The next class change is 1 September 2000 plus TIntero months: 14 gives 1 November 2001.
         ProssimoCambio = DateAdd("m", TIntero, DataDecorDsgaNew)

@@ -23,7 +23,6 @@ Partial Public Class FrmInquadramentoCambioMansione
 		Dim Ritorno As Integer
 		Dim ClassePrec As Integer
 		Dim ClasseSucc As Integer
-		Dim MensilitaStraPec As Integer
 		Dim NumMensSupEquiparatePrec As Integer
 		Dim MesiSupEquiparatePrec As Integer
 		Dim GiorniSupEquiparatePrec As Integer

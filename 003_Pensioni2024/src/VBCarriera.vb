@@ -375,13 +375,11 @@ Module VbCarriera
         Dim Codicedip As String = DatiAnagrafe.CodiceDipende
         Dim Mansio As String = DatiAnagrafe.CodiceMansione(True)
         Dim Obb As Decimal = 0
-        Dim Sent As Decimal = 0
         Dim iMesi As Integer
         Dim iGg As Integer
         Dim iAnni As Integer
         Dim Ok_Imp As Boolean
         Dim Ok_Denom As Boolean
-        Dim Deep As Integer
         Dim Repeat As Integer
         Dim aggiorna As Boolean
         Dim AL As Integer
@@ -1327,7 +1325,7 @@ Errore:
         Dim LivIni As Integer
 
         Dim GG As Integer
-        Dim ScattiRiptassati As Integer
+        Dim ScattiFatti As Integer
         Dim Errore As String
         Dim Ris As Object
         Dim Mansione As Integer
@@ -1425,10 +1423,10 @@ Errore:
         FasciaTrovata = DsStipendi.Tables("PosizioniRetributive").DefaultView(Ris1).Item("posizione")
         ' The gap in positions is also the number of years. For example, from position 8 to the
         ' next position 14 the move is dated 6 years after DataIniziale.
-        ScattiRiptassati = FasciaTrovata - FasciaIniziale
+        ScattiFatti = FasciaTrovata - FasciaIniziale
 
-        Anno -= ScattiRiptassati
-        DataTrovata = DataIniziale.AddYears(ScattiRiptassati)
+        Anno -= ScattiFatti
+        DataTrovata = DataIniziale.AddYears(ScattiFatti)
 
         ' The move date never crosses the end of 1995. Starts after 1995 are lifted to 01/01/1996
         ' at the earliest, and starts up to 1995 are capped at 31/12/1995.

@@ -213,7 +213,7 @@ Module VbInquadramenti
                                     ByRef AnnoFasciaCorrente As Integer, ByRef AnnoFasciaPrecedente As Integer, ByRef AnnoFasciaSuccessiva As Integer, _
                                     ByRef Stato As Integer, Optional ByRef ClasseCorrente As String = "", _
                                     Optional ByRef DataContratto As Date = Nothing) As Boolean
-        Dim livellist As Integer
+        Dim LivelloMansione As Integer
         Dim MesiPrimoMob As Integer
         Dim AnniPrimoMob As Integer
         Dim ImpoDa As Integer
@@ -236,9 +236,9 @@ Module VbInquadramenti
         On Error GoTo ErrTrovaFascia
 
         DividiGiorni(GiorniCorrenti, AnniPrimoMob, MesiPrimoMob, ImpoDa, Stato)
-        livellist = LivelloStipendio(Mansione)
-        If livellist = 31 Then
-            livellist = 30
+        LivelloMansione = LivelloStipendio(Mansione)
+        If LivelloMansione = 31 Then
+            LivelloMansione = 30
         End If
         ' Up to 1995, the latest contract starting on or before the date applies. From 1996 it is
         ' always the 1/1/1996 contract.
@@ -256,7 +256,7 @@ Module VbInquadramenti
 
         vista = New DataView(DsStipendi.Tables("Stipendi"))
         vista.RowFilter = Nothing
-        vista.RowFilter = "livello = " & livellist & " and DataInizio = #" & dataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
+        vista.RowFilter = "livello = " & LivelloMansione & " and DataInizio = #" & dataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         vista.Sort = "Anno"
         IndiceCorr = vista.Count - 1
         ' Scans from the highest year down, so the first match is the current band.
@@ -315,7 +315,7 @@ ErrTrovaFascia:
         Dim FormaLungaDataCalc As Integer
         Dim giorniruolo As Integer
         Dim giorniprer As Integer
-        Dim RuoloPrem As Integer
+        Dim GiorniRuoloPreruolo As Integer
 
         CalcDiffDate(DataGiur, DataCalcolo, anni, mesi, giorni, FormaLungaDataCalc)
         giorniruolo = anni * 360 + mesi * 30 + giorni
@@ -325,12 +325,12 @@ ErrTrovaFascia:
         ' in the Integer.
         If GiorniPreruolo >= 1440 Then
             giorniprer = 1440 + ((GiorniPreruolo - 1440) * 2 / 3)
-            RuoloPrem = giorniprer + giorniruolo
+            GiorniRuoloPreruolo = giorniprer + giorniruolo
             ' When the reduced total already reaches the recovery threshold, the full total counts
             ' as legal.
-            If ControllaAnzianitaGiuridica(Mansione, RuoloPrem, DataCalcolo) Then
+            If ControllaAnzianitaGiuridica(Mansione, GiorniRuoloPreruolo, DataCalcolo) Then
                 GiorniGiuridici = GiorniTotali
-            Else : GiorniGiuridici = RuoloPrem
+            Else : GiorniGiuridici = GiorniRuoloPreruolo
             End If
         Else
             GiorniGiuridici = GiorniTotali
@@ -765,10 +765,10 @@ ErrInquadraDSGA:
         Dim deltaAdPers As Decimal
         Dim Aumenti95 As Decimal
         Dim StipTot95 As Decimal
-        Dim DataStaffiva As Date
+        Dim DataProssimoCambio As Date
         Dim dati1 As String = ""
         Dim dati As String = ""
-        Dim sbi As Integer
+        Dim Classe96 As Integer
         Dim mesiclasse96 As Integer
         Dim MesiTot96 As Integer
         Dim AnniGiurid As Integer
@@ -805,7 +805,7 @@ ErrInquadraDSGA:
         StipendioBaseAttuale96 = 0
         delta9596 = 0
         DeltafunzTotale = 0
-        sbi = 0
+        Classe96 = 0
         mesiclasse96 = 0
         ' Legal months: total months less economic months.
         MesiTot96 = Mesitotali95 - MesiEconomici95
@@ -838,21 +838,21 @@ ErrInquadraDSGA:
         ' economic give 3601 and 721 days, that is 121 and 24 months, so 97 legal months or 8
         ' years 1 month. The 1/1/1996 date also triggers the six-month round-up in
         ' ClasseStipendioGiorni.
-        sbi = ClasseStipendioGiorni(#12/31/1995#.AddDays(1), GiorniGiurEcon + 1, GiorniTotEcon + 1, Mansione96, MesiMancClasse, FascialastAssegnata, ClasseSucc95, dati1)
-        DurataClasse = ClasseSucc95 - sbi
+        Classe96 = ClasseStipendioGiorni(#12/31/1995#.AddDays(1), GiorniGiurEcon + 1, GiorniTotEcon + 1, Mansione96, MesiMancClasse, FascialastAssegnata, ClasseSucc95, dati1)
+        DurataClasse = ClasseSucc95 - Classe96
         anni = MesiMancClasse \ 12
         ' Rate per year left. Codes below 3 get 10 in class 0 and 60 over the class length
         ' otherwise; other codes get 50/3 in class 0 and 100 over the length. Example: code 2 in
         ' class 9-14 with 40 months left gives 10 * 3 = 30.
-        If sbi < 35 Then
+        If Classe96 < 35 Then
             If MansioneStipendio95 < 3 Then
-                If sbi = 0 Then
+                If Classe96 = 0 Then
                     impoad = 10
                 Else
                     impoad = 60 / DurataClasse
                 End If
             Else
-                If sbi = 0 Then
+                If Classe96 = 0 Then
                     impoad = 50 / 3
                 Else
                     impoad = 100 / DurataClasse
@@ -861,22 +861,22 @@ ErrInquadraDSGA:
             If anni > 0 Then ImpoText = impoad * anni
             ' The next change falls on 1 January of 1996 plus the whole years left. From class 35
             ' the date is set to 2100, so no change falls due.
-            DataStaffiva = DateSerial(1996 + anni, 1, 1)
+            DataProssimoCambio = DateSerial(1996 + anni, 1, 1)
         Else
-            DataStaffiva = DateSerial(2100, 1, 1)
+            DataProssimoCambio = DateSerial(2100, 1, 1)
             ImpoText = 0
         End If
-        RigaInquadro96("Classe96") = sbi.ToString
+        RigaInquadro96("Classe96") = Classe96.ToString
         RigaInquadro96("AnniNellaClasse") = FascialastAssegnata
         RigaInquadro96("AnniMancanti") = anni
         RigaInquadro96("OreAggiornamento") = ImpoText
-        RigaInquadro96("DataProssimoCambio") = DataStaffiva
+        RigaInquadro96("DataProssimoCambio") = DataProssimoCambio
         RigaInquadro96("ClasseSuccessiva") = ClasseSucc95
-        RigaInquadro96("AnnoClasse96Assegnata") = sbi
+        RigaInquadro96("AnnoClasse96Assegnata") = Classe96
         RigaInquadro96("NomeClasse96Assegnata") = dati1
 
         RigaInquadro96("AnnoClasseSuccessivaAssegnata") = ClasseSucc95
-        RigaInquadro96("NomeClasseSuccessivaAssegnata") = Nomeclasse95(DataStaffiva, ClasseSucc95)
+        RigaInquadro96("NomeClasseSuccessivaAssegnata") = Nomeclasse95(DataProssimoCambio, ClasseSucc95)
         ' Stipendi  Fine 95
         Dim dato As String = ""
         Adpersona = ImpAdPersona(#12/31/1995#, Stato)
@@ -892,7 +892,7 @@ ErrInquadraDSGA:
         RigaInquadro96("Aumenti95") = Aumenti95
         RigaInquadro96("StipTot95") = StipTot95
 
-        AltroStipBase96 = ImpStipendi(sbi, Mansione96, #12/31/1995#.AddDays(1))
+        AltroStipBase96 = ImpStipendi(Classe96, Mansione96, #12/31/1995#.AddDays(1))
 
         RigaInquadro96("Stip96") = AltroStipBase96
         RigaInquadro96("StipTot96") = AltroStipBase96
