@@ -77,7 +77,7 @@ Public Class StampeTests
     End Sub
 
     <Fact>
-    Public Sub Job55_Career_prints_the_grid_rows_on_one_page()
+    Public Sub Job55_Career_prints_the_grid_rows_page_by_page()
         Dim Esito As Anteprima = Stampa(Base.MnuStampaCarriera)
         Assert.Contains("Rossi Mario", Esito.Nome)
         Assert.Equal(1, Esito.Pagine)
