@@ -31,14 +31,14 @@ Public Class Programma
     End Function
 
     ''' <summary>
-    ''' Makes the three databases from the scripts in 003_Pensioni2024/src/Archivi.
+    ''' Makes the three databases from the scripts in Pensioni2024/src/Archivi.
     ''' </summary>
     Public Shared Sub CreaArchivi(Cartella As String)
         Dim Sorgente As String = Environment.CurrentDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(Sorgente, "003_Pensioni2024"))
+        Do Until IO.Directory.Exists(IO.Path.Combine(Sorgente, "Pensioni2024"))
             Sorgente = IO.Path.GetDirectoryName(Sorgente)
         Loop
-        Sorgente = IO.Path.Combine(Sorgente, "003_Pensioni2024", "src", "Archivi")
+        Sorgente = IO.Path.Combine(Sorgente, "Pensioni2024", "src", "Archivi")
         IO.Directory.CreateDirectory(Cartella)
         For Each Archivio As String() In {New String() {"Stipendi.sql", "Stipendi.mdb"}, New String() {"Irpef.sql", "Irpef.mdb"}, New String() {"ArcPensDip.sql", "ArcPensDip.Mdb"}}
             Dim Destinazione As String = IO.Path.Combine(Cartella, Archivio(1))
