@@ -1,4 +1,0 @@
-Partial Class MdiFrmBase
-    Inherits System.Windows.Forms.Form
-
-End Class
