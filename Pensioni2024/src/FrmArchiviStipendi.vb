@@ -547,9 +547,9 @@ Errori:
         StampaGriglia.Draw(e)
         rigainiz = StampaGriglia.RigaFinale
 
+        e.Graphics.DrawString("Pagina n." & paginecorr, fonti, Brushes.Black, 100, 20)
         ' More pages follow while the last row drawn is before the final row of the grid.
         If (rigainiz < totrighe - 1) Then
-            e.Graphics.DrawString("Pagina n." & paginecorr, fonti, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False

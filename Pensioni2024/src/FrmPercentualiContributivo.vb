@@ -380,11 +380,10 @@ Public Class FrmPercentualiContributivo
         ' La riga finale da stampare diventa l'ultima stampata 
         RowRimaste = PrintGrid.RigaFinale ' Variabile che indica quale è l'ultima riga stampata.
 
+        e.Graphics.DrawString("Pagina n." & Pagina, Fontx, Brushes.Black, 100, 20)
         ' NumRighe - 1 is the last row index. Example: with 100 rows, a page ending at RigaFinale
         ' 45 gives 45 < 99, so another page starts from row 45.
         If RowRimaste < NumRighe - 1 Then
-            ' Only pages followed by another page get a number.
-            e.Graphics.DrawString("Pagina n." & Pagina, Fontx, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False

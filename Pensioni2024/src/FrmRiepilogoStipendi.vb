@@ -56,14 +56,13 @@ Public Class FrmRiepilogoStipendi
         'Imposto il nuovo indice di stampa
         RigaInizioStampa = StpGriglia.RigaFinale
 
+        ' Coordinates are in hundredths of an inch, the default unit of a printer Graphics.
+        e.Graphics.DrawString("Pagina n." & PaginaStampa, FontStampa, Brushes.Black, 100, 20)
         ' With 120 rows, a page ending at row 45 asks for another page; printing stops once the
         ' last row index, 119, is reached.
         If (RigaInizioStampa < RigheDaStampare - 1) Then
 
 
-            ' Coordinates are in hundredths of an inch, the default unit of a printer Graphics.
-            ' Only pages followed by another page get a number.
-            e.Graphics.DrawString("Pagina n." & PaginaStampa, FontStampa, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -229,8 +228,8 @@ Public Class FrmRiepilogoStipendi
             End If
         Next
 
+        e.Graphics.DrawString("Pagina n." & PaginaStampaRiepilogo, FontStampa, Brushes.Black, 100, 20)
         If PaginaRighe < RigheTotali - 1 Then
-            e.Graphics.DrawString("Pagina n." & PaginaStampaRiepilogo, FontStampa, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -284,10 +284,10 @@ Public Class FrmRiepilogoStipendiPerAnno
 
         Next IndiceColonna
 
+        e.Graphics.DrawString("Pagina n." & NumeroPagine, FontStampa, Brushes.Black, 100, 20)
         ' More pages follow while the resume row is below RigaFinale. For example, with 40 rows
         ' the job continues until RigaPartenza reaches 40.
         If RigaPartenza < RigaFinale Then
-            e.Graphics.DrawString("Pagina n." & NumeroPagine, FontStampa, Brushes.Black, 100, 20)
 
             e.HasMorePages = True
         Else
@@ -360,8 +360,8 @@ Public Class FrmRiepilogoStipendiPerAnno
         RigaInizio = TabellaDaStampare.RigaFinale
 
 
+        e.Graphics.DrawString("Pagina n." & NumeroPagina, FontStampa, Brushes.Black, 100, 20)
         If RigaInizio < NumeroRighe - 1 Then
-            e.Graphics.DrawString("Pagina n." & NumeroPagina, FontStampa, Brushes.Black, 100, 20)
 
             e.HasMorePages = True
         Else

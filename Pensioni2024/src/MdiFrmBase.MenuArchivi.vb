@@ -134,10 +134,10 @@ Partial Public Class MdiFrmBase
         ' page starts at row 40.
         cq = StampaDatiGriglia.RigaFinale 'Sono arrivato alla prima riga che separa un racord
 
+        e.Graphics.DrawString("Pagina n." & CStr(cp), FontGriglia, Brushes.Black, 100, 20)
         ' More pages follow only while the next start row is below the last index. On the final
         ' page cp and cq go back to 0, so the next print job starts again from row 0 and page 1.
         If cq < NumRighe - 1 Then
-            e.Graphics.DrawString("Pagina n." & CStr(cp), FontGriglia, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
