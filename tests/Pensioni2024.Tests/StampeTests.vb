@@ -286,9 +286,14 @@ Public Class StampeTests
     ''' <summary>
     ''' A page of the sample document drawn on a bitmap.
     ''' </summary>
+    ' Every page is drawn on this one sheet, kept as long as the tests run: a Graphics finalized
+    ' after its Bitmap corrupts libgdiplus's memory and ends the test host.
+    Private Shared Foglio As Bitmap
+
     Private Shared Function NuovaPagina() As PrintPageEventArgs
         Dim Impostazioni As PageSettings = DocumentoCampione.DefaultPageSettings
-        Dim Grafica As Graphics = Graphics.FromImage(New Bitmap(Impostazioni.Bounds.Width, Impostazioni.Bounds.Height))
+        If Foglio Is Nothing Then Foglio = New Bitmap(Impostazioni.Bounds.Width, Impostazioni.Bounds.Height)
+        Dim Grafica As Graphics = Graphics.FromImage(Foglio)
         Return New PrintPageEventArgs(Grafica, Impostazioni.Bounds, Impostazioni.Bounds, Impostazioni)
     End Function
 
