@@ -296,10 +296,6 @@ Public Class ClsCalcoloRiscatto
                 Return CalcolaRiscatto82()
             Case "Domanda97StudioDopo96"
                 Return CalcolaRiscattoDomanda97StudioDopo96()
-            Case Is < DataOttobre82.ToString
-                Return False
-            Case DataOttobre82.ToString To DataLuglio97.ToString
-                Return False
             Case Else
                 Return False
         End Select
