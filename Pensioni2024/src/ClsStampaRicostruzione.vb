@@ -728,7 +728,6 @@ Public Class ClsStampaRicostruzione
     ''' lands on row 2.
     ''' </summary>
     Private Function StampaInizioReportPagina2(ByRef DatiStampaInizioReport() As VbStampaFunzioni.TipoDatiStampa, ByRef Testo01 As String, ByVal Testo02 As String, ByRef e As Drawing.Printing.PrintPageEventArgs) As Boolean
-        Dim PenCorBlack As Pen = PennaCor
 
         Dim Allineamentoorizz As StringAlignment = StringAlignment.Center
         Dim AllineamentoVert As StringAlignment = StringAlignment.Near
@@ -776,15 +775,15 @@ Public Class ClsStampaRicostruzione
         Dim AltezzaRipiano As Integer = Altezza9 * 4
         Dim Grandezza As New Size(LarghezzaDaStampare, AltezzaRipiano)
         Dim AreaPreruolo = New Rectangle(InizioMesiPreRuolo, Grandezza)
-        e.Graphics.DrawRectangle(PenCorBlack, AreaPreruolo)
+        e.Graphics.DrawRectangle(PennaCor, AreaPreruolo)
 
         'dimensionamenti generici
         For i = 1 To DatiStampaInizioReport.Count - 1
             With DatiStampaInizioReport(i)
                 .Font = Font9
                 .Coloretesto = Brushes.Black
-                .PennaRettangolo = PenCorBlack
-                .PennaTesto = PenCorBlack
+                .PennaRettangolo = PennaCor
+                .PennaTesto = PennaCor
                 .ColoreRettangolo = Brushes.Black
                 .ColoraRettangolo = False
                 .DisegnaRettangolo = True
