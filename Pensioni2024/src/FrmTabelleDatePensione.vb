@@ -56,7 +56,6 @@ Public Class FrmTabelleDatePensione
         Dim fontCella As Font = GrdPensione.DefaultCellStyle.Font
 
 
-        StampaTabella.DefaultPageSettings = e.PageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
         nPage = nPage + 1
         PrintPos = contaRigheProspetto
