@@ -15,11 +15,6 @@ Partial Module VBStampaReport
         Dim FontCorCaratteNormale As Font
         Dim FontCorCarattereCorsivo As Font
         Dim FontCorCarattereGrassetto As Font
-        Dim FontCorCaratteregrassetto12Corsivo As Font
-        Dim FontCorCaratteNormale12 As Font
-        Dim FontCorCaratteNormale14 As Font
-        Dim FontCorCaratteItalic14 As Font
-        Dim FontCorCaratteBold14Italic As Font
         Dim FontCorCarattereTitolo14 As Font
         Dim PennaCorRettangolo As System.Drawing.Pen
         Dim hRiga As Integer
@@ -82,14 +77,9 @@ Partial Module VBStampaReport
         FontCorCarattereCorsivo = New Font("Arial", 9, FontStyle.Italic)
         FontCorCarattereGrassetto = New Font("Arial", 9, FontStyle.Bold Or FontStyle.Italic)
 
-        FontCorCaratteNormale12 = New Font("Arial", 12, FontStyle.Regular)
-        FontCorCaratteregrassetto12Corsivo = New Font("Arial", 12, FontStyle.Bold)
-        FontCorCaratteBold14Italic = New Font("Arial", 12, FontStyle.Bold Or FontStyle.Italic)
 
 
 
-        FontCorCaratteNormale14 = New Font("Arial", 14, FontStyle.Regular)
-        FontCorCaratteItalic14 = New Font("Arial", 14, FontStyle.Italic)
         FontCorCarattereTitolo14 = New Font("Arial", 14, FontStyle.Bold Or FontStyle.Italic)
 
 
@@ -2155,11 +2145,6 @@ Partial Module VBStampaReport
             Exit Function
         Finally
 
-            FontCorCaratteNormale12.Dispose()
-            FontCorCaratteregrassetto12Corsivo.Dispose()
-            FontCorCaratteBold14Italic.Dispose()
-            FontCorCaratteNormale14.Dispose()
-            FontCorCaratteItalic14.Dispose()
             ' This also runs after the Exit Function in the Catch above. Clearing removes every
             ' row in the table. That is only the placeholder, because each flag is False only when
             ' its table was empty on entry. Tables that held data on entry are left untouched.
