@@ -36,7 +36,7 @@ Public Class FrmArchiviStipendi
         InizializzaBinding()
 
         DbcTabelle.SelectedIndex = 0  'Stipendi 
-        Dim NomeCorrente As String = DbcTabelle.SelectedText
+        Dim NomeCorrente As String = DbcTabelle.Text
 
         DvImportiVariaTabelle.Table = DsStipendi.Tables.Item(NomeCorrente)
         AggiornaDate(NomeCorrente)
