@@ -241,7 +241,7 @@ Public Class FrmArchiviStipendi
 
         DvImportiVariaTabelle.RowFilter = Nothing
         ' Keeps only the rows of the chosen start date and drops negative amounts.
-        DvImportiVariaTabelle.RowFilter = "DataInizio = '#" & DataCorrente & "#' and Importo >=0"
+        DvImportiVariaTabelle.RowFilter = "DataInizio = #" & DataCorrente.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Importo >=0"
 
         If NomeCorrente = "VacaAumentiInLire" Then
             colonna = 2
