@@ -22,7 +22,7 @@ Public Class FrmModificaStipendi
         Call CreaDataset()
         Call InizializzaBinding()
         DbcTabelle.SelectedIndex = 0
-        NomeCorrente = DbcTabelle.SelectedText
+        NomeCorrente = DbcTabelle.Text
         Call AggiornaDate(NomeCorrente)
         DataInizioTabella = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(NomeCorrente, DataInizioTabella)
