@@ -197,7 +197,7 @@ Public Class FrmModificaStipendi
         End If
         DvImportiVariaTabelle.RowFilter = Nothing
         ' Keeps only the rows of the chosen start date, written as a # date literal in the filter.
-        DvImportiVariaTabelle.RowFilter = "DataInizio = '#" & DataCorrente & "#'"
+        DvImportiVariaTabelle.RowFilter = "DataInizio = #" & DataCorrente.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DvImportiVariaTabelle.Sort = "Livello asc"
 
         Exit Sub
