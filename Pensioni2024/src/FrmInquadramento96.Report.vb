@@ -254,7 +254,7 @@ Partial Public Class FrmInquadramento96
         IndDato = IndDato + 1
         With DatiStampa(IndDato)
             .Nome = "classe95"
-            .Testo = Eticlasse96.Text
+            .Testo = EtiClasse95.Text
             .PosiX = PosIniOB1 + TrasformainCentPollici(60)
             .PosiY = PosY
             .LarghezzaF = TrasformainCentPollici(8)

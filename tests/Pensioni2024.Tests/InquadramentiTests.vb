@@ -162,6 +162,9 @@ Public Class InquadramentiTests
                     For Each Etichetta As Label In {Inquadro.EtiClasse95, Inquadro.Eticlasse96, Inquadro.Etiannimancanti, Inquadro.Etiprossimocambio}
                         Esito(Etichetta.Name) = Etichetta.Text
                     Next
+                    Dim Pagina(75) As TipoDatiStampa
+                    Inquadro.RptInquadro96(Pagina)
+                    Esito("Stampa95") = Pagina.First(Function(T) T.Nome = "classe95").Testo
                     Inquadro.CmdInserisci.PerformClick()
                     Inquadro.CmdStampa.PerformClick()
                     Inquadro.CmdDatiInizialiCarriera.PerformClick()
@@ -178,6 +181,8 @@ Public Class InquadramentiTests
         Assert.Equal("8", Esito("Mansione"))
         Assert.Equal("8-13/0", Esito("EtiClasse95"))
         Assert.Equal("9", Esito("Eticlasse96"))
+        ' The printed salary position of 1995 shows the class of 1995 beside it.
+        Assert.Equal("8-13/0", Esito("Stampa95"))
         Assert.Equal("5", Esito("Etiannimancanti"))
         Assert.Equal("01/01/2001", Esito("Etiprossimocambio"))
         Assert.Equal("ClsPrintPreviewDialogSelectPrinter", Esito("Anteprima"))
