@@ -40,8 +40,9 @@ Public Class ClsTipoDatiStampa
         End Get
         Set(ByVal Value As Integer)
             Me._PosiX = Value
-            ' Keeps the rectangle's top-left corner in step with the item position.
+            ' Keeps the rectangle's and the text's top-left corners in step with the item position.
             Me._PuntoINRett.X = Me._PosiX
+            Me._PuntoINTesto.X = Me._PosiX
         End Set
     End Property
     Friend Property PosiY() As Integer
@@ -51,6 +52,7 @@ Public Class ClsTipoDatiStampa
         Set(ByVal Value As Integer)
             Me._PosiY = Value
             Me._PuntoINRett.Y = Me._PosiY
+            Me._PuntoINTesto.Y = Me._PosiY
         End Set
     End Property
     Friend Property Testo() As String
@@ -139,8 +141,7 @@ Public Class ClsTipoDatiStampa
                 _AllineamentoTesto.Alignment = Center
                 _AllineamentoRett.LineAlignment = Center
         End Select
-        ' Keeps the text from starting above the rectangle. This runs only when
-        ' AllineamentoVerticale is set, so PosiY must be set first.
+        ' Keeps the text from starting above the rectangle.
         If _PuntoINTesto.Y < _PuntoINRett.Y Then
             _PuntoINTesto.Y = _PuntoINRett.Y
         End If
