@@ -128,17 +128,17 @@ Public Class ClsTipoDatiStampa
     Private Function AggiornaAllineamentoVerticaleTesto() As Boolean
         Dim AV As String = _AllineamentoVerticale
 
-        ' Any value other than these six leaves both formats unchanged. The text format gets
-        ' Alignment and the rectangle format gets LineAlignment.
+        ' Any value other than these six leaves both formats unchanged. Both formats get
+        ' LineAlignment.
         Select Case AV
             Case "Alto", "A"
-                _AllineamentoTesto.Alignment = Near
+                _AllineamentoTesto.LineAlignment = Near
                 _AllineamentoRett.LineAlignment = Near
             Case "Basso", "B"
-                _AllineamentoTesto.Alignment = Far
+                _AllineamentoTesto.LineAlignment = Far
                 _AllineamentoRett.LineAlignment = Far
             Case "Centro", "C"
-                _AllineamentoTesto.Alignment = Center
+                _AllineamentoTesto.LineAlignment = Center
                 _AllineamentoRett.LineAlignment = Center
         End Select
         ' Keeps the text from starting above the rectangle.
