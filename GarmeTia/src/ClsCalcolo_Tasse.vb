@@ -492,10 +492,10 @@ Public Class ClsCalcolo_Tasse
             ElseIf Det_Coniuge = 0 Then
                 Return DetrazioneMinima
 
-            ElseIf Det_Coniuge < 0 Then
-                ' A negative ImportoDetrazione is scaled by the distance to the band end over a
-                ' fixed width of 15000.
-                Return Det_Coniuge * (InitialeFinale - _Imponibile) / 15000
+            ElseIf DetrazioneMinima < 0 Then
+                ' A negative DetrazioneMinima marks the band where ImportoDetrazione is scaled by
+                ' the distance to the band end over its width of 40000: 690 at 40001, 0 at 80000.
+                Return Det_Coniuge * (InitialeFinale - _Imponibile) / 40000
 
             Else
                 ' DetrazioneMinima is reduced in proportion to income / ImportoFinale. With

@@ -383,9 +383,9 @@ Public Class ClsTabelleDati
         Dim ImportoFinale() As Decimal = {15493.71D, 30987.41D, _
         51645.69D, 10000000, 15000, 29000, 29200, 34700, 35000, 35100, 35200, 40000, 80000, 100000000}
 
-        ' Only the first 14 entries are read, matching the count of ImportoIniziale.
+        ' One entry per band of ImportoIniziale.
         Dim Dettrazione() As Decimal = _
-         {546.18D, 496.6D, 459.42D, 422.23D, 110, 0, 0, 0, 0, 0, 0, 0, 0, 690, 0}
+         {546.18D, 496.6D, 459.42D, 422.23D, 110, 0, 0, 0, 0, 0, 0, 0, 690, 0}
 
         Dim DetrazioneMinima() As Decimal = _
                     {0, 0, 0, 0, 800, 690, 700, 710, 720, 710, 700, 690, -1, 0}

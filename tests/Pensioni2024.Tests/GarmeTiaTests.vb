@@ -59,6 +59,13 @@ Public Class GarmeTiaTests
         ' 7140 - (710 + 1163.64 + 750 + 1801.36)
         Assert.Equal(2715D, Math.Round(Tasse.ImpIrpefNetto, 2))
         Assert.Equal(35.0F, Tasse.PercMax)
+        ' Spouse band 40001-80000: 690 * (80000 - 60000) / 40000; none above 80000.
+        Tasse.ImponibileLordo(True) = 60000D
+        Tasse.Ricalcola()
+        Assert.Equal(345D, Tasse.DetMoglie)
+        Tasse.ImponibileLordo(True) = 90000D
+        Tasse.Ricalcola()
+        Assert.Equal(0D, Tasse.DetMoglie)
     End Sub
 
     <Fact>
