@@ -146,6 +146,9 @@ Public Class GarmeTiaTests
         ' 2024 top bracket: 6440 + 22000 * 35% = 14140 at 50000, then 43%.
         Assert.Equal(18440D, Math.Round(Irpef.Importo_Irpef(New Date(2024, 3, 1), 60000D), 2))
         Assert.Equal(43.0F, Irpef.PercMax)
+        ' 2000: 3700000 + 25.5% up to 30000000 is the 6250000 the next bracket starts from.
+        Assert.Equal(6250000D, Math.Round(Irpef.Importo_Irpef(New Date(2000, 6, 1), 30000000D)))
+        Assert.Equal(6250000D, Math.Round(New ClsCalcolo_Tasse().CalcoloIrpef(30000000D, 0, New Date(2000, 6, 1))))
     End Sub
 
     <Fact>
