@@ -635,7 +635,6 @@ Public Class ClsPensione_CalcoloDatiUtili
 
             DataCessazioneAnni = DataPensioneAnni
             DataCessazioneMesi = DataPensioneMesi
-            DataCessazionePerc = DataPensionePerc
 
             CalcolaPercentualeRetributivo(Fine94MesiTot, Fine92MesiTot, Fine92Perc)
             CalcolaPercentualeRetributivo(Fine94MesiTot, Fine95MesiTot, Fine95Perc)
@@ -650,6 +649,7 @@ Public Class ClsPensione_CalcoloDatiUtili
             If DataPensionePerc > PercentualeMassimaRetributivo Then
                 DataPensionePerc = PercentualeMassimaRetributivo
             End If
+            DataCessazionePerc = DataPensionePerc
 
             Dim DPensione = DatiAnagrafe.DataPensione
             Dim AP As Integer = DatiAnagrafe.EtaAnniDataPensione

@@ -187,6 +187,12 @@ Public Class CalcoloTests
         Assert.Equal(Valore(DsResoconti.TFS_TFR, "ImportoTotaleTFS_TFR_Netto").ToString("N2"), Resoconti.EtiTFRTFSFinale.Text)
         Base.MnuBuonuscita.PerformClick()
         Assert.Equal(3, Resoconti.TabTabelle.SelectedIndex)
+
+        ' One more year of service recomputes the useful data once: the percentage at cessation
+        ' follows the one at the pension date.
+        Dim Utili As ClsPensione_CalcoloDatiUtili = DatiAnagrafe.C_Pensione_CalcoliDatiUtili
+        Utili.Anni(9) = 1
+        Assert.Equal(Utili.DataPensionePerc, Utili.DataCessazionePerc)
     End Sub
 
     <Fact>
