@@ -886,13 +886,13 @@ GestisciErrore:
             MsgBar("ERRORE: Non è stata fornita la data di fine lavoro", 0)
             Return False
         End If
-        DataFineCalcolo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Rows.Item(RigFC).Item("DataCorrente")
+        DataFineCalcolo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(RigFC).Item("DataCorrente")
         RigFC = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Find("2")
         If RigFC < 0 Then
             MsgBar("ERRORE: Non è stata fornita la data di calcolo stipendio", 0)
             Return False
         End If
-        DataCalcoloStip = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Rows.Item(RigFC).Item("DataCorrente")
+        DataCalcoloStip = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(RigFC).Item("DataCorrente")
         '************************************************
         'Trova la posizione di partenza iniziale del calcolo
         '*************************************************
@@ -907,7 +907,7 @@ GestisciErrore:
             MsgBar("ERRORE: Non è stata fornita la data di inizio TFR", 0)
             Return False
         End If
-        DataInizioRiga = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Rows.Item(RigFC).Item("DataCorrente")
+        DataInizioRiga = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(RigFC).Item("DataCorrente")
 
         ' End of work must be strictly after the TFR start row.
         If Not DataFineCalcolo > DataInizioRiga Then

@@ -208,6 +208,9 @@ Public Class CalcoloTests
         ' start is the entry date.
         Assert.Equal(Valore(DsResoconti.TFR, "ImportoTFRNetto").ToString("N2"), Pensioni_2024.My.MyProject.Forms.FrmResoconti.EtiTfrNetto.Text)
         Assert.Equal(#9/1/2001#, DatiAnagrafe.DataInizioContributivo)
+        ' The monthly TFR pay reads its dates from the summary rows found by code and date: the
+        ' end of work (31/8/2032) is after the TFR start (1/9/2001).
+        Assert.True(VBCalcoli.CalcolaStipendiMensiliperTFR())
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
         Inserisci("15/03/1958", "10/09/1985", 8, 2025)
