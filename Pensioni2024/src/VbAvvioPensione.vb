@@ -1490,7 +1490,7 @@ pd:
                     MediaRiv = CoeffRacc * MediaIst
 
 
-                    dRIstat("Anno") = AnnoBase
+                    dRIstat("Anno") = drR("Anno")
                     dRIstat("MediaIstat") = MediaIst
                     dRIstat("MediaRivalutata") = MediaRiv
                     DsCalcoli.IstatRivalutato.Rows.Add(dRIstat)

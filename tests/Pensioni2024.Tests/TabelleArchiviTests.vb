@@ -414,6 +414,13 @@ Public Class TabelleArchiviTests
             VbAvvioPensione.CAV_IndiciIstat.RivalutaIstat(-1)
         End Try
         Assert.Equal(108.3, CDbl(Archivio(VbAvvioPensione.CnIrpef, "SELECT Media FROM IndiciIstat WHERE Anno = 1994").Rows(0)(0)), 4)
+        ' The start module's RivalutaIstat: each revalued row keeps the year of its index row.
+        VbAvvioPensione.DsCalcoli.IstatRivalutato.Clear()
+        Assert.True(VbAvvioPensione.RivalutaIstat())
+        Istat.AcceptChanges()
+        Dim Anni As List(Of Integer) = VbAvvioPensione.DsCalcoli.IstatRivalutato.Rows.Cast(Of DataRow).Select(Function(R) CInt(R("Anno"))).ToList
+        VbAvvioPensione.DsCalcoli.IstatRivalutato.Clear()
+        Assert.Equal({1981, 1982, 1983, 1984, 1985}, Anni)
     End Sub
 
     <Fact>
