@@ -149,6 +149,9 @@ Public Class GarmeTiaTests
         ' 2000: 3700000 + 25.5% up to 30000000 is the 6250000 the next bracket starts from.
         Assert.Equal(6250000D, Math.Round(Irpef.Importo_Irpef(New Date(2000, 6, 1), 30000000D)))
         Assert.Equal(6250000D, Math.Round(New ClsCalcolo_Tasse().CalcoloIrpef(30000000D, 0, New Date(2000, 6, 1))))
+        ' 1995: the 27% bracket starts at 14400000, where 720000 + 22% gives the 2304000 it starts from.
+        Assert.Equal(3816000D, Math.Round(Irpef.Importo_Irpef(New Date(1995, 6, 1), 20000000D)))
+        Assert.Equal(3816000D, Math.Round(New ClsCalcolo_Tasse().CalcoloIrpef(20000000D, 0, New Date(1995, 6, 1))))
     End Sub
 
     <Fact>
