@@ -1089,8 +1089,8 @@ MettiinGrado:
                 ImportoTotale = ImportoTotale + DRTab("Contingenza")
             End If
 
-            If Not IsDBNull(DRTab("Funzione")) Then
-                ImportoTotale = ImportoTotale + DRTab("Funzione")
+            If Not IsDBNull(DRTab("IndennitaFunzione")) Then
+                ImportoTotale = ImportoTotale + DRTab("IndennitaFunzione")
             End If
             If Not IsDBNull(DRTab("CompensoAggiuntivo")) Then
                 ImportoTotale = ImportoTotale + DRTab("CompensoAggiuntivo")

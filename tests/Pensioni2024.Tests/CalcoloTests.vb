@@ -188,6 +188,14 @@ Public Class CalcoloTests
         Base.MnuBuonuscita.PerformClick()
         Assert.Equal(3, Resoconti.TabTabelle.SelectedIndex)
 
+        ' "Ricostruzione carriera" → "Stipendi": a salary row of 1995 counts its function allowance in its total.
+        Dim Paga95 As DataRow = Nothing
+        Rispondi(Sub() Base.CmdRicostruzioneCarriera.PerformClick(),
+                 Sub(F) CType(F, FrmImmissioneRuolo).CmdStipendiCarriera.PerformClick(),
+                 Sub(F) Paga95 = CType(CType(F, FrmStipendiCarriera).GrdStipendiCarriera.DataSource, DataView).Cast(Of DataRowView).First(Function(R) CDate(R("DataCorrente")).Year = 1995).Row)
+        Assert.True(CDec(Paga95("IndennitaFunzione")) > 0)
+        Assert.Equal(CDbl(Paga95("IndennitaFunzione")), CDbl(Paga95("Totale")) - {"Stipendio", "Contingenza", "CompensoAggiuntivo", "ElementoPerequativo", "AdPersonam", "ImportoFisso", "Vacanza", "Aumento"}.Sum(Function(C) If(IsDBNull(Paga95(C)), 0, CDbl(Paga95(C)))), 0)
+
         ' One more year of service recomputes the useful data once: the percentage at cessation
         ' follows the one at the pension date.
         Dim Utili As ClsPensione_CalcoloDatiUtili = DatiAnagrafe.C_Pensione_CalcoliDatiUtili
