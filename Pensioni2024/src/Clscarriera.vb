@@ -1715,13 +1715,13 @@ Aggiungi:
 Uscita:
 
         Exit Sub
-' Error 5 is shown and Resume retries the same statement. 3021 ends silently, and every other
+' Error 5 is shown and Resume leaves through Uscita. 3021 ends silently, and every other
 ' error is shown before leaving.
 errore:
         Select Case Err.Number
             Case 5
                 ShowError()
-                Resume
+                Resume Uscita
             Case 91, 430
                 ShowError()
 
