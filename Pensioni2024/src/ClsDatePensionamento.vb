@@ -821,7 +821,6 @@ Public Class ClsDatePensionamento
 
 Errore:
         ShowError()
-        Resume
         Return False
 
     End Function
