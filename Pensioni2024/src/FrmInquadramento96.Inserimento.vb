@@ -228,8 +228,8 @@ Partial Public Class FrmInquadramento96
 
     VbAvvioPensione.CnPensDip.Close()
     ' After the update the rows are marked unchanged, so clicking again does not resend the same
-    ' inserts and deletes.
-    VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").AcceptChanges()
+    ' inserts and deletes. An update that failed leaves NumRighe at 0 and the rows still to be saved.
+    If NumRighe > 0 Then VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").AcceptChanges()
 
 
     Exit Sub
@@ -238,8 +238,8 @@ ErrExit:
 
     ShowError()
 
-    ' Execution continues with the statement after the one that failed, so the remaining rows, the
-    ' update and AcceptChanges still run after the error is shown.
+    ' Execution continues with the statement after the one that failed, so the remaining rows and the
+    ' update still run after the error is shown; AcceptChanges only after an update that succeeded.
     Resume Next
 
 

@@ -195,6 +195,25 @@ Public Class InquadramentiTests
         Assert.Contains("Il dato inserito è errato", Testi)
         Assert.Equal("3", Esito("Mancanti2"))
         Assert.Equal("01/01/1999", Esito("Cambio2"))
+
+        ' Another session has stored a row of 1/1/1996 first: the update fails and says so, the
+        ' rows stay to be saved, and "Inserisci" again, once that row is gone, stores them.
+        Nuovo("TSTJ001", "Rossi", "10/09/1985", 8)
+        Leggi("INSERT INTO ServiziRuolo (CodiceLavoratore, DataInizio, CodiceMotivazione) VALUES (?, '1996-01-01 00:00:00', 110)", "TSTJ001")
+        Testi = Dialoghi(Sub() Base.CmdInquadro96.PerformClick(),
+            Sub(F)
+                Dim Inquadro As FrmInquadramento96 = DirectCast(F, FrmInquadramento96)
+                Digita(Inquadro.TxtAnniGiuridici, "10")
+                Digita(Inquadro.TxtMesiGiuridici, "4")
+                Digita(Inquadro.TxtAnniEconomici, "0")
+                Digita(Inquadro.TxtMesiEconomici, "0")
+                Inquadro.CmdInserisci.PerformClick()
+                Leggi("DELETE FROM ServiziRuolo WHERE CodiceLavoratore = ?", "TSTJ001")
+                Inquadro.CmdInserisci.PerformClick()
+                F.Close()
+            End Sub)
+        Assert.Single(Testi, Function(T) T.StartsWith("Si è verificato il seguente errore"))
+        Assert.Equal(2, Conta("ServiziRuolo", "TSTJ001"))
     End Sub
 
     <Fact>
