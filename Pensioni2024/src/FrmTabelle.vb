@@ -175,13 +175,13 @@ Public Class FrmTabelle
                 ' whatever happens.
                 CnPensDip.Open()
                 Adp.Update(DsArcPensDip, TableName)
+                ' Only after a successful Update: rows a failed one did not write stay pending for
+                ' the next save.
+                DsArcPensDip.Tables(TableName).AcceptChanges()
             Catch ex As Exception
                 Call MostraErrore(ex, "Errore in salvataggio", "")
             Finally
                 CnPensDip.Close()
-                ' This runs even when Update failed. Rows that were not written are still marked
-                ' unchanged, so a later save will not send them again.
-                DsArcPensDip.Tables(TableName).AcceptChanges()
             End Try
 
         End If

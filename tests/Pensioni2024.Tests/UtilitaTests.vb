@@ -348,6 +348,24 @@ Public Class UtilitaTests
                         Assert.Equal("Verdi", LeggiArchivio("SELECT Cognome FROM Anagrafe WHERE CodiceLavoratore = 'TSTU002'"))
                         Assert.Equal("Rossi", LeggiArchivio("SELECT Cognome FROM Anagrafe WHERE CodiceLavoratore = 'TSTU001'"))
 
+                        ' A code changed while the employee's services still use it is refused by ArcPensDip;
+                        ' the edits stay pending, and Salva sends the new name once the code is put back.
+                        For Each Codice As String In {"TSTU009", "TSTU002"}
+                            Riga = Tabelle.GrdTabelle.Rows.Cast(Of DataGridViewRow).First(Function(R) {"TSTU002", "TSTU009"}.Contains(CStr(R.Cells("CodiceLavoratore").Value)))
+                            For Each Cella As String() In {New String() {"CodiceLavoratore", Codice}, New String() {"Nome", "Marco"}}
+                                Tabelle.GrdTabelle.CurrentCell = Riga.Cells(Cella(0))
+                                Tabelle.GrdTabelle.BeginEdit(True)
+                                Tabelle.GrdTabelle.EditingControl.Text = Cella(1)
+                                Tabelle.GrdTabelle.EndEdit()
+                            Next
+                            Tabelle.BindingContext(Tabelle.GrdTabelle.DataSource).EndCurrentEdit()
+                            Using Risposte As New Dialoghi("OK")
+                                Tabelle.CmdSalva.PerformClick()
+                                Assert.Equal(If(Codice = "TSTU009", 1, 0), Risposte.Visti.Count)
+                            End Using
+                        Next
+                        Assert.Equal("Marco", LeggiArchivio("SELECT Nome FROM Anagrafe WHERE CodiceLavoratore = 'TSTU002'"))
+
                         ' Esporta writes the table shown on its tab: the Anagrafe of DsArcPensDip, then
                         ' one table of DsArchivi, DsPensione and DsStipendi.
                         For Each Scheda As Object() In {New Object() {0, Tabelle.LstTabelleDataset, "Anagrafe"}, New Object() {2, Tabelle.LstDsArchivi, "ImportoMassimoPensionabileContributivo"},
@@ -375,7 +393,10 @@ Public Class UtilitaTests
                 End Sub)
         Finally
             VbAvvioPensione.FlagProva = False
-            CancellaDipendenti()
+            ' Rows left out of step with ArcPensDip by a failed save make the clean-up show errors: they are closed.
+            Using New Dialoghi()
+                CancellaDipendenti()
+            End Using
         End Try
     End Sub
 
