@@ -213,7 +213,7 @@ Partial Public Class FrmServiziUtiliPensione
         Process.Start(oDefaultViewer)
 
     End Sub
-    Private Sub MtxtAnni_16_TextChanged(sender As Object, e As EventArgs) Handles MtxtAnni_In.TextChanged
+    Private Sub MtxtAnni_16_TextChanged(sender As Object, e As EventArgs)
         Dim oDefaultViewer As New System.Diagnostics.ProcessStartInfo("Calc.exe", 1)
         Process.Start(oDefaultViewer)
     End Sub
