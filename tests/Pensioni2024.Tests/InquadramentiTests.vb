@@ -456,6 +456,27 @@ Public Class InquadramentiTests
                 DirectCast(F, FrmDirigente_DataIniziale).CmdInserisci.PerformClick()
             End Sub)
         Assert.Equal(#10/1/2009#, CDate(Leggi("SELECT DataInizio FROM ServiziRuolo WHERE CodiceMansione = 13 AND CodiceLavoratore = ?", "TSTJ001")))
+        ' "Salva - Nuovo" stores the month typed, March 2017, and starts an empty one, dropped with
+        ' "Annulla" once a year is typed (an empty year keeps the focus).
+        Dim Prossimo As String = ""
+        Dialoghi(Sub() Base.MnuDirigenti_Stipendi.PerformClick(),
+            Sub(F)
+                Dim Paga As FrmDirigenti_Stipendi = DirectCast(F, FrmDirigenti_Stipendi)
+                Clic(Paga.CmdNuovo)
+                Paga.MTxtAnnoStipendio.SelectAll()
+                Tasti(Paga.MTxtAnnoStipendio, "2017")
+                Paga.CmbMeseStipendio.Focus()
+                Paga.CmbMeseStipendio.SelectedIndex = 2
+                Importi(Paga, "3500")
+                Clic(Paga.CmdSalva_Nuovo)
+                Prossimo = Paga.MTxtAnnoStipendio.Text & " " & Paga.CmbMeseStipendio.Text
+                Paga.MTxtAnnoStipendio.SelectAll()
+                Tasti(Paga.MTxtAnnoStipendio, "2018")
+                Clic(Paga.CmdAnnulla)
+                F.Close()
+            End Sub)
+        Assert.Equal(3500D, CDec(Leggi("SELECT StipendioBase FROM CompensiMensiliDirigenti WHERE Anno = 2017 AND NumeroMese = 3 AND CodiceLavoratore = ?", "TSTJ001")))
+        Assert.Equal(" Settembre", Prossimo)
     End Sub
 
     ''' <summary>
