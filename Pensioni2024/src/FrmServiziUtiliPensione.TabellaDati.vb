@@ -14,9 +14,10 @@ Partial Public Class FrmServiziUtiliPensione
         C_DatePensionamento.C_TabellaDatiUtili = VbAvvioPensione.CAV_TabellaDatiUtili
         Dim Precedente As ClsPensione_CalcoloDatiUtili = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili = New ClsPensione_CalcoloDatiUtili()
-        ' The role period keeps the dates of the employee's data.
+        ' The role period keeps the dates of the employee's data, and the percentages their cap.
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.DataInizioruolo = Precedente.DataInizioruolo
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.DataFineRuolo = Precedente.DataFineRuolo
+        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.PercentualeMassimaRetributivo = Precedente.PercentualeMassimaRetributivo
         ' The new object needs its table before Ricalcola uses it.
         VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TabellaDatiUtili = VbAvvioPensione.DsCalcoli.DatiUtiliPensione
         Ricalcola()

@@ -109,8 +109,10 @@ Public Class ServiziTests
                      Totali.Add(Totale())
                      Clic(Utili.CmdSalva)
                      Totali.Add(CStr(Leggi("SELECT Anni || '/' || Mesi FROM DatiPeriodiPensione WHERE CodiceDato = 9 AND CodiceLavoratore = ?", "TSTK001")))
+                     Dim Percentuale As String = Utili.EtiPercDataCess.Text
                      Clic(Utili.CmdAzzera)
                      Totali.Add(Totale() & " " & Utili.TxtAnni(9).Text)
+                     Totali.Add(Percentuale & " " & Utili.EtiPercDataCess.Text)
                      ' A service end given past the pension date (9/2026) is refused on screen.
                      Utili.OpzDataCessazioneFornita.Focus()
                      Utili.OpzDataCessazioneFornita.PerformClick()
@@ -127,8 +129,9 @@ Public Class ServiziTests
                      Utili.CmdChiudi.PerformClick()
                  End Sub)
         ' Row 9 adds 2 years 6 months to pension and buonuscita and is saved; Azzera keeps only the
-        ' ruolo, and closing saves again. December 2026 as service end is refused, June is shown.
-        Assert.Equal({"31/0 31/0", "33/6 33/6", "2/6", "31/0 31/0 ", "La Data di termine servizio non può essere successiva alla data di pensione", "[]", "30/06/2026"}, Totali)
+        ' ruolo, whose 31 years give 62% at cessation, and closing saves again. December 2026 as
+        ' service end is refused, June is shown.
+        Assert.Equal({"31/0 31/0", "33/6 33/6", "2/6", "31/0 31/0 ", "67,611 62,000", "La Data di termine servizio non può essere successiva alla data di pensione", "[]", "30/06/2026"}, Totali)
         Assert.Equal(15, Righe("DatiPeriodiPensione", "TSTK001"))
         Assert.Equal("0/0", CStr(Leggi("SELECT Anni || '/' || Mesi FROM DatiPeriodiPensione WHERE CodiceDato = 9 AND CodiceLavoratore = ?", "TSTK001")))
     End Sub
