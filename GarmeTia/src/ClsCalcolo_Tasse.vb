@@ -494,8 +494,9 @@ Public Class ClsCalcolo_Tasse
 
             ElseIf DetrazioneMinima < 0 Then
                 ' A negative DetrazioneMinima marks the band where ImportoDetrazione is scaled by
-                ' the distance to the band end over its width of 40000: 690 at 40001, 0 at 80000.
-                Return Det_Coniuge * (InitialeFinale - _Imponibile) / 40000
+                ' the distance to the band end over the band's width (40001-80000: 690 at 40001, 0
+                ' at 80000); bands start one above the previous end, hence the + 1.
+                Return Det_Coniuge * (InitialeFinale - _Imponibile) / (InitialeFinale - InitialeIniziale + 1)
 
             Else
                 ' DetrazioneMinima is reduced in proportion to income / ImportoFinale. With
