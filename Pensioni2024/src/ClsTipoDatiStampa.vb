@@ -12,12 +12,14 @@ Public Class ClsTipoDatiStampa
         Return CType(Me.MemberwiseClone(), ClsTipoDatiStampa)
     End Function
     ''' <summary>
-    ''' MemberwiseClone copies only field references, so the copy shares its Font, pens, brushes and
-    ''' StringFormat objects with this instance.
+    ''' MemberwiseClone copies only field references, so the copy shares its Font, pens and brushes
+    ''' with this instance; the two alignment formats, which the setters change in place, are copied.
     ''' </summary>
     Public Function DeepCopy() As ClsTipoDatiStampa
         ' Clono me come classe base
         Dim miracopy As ClsTipoDatiStampa = CType(Me.MemberwiseClone(), ClsTipoDatiStampa)
+        miracopy._AllineamentoTesto = New StringFormat(_AllineamentoTesto)
+        miracopy._AllineamentoRett = New StringFormat(_AllineamentoRett)
         Return miracopy
     End Function
     'Inizio Proprieta'
