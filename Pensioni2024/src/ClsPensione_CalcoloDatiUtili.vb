@@ -283,8 +283,8 @@ Public Class ClsPensione_CalcoloDatiUtili
     End Property
     ''' <summary>
     ''' Full recalculation. Old "CL" rows are removed before any check, so a failed check leaves no
-    ''' summary row. Then come the input checks, the table recalculation, the percentages and the
-    ''' new row.
+    ''' summary row. Then come the input checks, the table recalculation, the percentages, the
+    ''' part-time years and the new row.
     ''' </summary>
     Friend Function Ricalcola_InDatiUtili() As Boolean
         Try
@@ -342,7 +342,6 @@ Public Class ClsPensione_CalcoloDatiUtili
             ' Again, now that InizioRuoloMesi is known: the contributory start of a "C" career is
             ' taken back from the entry date by those months.
             C_TabellaDatiUtili.TrovaTipoCalcoloPensione()
-            AggiornaRigaDatiUtiliPensione()
         Catch ex As Exception
             MostraErrore(ex, "Crea Riga DatiUtili", "")
             Return False
@@ -353,6 +352,8 @@ Public Class ClsPensione_CalcoloDatiUtili
                 PartTimeAnni = AnniPT
                 PartTimeMesi = MesiPT
             End If
+            ' The row is written once the part-time years and months of this run are known.
+            AggiornaRigaDatiUtiliPensione()
         Catch ex As Exception
             MostraErrore(ex, "Crea Riga DatiUtili", "")
             Return False

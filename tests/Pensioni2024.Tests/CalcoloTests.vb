@@ -219,6 +219,9 @@ Public Class CalcoloTests
         ' The monthly TFR pay reads its dates from the summary rows found by code and date: the
         ' end of work (31/8/2032) is after the TFR start (1/9/2001).
         Assert.True(VBCalcoli.CalcolaStipendiMensiliperTFR())
+        ' The summary row of the useful data holds the part-time years and months of this run
+        ' (none without the option), as the object does.
+        Assert.Equal({0, 0}, {CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeAnni")), CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeMesi"))})
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
         Inserisci("15/03/1958", "10/09/1985", 8, 2025)
