@@ -383,12 +383,12 @@ Public Class ClsDatePensionamento
             End If
 
             ' The requirement is counted in 360-day years: 38 × 360 = 13,680 days. Only a total
-            ' strictly above it gives the age-62 date straight away. An exact match goes through
-            ' the calculation below with zero days missing.
+            ' strictly above it gives the age-62 date straight away, which then goes to the window
+            ' check. An exact match goes through the calculation below with zero days missing.
             Dim Giorni_Req_Quota100 As Integer = 38 * 360
             If Giorni_Req_Quota100 < Giornitotali Then
                 _DataPensioneQuota100 = C_Eta.Data62Anni
-                Return True
+                GoTo FinestraQuota100
             End If
 
             Dim Giorni_Diff_Req_Quota100 As Integer = Giorni_Req_Quota100 - Giornitotali
@@ -443,6 +443,7 @@ Public Class ClsDatePensionamento
             ' Quota 100 dates are kept only inside their window. Anything earlier is moved to 1
             ' January 2019. DateSerial(2021, 11, 31) rolls over to 1 December 2021, so only dates
             ' after that are cleared to DataErrata.
+FinestraQuota100:
             If _DataPensioneQuota100 < DateSerial(2019, 1, 1) Then
                 _DataPensioneQuota100 = DateSerial(2019, 1, 1)
 

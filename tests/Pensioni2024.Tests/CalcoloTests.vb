@@ -222,6 +222,14 @@ Public Class CalcoloTests
         ' The summary row of the useful data holds the part-time years and months of this run
         ' (none without the option), as the object does.
         Assert.Equal({0, 0}, {CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeAnni")), CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeMesi"))})
+        ' 42 years of other service by 62 (20/06/2030): each quota keeps its window.
+        Dim Utili As ClsPensione_CalcoloDatiUtili = DatiAnagrafe.C_Pensione_CalcoliDatiUtili
+        Dim Date62 As ClsDatePensionamento = DatiAnagrafe.C_DatePensionamento
+        Utili.Anni(2) = 42
+        Assert.True(Date62.RicalcolaDatePensione())
+        ' No Quota 100 (2019-2021).
+        Assert.Equal(Date62.DataErrata, Date62.DataPensioneQuota100)
+        Utili.Anni(2) = 0
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
         Inserisci("15/03/1958", "10/09/1985", 8, 2025)
