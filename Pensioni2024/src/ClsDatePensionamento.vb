@@ -504,7 +504,7 @@ FinestraQuota100:
             Dim Giorni_Req_Quota100 As Integer = 38 * 360
             If Giorni_Req_Quota100 < Giornitotali Then
                 _DataPensioneQuota102 = C_Eta.Data64Anni
-                Return True
+                GoTo FinestraQuota102
             End If
 
             Dim Giorni_Diff_Req_Quota100 As Integer = Giorni_Req_Quota100 - Giornitotali
@@ -549,6 +549,7 @@ FinestraQuota100:
 
             ' Quota 102 window: earlier dates move to 1 January 2022. DateSerial(2022, 11, 31)
             ' rolls over to 1 December 2022, and only dates after it are cleared.
+FinestraQuota102:
             If _DataPensioneQuota102 < DateSerial(2022, 1, 1) Then
                 _DataPensioneQuota102 = DateSerial(2022, 1, 1)
 

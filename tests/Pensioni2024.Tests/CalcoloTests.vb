@@ -229,6 +229,8 @@ Public Class CalcoloTests
         Assert.True(Date62.RicalcolaDatePensione())
         ' No Quota 100 (2019-2021).
         Assert.Equal(Date62.DataErrata, Date62.DataPensioneQuota100)
+        ' No Quota 102 (2022; 64 in 2032).
+        Assert.Equal(Date62.DataErrata, Date62.DataPensioneQuota102)
         Utili.Anni(2) = 0
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
@@ -276,6 +278,12 @@ Public Class CalcoloTests
         Assert.Equal(Math.Round(69.65 - 35.6, 2), Math.Round(CDbl(Pensione("PercentualeQuotaB")), 2))
         Assert.Equal(#12/31/2011#, CDate(DsCalcoli.DatiOreGiorno.Rows(0)("DataFine")))
         Assert.Equal({1, 0}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
+        ' Other service above 38 years at 64 (12/05/2021): the Quota 102 date moves to the start
+        ' of its 2022 window.
+        DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(2) = 39
+        Assert.True(DatiAnagrafe.C_DatePensionamento.RicalcolaDatePensione())
+        Assert.Equal(#1/1/2022#, DatiAnagrafe.C_DatePensionamento.DataPensioneQuota102)
+        DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(2) = 0
 
         ' "Tipo Buonuscita" -> "Tutto TFS": a 2001 hire gets the TFS instead of the TFR.
         Inserisci("20/06/1968", "01/09/2001", 2, 2032)
