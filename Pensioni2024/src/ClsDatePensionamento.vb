@@ -609,7 +609,7 @@ FinestraQuota102:
             Dim Giorni_Req_Quota100 As Integer = 41 * 360
             If Giorni_Req_Quota100 < Giornitotali Then
                 _DataPensioneQuota103 = C_Eta.Data62Anni
-                Return True
+                GoTo FinestraQuota103
             End If
 
             Dim Giorni_Diff_Req_Quota100 As Integer = Giorni_Req_Quota100 - Giornitotali
@@ -652,6 +652,7 @@ FinestraQuota102:
                 _DataPensioneQuota103 = C_Eta.Data62Anni
             End If
 
+FinestraQuota103:
             _DataPensioneQuota103_Contributivo = _DataPensioneQuota103
 
             ' One computed date feeds both fields. The ordinary Quota 103 keeps it only up to 31

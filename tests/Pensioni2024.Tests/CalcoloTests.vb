@@ -231,6 +231,8 @@ Public Class CalcoloTests
         Assert.Equal(Date62.DataErrata, Date62.DataPensioneQuota100)
         ' No Quota 102 (2022; 64 in 2032).
         Assert.Equal(Date62.DataErrata, Date62.DataPensioneQuota102)
+        ' Quota 103 after 2023 only as the contributory one.
+        Assert.Equal({Date62.DataErrata, #6/20/2030#}, {Date62.DataPensioneQuota103, Date62.DataPensioneQuota103_Contributivo})
         Utili.Anni(2) = 0
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
