@@ -1796,8 +1796,7 @@ gesterr:
                         If Soglia <= Etautente And Val(DatiAnagrafe.EtaAnniDataPensione) >= AnniRiferimento Then
                             VecchiaPossibilita(AnniPens, PercRiduzione)
                             DsPensione.Pensione.Rows(0).Item("TipoPensione") = "Calcolo fatto per anzianità, riduzione per anzianità < 35 3p"
-                        Else
-                            Possibilita37(AnnoCorrente, AnniPens, PercRiduzione)
+                        ElseIf Not Possibilita37(AnnoCorrente, AnniPens, PercRiduzione) Then
                             DsPensione.Pensione.Rows(0).Item("TipoPensione") = "Non si può andare - Calcolo fatto per anzianità con riduzioni"
                             VecchiaPossibilita(AnniPens, PercRiduzione)
                         End If

@@ -286,6 +286,12 @@ Public Class CalcoloTests
         Assert.True(DatiAnagrafe.C_DatePensionamento.RicalcolaDatePensione())
         Assert.Equal(#1/1/2022#, DatiAnagrafe.C_DatePensionamento.DataPensioneQuota102)
         DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(2) = 0
+        ' A seniority pension in 1997 with 34 years at 50, short of the age for the reduction
+        ' by 35: the reduction is the one against 37 years, 2 x 3 - 1 = 5.
+        DatiAnagrafe.CodiceTipoPensione = "Anz"
+        Assert.Equal(5, VBCalcoliPensione.PercRid(34 * 12, 50, #9/1/1997#, 0))
+        Assert.Equal("Anzianità - Detrazioni fatte con riferimento a 37 anni 4p", CStr(DsPensione.Pensione.Rows(0)("TipoPensione")))
+        DatiAnagrafe.CodiceTipoPensione = "Vec"
 
         ' "Tipo Buonuscita" -> "Tutto TFS": a 2001 hire gets the TFS instead of the TFR.
         Inserisci("20/06/1968", "01/09/2001", 2, 2032)
