@@ -813,15 +813,15 @@ Public Class ClsCalcolo_Tasse
         End If
 
 
-        If Ds_Irpef.Tables("NotaxArea").Rows.Count = 0 Then
+        If Ds_Irpef.Tables("NoTaxFamiglia").Rows.Count = 0 Then
             Return 0
 
         End If
 
-        Dim Condizione As String = "DataInizio <= " & DataCalcolo
+        Dim Condizione As String = "DataInizio <= " & "#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
 
-        Dim ColSel() As DataRow = Ds_Irpef.Tables("NotaxArea").Select(Condizione)
+        Dim ColSel() As DataRow = Ds_Irpef.Tables("NoTaxFamiglia").Select(Condizione)
         Dim Test As Integer
 
         If ColSel.Length = 0 Then

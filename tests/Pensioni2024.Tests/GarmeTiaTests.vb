@@ -66,6 +66,18 @@ Public Class GarmeTiaTests
         Tasse.ImponibileLordo(True) = 90000D
         Tasse.Ricalcola()
         Assert.Equal(0D, Tasse.DetMoglie)
+        ' 2005: no work deduction; the family area comes from NoTaxFamiglia, the table the loaders
+        ' fill: (78000 - 30000 + 12450) / 78000 = 0.775 of 3200 + 2900 + 3450 + 2900.
+        Dim NoTax As DataTable = Tasse.Ds_Irpef.Tables.Add("NoTaxFamiglia")
+        For Each Colonna As String In {"BaseCalcoloDeduzione", "DeduzioneConiuge", "DeduzionePerFiglio", "DeduzioneFiglioMenoTreAnni", "DeduzioneAltriFamiliari"}
+            NoTax.Columns.Add(Colonna, GetType(Decimal))
+        Next
+        NoTax.Columns.Add("DataInizio", GetType(Date))
+        NoTax.Rows.Add(78000D, 3200D, 2900D, 3450D, 2900D, New Date(2005, 1, 1))
+        Tasse.DataCalcolo(True) = New Date(2005, 6, 1)
+        Tasse.ImponibileLordo(True) = 30000D
+        Assert.Equal(0D, Tasse.DetrazioniLavDip_Pens())
+        Assert.Equal(9648.75D, Math.Round(Tasse.ImportoNoFamiliArea, 2))
     End Sub
 
     <Fact>
