@@ -420,7 +420,7 @@ Public Class ClsDetrazioniLavPens
         Dim Detrazioni As Decimal() = {0, 1840, 1338, 1338, 0, 1880, 1190, 1910, 0}
         ' The loop length follows Importoiniziale, so every other array needs at least that many
         ' entries.
-        Dim DetrazioneMinima As Decimal() = {690, 690, 0, 1725, 1255, 1255, 0, 713, 700, 700, 0}
+        Dim DetrazioneMinima As Decimal() = {690, 690, 0, 0, 0, 0, 1910, 0, 0}
 
         Dim DataInizioPeriodo As Date
         For Each DataInizioPeriodo In DataInizio

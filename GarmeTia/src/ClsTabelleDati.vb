@@ -315,9 +315,9 @@ Public Class ClsTabelleDati
         {3000, 8000, 15000, 55000, 10000000, 15000, 28000, 50000, 10000000}
         Dim Dettrazione() As Decimal = _
         {0, 1840, 1338, 1338, 0, 1880, 1190, 1910, 0}
-        ' Only the first nine entries are read, because the loop runs over ImportoIniziale.
+        ' One entry per band of ImportoIniziale.
         Dim DetrazioneMinima() As Decimal = _
-            {690, 690, 0, 1725, 1255, 1255, 0, 713, 700, 700, 0}
+            {690, 690, 0, 0, 0, 0, 1910, 0, 0}
 
 
         For Each Data As Date In ArDateInizio

@@ -78,6 +78,9 @@ Public Class GarmeTiaTests
         Tasse.ImponibileLordo(True) = 30000D
         Assert.Equal(0D, Tasse.DetrazioniLavDip_Pens())
         Assert.Equal(9648.75D, Math.Round(Tasse.ImportoNoFamiliArea, 2))
+        ' 2015, employee band 15000-55000: 1338 * 25000 / 40000, a month.
+        Tasse.DataCalcolo(True) = New Date(2015, 6, 1)
+        Assert.Equal(69.69D, Math.Round(Tasse.DetrazioniLavDip_Pens(), 2))
     End Sub
 
     <Fact>
@@ -182,6 +185,10 @@ Public Class GarmeTiaTests
         Assert.Equal(2642.31D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 20000D, "LavDip", ""), 2))
         ' Pensioner under 8500, a year as in the other bands: 1955 * 3500 / 8500.
         Assert.Equal(805D, Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 5000D, "Pens", ""))
+        ' Employee bands from the table, each with its own minimum: 2022 at 20000, (1910 + 1190 *
+        ' 8000 / 13000) / 12; above 55000 in 2015 nothing.
+        Assert.Equal(220.19D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 20000D, "LavDip", ""), 2))
+        Assert.Equal(0D, Detrazioni.DetrazioniLavDip_Pens(New Date(2015, 6, 1), 60000D, "LavDip", ""))
     End Sub
 
     <Fact>
