@@ -280,10 +280,10 @@ Public Class ClsCalcolo_Tasse
             ' Linear interpolation inside the income band: Manca is the share of the band still
             ' above the income. For a band of 8000-15000 and an income of 10000, Manca = 5000/7000
             ' ≈ 0.714. With DetrazioneMinima 1000 and ImportoDetrazione 700, the yearly amount is
-            ' 1000 + 500 = 1500, or 125 a month. A band whose ImportoIniziale equals its
-            ' ImportoFinale throws DivideByZeroException.
+            ' 1000 + 500 = 1500, as the other periods and the callers take it. A band whose
+            ' ImportoIniziale equals its ImportoFinale throws DivideByZeroException.
             Manca = CSng((InitialeFinale - ImponibileLordo) / (InitialeFinale - InitialeIniziale))
-            Return CSng(DetrazioneMinima + (CSng(ImportoRitornato) * Manca)) / 12
+            Return CSng(DetrazioneMinima + (CSng(ImportoRitornato) * Manca))
 
         Else
             Return ValoreErrato

@@ -129,11 +129,11 @@ Public Class ClsDetrazioniLavPens
         Dim ImportoFinale As Decimal = R.Last()("ImportoFinale")
         Dim ImportoIniziale As Decimal = R.Last()("importoiniziale")
         ' Coeff is 1 at the band start and 0 at its end. For a pensioner in 2022 at 18250, Coeff =
-        ' (28000-18250)/19500 = 0.5, so (700 + 1255*0.5)/12 = 110.625 a month.
+        ' (28000-18250)/19500 = 0.5, so 700 + 1255*0.5 = 1327.5 a year.
         Dim Coeff As Single = (ImportoFinale - _Imponibile) / (ImportoFinale - ImportoIniziale)
 
-        ' Annual table amounts are divided by 12 to give a monthly deduction.
-        Return ((ImportoAiutoRiga + ImportoDetrazioneRiga * Coeff) / 12)
+        ' Annual table amounts give a yearly deduction, as from 2024 and as FrmIrpef shows it.
+        Return (ImportoAiutoRiga + ImportoDetrazioneRiga * Coeff)
 
     End Function
     ''' <summary>
@@ -146,12 +146,12 @@ Public Class ClsDetrazioniLavPens
 
             Select Case _Imponibile
                 Case 0 To 8500
-                    ' For example, income 4250 gives 1955*4250/8500 = 977.5, or 81.46 a month.
+                    ' For example, income 4250 gives 1955*4250/8500 = 977.5 a year.
                     Dim _DetrazPensDa12000 As Decimal = 1955 * (8500 - _Imponibile) / 8500
                     If _DetrazPensDa12000 < 713 Then
                         Return 713
                     Else
-                        Return _DetrazPensDa12000 / 12
+                        Return _DetrazPensDa12000
                     End If
 
                 Case 8500 To 28000
@@ -182,7 +182,7 @@ Public Class ClsDetrazioniLavPens
                     If _DetrazPensDa12000 < 690 Then
                         Return 690
                     Else
-                        Return _DetrazPensDa12000 / 12
+                        Return _DetrazPensDa12000
                     End If
 
                 Case 15000 To 28000

@@ -78,9 +78,9 @@ Public Class GarmeTiaTests
         Tasse.ImponibileLordo(True) = 30000D
         Assert.Equal(0D, Tasse.DetrazioniLavDip_Pens())
         Assert.Equal(9648.75D, Math.Round(Tasse.ImportoNoFamiliArea, 2))
-        ' 2015, employee band 15000-55000: 1338 * 25000 / 40000, a month.
+        ' 2015, employee band 15000-55000: 1338 * 25000 / 40000, a year as from 2022.
         Tasse.DataCalcolo(True) = New Date(2015, 6, 1)
-        Assert.Equal(69.69D, Math.Round(Tasse.DetrazioniLavDip_Pens(), 2))
+        Assert.Equal(836.25D, Math.Round(Tasse.DetrazioniLavDip_Pens(), 2))
     End Sub
 
     <Fact>
@@ -179,15 +179,15 @@ Public Class GarmeTiaTests
     <Fact>
     Public Sub L4_DetrazioniLavDip_Pens_for_pensioner_and_employee()
         Dim Detrazioni As New ClsDetrazioniLavPens
-        ' 2022 pensioner band 8500-28000: (700 + 1255 * 0.5) / 12.
-        Assert.Equal(110.625D, Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 18250D, "Pens", ""))
+        ' 2022 pensioner band 8500-28000: 700 + 1255 * 0.5 a year, as FrmIrpef shows it.
+        Assert.Equal(1327.5D, Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 18250D, "Pens", ""))
         ' From 2024, employee 15000-28000: 1910 + 1190 * 8000 / 13000 a year.
         Assert.Equal(2642.31D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 20000D, "LavDip", ""), 2))
         ' Pensioner under 8500, a year as in the other bands: 1955 * 3500 / 8500.
         Assert.Equal(805D, Detrazioni.DetrazioniLavDip_Pens(New Date(2024, 3, 1), 5000D, "Pens", ""))
-        ' Employee bands from the table, each with its own minimum: 2022 at 20000, (1910 + 1190 *
-        ' 8000 / 13000) / 12; above 55000 in 2015 nothing.
-        Assert.Equal(220.19D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 20000D, "LavDip", ""), 2))
+        ' Employee bands from the table, each with its own minimum: 2022 at 20000, 1910 + 1190 *
+        ' 8000 / 13000 a year; above 55000 in 2015 nothing.
+        Assert.Equal(2642.31D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 20000D, "LavDip", ""), 2))
         Assert.Equal(0D, Detrazioni.DetrazioniLavDip_Pens(New Date(2015, 6, 1), 60000D, "LavDip", ""))
     End Sub
 
