@@ -376,9 +376,9 @@ Public Class ClsDetrazioniLavPens
         Dim Importoiniziale As Decimal() = {0, 7500, 0, 7500, 15000, 55000, 0, 3100, 8500, 28000, 50000}
         Dim ImportoFinale As Decimal() = {7500, 55000, 7500, 15000, 55000, 1000000, 3100, 8500, 28000, 50000, 1000000}
 
-        Dim Detrazioni As Decimal() = {1725, 1725, 0, 470, 0, 0, 0, 1955, 1255, 700, 0}
+        Dim Detrazioni As Decimal() = {1725, 1725, 0, 470, 1255, 0, 0, 1955, 1255, 700, 0}
         'Detrazione minima
-        Dim DetrazioneMinima As Decimal() = {0, 0, 1725, 1255, 1255, 0, 713, 713, 700, 700, 0}
+        Dim DetrazioneMinima As Decimal() = {0, 0, 1725, 1255, 0, 0, 713, 713, 700, 0, 0}
 
         Dim DataInizioPeriodo As Date
         ' Each start date becomes one row used to find the applicable period.

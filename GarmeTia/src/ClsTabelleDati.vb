@@ -254,9 +254,9 @@ Public Class ClsTabelleDati
         Dim ImportoFinale() As Decimal = _
         {7500, 55000, 7500, 15000, 55000, 1000000, 3100, 8500, 28000, 50000, 1000000}
         Dim Dettrazione() As Decimal = _
-        {1725, 1725, 9, 470, 0, 0, 0, 1955, 1255, 700, 0}
+        {1725, 1725, 9, 470, 1255, 0, 0, 1955, 1255, 700, 0}
         Dim DetrazioneMinima() As Decimal = _
-        {0, 0, 1725, 1255, 1255, 0, 713, 713, 700, 700, 0}
+        {0, 0, 1725, 1255, 0, 0, 713, 713, 700, 0, 0}
 
         For Each Data As Date In ArDateInizio
 

@@ -105,6 +105,10 @@ Public Class GarmeTiaTests
         Tasse.ImponibileLordo(True) = 8000D
         Tasse.Ricalcola()
         Assert.Equal(1127D, Math.Round(Tasse.ImpIrpefNetto, 2))
+        ' 2015, band 15000-55000: 1255 * 20000 / 40000, down to 0 at 55000.
+        Tasse.DataCalcolo(True) = New Date(2015, 6, 1)
+        Tasse.ImponibileLordo(True) = 35000D
+        Assert.Equal(627.5D, Tasse.DetrazioniLavDip_Pens())
     End Sub
 
     <Fact>
@@ -189,6 +193,10 @@ Public Class GarmeTiaTests
         ' 8000 / 13000 a year; above 55000 in 2015 nothing.
         Assert.Equal(2642.31D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 20000D, "LavDip", ""), 2))
         Assert.Equal(0D, Detrazioni.DetrazioniLavDip_Pens(New Date(2015, 6, 1), 60000D, "LavDip", ""))
+        ' Pensioner bands that fall to 0 at their end: 700 * 10000 / 22000 in 2022, 1255 * 20000 /
+        ' 40000 in 2015.
+        Assert.Equal(318.18D, Math.Round(Detrazioni.DetrazioniLavDip_Pens(New Date(2022, 6, 1), 40000D, "Pens", ""), 2))
+        Assert.Equal(627.5D, Detrazioni.DetrazioniLavDip_Pens(New Date(2015, 6, 1), 35000D, "Pens", ""))
     End Sub
 
     <Fact>
