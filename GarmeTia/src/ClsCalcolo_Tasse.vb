@@ -385,8 +385,8 @@ Public Class ClsCalcolo_Tasse
         Dim dtDateDetrFigli As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniFigli"))
         DatoNoTaxArea = dtDateDetrFigli.Count
 
-        Dim dtDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DetrazioniAltriFamiliari"))
-        Dim dtDateDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniAltriFamiliari"))
+        Dim dtDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DetrazioniAltriFam"))
+        Dim dtDateDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniAltriFam"))
 
         CountDetrazioni = dtDateDetrAltri.Count
 
@@ -442,7 +442,7 @@ Public Class ClsCalcolo_Tasse
 
         If CountDetrazioni > 0 Then
 
-            ColSel = Ds_Irpef.Tables("DetrazioniAltriFamiliari").Select(Stringa, Ord)
+            ColSel = Ds_Irpef.Tables("DetrazioniAltriFam").Select(Stringa, Ord)
 
             If ColSel.Length > 0 Then
                 DetrazioneAltri = ColSel.Last.Item("detrazionealtri")
@@ -1112,8 +1112,8 @@ Public Class ClsCalcolo_Tasse
         Dim dtDateDetrFigli As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniFigli"))
         Dim DatoNoTaxArea As Integer = dtDateDetrFigli.Count
 
-        Dim dtDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DetrazioniAltriFamiliari"))
-        Dim dtDateDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniAltriFamiliari"))
+        Dim dtDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DetrazioniAltriFam"))
+        Dim dtDateDetrAltri As DataView = New DataView(Ds_Irpef.Tables("DateDetrazioniAltriFam"))
 
         Dim CountDetrazioni As Integer = dtDateDetrAltri.Count
 
@@ -1169,7 +1169,7 @@ Public Class ClsCalcolo_Tasse
 
         If CountDetrazioni > 0 Then
 
-            ColSelAltroDet = Ds_Irpef.Tables("DetrazioniAltriFamiliari").Select(Stringa, Ord)
+            ColSelAltroDet = Ds_Irpef.Tables("DetrazioniAltriFam").Select(Stringa, Ord)
 
             If ColSelAltroDet.Length > 0 Then
                 DetrazioneAltroBase = ColSelAltroDet.Last.Item("detrazionealtri")

@@ -21,14 +21,14 @@ Public Class GarmeTiaTests
         Figli.Rows.Add(New Date(2007, 1, 1), 0D, 95000D, 800D)
         Ds.Tables.Add("DateDetrazioniFigli").Columns.Add("DataInizio", GetType(Date))
         Ds.Tables("DateDetrazioniFigli").Rows.Add(New Date(2007, 1, 1))
-        Dim Altri As DataTable = Ds.Tables.Add("DetrazioniAltriFamiliari")
+        Dim Altri As DataTable = Ds.Tables.Add("DetrazioniAltriFam")
         Altri.Columns.Add("DataInizio", GetType(Date))
         Altri.Columns.Add("ImportoIniziale", GetType(Decimal))
         Altri.Columns.Add("ImportoFinale", GetType(Decimal))
         Altri.Columns.Add("DetrazioneAltri", GetType(Decimal))
         Altri.Rows.Add(New Date(2007, 1, 1), 0D, 80000D, 750D)
-        Ds.Tables.Add("DateDetrazioniAltriFamiliari").Columns.Add("DataInizio", GetType(Date))
-        Ds.Tables("DateDetrazioniAltriFamiliari").Rows.Add(New Date(2007, 1, 1))
+        Ds.Tables.Add("DateDetrazioniAltriFam").Columns.Add("DataInizio", GetType(Date))
+        Ds.Tables("DateDetrazioniAltriFam").Rows.Add(New Date(2007, 1, 1))
         Return Ds
     End Function
 
