@@ -982,6 +982,7 @@ GestisciErrore:
                 RigaImpMensile.Item("TfrLordo") = TfrSomma
                 RigaImpMensile.Item("Rivalsa") = RivalsaTFR
                 RigaImpMensile.Item("TfrNetto") = TFRNetto
+                VbAvvioPensione.DsCalcoli.StipendiMensiliTFR.Rows.Add(RigaImpMensile)
                 MeseMensile = MeseMensile + 1
                 ' Months run 1 to 13. Month 13 is the thirteenth monthly payment, dated 1 December
                 ' of the same year, and month 14 wraps to January of the next year.
