@@ -920,7 +920,7 @@ GestisciErrore:
         MeseMensile = DataInizioRiga.Month
         AnnoMensile = DataInizioRiga.Year
         DataMensile = DataInizioRiga
-        DiffMese = 0
+        DiffMese = RigFC
         Dim PosDurataStipendio As Integer = 1
         Dim DataCorrThen As DateTime
 
@@ -934,7 +934,7 @@ GestisciErrore:
             Dim RigaImpMensile, RigaImpRiepilogo As DataRow
             Dim Differenza As Integer
 
-            RigaImpRiepilogo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Rows.Item(DiffMese)
+            RigaImpRiepilogo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(DiffMese).Row
             Differenza = RigaImpRiepilogo.Item("OreFatte") / RigaImpRiepilogo.Item("Orecontratto")
             ImpStipMensile = RigaImpRiepilogo.Item("stipendio") * Differenza
             ImpStipMensile = ImpStipMensile + (RigaImpRiepilogo.Item("ImportoFisso") * Differenza)
@@ -1001,7 +1001,7 @@ GestisciErrore:
                     PosDurataStipendio = 1
                 End If
                 'caso in cui 13 mensilità ed il mese aggiuntivo coincide
-                RigaImpRiepilogo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Rows(DiffMese + 1)
+                RigaImpRiepilogo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView(DiffMese + 1).Row
                 DataCorrThen = RigaImpRiepilogo.Item("Datacorrente")
             Loop While DataMensile < DataCorrThen
             DiffMese = DiffMese + 1
