@@ -962,8 +962,8 @@ GestisciErrore:
                 Dim TfrSomma As Decimal
 
                 ' 7.41 / 10000 times the rate of 100 gives 7.41 percent: 2,000 accrues 148.20.
-                TfrAccantonato = ImpStipMensile * AliquotaStipendioTFR * 7.41 / 10000
-                TfrAccDecurt = ImpCont * AliquotaIISTFR * 7.41 / 10000
+                TfrAccantonato = ImpStipMensile / PosDurataStipendio * AliquotaStipendioTFR * 7.41 / 10000
+                TfrAccDecurt = ImpCont / PosDurataStipendio * AliquotaIISTFR * 7.41 / 10000
 
                 TfrAccDeTot = TfrAccantonato + TfrAccDecurt
                 ImponibileRivalsa = ImpTotMens
