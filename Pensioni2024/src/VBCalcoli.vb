@@ -932,7 +932,7 @@ GestisciErrore:
         Do
             Dim ImpStipMensile, ImpCont, ImpTotMens As Decimal
             Dim RigaImpMensile, RigaImpRiepilogo As DataRow
-            Dim Differenza As Integer
+            Dim Differenza As Decimal
 
             RigaImpRiepilogo = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(DiffMese).Row
             Differenza = RigaImpRiepilogo.Item("OreFatte") / RigaImpRiepilogo.Item("Orecontratto")
