@@ -627,12 +627,12 @@ Module VBCalcoli
                         Dim AnnoCorr, MeseCorr As Integer
                         AnnoCorr = DataCorrenteRiga.Year
                         MeseCorr = DataCorrenteRiga.Month
-                        ' Anno and NumeroMese are compared as quoted values, each on its own. The
-                        ' last row in year and month order supplies the amounts. With no match, k
-                        ' is -1 and the indexing raises.
+                        ' Anno and NumeroMese are compared as quoted values, together: earlier
+                        ' years, or the same year up to this month. The last row in year and month
+                        ' order supplies the amounts. With no match, k is -1 and the indexing raises.
                         Filtro = "Codicelavoratore like '" & CodiceDipendente &
-                            "'   and Anno <= '" & AnnoCorr &
-                            "' and NumeroMese <= '" & MeseCorr & "'"
+                            "'   and (Anno < '" & AnnoCorr & "' or (Anno = '" & AnnoCorr &
+                            "' and NumeroMese <= '" & MeseCorr & "'))"
 
                         Ordinamento = "Anno ASC, NumeroMese ASC"
                         Dim RigheArray As DataRow()
