@@ -24,6 +24,9 @@ Public Class CalcoloTests
             Riga.Delete()
         Next
         DsArcPensDip.ServiziRuolo.AcceptChanges()
+        For Each Riga As DataRow In DsArcPensDip.CompensiMensiliTotali.Select("CodiceLavoratore = 'NESSUNO'")
+            Riga.Delete()
+        Next
         DatiAnagrafe.OpzioneTuttoContributivo = False
         Rispondi(Sub() VBLeggeArchivi.CreaNuovoDipende())
         Base.Hide()
@@ -218,7 +221,10 @@ Public Class CalcoloTests
         Assert.Equal(#9/1/2001#, DatiAnagrafe.DataInizioContributivo)
         ' The monthly TFR pay reads its dates from the summary rows found by code and date: the
         ' end of work (31/8/2032) is after the TFR start (1/9/2001).
+        DsCalcoli.StipendiMensiliTFR.Clear()
         Assert.True(VBCalcoli.CalcolaStipendiMensiliperTFR())
+        ' One row a month, the thirteenth included, from September 2001 to August 2032.
+        Assert.Equal(5 + 30 * 13 + 8, DsCalcoli.StipendiMensiliTFR.Rows.Count)
         ' The summary row of the useful data holds the part-time years and months of this run
         ' (none without the option), as the object does.
         Assert.Equal({0, 0}, {CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeAnni")), CInt(DsCalcoli.DatiUtiliPensione.Rows(0)("PartTimeMesi"))})
@@ -234,6 +240,43 @@ Public Class CalcoloTests
         ' Quota 103 after 2023 only as the contributory one.
         Assert.Equal({Date62.DataErrata, #6/20/2030#}, {Date62.DataPensioneQuota103, Date62.DataPensioneQuota103_Contributivo})
         Utili.Anni(2) = 0
+        ' Each month takes the summary row in force by date from the TFR start (April 2002: the
+        ' euro row of 1/1/2002, not the lire one of 2001) and accrues 7.41% of its total in euro.
+        Dim MeseTFR As Func(Of String, DataRow) = Function(Mese) DsCalcoli.StipendiMensiliTFR.Select(Mese)(0)
+        Dim InVigore As Func(Of String, DataRow) = Function(Data) DsCalcoli.RiepilogoImportiStipendi.Select("DataCorrente <= #" & Data & "#", "DataCorrente DESC")(0)
+        Assert.Equal(Math.Round(CDec(InVigore("4/1/2002")("Stipendio")) / 12, 2), Math.Round(CDec(MeseTFR("Anno = 2002 AND Mese = 4")("Stipendio")), 2))
+        Assert.Equal(Math.Round(CDec(InVigore("9/1/2001")("Stipendio")) / 12, 2), Math.Round(CDec(MeseTFR("Anno = 2001 AND Mese = 9")("Stipendio")), 2))
+        Assert.Equal(Math.Round(CDec(MeseTFR("Anno = 2001 AND Mese = 9")("Totale")) * 0.0741D, 2), Math.Round(CDec(MeseTFR("Anno = 2001 AND Mese = 9")("TfrLordo")), 2))
+        ' Half time (18 of 36 hours) from 1/5/2002: half the pay, not a ratio rounded to 0.
+        For Each Riga As DataRow In DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'NESSUNO' AND DataInizio > #9/1/2001#")
+            Riga("OrarioSvolto") = 18
+        Next
+        Assert.Empty(Calcola())
+        DsCalcoli.StipendiMensiliTFR.Clear()
+        Assert.True(VBCalcoli.CalcolaStipendiMensiliperTFR())
+        Assert.Equal(0.5, CDbl(InVigore("6/1/2002")("OreFatte")) / CDbl(InVigore("6/1/2002")("OreContratto")))
+        Assert.Equal(Math.Round(CDec(InVigore("6/1/2002")("Stipendio")) / 24, 2), Math.Round(CDec(MeseTFR("Anno = 2002 AND Mese = 6")("Stipendio")), 2))
+
+        ' Manager from 1/10/2010 with monthly pay for October to December 2010 only: the career
+        ' row of 1/9/2017 takes the last pay before it (December, 3012 a month), not only the
+        ' months up to September of each year, which found none and stopped the calculation.
+        Inserisci("20/06/1968", "01/09/2001", 2, 2032)
+        Dim Dirigente As DataRow = DsArcPensDip.ServiziRuolo.NewRow()
+        Dirigente.ItemArray = DsArcPensDip.ServiziRuolo.Select("CodiceLavoratore = 'NESSUNO'")(0).ItemArray
+        Dirigente("DataInizio") = #10/1/2010#
+        Dirigente("CodiceMansione") = 13
+        Dirigente("CodiceMotivazione") = 130
+        DsArcPensDip.ServiziRuolo.Rows.Add(Dirigente)
+        For Mese As Integer = 10 To 12
+            Dim Compenso As DataRow = DsArcPensDip.CompensiMensiliTotali.NewRow()
+            Compenso("CodiceLavoratore") = "NESSUNO"
+            Compenso("Anno") = 2010
+            Compenso("NumeroMese") = Mese
+            Compenso("Stipendio") = 3000D + Mese
+            DsArcPensDip.CompensiMensiliTotali.Rows.Add(Compenso)
+        Next
+        Assert.Empty(Calcola())
+        Assert.Equal(3012D * 12, CDec(DsCalcoli.RiepilogoImportiStipendi.Select("DataCorrente = #9/1/2017#")(0)("Stipendio")))
 
         ' Hired in 1985, full time, then the same with the Tutto Contributivo option.
         Inserisci("15/03/1958", "10/09/1985", 8, 2025)
