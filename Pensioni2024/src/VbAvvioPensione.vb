@@ -448,7 +448,9 @@ pd:
                 objWriter.Close()
             End Using
         Catch ex As Exception
-            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PensSET.dat") = True Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+            End If
             If My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) = False Then
                 MessageBox.Show("Per il salvataggio in uscita è necessario eseguire  il programma come amministratore", "ATTENZIONE", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 

@@ -50,6 +50,27 @@ Public Class AvvioTests
         End Try
         ' Without the file the program falls back on the archive search.
         Assert.False(CBool(Programma.Chiama("LeggePensSET")))
+        ' A settings file that cannot be created (here a folder holds its name) is reported as
+        ' not written, with the administrator message, instead of an exception.
+        Dim Avviso As String = ""
+        Dim Orologio As New Timer With {.Interval = 100}
+        AddHandler Orologio.Tick, Sub()
+                                      Dim Box As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal AndAlso F.Visible)
+                                      If Box Is Nothing Then Return
+                                      Orologio.Stop()
+                                      Avviso = Box.Text
+                                      Box.Close()
+                                  End Sub
+        Dim Cartella As String = IO.Path.Combine(Application.StartupPath, "PensSET.dat")
+        IO.Directory.CreateDirectory(Cartella)
+        Try
+            Orologio.Start()
+            Assert.False(VbAvvioPensione.ScrivePensSET())
+        Finally
+            Orologio.Dispose()
+            IO.Directory.Delete(Cartella)
+        End Try
+        Assert.Equal("ATTENZIONE", Avviso)
     End Sub
 
     <Fact>
