@@ -292,7 +292,7 @@ Public Class FrmArchiviStipendi
         ' Merges consecutive source rows that share the same Anno into one ImportiSet row. Each
         ' Livello value must match an ImportiSet column name such as "20" or "100".
         Dim Conta As Integer
-        While Conta < DvImportiVariaTabelle.ToTable.Rows.Count - 1
+        While Conta < DvImportiVariaTabelle.ToTable.Rows.Count
             Dim RigaNuova1 As DataRow = DataSetImporti.Tables.Item("ImportiSet").NewRow
             Dim AnnoNew As Integer
             Dim DataIniziale As Date

@@ -134,6 +134,19 @@ Public Class TabelleArchiviTests
                     Frm.CkFlagEuro.Checked = True
                     Classe0 = Importi.Rows.Cast(Of DataRow).Single(Function(r) CInt(r("Anno")) = 0)
                     Assert.Equal(3695.77D, Math.Round(CDec(Classe0("20")), 2))
+                    ' A last class with a single grade gets its own row too.
+                    Dim Stipendi As DataTable = VbAvvioPensione.DsStipendi.Tables("Stipendi")
+                    Dim Sola As DataRow = Stipendi.NewRow
+                    Sola("DataInizio") = #1/1/1985# : Sola("Anno") = 40 : Sola("Livello") = 100 : Sola("Importo") = 1936270
+                    Stipendi.Rows.Add(Sola)
+                    Try
+                        Frm.DbcDate.SelectedIndex = 2
+                        Frm.DbcDate.SelectedIndex = 0
+                        Assert.Equal(8, Importi.Rows.Count)
+                        Assert.Equal(1000D, Math.Round(CDec(Importi.Rows.Cast(Of DataRow).Single(Function(r) CInt(r("Anno")) = 40)("100"))))
+                    Finally
+                        Stipendi.Rows.Remove(Sola)
+                    End Try
                 End Sub)
     End Sub
 
