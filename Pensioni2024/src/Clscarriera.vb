@@ -1582,7 +1582,11 @@ Aggiungi:
             MesiCSE = MesiCSE - MesiMaturati
         End If
         ' primo rateo
-        Dim GiorniMaturati As Decimal = 18.0 * AumentiMaturati * MesiCSE / (MesiMaturati * 18)
+        ' With no months to spread it over (the matured class rounds to the 1995 one) there is none.
+        Dim GiorniMaturati As Decimal = 0
+        If MesiMaturati > 0 Then
+            GiorniMaturati = 18.0 * AumentiMaturati * MesiCSE / (MesiMaturati * 18)
+        End If
 
         Dim DataInizio96 As Date = DateAdd("m", MesiMancEcon95 - 1, #12/31/1995#)
         'SECONDO RATEO ANNO 1997

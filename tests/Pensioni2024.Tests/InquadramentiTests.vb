@@ -214,6 +214,16 @@ Public Class InquadramentiTests
             End Sub)
         Assert.Single(Testi, Function(T) T.StartsWith("Si è verificato il seguente errore"))
         Assert.Equal(2, Conta("ServiziRuolo", "TSTJ001"))
+
+        ' 35 years at the end of 1995, the top class: no month is left to spread an instalment
+        ' over, so none is written and the row is completed.
+        Dim Quadro As DataTable = VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Clone()
+        For Each Routine As Action(Of DataRow) In {Sub(R) DatiAnagrafe.C_Carriera.EldazaInquadramento96(8, 8, 420, 0, 420, R)}
+            Dim Riga As DataRow = Quadro.Rows.Add()
+            Assert.Empty(Dialoghi(Sub() Routine(Riga), Sub(F) F.Close()))
+            Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+            Assert.Equal(0D, CDec(Riga("Rateo96Annuale")))
+        Next
     End Sub
 
     <Fact>
