@@ -969,9 +969,12 @@ ErrInquadraDSGA:
         If MesiMatGiur > MesiClasseGiur Then MesiMatGiur = MesiMatGiur - MesiClasseGiur
 
         ' The two 18s cancel, leaving DiffStipRuoloTot times matured months over class months:
-        ' 1,200,000 * 24 / 72 = 400,000. A zero MesiClasseGiur raises here and control passes to
-        ' Errinquadramento.
-        Rateo96Giur = 18.0 * DiffStipRuoloTot * MesiMatGiur / (MesiClasseGiur * 18)
+        ' 1,200,000 * 24 / 72 = 400,000. With no class months (the class reached rounds to the
+        ' 1995 one) there is no rateo.
+        Rateo96Giur = 0
+        If MesiClasseGiur > 0 Then
+            Rateo96Giur = 18.0 * DiffStipRuoloTot * MesiMatGiur / (MesiClasseGiur * 18)
+        End If
 
         ' Date of the legal class change; DataEco97 below is the date of the total change. Their
         ' order decides which increment falls in 1996 and which in 1997. If neither falls by the

@@ -216,9 +216,10 @@ Public Class InquadramentiTests
         Assert.Equal(2, Conta("ServiziRuolo", "TSTJ001"))
 
         ' 35 years at the end of 1995, the top class: no month is left to spread an instalment
-        ' over, so none is written and the row is completed.
+        ' over, so none is written and the row is completed, in both routines.
         Dim Quadro As DataTable = VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Clone()
-        For Each Routine As Action(Of DataRow) In {Sub(R) DatiAnagrafe.C_Carriera.EldazaInquadramento96(8, 8, 420, 0, 420, R)}
+        For Each Routine As Action(Of DataRow) In {Sub(R) DatiAnagrafe.C_Carriera.EldazaInquadramento96(8, 8, 420, 0, 420, R),
+                                                   Sub(R) VbInquadramenti.EldazaInquadramento96(8, 8, 420, 0, 420, R)}
             Dim Riga As DataRow = Quadro.Rows.Add()
             Assert.Empty(Dialoghi(Sub() Routine(Riga), Sub(F) F.Close()))
             Assert.Equal(DataRowState.Unchanged, Riga.RowState)
