@@ -423,13 +423,15 @@ ErrTrovaFascia:
                 MsgBox("Codice Mansione Errato " & Mansione.ToString, MsgBoxStyle.Critical, "Attenzione")
 
         End Select
-        If GiorniGiuridici > AnniGiuridici Then Return DataImGiuridica
+        ' The legal days are compared with the months in days, and the date moves on by the
+        ' months still missing.
+        If GiorniGiuridici > AnniGiuridici * 30 Then Return DataImGiuridica
         AnniImm = 0
         mesiImm = 0
         impoIng = 0
-        DividiGiorni(impoIng, AnniImm, mesiImm, impoIng, 0)
+        DividiGiorni(GiorniGiuridici, AnniImm, mesiImm, impoIng, 0)
         If impoIng > 15 Then mesiImm = mesiImm + 1  ' se possiede più di 15 giorni conta un mese di più IMPIEGATI
-        mesiImm = mesiImm + (AnniImm * 12)
+        mesiImm = AnniGiuridici - (mesiImm + (AnniImm * 12))
         Return DateAdd(DateInterval.Month, mesiImm, DataImGiuridica)
     End Function
     ''' <summary>

@@ -132,6 +132,10 @@ Public Class InquadramentiTests
         Assert.Equal("3/10/0", Caselle)
         Assert.Equal(3, DatiAnagrafe.C_Carriera.AnniPreruolo(True))
         Assert.Equal(10, DatiAnagrafe.C_Carriera.MesiPreruolo(True))
+        ' A teacher (20 years) placed on 1/9/1990 with 14 years of legal seniority recovers it 6
+        ' years later; with more than 20 years the placement date itself.
+        Assert.Equal(#9/1/1996#, VbInquadramenti.EldazaFDataRecuperoAnzianita(#9/1/1990#, 1, 5040))
+        Assert.Equal(#9/1/1990#, VbInquadramenti.EldazaFDataRecuperoAnzianita(#9/1/1990#, 1, 7300))
     End Sub
 
     <Fact>
