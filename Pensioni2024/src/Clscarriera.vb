@@ -184,9 +184,11 @@ Public Class Clscarriera
         ' su ruolo e prima del 1996
         If DataCalcolo >= #12/31/1995#.AddDays(1) Then GoTo SaltaCalcoloPrima96
 
-        ' This runs only when the start date is before 1 Jan 1996. It updates
-        ' GiorniTotConfermaRuolo and GiorniTotEconomiciConfermaRuolo through ByRef, not the local
-        ' GiorniTot and GiorniEcon.
+        ' This runs only when the start date is before 1 Jan 1996. The walk starts from the
+        ' confirmation, with the totals and the months to the next change found there: the
+        ' ReadOnly totals are passed as copies, and the local GiorniTot and GiorniEcon stay as they
+        ' are.
+        DataCalcolo = DataConfermainruolo
         CalcolaCarrieraPrima96(DataCalcolo, _DataProssimoCambioClasse, GiorniTotConfermaRuolo, GiorniTotEconomiciConfermaRuolo)
 SaltaCalcoloPrima96:
 

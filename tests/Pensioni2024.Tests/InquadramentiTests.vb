@@ -88,6 +88,11 @@ Public Class InquadramentiTests
         Assert.Equal(#9/1/1986#, CDate(Carriera(1)("DataCorrente")))
         Dim Fine95 As DataRow = Carriera.Single(Function(r) CDate(r("DataCorrente")) = #12/31/1995#)
         Assert.Equal("8-13/0", Fine95("NomeClasseStip"))
+        ' Before 1996 the walk goes on from the confirmation year (1 year): class 3 after 3 years on
+        ' 1/9/1988, class 8 after 8 on 1/9/1993, and 10 years 4 months at the end of 1995.
+        Assert.Equal({#9/1/1988#, #9/1/1993#}, Carriera.Where(Function(r) CInt(r("CodiceMotivazione")) = 137 And CDate(r("DataCorrente")) < #1/1/1996#).Select(Function(r) CDate(r("DataCorrente"))))
+        Assert.Equal({3, 8}, Carriera.Where(Function(r) CInt(r("CodiceMotivazione")) = 137 And CDate(r("DataCorrente")) < #1/1/1996#).Select(Function(r) CInt(r("AnnoClasseStip"))))
+        Assert.Equal("10/4", Fine95("AnniGiuridici").ToString & "/" & Fine95("MesiGiuridici").ToString)
         Assert.Equal(9, CInt(Carriera.Single(Function(r) CDate(r("DataCorrente")) = #1/1/1996#)("AnnoClasseStip")))
         Assert.Equal(15, CInt(Carriera.Single(Function(r) CDate(r("DataCorrente")) = #1/1/2001#)("AnnoClasseStip")))
         ' "Inserisci" archives every row (none has motive 105) in ServiziRuolo, in the database too.
