@@ -234,7 +234,7 @@ Public Class ClsIrpef
             23, 29, 31, 39, 45, _
             23, 33, 39, 43, _
             23, 27, 38, 41, 43, _
-            23, 25, 33, 43, _
+            23, 25, 35, 43, _
             23, 35, 43}
         ' Tax due on the whole of the lower brackets. For 2022: 15000 * 23% = 3450, then 3450 +
         ' 13000 * 25% = 6700.
@@ -249,7 +249,7 @@ Public Class ClsIrpef
             0, 3450, 7510, 8626, 23212, _
             0, 5980, 8455, 34390, _
             0, 3450, 6960, 17220, 25420, _
-            0, 3450, 6700, 13960, _
+            0, 3450, 6700, 14400, _
             0, 6440, 14140.0}
 
         ' Dates must stay ascending, because the lookup takes the last match.

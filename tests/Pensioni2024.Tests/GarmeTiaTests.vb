@@ -162,6 +162,8 @@ Public Class GarmeTiaTests
         ' 2022: 3450 + 4999.99 * 25%.
         Assert.Equal(4700D, Math.Round(Irpef.Importo_Irpef(New Date(2022, 3, 1), 20000D), 2))
         Assert.Equal(25.0F, Irpef.PercMax)
+        ' 2022 third bracket: 6700 + 11999.99 * 35%.
+        Assert.Equal(10900D, Math.Round(Irpef.Importo_Irpef(New Date(2022, 3, 1), 40000D), 2))
         ' 2024 top bracket: 6440 + 22000 * 35% = 14140 at 50000, then 43%.
         Assert.Equal(18440D, Math.Round(Irpef.Importo_Irpef(New Date(2024, 3, 1), 60000D), 2))
         Assert.Equal(43.0F, Irpef.PercMax)
