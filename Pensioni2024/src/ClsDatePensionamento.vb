@@ -881,14 +881,14 @@ Errore:
             GiorniTotali = AnniUtili * 360 + MesiUtili * 30 + GiorniUtili
             ' Days left in the year are counted from the target. Example: a recomputed total 54
             ' days over target gives 360 − 54 = 306 days, about 10 months 6 days. These are
-            ' applied from the year end one year before the one found by the loop.
+            ' applied from the year end one year before the one stepped back to.
             Dim GironoRimanenti As Integer = 360 - (GiorniTotali - Giorni35Anni)
 
             AnniUtili = 0
             MesiUtili = 0
             GiorniUtili = 0
             DividiGiorni(GironoRimanenti, AnniUtili, MesiUtili, GiorniUtili, 0)
-            CalcDataDaDiffGiorni(Data35AnniOpzioneDonna.AddYears(-1), AnniUtili, MesiUtili, GiorniUtili, DataTempo, False)
+            CalcDataDaDiffGiorni(Data35AnniOpzioneDonna.AddYears(-Deltanni - 1), AnniUtili, MesiUtili, GiorniUtili, DataTempo, False)
             Exit Do
         Loop
 

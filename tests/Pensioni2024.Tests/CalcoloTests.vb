@@ -323,6 +323,9 @@ Public Class CalcoloTests
         Assert.Equal(Math.Round(69.65 - 35.6, 2), Math.Round(CDbl(Pensione("PercentualeQuotaB")), 2))
         Assert.Equal(#12/31/2011#, CDate(DsCalcoli.DatiOreGiorno.Rows(0)("DataFine")))
         Assert.Equal({1, 0}, {DsResoconti.TFS.Rows.Count, DsResoconti.TFR.Rows.Count})
+        ' 38 years 3 months at the end of 2015: the 35 years 11 months 16 days of the women's
+        ' option were reached in 2013, two years back, not in 2015.
+        Assert.Equal(#8/25/2013#, CDate(Pensioni_2024.My.MyProject.Forms.FrmResoconti.EtiData35AnniOpzioneDonna.Text))
         ' Other service above 38 years at 64 (12/05/2021): the Quota 102 date moves to the start
         ' of its 2022 window.
         DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(2) = 39
