@@ -562,10 +562,11 @@ Public Class ClsDatiFormAnagrafe
     End Function
     ''' <summary>
     ''' Each branch adds a minimum age in months to the birth date, taking the first age whose
-    ''' result falls within that band's year-end limit. 780 months is 65 years and 720 is 60.
+    ''' result falls within that band's year-end limit, and hands the date back in Data. 780
+    ''' months is 65 years and 720 is 60.
     ''' </summary>
-    Friend Overridable Function EldazaTrovaDataPensioneVecchiaia() As Boolean 'è usata nel falcolo di convenienza
-        Dim Data As Date = DataErrata
+    Friend Overridable Function EldazaTrovaDataPensioneVecchiaia(ByRef Data As Date) As Boolean 'è usata nel falcolo di convenienza
+        Data = DataErrata
         Try
             ' This also rejects the 1/1/1900 error date, so an unset birth date never reaches the
             ' age chain.
