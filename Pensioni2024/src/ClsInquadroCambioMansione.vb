@@ -409,7 +409,7 @@ Public Class ClsInquadroCambioMansione
         End If
 
         'l'anzianità giuridica non può essere inferiore a quella economicia
-        If _GiorniTotaliGiuridici <= _GiorniTotaliEconomici Then
+        If _GiorniTotaliGiuridici < _GiorniTotaliEconomici Then
             DatoErrore = "L'anzianità giuridica non può essere inferiore a quella economicia"
             Return False
 
