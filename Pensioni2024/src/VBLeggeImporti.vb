@@ -407,22 +407,22 @@ errore_Stipendi:
         Dim FiltroSelect As String = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " &
          " ImportoFinale > " & ImpCor & " and " &
          " ImportoIniziale <= " & ImpCor & ""
-        ' A bracket covering ImpCor at this date must exist in each of these tables, because
-        ' Last() throws on an empty match.
+        ' A table with no bracket covering ImpCor at this date (an income above every bracket,
+        ' or a date before the table starts) gives no deduction.
         Dim foundRowsLav() As System.Data.DataRow = myDS.Tables("DetrazioniLav").Select(FiltroSelect)
         ' The divisor is the constant DSGA, which is 12, so this gives a monthly share of the
         ' yearly amount.
-        DetLav = foundRowsLav.Last()("importodetrazione") / DSGA
+        If foundRowsLav.Length > 0 Then DetLav = foundRowsLav.Last()("importodetrazione") / DSGA
 
         Dim foundRowsMoglie() As System.Data.DataRow = myDS.Tables("DetrazioniMoglie").Select(FiltroSelect)
-        Dim DetrazioneMoglie2 As Decimal = foundRowsMoglie.Last()("detrazionemoglie")
+        Dim DetrazioneMoglie2 As Decimal = If(foundRowsMoglie.Length > 0, foundRowsMoglie.Last()("detrazionemoglie"), 0)
 
         Dim foundRowsFigli() As System.Data.DataRow = myDS.Tables("DetrazioniFigli").Select(FiltroSelect)
-        Dim DetrazioneFiglio2 As Decimal = foundRowsFigli.Last()("detrazionefiglio")
+        Dim DetrazioneFiglio2 As Decimal = If(foundRowsFigli.Length > 0, foundRowsFigli.Last()("detrazionefiglio"), 0)
 
         If myDS.Tables("DetrazioniAltriFam").Rows.Count > 0 Then
             Dim foundRowsAltriFam() As System.Data.DataRow = myDS.Tables("DetrazioniAltriFam").Select(FiltroSelect)
-            Dim DetrazioneAltri As Single = foundRowsAltriFam.Last()("importodetrazione") / DSGA
+            Dim DetrazioneAltri As Single = If(foundRowsAltriFam.Length > 0, foundRowsAltriFam.Last()("importodetrazione"), 0) / DSGA
             Dim NumAltriMag3 As Integer = DatiAnagrafe.NumeroAltriFam
             DetFam = NumAltriMag3 * DetrazioneAltri
         End If
