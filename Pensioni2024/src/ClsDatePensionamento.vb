@@ -704,11 +704,15 @@ FinestraQuota103:
         Dim _DataTerminePeriodo As Date = DateSerial(2012, 12, 31)
 
         ' Scans year ends from 31/12/2012, one year at a time. It stops only when the requirement
-        ' is exceeded or when the table object reports no calculation, which leaves the date at
-        ' DataErrata.
+        ' is exceeded, or when the requirement lookup fails or the table object reports no
+        ' calculation, which leave the date at DataErrata.
         Do
 
             Dim MesiRichiesti As Integer = MesiRichiestiPensioneAnticipata_Tabella(_DataTerminePeriodo, _Sesso)
+            If MesiRichiesti <= 0 Then
+                _DataPensioneAnticipata = DataErrata
+                Exit Do
+            End If
 
             ' The period end is set before CalcoloEffettuato and the period totals are read, since
             ' those refer to this end date. The object keeps the last date tried here.
