@@ -148,12 +148,13 @@ Public Class FrmTabelle
     End Sub
 
     ''' <summary>
-    ''' Saves the table picked in LstTabelleDataset through CnPensDip, whichever tab is showing.
+    ''' Saves the table picked in LstTabelleDataset through CnPensDip, whichever tab is showing;
+    ''' with none picked it does nothing.
     ''' </summary>
     Private Sub CmdSalva_Click(sender As Object, e As EventArgs) Handles CmdSalva.Click
         Dim OledbComm As OleDb.OleDbCommand
 
-        If TabCcontrol1.Enabled = True Then
+        If TabCcontrol1.Enabled = True AndAlso LstTabelleDataset.SelectedItem IsNot Nothing Then
             Dim TableName As String
             TableName = LstTabelleDataset.SelectedItem.ToString
 

@@ -333,6 +333,11 @@ Public Class UtilitaTests
                         End Using
                         Assert.Single(IO.Directory.GetFiles(Cartella))
 
+                        ' Salva with no table picked does nothing.
+                        Using Risposte As New Dialoghi()
+                            Tabelle.CmdSalva.PerformClick()
+                            Assert.Empty(Risposte.Visti)
+                        End Using
                         ' A surname changed in the Anagrafe grid goes to ArcPensDip with Salva.
                         Tabelle.LstTabelleDataset.SelectedItem = "Anagrafe"
                         Dim Riga As DataGridViewRow = Tabelle.GrdTabelle.Rows.Cast(Of DataGridViewRow).First(Function(R) "TSTU002".Equals(R.Cells("CodiceLavoratore").Value))
