@@ -1535,10 +1535,14 @@ GestisciErrore:
             DataFinePeriodo = DateSerial(Anno, 12, 31)
             Dim CriterioRicerca As String = "Anno = " & Anno & ""
             ' The first year starts at the TFR start month, and the last year stops at the
-            ' cessation month. When both fall in the same year, only the first branch runs.
+            ' cessation month. When both fall in the same year, the first branch takes both.
             If Anno = DataInizioTFR.Year Then
                 DataInizioPeriodo = DataInizioTFR
                 CriterioRicerca = "Anno = " & Anno & " and mese >= " & DataInizioPeriodo.Month & ""
+                If Anno = DataCessazioneLav.Year Then
+                    DataFinePeriodo = DataCessazioneLav
+                    CriterioRicerca = CriterioRicerca & "  and Mese <= " & DataFinePeriodo.Month & ""
+                End If
             Else
                 If Anno = DataCessazioneLav.Year Then
                     DataFinePeriodo = DataCessazioneLav
