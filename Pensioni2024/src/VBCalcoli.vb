@@ -1733,8 +1733,8 @@ GestisciErrore:
 
 GestisciErrore:
         ' Errors 5 and 13 show the message and resume. Error 3021 increments annoi and resumes
-        ' only when annoi becomes 1. In every other case the Sub ends without the restore block
-        ' above.
+        ' only when annoi becomes 1. In every other case the Sub puts back the saved state and
+        ' ends.
         Select Case Err.Number
             Case 5, 13
                 Call ShowError()
@@ -1748,6 +1748,11 @@ GestisciErrore:
             Case Else
                 Call ShowError()
         End Select
+        DatiAnagrafe.AnnoCalcoloStipendio = AnnoCalcolo
+        DatiAnagrafe.MeseCalcoloStipendio = Mese
+        DatiAnagrafe.AnnoPensione(True) = AnnoPens
+        DatiAnagrafe.MesePensione(True) = MeseSott
+        Call AggiornaCarriera()
 
     End Sub
 

@@ -392,6 +392,16 @@ Public Class CalcoloTests
         Assert.True(CDec(Righe(0)("ImpPensioneTuttoContributivo")) < CDec(Righe(0)("ImpPensione")))
         Assert.False(DatiAnagrafe.OpzioneTuttoContributivo)
         Assert.Equal(2025, DatiAnagrafe.AnnoCalcoloStipendio)
+
+        ' Too few years for a pension in June 2032: the forecast stops on its error, and the
+        ' pension month is put back all the same.
+        Inserisci("20/06/1990", "01/09/2015", 2, 2032)
+        Anagrafe.CmbMesePensione.Focus()
+        Anagrafe.CmbMesePensione.SelectedIndex = 5
+        Anagrafe.TxtCognome.Focus()
+        Calcola()
+        Rispondi(Sub() Base.MnuPrevisione.PerformClick(), Leggi)
+        Assert.Equal(6, DatiAnagrafe.MesePensione(True))
     End Sub
 
     <Fact>
